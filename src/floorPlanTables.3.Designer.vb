@@ -1,0 +1,53 @@
+Partial Class floorPlanTables
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn3 As System.Windows.Forms.Button
+    Friend WithEvents btn2 As System.Windows.Forms.Button
+    Friend WithEvents btn1 As System.Windows.Forms.Button
+    Friend WithEvents btnGetTakeaway_2 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents pnlTab As System.Windows.Forms.Panel
+    Friend WithEvents Tabtbl101 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl130 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl129 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl128 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl114 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl102 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl140 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl127 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl139 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl103 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl113 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl126 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl115 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl150 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl141 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl125 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl138 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl104 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl112 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl124 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl116 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl149 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl142 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl123 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl137 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl105 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl111 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl131 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl117 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl148 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl143 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl122 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl136 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl106 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl110 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl132 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl118 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl147 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl144 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl121 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl135 As System.Windows.Forms.Button
+    Friend WithEvents Tabtbl107 As System.Windows.Forms.Button
+End Class

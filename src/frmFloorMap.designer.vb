@@ -1,0 +1,1222 @@
+Partial Class frmFloorMap
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFloorMap))
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.btn4 = New System.Windows.Forms.Button
+        Me.btn3 = New System.Windows.Forms.Button
+        Me.btn2 = New System.Windows.Forms.Button
+        Me.btn1 = New System.Windows.Forms.Button
+        Me.btnReset = New System.Windows.Forms.Button
+        Me.tbl1 = New System.Windows.Forms.Button
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.tbl2 = New System.Windows.Forms.Button
+        Me.tbl3 = New System.Windows.Forms.Button
+        Me.tbl50 = New System.Windows.Forms.Button
+        Me.tbl4 = New System.Windows.Forms.Button
+        Me.tbl49 = New System.Windows.Forms.Button
+        Me.tbl5 = New System.Windows.Forms.Button
+        Me.tbl48 = New System.Windows.Forms.Button
+        Me.tbl6 = New System.Windows.Forms.Button
+        Me.tbl47 = New System.Windows.Forms.Button
+        Me.tbl7 = New System.Windows.Forms.Button
+        Me.tbl46 = New System.Windows.Forms.Button
+        Me.tbl8 = New System.Windows.Forms.Button
+        Me.tbl45 = New System.Windows.Forms.Button
+        Me.tbl9 = New System.Windows.Forms.Button
+        Me.tbl44 = New System.Windows.Forms.Button
+        Me.tbl10 = New System.Windows.Forms.Button
+        Me.tbl43 = New System.Windows.Forms.Button
+        Me.tbl11 = New System.Windows.Forms.Button
+        Me.tbl42 = New System.Windows.Forms.Button
+        Me.tbl12 = New System.Windows.Forms.Button
+        Me.tbl41 = New System.Windows.Forms.Button
+        Me.tbl13 = New System.Windows.Forms.Button
+        Me.tbl40 = New System.Windows.Forms.Button
+        Me.tbl14 = New System.Windows.Forms.Button
+        Me.tbl39 = New System.Windows.Forms.Button
+        Me.tbl15 = New System.Windows.Forms.Button
+        Me.tbl38 = New System.Windows.Forms.Button
+        Me.tbl16 = New System.Windows.Forms.Button
+        Me.tbl37 = New System.Windows.Forms.Button
+        Me.tbl17 = New System.Windows.Forms.Button
+        Me.tbl36 = New System.Windows.Forms.Button
+        Me.tbl18 = New System.Windows.Forms.Button
+        Me.tbl35 = New System.Windows.Forms.Button
+        Me.tbl19 = New System.Windows.Forms.Button
+        Me.tbl34 = New System.Windows.Forms.Button
+        Me.tbl20 = New System.Windows.Forms.Button
+        Me.tbl33 = New System.Windows.Forms.Button
+        Me.tbl21 = New System.Windows.Forms.Button
+        Me.tbl32 = New System.Windows.Forms.Button
+        Me.tbl22 = New System.Windows.Forms.Button
+        Me.tbl31 = New System.Windows.Forms.Button
+        Me.tbl23 = New System.Windows.Forms.Button
+        Me.tbl24 = New System.Windows.Forms.Button
+        Me.tbl25 = New System.Windows.Forms.Button
+        Me.tbl26 = New System.Windows.Forms.Button
+        Me.tbl27 = New System.Windows.Forms.Button
+        Me.tbl28 = New System.Windows.Forms.Button
+        Me.tbl29 = New System.Windows.Forms.Button
+        Me.tbl30 = New System.Windows.Forms.Button
+        Me.lnkSaveAs = New System.Windows.Forms.LinkLabel
+        Me.lnkDeleteMap = New System.Windows.Forms.LinkLabel
+        Me.cboMaps = New System.Windows.Forms.ComboBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnDown = New System.Windows.Forms.Button
+        Me.btnUp = New System.Windows.Forms.Button
+        Me.btnLeft = New System.Windows.Forms.Button
+        Me.btnRight = New System.Windows.Forms.Button
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.Panel3.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Panel3.Controls.Add(Me.lnkDeleteMap)
+        Me.Panel3.Controls.Add(Me.btnClose)
+        Me.Panel3.Controls.Add(Me.Label3)
+        Me.Panel3.Controls.Add(Me.btn4)
+        Me.Panel3.Controls.Add(Me.lnkSaveAs)
+        Me.Panel3.Controls.Add(Me.btn3)
+        Me.Panel3.Controls.Add(Me.cboMaps)
+        Me.Panel3.Controls.Add(Me.btn2)
+        Me.Panel3.Controls.Add(Me.btn1)
+        Me.Panel3.Controls.Add(Me.Label2)
+        Me.Panel3.Controls.Add(Me.btnReset)
+        Me.Panel3.Controls.Add(Me.btnUp)
+        Me.Panel3.Controls.Add(Me.btnRight)
+        Me.Panel3.Controls.Add(Me.btnLeft)
+        Me.Panel3.Controls.Add(Me.btnDown)
+        Me.Panel3.Location = New System.Drawing.Point(612, 1)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(250, 506)
+        Me.Panel3.TabIndex = 763
+        '
+        'btn4
+        '
+        Me.btn4.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btn4.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn4.FlatAppearance.BorderSize = 2
+        Me.btn4.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btn4.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btn4.ForeColor = System.Drawing.Color.Transparent
+        Me.btn4.Location = New System.Drawing.Point(84, 40)
+        Me.btn4.Name = "btn4"
+        Me.btn4.Size = New System.Drawing.Size(85, 40)
+        Me.btn4.TabIndex = 849
+        Me.btn4.Text = "Downstairs"
+        Me.btn4.UseVisualStyleBackColor = False
+        '
+        'btn3
+        '
+        Me.btn3.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btn3.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn3.FlatAppearance.BorderSize = 2
+        Me.btn3.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn3.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btn3.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btn3.ForeColor = System.Drawing.Color.Transparent
+        Me.btn3.Location = New System.Drawing.Point(0, 40)
+        Me.btn3.Name = "btn3"
+        Me.btn3.Size = New System.Drawing.Size(85, 40)
+        Me.btn3.TabIndex = 848
+        Me.btn3.Text = "Upstairs"
+        Me.btn3.UseVisualStyleBackColor = False
+        '
+        'btn2
+        '
+        Me.btn2.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btn2.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn2.FlatAppearance.BorderSize = 2
+        Me.btn2.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btn2.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btn2.ForeColor = System.Drawing.Color.Transparent
+        Me.btn2.Location = New System.Drawing.Point(84, 0)
+        Me.btn2.Name = "btn2"
+        Me.btn2.Size = New System.Drawing.Size(85, 40)
+        Me.btn2.TabIndex = 847
+        Me.btn2.Text = "Outside"
+        Me.btn2.UseVisualStyleBackColor = False
+        '
+        'btn1
+        '
+        Me.btn1.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(74, Byte), Integer))
+        Me.btn1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btn1.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn1.FlatAppearance.BorderSize = 2
+        Me.btn1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btn1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btn1.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btn1.ForeColor = System.Drawing.Color.Transparent
+        Me.btn1.Location = New System.Drawing.Point(0, 0)
+        Me.btn1.Name = "btn1"
+        Me.btn1.Size = New System.Drawing.Size(85, 40)
+        Me.btn1.TabIndex = 846
+        Me.btn1.Text = "Inside"
+        Me.btn1.UseVisualStyleBackColor = False
+        '
+        'btnReset
+        '
+        Me.btnReset.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnReset.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnReset.FlatAppearance.BorderSize = 2
+        Me.btnReset.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btnReset.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.btnReset.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btnReset.Font = New System.Drawing.Font("Segoe UI", 11.25!)
+        Me.btnReset.ForeColor = System.Drawing.Color.Transparent
+        Me.btnReset.Location = New System.Drawing.Point(0, 476)
+        Me.btnReset.Name = "btnReset"
+        Me.btnReset.Size = New System.Drawing.Size(250, 31)
+        Me.btnReset.TabIndex = 760
+        Me.btnReset.Text = "Reset Tables"
+        Me.btnReset.UseVisualStyleBackColor = False
+        '
+        'tbl1
+        '
+        Me.tbl1.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl1.FlatAppearance.BorderSize = 0
+        Me.tbl1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl1.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl1.Location = New System.Drawing.Point(2, 2)
+        Me.tbl1.Name = "tbl1"
+        Me.tbl1.Size = New System.Drawing.Size(60, 49)
+        Me.tbl1.TabIndex = 10
+        Me.tbl1.Text = " 1"
+        Me.tbl1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl1.UseVisualStyleBackColor = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Segoe UI", 9.75!)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(74, Byte), Integer))
+        Me.Label3.Location = New System.Drawing.Point(-2, 349)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(123, 34)
+        Me.Label3.TabIndex = 762
+        Me.Label3.Text = "<< drag to here in " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "order to hide table!"
+        '
+        'tbl2
+        '
+        Me.tbl2.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl2.FlatAppearance.BorderSize = 0
+        Me.tbl2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl2.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl2.Location = New System.Drawing.Point(2, 52)
+        Me.tbl2.Name = "tbl2"
+        Me.tbl2.Size = New System.Drawing.Size(60, 49)
+        Me.tbl2.TabIndex = 12
+        Me.tbl2.Text = " 2"
+        Me.tbl2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl2.UseVisualStyleBackColor = False
+        '
+        'tbl3
+        '
+        Me.tbl3.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl3.FlatAppearance.BorderSize = 0
+        Me.tbl3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl3.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl3.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl3.Location = New System.Drawing.Point(2, 102)
+        Me.tbl3.Name = "tbl3"
+        Me.tbl3.Size = New System.Drawing.Size(60, 49)
+        Me.tbl3.TabIndex = 13
+        Me.tbl3.Text = " 3"
+        Me.tbl3.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl3.UseVisualStyleBackColor = False
+        '
+        'tbl50
+        '
+        Me.tbl50.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl50.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl50.FlatAppearance.BorderSize = 0
+        Me.tbl50.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl50.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl50.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl50.Location = New System.Drawing.Point(246, 452)
+        Me.tbl50.Name = "tbl50"
+        Me.tbl50.Size = New System.Drawing.Size(60, 49)
+        Me.tbl50.TabIndex = 745
+        Me.tbl50.Text = " 50"
+        Me.tbl50.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl50.UseVisualStyleBackColor = False
+        '
+        'tbl4
+        '
+        Me.tbl4.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl4.FlatAppearance.BorderSize = 0
+        Me.tbl4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl4.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl4.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl4.Location = New System.Drawing.Point(2, 152)
+        Me.tbl4.Name = "tbl4"
+        Me.tbl4.Size = New System.Drawing.Size(60, 49)
+        Me.tbl4.TabIndex = 14
+        Me.tbl4.Text = " 4"
+        Me.tbl4.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl4.UseVisualStyleBackColor = False
+        '
+        'tbl49
+        '
+        Me.tbl49.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl49.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl49.FlatAppearance.BorderSize = 0
+        Me.tbl49.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl49.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl49.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl49.Location = New System.Drawing.Point(246, 402)
+        Me.tbl49.Name = "tbl49"
+        Me.tbl49.Size = New System.Drawing.Size(60, 49)
+        Me.tbl49.TabIndex = 744
+        Me.tbl49.Text = " 49"
+        Me.tbl49.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl49.UseVisualStyleBackColor = False
+        '
+        'tbl5
+        '
+        Me.tbl5.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl5.FlatAppearance.BorderSize = 0
+        Me.tbl5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl5.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl5.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl5.Location = New System.Drawing.Point(2, 202)
+        Me.tbl5.Name = "tbl5"
+        Me.tbl5.Size = New System.Drawing.Size(60, 49)
+        Me.tbl5.TabIndex = 15
+        Me.tbl5.Text = " 5"
+        Me.tbl5.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl5.UseVisualStyleBackColor = False
+        '
+        'tbl48
+        '
+        Me.tbl48.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl48.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl48.FlatAppearance.BorderSize = 0
+        Me.tbl48.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl48.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl48.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl48.Location = New System.Drawing.Point(246, 352)
+        Me.tbl48.Name = "tbl48"
+        Me.tbl48.Size = New System.Drawing.Size(60, 49)
+        Me.tbl48.TabIndex = 743
+        Me.tbl48.Text = " 48"
+        Me.tbl48.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl48.UseVisualStyleBackColor = False
+        '
+        'tbl6
+        '
+        Me.tbl6.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl6.FlatAppearance.BorderSize = 0
+        Me.tbl6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl6.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl6.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl6.Location = New System.Drawing.Point(2, 252)
+        Me.tbl6.Name = "tbl6"
+        Me.tbl6.Size = New System.Drawing.Size(60, 49)
+        Me.tbl6.TabIndex = 16
+        Me.tbl6.Text = " 6"
+        Me.tbl6.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl6.UseVisualStyleBackColor = False
+        '
+        'tbl47
+        '
+        Me.tbl47.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl47.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl47.FlatAppearance.BorderSize = 0
+        Me.tbl47.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl47.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl47.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl47.Location = New System.Drawing.Point(246, 302)
+        Me.tbl47.Name = "tbl47"
+        Me.tbl47.Size = New System.Drawing.Size(60, 49)
+        Me.tbl47.TabIndex = 742
+        Me.tbl47.Text = " 47"
+        Me.tbl47.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl47.UseVisualStyleBackColor = False
+        '
+        'tbl7
+        '
+        Me.tbl7.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl7.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl7.FlatAppearance.BorderSize = 0
+        Me.tbl7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl7.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl7.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl7.Location = New System.Drawing.Point(2, 302)
+        Me.tbl7.Name = "tbl7"
+        Me.tbl7.Size = New System.Drawing.Size(60, 49)
+        Me.tbl7.TabIndex = 17
+        Me.tbl7.Text = " 7"
+        Me.tbl7.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl7.UseVisualStyleBackColor = False
+        '
+        'tbl46
+        '
+        Me.tbl46.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl46.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl46.FlatAppearance.BorderSize = 0
+        Me.tbl46.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl46.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl46.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl46.Location = New System.Drawing.Point(246, 252)
+        Me.tbl46.Name = "tbl46"
+        Me.tbl46.Size = New System.Drawing.Size(60, 49)
+        Me.tbl46.TabIndex = 741
+        Me.tbl46.Text = " 46"
+        Me.tbl46.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl46.UseVisualStyleBackColor = False
+        '
+        'tbl8
+        '
+        Me.tbl8.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl8.FlatAppearance.BorderSize = 0
+        Me.tbl8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl8.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl8.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl8.Location = New System.Drawing.Point(2, 352)
+        Me.tbl8.Name = "tbl8"
+        Me.tbl8.Size = New System.Drawing.Size(60, 49)
+        Me.tbl8.TabIndex = 18
+        Me.tbl8.Text = " 8"
+        Me.tbl8.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl8.UseVisualStyleBackColor = False
+        '
+        'tbl45
+        '
+        Me.tbl45.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl45.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl45.FlatAppearance.BorderSize = 0
+        Me.tbl45.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl45.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl45.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl45.Location = New System.Drawing.Point(246, 202)
+        Me.tbl45.Name = "tbl45"
+        Me.tbl45.Size = New System.Drawing.Size(60, 49)
+        Me.tbl45.TabIndex = 740
+        Me.tbl45.Text = " 45"
+        Me.tbl45.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl45.UseVisualStyleBackColor = False
+        '
+        'tbl9
+        '
+        Me.tbl9.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl9.FlatAppearance.BorderSize = 0
+        Me.tbl9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl9.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl9.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl9.Location = New System.Drawing.Point(2, 402)
+        Me.tbl9.Name = "tbl9"
+        Me.tbl9.Size = New System.Drawing.Size(60, 49)
+        Me.tbl9.TabIndex = 19
+        Me.tbl9.Text = " 9"
+        Me.tbl9.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl9.UseVisualStyleBackColor = False
+        '
+        'tbl44
+        '
+        Me.tbl44.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl44.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl44.FlatAppearance.BorderSize = 0
+        Me.tbl44.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl44.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl44.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl44.Location = New System.Drawing.Point(246, 152)
+        Me.tbl44.Name = "tbl44"
+        Me.tbl44.Size = New System.Drawing.Size(60, 49)
+        Me.tbl44.TabIndex = 739
+        Me.tbl44.Text = " 44"
+        Me.tbl44.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl44.UseVisualStyleBackColor = False
+        '
+        'tbl10
+        '
+        Me.tbl10.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl10.FlatAppearance.BorderSize = 0
+        Me.tbl10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl10.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl10.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl10.Location = New System.Drawing.Point(2, 452)
+        Me.tbl10.Name = "tbl10"
+        Me.tbl10.Size = New System.Drawing.Size(60, 49)
+        Me.tbl10.TabIndex = 20
+        Me.tbl10.Text = " 10"
+        Me.tbl10.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl10.UseVisualStyleBackColor = False
+        '
+        'tbl43
+        '
+        Me.tbl43.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl43.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl43.FlatAppearance.BorderSize = 0
+        Me.tbl43.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl43.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl43.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl43.Location = New System.Drawing.Point(246, 102)
+        Me.tbl43.Name = "tbl43"
+        Me.tbl43.Size = New System.Drawing.Size(60, 49)
+        Me.tbl43.TabIndex = 738
+        Me.tbl43.Text = " 43"
+        Me.tbl43.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl43.UseVisualStyleBackColor = False
+        '
+        'tbl11
+        '
+        Me.tbl11.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl11.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl11.FlatAppearance.BorderSize = 0
+        Me.tbl11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl11.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl11.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl11.Location = New System.Drawing.Point(63, 2)
+        Me.tbl11.Name = "tbl11"
+        Me.tbl11.Size = New System.Drawing.Size(60, 49)
+        Me.tbl11.TabIndex = 21
+        Me.tbl11.Text = " 11"
+        Me.tbl11.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl11.UseVisualStyleBackColor = False
+        '
+        'tbl42
+        '
+        Me.tbl42.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl42.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl42.FlatAppearance.BorderSize = 0
+        Me.tbl42.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl42.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl42.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl42.Location = New System.Drawing.Point(246, 52)
+        Me.tbl42.Name = "tbl42"
+        Me.tbl42.Size = New System.Drawing.Size(60, 49)
+        Me.tbl42.TabIndex = 737
+        Me.tbl42.Text = " 42"
+        Me.tbl42.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl42.UseVisualStyleBackColor = False
+        '
+        'tbl12
+        '
+        Me.tbl12.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl12.FlatAppearance.BorderSize = 0
+        Me.tbl12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl12.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl12.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl12.Location = New System.Drawing.Point(63, 52)
+        Me.tbl12.Name = "tbl12"
+        Me.tbl12.Size = New System.Drawing.Size(60, 49)
+        Me.tbl12.TabIndex = 22
+        Me.tbl12.Text = " 12"
+        Me.tbl12.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl12.UseVisualStyleBackColor = False
+        '
+        'tbl41
+        '
+        Me.tbl41.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl41.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl41.FlatAppearance.BorderSize = 0
+        Me.tbl41.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl41.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl41.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl41.Location = New System.Drawing.Point(246, 2)
+        Me.tbl41.Name = "tbl41"
+        Me.tbl41.Size = New System.Drawing.Size(60, 49)
+        Me.tbl41.TabIndex = 736
+        Me.tbl41.Text = " 41"
+        Me.tbl41.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl41.UseVisualStyleBackColor = False
+        '
+        'tbl13
+        '
+        Me.tbl13.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl13.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl13.FlatAppearance.BorderSize = 0
+        Me.tbl13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl13.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl13.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl13.Location = New System.Drawing.Point(63, 102)
+        Me.tbl13.Name = "tbl13"
+        Me.tbl13.Size = New System.Drawing.Size(60, 49)
+        Me.tbl13.TabIndex = 23
+        Me.tbl13.Text = " 13"
+        Me.tbl13.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl13.UseVisualStyleBackColor = False
+        '
+        'tbl40
+        '
+        Me.tbl40.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl40.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl40.FlatAppearance.BorderSize = 0
+        Me.tbl40.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl40.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl40.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl40.Location = New System.Drawing.Point(185, 452)
+        Me.tbl40.Name = "tbl40"
+        Me.tbl40.Size = New System.Drawing.Size(60, 49)
+        Me.tbl40.TabIndex = 60
+        Me.tbl40.Text = " 40"
+        Me.tbl40.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl40.UseVisualStyleBackColor = False
+        '
+        'tbl14
+        '
+        Me.tbl14.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl14.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl14.FlatAppearance.BorderSize = 0
+        Me.tbl14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl14.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl14.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl14.Location = New System.Drawing.Point(63, 152)
+        Me.tbl14.Name = "tbl14"
+        Me.tbl14.Size = New System.Drawing.Size(60, 49)
+        Me.tbl14.TabIndex = 24
+        Me.tbl14.Text = " 14"
+        Me.tbl14.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl14.UseVisualStyleBackColor = False
+        '
+        'tbl39
+        '
+        Me.tbl39.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl39.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl39.FlatAppearance.BorderSize = 0
+        Me.tbl39.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl39.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl39.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl39.Location = New System.Drawing.Point(185, 402)
+        Me.tbl39.Name = "tbl39"
+        Me.tbl39.Size = New System.Drawing.Size(60, 49)
+        Me.tbl39.TabIndex = 59
+        Me.tbl39.Text = " 39"
+        Me.tbl39.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl39.UseVisualStyleBackColor = False
+        '
+        'tbl15
+        '
+        Me.tbl15.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl15.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl15.FlatAppearance.BorderSize = 0
+        Me.tbl15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl15.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl15.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl15.Location = New System.Drawing.Point(63, 202)
+        Me.tbl15.Name = "tbl15"
+        Me.tbl15.Size = New System.Drawing.Size(60, 49)
+        Me.tbl15.TabIndex = 25
+        Me.tbl15.Text = " 15"
+        Me.tbl15.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl15.UseVisualStyleBackColor = False
+        '
+        'tbl38
+        '
+        Me.tbl38.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl38.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl38.FlatAppearance.BorderSize = 0
+        Me.tbl38.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl38.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl38.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl38.Location = New System.Drawing.Point(185, 352)
+        Me.tbl38.Name = "tbl38"
+        Me.tbl38.Size = New System.Drawing.Size(60, 49)
+        Me.tbl38.TabIndex = 58
+        Me.tbl38.Text = " 38"
+        Me.tbl38.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl38.UseVisualStyleBackColor = False
+        '
+        'tbl16
+        '
+        Me.tbl16.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl16.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl16.FlatAppearance.BorderSize = 0
+        Me.tbl16.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl16.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl16.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl16.Location = New System.Drawing.Point(63, 252)
+        Me.tbl16.Name = "tbl16"
+        Me.tbl16.Size = New System.Drawing.Size(60, 49)
+        Me.tbl16.TabIndex = 26
+        Me.tbl16.Text = " 16"
+        Me.tbl16.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl16.UseVisualStyleBackColor = False
+        '
+        'tbl37
+        '
+        Me.tbl37.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl37.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl37.FlatAppearance.BorderSize = 0
+        Me.tbl37.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl37.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl37.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl37.Location = New System.Drawing.Point(185, 302)
+        Me.tbl37.Name = "tbl37"
+        Me.tbl37.Size = New System.Drawing.Size(60, 49)
+        Me.tbl37.TabIndex = 57
+        Me.tbl37.Text = " 37"
+        Me.tbl37.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl37.UseVisualStyleBackColor = False
+        '
+        'tbl17
+        '
+        Me.tbl17.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl17.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl17.FlatAppearance.BorderSize = 0
+        Me.tbl17.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl17.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl17.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl17.Location = New System.Drawing.Point(63, 302)
+        Me.tbl17.Name = "tbl17"
+        Me.tbl17.Size = New System.Drawing.Size(60, 49)
+        Me.tbl17.TabIndex = 27
+        Me.tbl17.Text = " 17"
+        Me.tbl17.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl17.UseVisualStyleBackColor = False
+        '
+        'tbl36
+        '
+        Me.tbl36.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl36.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl36.FlatAppearance.BorderSize = 0
+        Me.tbl36.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl36.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl36.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl36.Location = New System.Drawing.Point(185, 252)
+        Me.tbl36.Name = "tbl36"
+        Me.tbl36.Size = New System.Drawing.Size(60, 49)
+        Me.tbl36.TabIndex = 56
+        Me.tbl36.Text = " 36"
+        Me.tbl36.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl36.UseVisualStyleBackColor = False
+        '
+        'tbl18
+        '
+        Me.tbl18.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl18.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl18.FlatAppearance.BorderSize = 0
+        Me.tbl18.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl18.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl18.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl18.Location = New System.Drawing.Point(63, 352)
+        Me.tbl18.Name = "tbl18"
+        Me.tbl18.Size = New System.Drawing.Size(60, 49)
+        Me.tbl18.TabIndex = 28
+        Me.tbl18.Text = " 18"
+        Me.tbl18.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl18.UseVisualStyleBackColor = False
+        '
+        'tbl35
+        '
+        Me.tbl35.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl35.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl35.FlatAppearance.BorderSize = 0
+        Me.tbl35.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl35.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl35.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl35.Location = New System.Drawing.Point(185, 202)
+        Me.tbl35.Name = "tbl35"
+        Me.tbl35.Size = New System.Drawing.Size(60, 49)
+        Me.tbl35.TabIndex = 55
+        Me.tbl35.Text = " 35"
+        Me.tbl35.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl35.UseVisualStyleBackColor = False
+        '
+        'tbl19
+        '
+        Me.tbl19.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl19.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl19.FlatAppearance.BorderSize = 0
+        Me.tbl19.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl19.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl19.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl19.Location = New System.Drawing.Point(63, 402)
+        Me.tbl19.Name = "tbl19"
+        Me.tbl19.Size = New System.Drawing.Size(60, 49)
+        Me.tbl19.TabIndex = 29
+        Me.tbl19.Text = " 19"
+        Me.tbl19.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl19.UseVisualStyleBackColor = False
+        '
+        'tbl34
+        '
+        Me.tbl34.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl34.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl34.FlatAppearance.BorderSize = 0
+        Me.tbl34.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl34.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl34.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl34.Location = New System.Drawing.Point(185, 152)
+        Me.tbl34.Name = "tbl34"
+        Me.tbl34.Size = New System.Drawing.Size(60, 49)
+        Me.tbl34.TabIndex = 54
+        Me.tbl34.Text = "34"
+        Me.tbl34.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl34.UseVisualStyleBackColor = False
+        '
+        'tbl20
+        '
+        Me.tbl20.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl20.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl20.FlatAppearance.BorderSize = 0
+        Me.tbl20.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl20.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl20.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl20.Location = New System.Drawing.Point(63, 452)
+        Me.tbl20.Name = "tbl20"
+        Me.tbl20.Size = New System.Drawing.Size(60, 49)
+        Me.tbl20.TabIndex = 30
+        Me.tbl20.Text = " 20"
+        Me.tbl20.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl20.UseVisualStyleBackColor = False
+        '
+        'tbl33
+        '
+        Me.tbl33.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl33.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl33.FlatAppearance.BorderSize = 0
+        Me.tbl33.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl33.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl33.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl33.Location = New System.Drawing.Point(185, 102)
+        Me.tbl33.Name = "tbl33"
+        Me.tbl33.Size = New System.Drawing.Size(60, 49)
+        Me.tbl33.TabIndex = 53
+        Me.tbl33.Text = "33"
+        Me.tbl33.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl33.UseVisualStyleBackColor = False
+        '
+        'tbl21
+        '
+        Me.tbl21.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl21.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl21.FlatAppearance.BorderSize = 0
+        Me.tbl21.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl21.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl21.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl21.Location = New System.Drawing.Point(124, 2)
+        Me.tbl21.Name = "tbl21"
+        Me.tbl21.Size = New System.Drawing.Size(60, 49)
+        Me.tbl21.TabIndex = 31
+        Me.tbl21.Text = " 21"
+        Me.tbl21.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl21.UseVisualStyleBackColor = False
+        '
+        'tbl32
+        '
+        Me.tbl32.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl32.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl32.FlatAppearance.BorderSize = 0
+        Me.tbl32.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl32.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl32.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl32.Location = New System.Drawing.Point(185, 52)
+        Me.tbl32.Name = "tbl32"
+        Me.tbl32.Size = New System.Drawing.Size(60, 49)
+        Me.tbl32.TabIndex = 52
+        Me.tbl32.Text = " 32"
+        Me.tbl32.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl32.UseVisualStyleBackColor = False
+        '
+        'tbl22
+        '
+        Me.tbl22.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl22.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl22.FlatAppearance.BorderSize = 0
+        Me.tbl22.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl22.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl22.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl22.Location = New System.Drawing.Point(124, 52)
+        Me.tbl22.Name = "tbl22"
+        Me.tbl22.Size = New System.Drawing.Size(60, 49)
+        Me.tbl22.TabIndex = 32
+        Me.tbl22.Text = " 22"
+        Me.tbl22.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl22.UseVisualStyleBackColor = False
+        '
+        'tbl31
+        '
+        Me.tbl31.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl31.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl31.FlatAppearance.BorderSize = 0
+        Me.tbl31.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl31.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl31.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl31.Location = New System.Drawing.Point(185, 2)
+        Me.tbl31.Name = "tbl31"
+        Me.tbl31.Size = New System.Drawing.Size(60, 49)
+        Me.tbl31.TabIndex = 51
+        Me.tbl31.Text = " 31"
+        Me.tbl31.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl31.UseVisualStyleBackColor = False
+        '
+        'tbl23
+        '
+        Me.tbl23.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl23.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl23.FlatAppearance.BorderSize = 0
+        Me.tbl23.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl23.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl23.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl23.Location = New System.Drawing.Point(124, 102)
+        Me.tbl23.Name = "tbl23"
+        Me.tbl23.Size = New System.Drawing.Size(60, 49)
+        Me.tbl23.TabIndex = 33
+        Me.tbl23.Text = " 23"
+        Me.tbl23.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl23.UseVisualStyleBackColor = False
+        '
+        'tbl24
+        '
+        Me.tbl24.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl24.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl24.FlatAppearance.BorderSize = 0
+        Me.tbl24.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl24.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl24.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl24.Location = New System.Drawing.Point(124, 152)
+        Me.tbl24.Name = "tbl24"
+        Me.tbl24.Size = New System.Drawing.Size(60, 49)
+        Me.tbl24.TabIndex = 34
+        Me.tbl24.Text = " 24"
+        Me.tbl24.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl24.UseVisualStyleBackColor = False
+        '
+        'tbl25
+        '
+        Me.tbl25.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl25.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl25.FlatAppearance.BorderSize = 0
+        Me.tbl25.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl25.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl25.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl25.Location = New System.Drawing.Point(124, 202)
+        Me.tbl25.Name = "tbl25"
+        Me.tbl25.Size = New System.Drawing.Size(60, 49)
+        Me.tbl25.TabIndex = 35
+        Me.tbl25.Text = " 25"
+        Me.tbl25.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl25.UseVisualStyleBackColor = False
+        '
+        'tbl26
+        '
+        Me.tbl26.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl26.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl26.FlatAppearance.BorderSize = 0
+        Me.tbl26.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl26.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl26.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl26.Location = New System.Drawing.Point(124, 252)
+        Me.tbl26.Name = "tbl26"
+        Me.tbl26.Size = New System.Drawing.Size(60, 49)
+        Me.tbl26.TabIndex = 36
+        Me.tbl26.Text = " 26"
+        Me.tbl26.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl26.UseVisualStyleBackColor = False
+        '
+        'tbl27
+        '
+        Me.tbl27.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl27.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl27.FlatAppearance.BorderSize = 0
+        Me.tbl27.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl27.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl27.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl27.Location = New System.Drawing.Point(124, 302)
+        Me.tbl27.Name = "tbl27"
+        Me.tbl27.Size = New System.Drawing.Size(60, 49)
+        Me.tbl27.TabIndex = 37
+        Me.tbl27.Text = " 27"
+        Me.tbl27.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl27.UseVisualStyleBackColor = False
+        '
+        'tbl28
+        '
+        Me.tbl28.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl28.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl28.FlatAppearance.BorderSize = 0
+        Me.tbl28.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl28.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl28.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl28.Location = New System.Drawing.Point(124, 352)
+        Me.tbl28.Name = "tbl28"
+        Me.tbl28.Size = New System.Drawing.Size(60, 49)
+        Me.tbl28.TabIndex = 38
+        Me.tbl28.Text = " 28"
+        Me.tbl28.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl28.UseVisualStyleBackColor = False
+        '
+        'tbl29
+        '
+        Me.tbl29.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl29.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl29.FlatAppearance.BorderSize = 0
+        Me.tbl29.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl29.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl29.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl29.Location = New System.Drawing.Point(124, 402)
+        Me.tbl29.Name = "tbl29"
+        Me.tbl29.Size = New System.Drawing.Size(60, 49)
+        Me.tbl29.TabIndex = 39
+        Me.tbl29.Text = " 29"
+        Me.tbl29.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl29.UseVisualStyleBackColor = False
+        '
+        'tbl30
+        '
+        Me.tbl30.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.tbl30.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.tbl30.FlatAppearance.BorderSize = 0
+        Me.tbl30.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.tbl30.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbl30.ForeColor = System.Drawing.Color.Transparent
+        Me.tbl30.Location = New System.Drawing.Point(124, 452)
+        Me.tbl30.Name = "tbl30"
+        Me.tbl30.Size = New System.Drawing.Size(60, 49)
+        Me.tbl30.TabIndex = 40
+        Me.tbl30.Text = " 30"
+        Me.tbl30.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.tbl30.UseVisualStyleBackColor = False
+        '
+        'lnkSaveAs
+        '
+        Me.lnkSaveAs.AutoSize = True
+        Me.lnkSaveAs.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lnkSaveAs.LinkColor = System.Drawing.Color.White
+        Me.lnkSaveAs.Location = New System.Drawing.Point(131, 444)
+        Me.lnkSaveAs.Name = "lnkSaveAs"
+        Me.lnkSaveAs.Size = New System.Drawing.Size(106, 21)
+        Me.lnkSaveAs.TabIndex = 764
+        Me.lnkSaveAs.TabStop = True
+        Me.lnkSaveAs.Text = "Save map as..."
+        '
+        'lnkDeleteMap
+        '
+        Me.lnkDeleteMap.AutoSize = True
+        Me.lnkDeleteMap.Font = New System.Drawing.Font("Segoe UI", 10.0!)
+        Me.lnkDeleteMap.LinkColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.lnkDeleteMap.Location = New System.Drawing.Point(5, 445)
+        Me.lnkDeleteMap.Name = "lnkDeleteMap"
+        Me.lnkDeleteMap.Size = New System.Drawing.Size(80, 19)
+        Me.lnkDeleteMap.TabIndex = 853
+        Me.lnkDeleteMap.TabStop = True
+        Me.lnkDeleteMap.Text = "Delete Map"
+        Me.lnkDeleteMap.Visible = False
+        '
+        'cboMaps
+        '
+        Me.cboMaps.BackColor = System.Drawing.Color.FromArgb(CType(CType(135, Byte), Integer), CType(CType(135, Byte), Integer), CType(CType(135, Byte), Integer))
+        Me.cboMaps.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboMaps.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cboMaps.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboMaps.ForeColor = System.Drawing.Color.White
+        Me.cboMaps.FormattingEnabled = True
+        Me.cboMaps.Location = New System.Drawing.Point(9, 417)
+        Me.cboMaps.Name = "cboMaps"
+        Me.cboMaps.Size = New System.Drawing.Size(228, 25)
+        Me.cboMaps.TabIndex = 852
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.75!)
+        Me.Label2.ForeColor = System.Drawing.Color.White
+        Me.Label2.Location = New System.Drawing.Point(6, 397)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(125, 17)
+        Me.Label2.TabIndex = 851
+        Me.Label2.Text = "Load map from list.."
+        '
+        'btnClose
+        '
+        Me.btnClose.BackColor = System.Drawing.Color.White
+        Me.btnClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnClose.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnClose.FlatAppearance.BorderSize = 2
+        Me.btnClose.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
+        Me.btnClose.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnClose.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btnClose.ForeColor = System.Drawing.Color.Black
+        Me.btnClose.Location = New System.Drawing.Point(170, 1)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(76, 79)
+        Me.btnClose.TabIndex = 840
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = False
+        '
+        'btnDown
+        '
+        Me.btnDown.BackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnDown.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnDown.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnDown.FlatAppearance.BorderSize = 2
+        Me.btnDown.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnDown.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnDown.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnDown.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btnDown.ForeColor = System.Drawing.Color.Transparent
+        Me.btnDown.Location = New System.Drawing.Point(84, 237)
+        Me.btnDown.Name = "btnDown"
+        Me.btnDown.Size = New System.Drawing.Size(80, 55)
+        Me.btnDown.TabIndex = 759
+        Me.btnDown.Text = "Move Down"
+        Me.btnDown.UseVisualStyleBackColor = False
+        '
+        'btnUp
+        '
+        Me.btnUp.BackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnUp.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnUp.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnUp.FlatAppearance.BorderSize = 2
+        Me.btnUp.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnUp.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnUp.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnUp.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btnUp.ForeColor = System.Drawing.Color.Transparent
+        Me.btnUp.Location = New System.Drawing.Point(84, 123)
+        Me.btnUp.Name = "btnUp"
+        Me.btnUp.Size = New System.Drawing.Size(80, 55)
+        Me.btnUp.TabIndex = 758
+        Me.btnUp.Text = "Move Up"
+        Me.btnUp.UseVisualStyleBackColor = False
+        '
+        'btnLeft
+        '
+        Me.btnLeft.BackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnLeft.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnLeft.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnLeft.FlatAppearance.BorderSize = 2
+        Me.btnLeft.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnLeft.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnLeft.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnLeft.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btnLeft.ForeColor = System.Drawing.Color.Transparent
+        Me.btnLeft.Location = New System.Drawing.Point(40, 180)
+        Me.btnLeft.Name = "btnLeft"
+        Me.btnLeft.Size = New System.Drawing.Size(80, 55)
+        Me.btnLeft.TabIndex = 757
+        Me.btnLeft.Text = "Move Left"
+        Me.btnLeft.UseVisualStyleBackColor = False
+        '
+        'btnRight
+        '
+        Me.btnRight.BackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnRight.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnRight.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnRight.FlatAppearance.BorderSize = 2
+        Me.btnRight.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnRight.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(196, Byte), Integer), CType(CType(71, Byte), Integer))
+        Me.btnRight.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnRight.Font = New System.Drawing.Font("Segoe UI", 10.25!)
+        Me.btnRight.ForeColor = System.Drawing.Color.Transparent
+        Me.btnRight.Location = New System.Drawing.Point(138, 180)
+        Me.btnRight.Name = "btnRight"
+        Me.btnRight.Size = New System.Drawing.Size(80, 55)
+        Me.btnRight.TabIndex = 756
+        Me.btnRight.Text = "Move Right"
+        Me.btnRight.UseVisualStyleBackColor = False
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
+        Me.Panel2.Controls.Add(Me.Panel3)
+        Me.Panel2.Controls.Add(Me.tbl1)
+        Me.Panel2.Controls.Add(Me.tbl2)
+        Me.Panel2.Controls.Add(Me.tbl3)
+        Me.Panel2.Controls.Add(Me.tbl50)
+        Me.Panel2.Controls.Add(Me.tbl4)
+        Me.Panel2.Controls.Add(Me.tbl49)
+        Me.Panel2.Controls.Add(Me.tbl5)
+        Me.Panel2.Controls.Add(Me.tbl48)
+        Me.Panel2.Controls.Add(Me.tbl6)
+        Me.Panel2.Controls.Add(Me.tbl47)
+        Me.Panel2.Controls.Add(Me.tbl7)
+        Me.Panel2.Controls.Add(Me.tbl46)
+        Me.Panel2.Controls.Add(Me.tbl8)
+        Me.Panel2.Controls.Add(Me.tbl45)
+        Me.Panel2.Controls.Add(Me.tbl9)
+        Me.Panel2.Controls.Add(Me.tbl44)
+        Me.Panel2.Controls.Add(Me.tbl10)
+        Me.Panel2.Controls.Add(Me.tbl43)
+        Me.Panel2.Controls.Add(Me.tbl11)
+        Me.Panel2.Controls.Add(Me.tbl42)
+        Me.Panel2.Controls.Add(Me.tbl12)
+        Me.Panel2.Controls.Add(Me.tbl41)
+        Me.Panel2.Controls.Add(Me.tbl13)
+        Me.Panel2.Controls.Add(Me.tbl40)
+        Me.Panel2.Controls.Add(Me.tbl14)
+        Me.Panel2.Controls.Add(Me.tbl39)
+        Me.Panel2.Controls.Add(Me.tbl15)
+        Me.Panel2.Controls.Add(Me.tbl38)
+        Me.Panel2.Controls.Add(Me.tbl16)
+        Me.Panel2.Controls.Add(Me.tbl37)
+        Me.Panel2.Controls.Add(Me.tbl17)
+        Me.Panel2.Controls.Add(Me.tbl36)
+        Me.Panel2.Controls.Add(Me.tbl18)
+        Me.Panel2.Controls.Add(Me.tbl35)
+        Me.Panel2.Controls.Add(Me.tbl19)
+        Me.Panel2.Controls.Add(Me.tbl34)
+        Me.Panel2.Controls.Add(Me.tbl20)
+        Me.Panel2.Controls.Add(Me.tbl33)
+        Me.Panel2.Controls.Add(Me.tbl21)
+        Me.Panel2.Controls.Add(Me.tbl32)
+        Me.Panel2.Controls.Add(Me.tbl22)
+        Me.Panel2.Controls.Add(Me.tbl31)
+        Me.Panel2.Controls.Add(Me.tbl23)
+        Me.Panel2.Controls.Add(Me.tbl24)
+        Me.Panel2.Controls.Add(Me.tbl25)
+        Me.Panel2.Controls.Add(Me.tbl26)
+        Me.Panel2.Controls.Add(Me.tbl27)
+        Me.Panel2.Controls.Add(Me.tbl28)
+        Me.Panel2.Controls.Add(Me.tbl29)
+        Me.Panel2.Controls.Add(Me.tbl30)
+        Me.Panel2.Location = New System.Drawing.Point(0, 0)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(861, 507)
+        Me.Panel2.TabIndex = 752
+        '
+        'frmFloorMap
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(43, Byte), Integer), CType(CType(43, Byte), Integer), CType(CType(43, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(861, 508)
+        Me.Controls.Add(Me.Panel2)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.Name = "frmFloorMap"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Floor Map Setup"
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTips As System.Windows.Forms.Label
+    Friend WithEvents xPanel_popup As System.Windows.Forms.Panel
+    Friend WithEvents x_btn_pro_1 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_2 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_35 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_3 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_34 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_4 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_33 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_5 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_32 As System.Windows.Forms.Button
+    Friend WithEvents lblStatic As System.Windows.Forms.Label
+    Friend WithEvents lblSelect As System.Windows.Forms.Label
+    Friend WithEvents x_btn_pro_6 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_31 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_7 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_30 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_8 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_29 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_9 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_28 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_10 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_27 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_11 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_26 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_12 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_25 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_13 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_24 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_14 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_23 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_15 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_22 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_16 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_21 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_17 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_20 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_18 As System.Windows.Forms.Button
+    Friend WithEvents x_btn_pro_19 As System.Windows.Forms.Button
+    Friend WithEvents btnRestart As System.Windows.Forms.Button
+    Friend WithEvents btnSkipAll As System.Windows.Forms.Button
+    Friend WithEvents inner_Popup As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents lblInnerTotal As System.Windows.Forms.Label
+    Friend WithEvents lblOriginal As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents lblExtraCharges As System.Windows.Forms.Label
+    Friend WithEvents lblExtras As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents lblProduct As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblLogin As System.Windows.Forms.Label
+    Friend WithEvents btn_0_login As System.Windows.Forms.Button
+    Friend WithEvents btn_1_login As System.Windows.Forms.Button
+    Friend WithEvents btn_6_login As System.Windows.Forms.Button
+    Friend WithEvents btnClear As System.Windows.Forms.Button
+    Friend WithEvents btn_2_login As System.Windows.Forms.Button
+    Friend WithEvents btn_7_login As System.Windows.Forms.Button
+    Friend WithEvents btn_5_login As System.Windows.Forms.Button
+    Friend WithEvents btnLogin As System.Windows.Forms.Button
+    Friend WithEvents btn_3_login As System.Windows.Forms.Button
+    Friend WithEvents btn_8_login As System.Windows.Forms.Button
+    Friend WithEvents btn_4_login As System.Windows.Forms.Button
+    Friend WithEvents btn_9_login As System.Windows.Forms.Button
+    Friend WithEvents btnCancel_Login As System.Windows.Forms.Button
+    Friend WithEvents btnCancel_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_Other_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_2_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_7_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_3_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_14_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_1_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_8_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_6_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_13_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_10_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_9_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_5_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_12_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_11_covers As System.Windows.Forms.Button
+    Friend WithEvents btn_4_covers As System.Windows.Forms.Button
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents tbl101 As System.Windows.Forms.Button
+    Friend WithEvents tbl130 As System.Windows.Forms.Button
+    Friend WithEvents tbl129 As System.Windows.Forms.Button
+    Friend WithEvents tbl128 As System.Windows.Forms.Button
+    Friend WithEvents tbl114 As System.Windows.Forms.Button
+    Friend WithEvents tbl102 As System.Windows.Forms.Button
+    Friend WithEvents tbl140 As System.Windows.Forms.Button
+    Friend WithEvents tbl127 As System.Windows.Forms.Button
+    Friend WithEvents tbl139 As System.Windows.Forms.Button
+    Friend WithEvents tbl103 As System.Windows.Forms.Button
+    Friend WithEvents tbl113 As System.Windows.Forms.Button
+    Friend WithEvents tbl126 As System.Windows.Forms.Button
+    Friend WithEvents tbl115 As System.Windows.Forms.Button
+    Friend WithEvents tbl150 As System.Windows.Forms.Button
+    Friend WithEvents tbl141 As System.Windows.Forms.Button
+    Friend WithEvents tbl125 As System.Windows.Forms.Button
+    Friend WithEvents tbl138 As System.Windows.Forms.Button
+    Friend WithEvents tbl104 As System.Windows.Forms.Button
+    Friend WithEvents tbl112 As System.Windows.Forms.Button
+    Friend WithEvents tbl124 As System.Windows.Forms.Button
+End Class

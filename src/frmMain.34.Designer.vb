@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbl116 As System.Windows.Forms.Button
+    Friend WithEvents tbl149 As System.Windows.Forms.Button
+    Friend WithEvents tbl142 As System.Windows.Forms.Button
+    Friend WithEvents tbl123 As System.Windows.Forms.Button
+    Friend WithEvents tbl137 As System.Windows.Forms.Button
+    Friend WithEvents tbl105 As System.Windows.Forms.Button
+    Friend WithEvents tbl111 As System.Windows.Forms.Button
+    Friend WithEvents tbl131 As System.Windows.Forms.Button
+    Friend WithEvents tbl117 As System.Windows.Forms.Button
+    Friend WithEvents tbl148 As System.Windows.Forms.Button
+    Friend WithEvents tbl143 As System.Windows.Forms.Button
+    Friend WithEvents tbl122 As System.Windows.Forms.Button
+    Friend WithEvents tbl136 As System.Windows.Forms.Button
+    Friend WithEvents tbl106 As System.Windows.Forms.Button
+    Friend WithEvents tbl110 As System.Windows.Forms.Button
+    Friend WithEvents tbl132 As System.Windows.Forms.Button
+    Friend WithEvents tbl118 As System.Windows.Forms.Button
+    Friend WithEvents tbl147 As System.Windows.Forms.Button
+    Friend WithEvents tbl144 As System.Windows.Forms.Button
+    Friend WithEvents tbl121 As System.Windows.Forms.Button
+    Friend WithEvents tbl135 As System.Windows.Forms.Button
+    Friend WithEvents tbl107 As System.Windows.Forms.Button
+    Friend WithEvents tbl109 As System.Windows.Forms.Button
+    Friend WithEvents tbl133 As System.Windows.Forms.Button
+    Friend WithEvents tbl119 As System.Windows.Forms.Button
+    Friend WithEvents tbl146 As System.Windows.Forms.Button
+    Friend WithEvents tbl145 As System.Windows.Forms.Button
+    Friend WithEvents tbl120 As System.Windows.Forms.Button
+    Friend WithEvents tbl134 As System.Windows.Forms.Button
+    Friend WithEvents tbl108 As System.Windows.Forms.Button
+    Friend WithEvents btn5 As System.Windows.Forms.Button
+    Friend WithEvents xPanel_Tap As System.Windows.Forms.Panel
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents btnCovers_2 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_7 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_3 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_1 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_8 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_6 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_10 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_9 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_5 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_12 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_11 As System.Windows.Forms.Button
+    Friend WithEvents btnCovers_4 As System.Windows.Forms.Button
+    Friend WithEvents t_number As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents t_name As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents btnGo As System.Windows.Forms.Button
+End Class

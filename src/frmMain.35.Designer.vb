@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_P2 As System.Windows.Forms.Button
+    Friend WithEvents btn_P1 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_7 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_8 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_9 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_4 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_5 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_6 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_1 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_2 As System.Windows.Forms.Button
+    Friend WithEvents customize_btn_3 As System.Windows.Forms.Button
+    Friend WithEvents customize_btnMinus As System.Windows.Forms.Button
+    Friend WithEvents customize_btnPlus As System.Windows.Forms.Button
+    Friend WithEvents customize_btnDelete As System.Windows.Forms.Button
+    Friend WithEvents t_qty As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents customize_t_sellingPrice As System.Windows.Forms.TextBox
+    Friend WithEvents customize_t_product As System.Windows.Forms.TextBox
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents customize_btnCancel As System.Windows.Forms.Button
+    Friend WithEvents customize_btnOK As System.Windows.Forms.Button
+    Friend WithEvents customize_Button1 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button31 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button32 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button33 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button34 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button35 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button36 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button37 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button38 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button39 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button28 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button27 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button25 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button13 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button26 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button12 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button3 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button14 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button17 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button11 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button4 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button15 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button18 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button10 As System.Windows.Forms.Button
+    Friend WithEvents customize_Button5 As System.Windows.Forms.Button
+End Class

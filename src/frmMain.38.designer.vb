@@ -1,0 +1,61 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents customer_Button18 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button10 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button5 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button16 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button19 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button9 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button6 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button24 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button20 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button8 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button7 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button23 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button21 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button22 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button40 As System.Windows.Forms.Button
+    Friend WithEvents customer_Button41 As System.Windows.Forms.Button
+    Friend WithEvents dgSearchResults As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl5_customer As System.Windows.Forms.Label
+    Friend WithEvents lbl4_customer As System.Windows.Forms.Label
+    Friend WithEvents lbl3_customer As System.Windows.Forms.Label
+    Friend WithEvents lbl2_customer As System.Windows.Forms.Label
+    Friend WithEvents lbl1_customer As System.Windows.Forms.Label
+    Friend WithEvents btnSearch_customer As System.Windows.Forms.Button
+    Friend WithEvents t_search_customer As System.Windows.Forms.TextBox
+    Friend WithEvents Label1_customer As System.Windows.Forms.Label
+    Friend WithEvents Label2_customer As System.Windows.Forms.Label
+    Friend WithEvents cboSearchOption_customer As System.Windows.Forms.ComboBox
+    Friend WithEvents POSMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents btnHelp2 As System.Windows.Forms.Button
+    Friend WithEvents btnPayTakeaway As System.Windows.Forms.Button
+    Friend WithEvents btnShowFloor As System.Windows.Forms.Button
+    Friend WithEvents btnBarcodeSearch As System.Windows.Forms.Button
+    Friend WithEvents btnPayTake As System.Windows.Forms.Button
+    Friend WithEvents btnPopupBack As System.Windows.Forms.Button
+    Friend WithEvents btnGiftVoucher2 As System.Windows.Forms.Button
+    Friend WithEvents btnSendThenPay As System.Windows.Forms.Button
+    Friend WithEvents btn_entree As System.Windows.Forms.Button
+    Friend WithEvents btn_main As System.Windows.Forms.Button
+    Friend WithEvents btnPartialPayVisa As System.Windows.Forms.Button
+    Friend WithEvents btnPartialPayEftpos As System.Windows.Forms.Button
+    Friend WithEvents btnPartialPayAmex As System.Windows.Forms.Button
+    Friend WithEvents btnPartialPayMastercard As System.Windows.Forms.Button
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+
+End Class

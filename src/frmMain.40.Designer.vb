@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents printerStatusLink5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents printerStatusLink4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents printerStatusLink3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents printerStatusLink2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents printerLink_Main As System.Windows.Forms.LinkLabel
+    Friend WithEvents printerName_Main As System.Windows.Forms.Label
+    Friend WithEvents printerStatus_Main As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_desssert As System.Windows.Forms.Button
+    Friend WithEvents btn_sides As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnEnd As System.Windows.Forms.Button
+    Friend WithEvents btnLogoutFromFloor As System.Windows.Forms.Button
+    Friend WithEvents btnReprintTable_Main As System.Windows.Forms.Button
+    Friend WithEvents btnMergeOrder_Main As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteOrder_Main As System.Windows.Forms.Button
+    Friend WithEvents btnViewOrder_Main As System.Windows.Forms.Button
+    Friend WithEvents btn2Dollars_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn1Dollars_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn50Cents_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn20Cents_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn10Cents_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn5Cents_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents xPanel_Append As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOnlyAppend As System.Windows.Forms.Button
+    Friend WithEvents btnAllergyAppend As System.Windows.Forms.Button
+    Friend WithEvents btnCancelAppend As System.Windows.Forms.Button
+    Friend WithEvents btnExtraAppend As System.Windows.Forms.Button
+    Friend WithEvents btnTakeOutAppend As System.Windows.Forms.Button
+    Friend WithEvents btn2Append As System.Windows.Forms.Button
+    Friend WithEvents btn1Append As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_61 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_54 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_60 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_55 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_59 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_56 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_58 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_57 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_53 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_52 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_43 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_36 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_45 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_51 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_42 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_append_pro_37 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_46 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_50 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_41 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_38 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_47 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_49 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_40 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_39 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_48 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_35 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_44 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_1 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_2 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_3 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_34 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_33 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_32 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_31 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_30 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_29 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_9 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_28 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_10 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_27 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_11 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_26 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_12 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_25 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_13 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_24 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_14 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_23 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_15 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_22 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_16 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_21 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_17 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_20 As System.Windows.Forms.Button
+    Friend WithEvents btn_append_pro_18 As System.Windows.Forms.Button
+End Class

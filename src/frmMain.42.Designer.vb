@@ -1,0 +1,67 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_append_pro_19 As System.Windows.Forms.Button
+    Friend WithEvents xPanel_Misc As System.Windows.Forms.Panel
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents inner_Misc As System.Windows.Forms.Panel
+    Friend WithEvents lblStatic_Misc As System.Windows.Forms.Label
+    Friend WithEvents btn_00_Misc As System.Windows.Forms.Button
+    Friend WithEvents lblAmount_Misc As System.Windows.Forms.Label
+    Friend WithEvents btnClear_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_1_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_2_Misc As System.Windows.Forms.Button
+    Friend WithEvents btnCancel_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_3_Misc As System.Windows.Forms.Button
+    Friend WithEvents btnGo_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_4_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_0_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_5_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_9_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_6_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_8_Misc As System.Windows.Forms.Button
+    Friend WithEvents btn_7_Misc As System.Windows.Forms.Button
+    Friend WithEvents inner_Append As System.Windows.Forms.Panel
+    Friend WithEvents inner_Customize As System.Windows.Forms.Panel
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents inner_Delivery As System.Windows.Forms.Panel
+    Friend WithEvents inner_Customer As System.Windows.Forms.Panel
+    Friend WithEvents xPanel_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents inner_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnRefresh_PrinterLogs As System.Windows.Forms.Button
+    Friend WithEvents Panel4_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents btnReprint_1_PrinterLogs As System.Windows.Forms.Button
+    Friend WithEvents lbl_inv_1_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_1_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents btnClose_PrinterLogs As System.Windows.Forms.Button
+    Friend WithEvents Panel6_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents Panel7_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents lbl_printer_id_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_time_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_sent_by_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_printer_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents btnReprint_2_PrinterLogs As System.Windows.Forms.Button
+    Friend WithEvents lbl_inv_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_2_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents Panel8_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents Panel9_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents lbl_printer_id_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_time_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_sent_by_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_printer_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents btnReprint_3_PrinterLogs As System.Windows.Forms.Button
+    Friend WithEvents lbl_inv_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_3_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents Panel10_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents Panel11_PrinterLogs As System.Windows.Forms.Panel
+    Friend WithEvents lbl_printer_id_4_PrinterLogs As System.Windows.Forms.Label
+    Friend WithEvents lbl_time_4_PrinterLogs As System.Windows.Forms.Label
+
+End Class

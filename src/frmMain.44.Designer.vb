@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents xPanel_BarcodeSearch As System.Windows.Forms.Panel
+    Friend WithEvents inner_BarcodeSearch As System.Windows.Forms.Panel
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents cboProduct_BarcodeSearch As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents t_barcode_BarcodeSearch As System.Windows.Forms.TextBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents btnCancel_BarcodeSearch As System.Windows.Forms.Button
+    Friend WithEvents dg_BarcodeSearch As System.Windows.Forms.DataGridView
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents btnSkip_BarcodeSearch As System.Windows.Forms.Button
+    Friend WithEvents xPanel_Discount As System.Windows.Forms.Panel
+    Friend WithEvents inner_Discount As System.Windows.Forms.Panel
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents btnPlus_Discount As System.Windows.Forms.Button
+    Friend WithEvents btnMinus_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn50_Discount As System.Windows.Forms.Button
+    Friend WithEvents lblAmount_Discount As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents btn_7_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn35_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_8_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn40_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_9_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn30_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_4_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn25_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_5_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn20_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_6_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn15_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_1_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn10_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_2_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn5_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_3_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn1_Discount As System.Windows.Forms.Button
+    Friend WithEvents btn_0_Discount As System.Windows.Forms.Button
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents btn_Dot_Discount As System.Windows.Forms.Button
+    Friend WithEvents btnOK_Discount As System.Windows.Forms.Button
+    Friend WithEvents btnCancel_Discount As System.Windows.Forms.Button
+    Friend WithEvents xPanel_OpenTill As System.Windows.Forms.Panel
+    Friend WithEvents inner_OpenTill As System.Windows.Forms.Panel
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents t_till_reason As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents btnCancelOpenTill As System.Windows.Forms.Button
+    Friend WithEvents xPanel_PayTakeaway As System.Windows.Forms.Panel
+    Friend WithEvents inner_PayTakeaway As System.Windows.Forms.Panel
+    Friend WithEvents btnCancelPayTakeaway As System.Windows.Forms.Button
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+End Class

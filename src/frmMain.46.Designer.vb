@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chk_topping_CustomPizza_24 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_23 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_22 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_topping_CustomPizza_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents chk_additional_CustomPizza_25 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_24 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_23 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_22 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_additional_CustomPizza_2 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class frmMaintainProduts
+    Inherits System.Windows.Forms.Form
+
+
+End Class

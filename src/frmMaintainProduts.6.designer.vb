@@ -1,0 +1,55 @@
+Partial Class frmMaintainProduts
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents t_productID As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents t_product As System.Windows.Forms.TextBox
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents btnSearch As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents t_ignoreStock As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents t_location As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents t_stock As System.Windows.Forms.TextBox
+    Friend WithEvents btnFirst As System.Windows.Forms.Button
+    Friend WithEvents btnPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents btnLast As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents t_barcode As System.Windows.Forms.TextBox
+    Friend WithEvents lnkGenerate As System.Windows.Forms.LinkLabel
+    Friend WithEvents t_picture As System.Windows.Forms.PictureBox
+    Friend WithEvents lnkChangePicture As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents t_notify As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCurrency_6 As System.Windows.Forms.Label
+    Friend WithEvents lblCurrency_5 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents t_IncTax_s As System.Windows.Forms.TextBox
+    Friend WithEvents t_ExTax_s As System.Windows.Forms.TextBox
+    Friend WithEvents t_Tax_s As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCurrency_2 As System.Windows.Forms.Label
+    Friend WithEvents lblCurrency_1 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents t_IncTax_c As System.Windows.Forms.TextBox
+    Friend WithEvents t_ExTax_c As System.Windows.Forms.TextBox
+    Friend WithEvents t_Tax_c As System.Windows.Forms.TextBox
+    Friend WithEvents t_category As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents t_line1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents t_line2 As System.Windows.Forms.TextBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmRoster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_day_4_3 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_3 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_3 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_3 As System.Windows.Forms.Button
+    Friend WithEvents pnl_4 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_4 As System.Windows.Forms.Button
+    Friend WithEvents pnl_5 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_5 As System.Windows.Forms.Button
+    Friend WithEvents pnl_6 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_6 As System.Windows.Forms.Button
+    Friend WithEvents pnl_7 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_7 As System.Windows.Forms.Button
+    Friend WithEvents pnl_8 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_3_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_2_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_1_8 As System.Windows.Forms.Button
+    Friend WithEvents pnl_9 As System.Windows.Forms.Panel
+    Friend WithEvents btn_day_7_9 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_6_9 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_5_9 As System.Windows.Forms.Button
+    Friend WithEvents btn_day_4_9 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmUpdateReservation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn3 As System.Windows.Forms.Button
+    Friend WithEvents btn2 As System.Windows.Forms.Button
+    Friend WithEvents btn1 As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblTableName As System.Windows.Forms.Label
+    Friend WithEvents btnSeated As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents t_contact As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents t_name As System.Windows.Forms.TextBox
+    Friend WithEvents t_covers As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnUpdateBooking As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents t_notes As System.Windows.Forms.TextBox
+    Friend WithEvents lblBookingDate As System.Windows.Forms.Label
+    Friend WithEvents t_email As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents btn_10 As System.Windows.Forms.Button
+    Friend WithEvents btn_11 As System.Windows.Forms.Button
+    Friend WithEvents btn_12 As System.Windows.Forms.Button
+    Friend WithEvents btn_7 As System.Windows.Forms.Button
+    Friend WithEvents btn_8 As System.Windows.Forms.Button
+    Friend WithEvents btn_9 As System.Windows.Forms.Button
+    Friend WithEvents btn_4 As System.Windows.Forms.Button
+    Friend WithEvents btn_5 As System.Windows.Forms.Button
+    Friend WithEvents btn_6 As System.Windows.Forms.Button
+    Friend WithEvents btn_1 As System.Windows.Forms.Button
+    Friend WithEvents btn_2 As System.Windows.Forms.Button
+    Friend WithEvents btn_3 As System.Windows.Forms.Button
+    Friend WithEvents btnArrived As System.Windows.Forms.Button
+    Friend WithEvents btnRunningLate As System.Windows.Forms.Button
+    Friend WithEvents btnTableReady As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+
+    Friend WithEvents lblPrinterLogsRight As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblBookedDate As System.Windows.Forms.Label
+    Friend WithEvents lblBookedBy As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents btnTableSend As System.Windows.Forms.Button
+End Class
