@@ -1,6 +1,7 @@
 Imports JALRATIX.DTO.Product
 Imports JALRATIX.DTO.WaiterPOS
 
+Namespace DAO.Product
 Public Interface productDAO
     ''' <summary>
     ''' theSupplier is a separate String beside the DTO, as in updateProduct and duplicateProduct.
@@ -107,3 +108,4 @@ Public Interface productDAO
     Function getWaiterPOSOtherProducts() As List(Of String)
     Function getProductIDIfExist(ByVal productID As Integer) As Double
 End Interface
+End Namespace

@@ -1,3 +1,4 @@
+Namespace DAO.Reservations
 ''' <summary>
 ''' Data-access contract for table bookings. Every implementing class must supply every member, so
 ''' adding or changing a signature here breaks each implementer at compile time.
@@ -106,3 +107,4 @@ Public Interface reservationDAO
 
 
 End Interface
+End Namespace

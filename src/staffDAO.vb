@@ -1,3 +1,4 @@
+Namespace DAO.Staff
 ''' <summary>
 ''' Contract for staff records, logins, clock-ins and rosters. Each implementer must supply every
 ''' member.
@@ -81,3 +82,4 @@ Public Interface staffDAO
     Function addPrintTillReportToLogs() As Integer
 
 End Interface
+End Namespace
