@@ -10,6 +10,8 @@ export MONO_IOMAP=all
 
 build() {
   dotnet build stubs/SqlServer/SqlServerStandIn.vbproj -c Release -o "$OUT/stubs/SqlServer" -v:q -nologo || return 1
+  dotnet build stubs/WebServices/WebServicesStandIn.vbproj -c Release -o "$OUT/stubs/WebServices" -v:q -nologo || return 1
+  dotnet build stubs/Ftp/FtpStandIn.vbproj -c Release -o "$OUT/stubs/Ftp" -v:q -nologo || return 1
   dotnet build tests/JALRATIX.Tests/JALRATIX.Tests.vbproj -c Release -o "$OUT/tests" -v:q -nologo || return 1
 }
 
@@ -21,7 +23,15 @@ start_standins() {
   mono "$OUT/stubs/SqlServer/SqlServerStandIn.exe" --port 14330 --data "$data" \
        --schema "$ROOT/src/Database/schema.sql" --schema-iTakeOut "$ROOT/src/Database/iTakeOut.sql" > "$data/sqlserver.log" 2>&1 &
   PIDS="$!"
-  for _ in $(seq 50); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
+  # The two SOAP services (127.0.0.1:8091 and :8092) and the update server (FTP on 127.0.0.1:2121).
+  mkdir -p "$data/ws" "$data/updates"
+  mono "$OUT/stubs/WebServices/WebServicesStandIn.exe" --data "$data/ws" > "$data/ws.log" 2>&1 &
+  PIDS="$PIDS $!"
+  mono "$OUT/stubs/Ftp/FtpStandIn.exe" --port 2121 --root "$data/updates" > "$data/ftp.log" 2>&1 &
+  PIDS="$PIDS $!"
+  for port in 14330 8091 8092 2121; do
+    for _ in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
+  done
 }
 
 stop_standins() { [ -n "${PIDS:-}" ] && kill $PIDS 2>/dev/null; true; }

@@ -24,7 +24,7 @@ Public Class frmBack
                 Dim sendBuffer() As Byte   '数据发送缓冲区'
                 Dim strCommand As String   '命令字符串'
                 ' Connect to the FTP Host Server. '
-                Dim ftpTcpClient As TcpClient = New TcpClient(hostname, 21)
+                Dim ftpTcpClient As TcpClient = New TcpClient(hostname, CInt(System.Configuration.ConfigurationManager.AppSettings("updatePort")))
                 ResponseStream = ftpTcpClient.GetStream()
                 ' The server sends an acknowledgement after a connection has been made. '
                 ' but the acknowledgement is not handled in this sample '
@@ -466,7 +466,7 @@ Public Class frmBack
 
             Dim pstrReturnMessage As String = ""
             Try
-                FTPDownLoad(driveLetter + ":\JalraTix\UpdateTemp\versionHospitalityBack.txt", "versionHospitalityBack.txt", pstrReturnMessage, "YOUR_FTP_USER", "YOUR_FTP_PASSWORD", "ftp.updates.example")
+                FTPDownLoad(driveLetter + ":\JalraTix\UpdateTemp\versionHospitalityBack.txt", "versionHospitalityBack.txt", pstrReturnMessage, "YOUR_FTP_USER", "YOUR_FTP_PASSWORD", System.Configuration.ConfigurationManager.AppSettings("updateServer"))
             Catch ex As Exception
             End Try
 

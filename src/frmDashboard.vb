@@ -106,7 +106,7 @@ Public Class frmDashboard
             ' Types are matched case-insensitively. CASH goes to Cash; EFTPOS, MASTERCARD, VISA
             ' and AMEX go to Eftpos; anything else goes to Other. Example: CASH 100, visa 40, Amex
             ' 10, Voucher 5 gives Cash $100.00, Eftpos $50.00, Other $5.00.
-            For int = 0 To allPaymentTypes.Count - 1
+            For int As Integer = 0 To allPaymentTypes.Count - 1
                 If (allPaymentTypes.Item(int).t_typeProperty.ToUpper = "CASH") Then
                     tempOut += allPaymentTypes.Item(int).t_salesProperty
                 ElseIf (allPaymentTypes.Item(int).t_typeProperty.ToUpper = "EFTPOS" Or allPaymentTypes.Item(int).t_typeProperty.ToUpper = "MASTERCARD" Or allPaymentTypes.Item(int).t_typeProperty.ToUpper = "VISA" Or allPaymentTypes.Item(int).t_typeProperty.ToUpper = "AMEX") Then
@@ -296,7 +296,7 @@ Public Class frmDashboard
                     frmBack.MenuStrip1.Items.Add(separator)
                     Dim HeadOffice As New ToolStripMenuItem
                     HeadOffice.Text = "Head Office"
-                    For int = 0 To stringFinal.Count - 1
+                    For int As Integer = 0 To stringFinal.Count - 1
                         HeadOffice.DropDownItems.Add(stringFinal.Item(int).ToString)
                     Next
                     frmBack.MenuStrip1.Items.Add(HeadOffice)

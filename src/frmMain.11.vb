@@ -352,8 +352,8 @@ Partial Public Class frmMain
                 ' order's values when it runs.
                 theNewOrderID = theID
                 givenProperty = theOrder.t_givenProperty
-                doPrint = New Thread(AddressOf checkPrintStatus)
-                doPrint.Start()
+                doPrintThread = New Thread(AddressOf checkPrintStatus)
+                doPrintThread.Start()
                 ' A new print thread is started for every order. The printer-status thread starts
                 ' only once per form instance, guarded by this flag.
                 If alreadyThreadStartedForPrinterStatus = 0 Then

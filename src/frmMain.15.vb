@@ -435,9 +435,9 @@ Partial Public Class frmMain
             Dim msgVar As String = ""
             Try
                 If Common.Constants.softwareName = "ELRODEX POS Front Office" Then
-                    FTPDownLoad(drivePath & ":\JalraTix\UpdateTemp\versionHospitality.txt", "versionHospitality.txt", msgVar, "update_user", "<password>", "ftp.updates.example")
+                    FTPDownLoad(drivePath & ":\JalraTix\UpdateTemp\versionHospitality.txt", "versionHospitality.txt", msgVar, "update_user", "<password>", System.Configuration.ConfigurationManager.AppSettings("updateServer"))
                 Else
-                    FTPDownLoad(drivePath & ":\JalraTix\UpdateTemp\versionHospitalityBack.txt", "versionHospitalityBack.txt", msgVar, "update_user", "<password>", "ftp.updates.example")
+                    FTPDownLoad(drivePath & ":\JalraTix\UpdateTemp\versionHospitalityBack.txt", "versionHospitalityBack.txt", msgVar, "update_user", "<password>", System.Configuration.ConfigurationManager.AppSettings("updateServer"))
                 End If
 
             Catch ex As Exception

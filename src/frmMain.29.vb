@@ -519,7 +519,7 @@ Partial Public Class frmMain
         dgSearchResults.Columns(23).Visible = False
     End Sub
 
-    Private Sub btnSearch_customer_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch_customer.Click
+    Private Sub btnSearch_customer_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch_customer.Click, t_search_customer.TextChanged
 
         If barcodeFlag = 1 Then
             enterKeyPressed()

@@ -168,7 +168,7 @@ Partial Public Class frmMain
         ' disabled. For example, with two rows, slots 3 and 4 stay empty.
         resetScreen_PrinterLogs()
         Dim theGetListOfLogs As New JALRATIX.DAO.KitchenDisplay.kitchenDisplayDAOImpl
-        Dim theLogs As New List(Of JALRATIX.DTO.Order.kitchenDisplayGetDTO)
+        Dim theLogs As New List(Of JALRATIX.DTO.KitchenDisplay.kitchenDisplayGetDTO)
         theLogs = theGetListOfLogs.getKitchenDisplay(theIndex_PrinterLogs, "")
         ' Only the first four rows are shown. Any extra rows are ignored.
         For ii = 1 To theLogs.Count

@@ -343,8 +343,8 @@ Partial Public Class frmMain
         Public Sub ftpLogin(ByVal strName As String, ByVal strPWD As String, ByVal hostname As String)
             '1. login
             Try
-                ' Create tcpClient handle to server's port 21
-                ftpTcpClient = New TcpClient(hostname, 21)
+                ' Create tcpClient handle to the update server's port (updatePort setting)
+                ftpTcpClient = New TcpClient(hostname, CInt(System.Configuration.ConfigurationManager.AppSettings("updatePort")))
 
                 ResponseStream = ftpTcpClient.GetStream()
 

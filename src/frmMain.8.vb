@@ -32,7 +32,7 @@ Partial Public Class frmMain
 
     Dim AmountEntered As Double
 
-    Public Shared doPrint As Threading.Thread
+    Public Shared doPrintThread As Threading.Thread
 
     Private _adapter As TerminalAdapter
 

@@ -36,33 +36,33 @@ Partial Public Class frmMaintainCustomers
 
         End If
 
-        t_company.Text = onecustomer.t_company.ToString.Trim
-        lblCustomer.Text = onecustomer.t_salut & " " & onecustomer.t_name & " " & onecustomer.t_surname
-        customerID = onecustomer.t_customerID
-        t_customerID.Text = onecustomer.t_customerID.ToString.Trim
-        t_salut.Text = onecustomer.t_salut.ToString.Trim
-        t_name.Text = onecustomer.t_name.ToString.Trim
-        t_surname.Text = onecustomer.t_surname.ToString.Trim
-        t_phone.Text = onecustomer.t_phone.ToString.Trim
-        t_mobile.Text = onecustomer.t_mobile.ToString.Trim
-        t_email.Text = onecustomer.t_email.ToString.Trim
-        t_add1_1.Text = onecustomer.t_add1_1.ToString.Trim
-        t_add2_1.Text = onecustomer.t_add2_1.ToString.Trim
-        t_add3_1.Text = onecustomer.t_add3_1.ToString.Trim
-        t_city_1.Text = onecustomer.t_city_1.ToString.Trim
-        t_postcode_1.Text = onecustomer.t_postcode_1.ToString.Trim
-        t_region_1.Text = onecustomer.t_region_1.ToString.Trim
-        t_country_1.Text = onecustomer.t_country_1.ToString.Trim
-        t_loyaltyDiscount.Text = onecustomer.t_loyaltyDiscount
-        t_day.SelectedIndex = onecustomer.t_day - 1
-        t_month.SelectedIndex = onecustomer.t_month - 1
-        t_year.SelectedIndex = onecustomer.t_year - 1940
-        If onecustomer.t_loyaltyID = 0 Then
+        t_company.Text = onecustomer.t_companyProperty.ToString.Trim
+        lblCustomer.Text = onecustomer.t_salutProperty & " " & onecustomer.t_nameProperty & " " & onecustomer.t_surnameProperty
+        customerID = onecustomer.t_customerIDProperty
+        t_customerID.Text = onecustomer.t_customerIDProperty.ToString.Trim
+        t_salut.Text = onecustomer.t_salutProperty.ToString.Trim
+        t_name.Text = onecustomer.t_nameProperty.ToString.Trim
+        t_surname.Text = onecustomer.t_surnameProperty.ToString.Trim
+        t_phone.Text = onecustomer.t_phoneProperty.ToString.Trim
+        t_mobile.Text = onecustomer.t_mobileProperty.ToString.Trim
+        t_email.Text = onecustomer.t_emailProperty.ToString.Trim
+        t_add1_1.Text = onecustomer.t_add1_1Property.ToString.Trim
+        t_add2_1.Text = onecustomer.t_add2_1Property.ToString.Trim
+        t_add3_1.Text = onecustomer.t_add3_1Property.ToString.Trim
+        t_city_1.Text = onecustomer.t_city_1Property.ToString.Trim
+        t_postcode_1.Text = onecustomer.t_postcode_1Property.ToString.Trim
+        t_region_1.Text = onecustomer.t_region_1Property.ToString.Trim
+        t_country_1.Text = onecustomer.t_country_1Property.ToString.Trim
+        t_loyaltyDiscount.Text = onecustomer.t_loyaltyDiscountProperty
+        t_day.SelectedIndex = onecustomer.t_dayProperty - 1
+        t_month.SelectedIndex = onecustomer.t_monthProperty - 1
+        t_year.SelectedIndex = onecustomer.t_yearProperty - 1940
+        If onecustomer.t_loyaltyIDProperty = 0 Then
             t_loyaltyID.Text = ""
         Else
-            t_loyaltyID.Text = onecustomer.t_loyaltyID
+            t_loyaltyID.Text = onecustomer.t_loyaltyIDProperty
         End If
-        If onecustomer.t_account = 1 Then
+        If onecustomer.t_accountProperty = 1 Then
             t_account.Checked = True
         Else
             t_account.Checked = False
@@ -72,7 +72,7 @@ Partial Public Class frmMaintainCustomers
         'get the favorites by customer ID. etc.
         Try
             Dim favoritesDTO As New DTO.Customer.favoritesDTO
-            favoritesDTO = customerDAO.returnAllFavorites(onecustomer.t_customerID)
+            favoritesDTO = customerDAO.returnAllFavorites(onecustomer.t_customerIDProperty)
 
             If favoritesDTO.customerID > 0 Then
                 btn_fav_1.Text = favoritesDTO.productDescription1
@@ -178,64 +178,64 @@ Partial Public Class frmMaintainCustomers
 
             Dim theUpdatedCustomerDTO As New DTO.Customer.customerDTO
             Try
-                theUpdatedCustomerDTO.t_company = t_company.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_salut = t_salut.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_name = t_name.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_surname = t_surname.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_phone = t_phone.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_mobile = t_mobile.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_email = t_email.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_add1_1 = t_add1_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_add2_1 = t_add2_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_add3_1 = t_add3_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_city_1 = t_city_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_postcode_1 = t_postcode_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_region_1 = t_region_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_country_1 = t_country_1.Text.ToString.Trim
-                theUpdatedCustomerDTO.t_show = 1
-                theUpdatedCustomerDTO.t_day = t_day.SelectedIndex + 1
-                theUpdatedCustomerDTO.t_month = t_month.SelectedIndex + 1
-                theUpdatedCustomerDTO.t_year = t_year.SelectedIndex + 1940
+                theUpdatedCustomerDTO.t_companyProperty = t_company.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_salutProperty = t_salut.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_nameProperty = t_name.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_surnameProperty = t_surname.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_phoneProperty = t_phone.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_mobileProperty = t_mobile.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_emailProperty = t_email.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_add1_1Property = t_add1_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_add2_1Property = t_add2_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_add3_1Property = t_add3_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_city_1Property = t_city_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_postcode_1Property = t_postcode_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_region_1Property = t_region_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_country_1Property = t_country_1.Text.ToString.Trim
+                theUpdatedCustomerDTO.t_showProperty = 1
+                theUpdatedCustomerDTO.t_dayProperty = t_day.SelectedIndex + 1
+                theUpdatedCustomerDTO.t_monthProperty = t_month.SelectedIndex + 1
+                theUpdatedCustomerDTO.t_yearProperty = t_year.SelectedIndex + 1940
                 Try
                     If t_loyaltyID.Text = "" Then
-                        theUpdatedCustomerDTO.t_loyaltyID = 0
+                        theUpdatedCustomerDTO.t_loyaltyIDProperty = 0
                     Else
-                        theUpdatedCustomerDTO.t_loyaltyID = t_loyaltyID.Text
+                        theUpdatedCustomerDTO.t_loyaltyIDProperty = t_loyaltyID.Text
                     End If
                 Catch ex As Exception
                     frmError.lblError.Text = "The barcode you are using is too long. Try a different barcode?"
                     frmError.ShowDialog()
-                    theUpdatedCustomerDTO.t_loyaltyID = 0
+                    theUpdatedCustomerDTO.t_loyaltyIDProperty = 0
                 End Try
 
-                If theUpdatedCustomerDTO.t_loyaltyID <> 0 Then
+                If theUpdatedCustomerDTO.t_loyaltyIDProperty <> 0 Then
                     'check if TOP 1 customerID in barcode table for the current loyaltyID, is higher than 0. If so - Exit. Error: Card already used.
                     If customerID = 0 Then
-                        If customerDAO.isLoyaltyCardUnique(theUpdatedCustomerDTO.t_loyaltyID, 0) > 0 Then
+                        If customerDAO.isLoyaltyCardUnique(theUpdatedCustomerDTO.t_loyaltyIDProperty, 0) > 0 Then
                             frmError.lblError.Text = "This Loyalty Card is already used for another customer!"
                             frmError.ShowDialog()
-                            theUpdatedCustomerDTO.t_loyaltyID = 0
+                            theUpdatedCustomerDTO.t_loyaltyIDProperty = 0
                         End If
                     Else
-                        If customerDAO.isLoyaltyCardUnique(theUpdatedCustomerDTO.t_loyaltyID, customerID) > 0 Then
+                        If customerDAO.isLoyaltyCardUnique(theUpdatedCustomerDTO.t_loyaltyIDProperty, customerID) > 0 Then
                             frmError.lblError.Text = "This Loyalty Card is already used for another customer!"
                             frmError.ShowDialog()
-                            theUpdatedCustomerDTO.t_loyaltyID = 0
+                            theUpdatedCustomerDTO.t_loyaltyIDProperty = 0
                         End If
                     End If
                     'if the value is 0, then card is not taken and we're good to go.
                 End If
 
-                If theUpdatedCustomerDTO.t_loyaltyID = 0 Then
+                If theUpdatedCustomerDTO.t_loyaltyIDProperty = 0 Then
                     t_loyaltyID.Text = ""
                 Else
-                    t_loyaltyID.Text = theUpdatedCustomerDTO.t_loyaltyID
+                    t_loyaltyID.Text = theUpdatedCustomerDTO.t_loyaltyIDProperty
                 End If
-                theUpdatedCustomerDTO.t_loyaltyDiscount = t_loyaltyDiscount.Text
+                theUpdatedCustomerDTO.t_loyaltyDiscountProperty = t_loyaltyDiscount.Text
                 If t_account.Checked = True Then
-                    theUpdatedCustomerDTO.t_account = 1
+                    theUpdatedCustomerDTO.t_accountProperty = 1
                 Else
-                    theUpdatedCustomerDTO.t_account = 0
+                    theUpdatedCustomerDTO.t_accountProperty = 0
                 End If
             Catch ex As Exception
 
@@ -245,7 +245,7 @@ Partial Public Class frmMaintainCustomers
             If customerID = 0 Then
                 done = customerDAO.addCustomer(theUpdatedCustomerDTO, "")
             Else
-                theUpdatedCustomerDTO.t_customerID = customerID
+                theUpdatedCustomerDTO.t_customerIDProperty = customerID
                 done = customerDAO.updateCustomer(theUpdatedCustomerDTO)
             End If
             If done = 1 Then
@@ -274,13 +274,13 @@ Partial Public Class frmMaintainCustomers
 
                 'Sync online orders customer data to Orderup
                 'Begin
-                If Constants.invoiceDTO.t_businessName.ToUpper.Contains("PELDENOR'S") Then
+                If Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("PELDENOR'S") Then
 
                     Dim foundCustomers As New List(Of DTO.Customer.customerDTO)
                     foundCustomers = customerDAO.getCustomer(customerID, "customer ID", 0, 0)
 
                     If foundCustomers.Count > 0 Then
-                        If foundCustomers(0).t_email.Trim <> "" Then 'Only syncs with orderup if there's customer email
+                        If foundCustomers(0).t_emailProperty.Trim <> "" Then 'Only syncs with orderup if there's customer email
 
                             Dim CurrentCredit As Double
                             Try
@@ -291,7 +291,7 @@ Partial Public Class frmMaintainCustomers
 
 
                             Dim request As String = "http://orderfeed.example/feed/confirm.php?passp=YOUR_PASSP&passi=YOUR_PASSI&passz=YOUR_PASSZ" & _
-                            "&email=" & Uri.EscapeDataString(foundCustomers(0).t_email.Trim) & "&total_remaining=" & Uri.EscapeDataString(CurrentCredit.ToString()) & "&fname=" & Uri.EscapeDataString(t_name.Text) & _
+                            "&email=" & Uri.EscapeDataString(foundCustomers(0).t_emailProperty.Trim) & "&total_remaining=" & Uri.EscapeDataString(CurrentCredit.ToString()) & "&fname=" & Uri.EscapeDataString(t_name.Text) & _
                             "&lname=" & Uri.EscapeDataString(t_surname.Text) & "&suite=&building=&level=" & _
                             "&street_no=" & Uri.EscapeDataString(t_add1_1.Text) & "&street_name=" & Uri.EscapeDataString(t_add2_1.Text & " " & t_add3_1.Text) & "&suburb=" & _
                             Uri.EscapeDataString(t_city_1.Text) & "&postcode=" & Uri.EscapeDataString(t_postcode_1.Text) & "&state=" & Uri.EscapeDataString(t_region_1.Text) & ""
@@ -335,7 +335,7 @@ Partial Public Class frmMaintainCustomers
 
         onecustomer = customerDAO.getCustomer(customerID, "", customerID, direction)
         If onecustomer.Count > 0 Then
-            customerID = onecustomer(0).t_customerID
+            customerID = onecustomer(0).t_customerIDProperty
             onecustomerDetailsDTO = onecustomer(0)
 
             populateFields(onecustomerDetailsDTO)
@@ -474,9 +474,9 @@ Partial Public Class frmMaintainCustomers
         Dim writeToPrinter As New List(Of String)
         writeToPrinter.Add("")
         writeToPrinter.Add("")
-        writeToPrinter.Add(invoiceDTO.t_businessName)
+        writeToPrinter.Add(invoiceDTO.t_businessNameProperty)
 
-        writeToPrinter.Add(theDTO(0).CreatedBy & " for: " & lblCustomer.Text)
+        writeToPrinter.Add(theDTO(0).CreatedByProperty & " for: " & lblCustomer.Text)
         writeToPrinter.Add("Transaction Report")
         writeToPrinter.Add("===============")
 
@@ -492,19 +492,19 @@ Partial Public Class frmMaintainCustomers
         theReceipt += "Initial Credit: " & String.Format("{0:C}", CreditUnitsToBeAdded) & "\r\n\r\n"
 
         For i As Integer = 0 To theDTO.Count - 1
-            If CInt(theDTO(i).t_charge) > 0 Then
-                theReceipt += "\r\nAccount Charged (" & theDTO(i).t_charge_how & "):\r\n" & theDTO(i).t_charge & ", " & FormatDateTime(theDTO(i).t_date, DateFormat.LongDate) & "\r\n\r\n"
-            ElseIf theDTO(i).t_charge_how.Contains("Online Order ") Then
-                theReceipt += theDTO(i).t_charge_how & ":\r\n" & theDTO(i).t_total & ", " & FormatDateTime(theDTO(i).t_date, DateFormat.LongDate) & "\r\n"
+            If CInt(theDTO(i).t_chargeProperty) > 0 Then
+                theReceipt += "\r\nAccount Charged (" & theDTO(i).t_charge_howProperty & "):\r\n" & theDTO(i).t_chargeProperty & ", " & FormatDateTime(theDTO(i).t_dateProperty, DateFormat.LongDate) & "\r\n\r\n"
+            ElseIf theDTO(i).t_charge_howProperty.Contains("Online Order ") Then
+                theReceipt += theDTO(i).t_charge_howProperty & ":\r\n" & theDTO(i).t_totalProperty & ", " & FormatDateTime(theDTO(i).t_dateProperty, DateFormat.LongDate) & "\r\n"
             Else
-                theReceipt += "Invoice: " & theDTO(i).t_invoice & ":\r\n" & theDTO(i).t_total & ", " & FormatDateTime(theDTO(i).t_date, DateFormat.LongDate) & "\r\n"
+                theReceipt += "Invoice: " & theDTO(i).t_invoiceProperty & ":\r\n" & theDTO(i).t_totalProperty & ", " & FormatDateTime(theDTO(i).t_dateProperty, DateFormat.LongDate) & "\r\n"
             End If
         Next
 
-        If theDTO(0).t_current < 0 Then
-            theReceipt += "\r\n\r\nRemaining Credit: " & "-" & String.Format("{0:C}", theDTO(0).t_current * -1) & "\r\n"
+        If theDTO(0).t_currentProperty < 0 Then
+            theReceipt += "\r\n\r\nRemaining Credit: " & "-" & String.Format("{0:C}", theDTO(0).t_currentProperty * -1) & "\r\n"
         Else
-            theReceipt += "\r\n\r\nRemaining Credit: " & String.Format("{0:C}", CDbl(theDTO(0).t_current)) & "\r\n"
+            theReceipt += "\r\n\r\nRemaining Credit: " & String.Format("{0:C}", CDbl(theDTO(0).t_currentProperty)) & "\r\n"
         End If
         theReceipt += "\r\nReport Run: " & Format(Now(), "dddd, dd MMM yyyy") & " at " & Now.ToString("HH:mm")
 

@@ -34,22 +34,22 @@ Partial Public Class frmOptions
     ''' pass through it.
     ''' </summary>
     Private Sub t_baudRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_baudRate.KeyPress
-        checkIfNumberIsDouble(sender, e)
+        Common.mainFunctions.checkIfNumberIsDouble(sender, e)
     End Sub
 
     Private Sub t_dataBits_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_dataBits.KeyPress
-        checkIfNumberIsDouble(sender, e)
+        Common.mainFunctions.checkIfNumberIsDouble(sender, e)
     End Sub
 
     Private Sub t_stopBits_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles t_stopBits.KeyPress
-        checkIfNumberIsDouble(sender, e)
+        Common.mainFunctions.checkIfNumberIsDouble(sender, e)
     End Sub
 
     Private Sub t_readTimeout_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_readTimeout.KeyPress
-        checkIfNumberIsDouble(sender, e)
+        Common.mainFunctions.checkIfNumberIsDouble(sender, e)
     End Sub
 
     Private Sub t_writeTimeout_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_writeTimeout.KeyPress
-        checkIfNumberIsDouble(sender, e)
+        Common.mainFunctions.checkIfNumberIsDouble(sender, e)
     End Sub
 End Class

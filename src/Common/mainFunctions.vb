@@ -175,7 +175,7 @@ Partial Public Class mainFunctions
     ''' Decimal filter. Digits, minus and backspace pass. A point passes only into an empty box or
     ''' one with no point yet. Minus is accepted anywhere in the text, any number of times.
     ''' </summary>
-    Public Sub checkIfNumberIsDouble(ByRef sender As Object, ByRef e As KeyPressEventArgs)
+    Public Shared Sub checkIfNumberIsDouble(ByRef sender As Object, ByRef e As KeyPressEventArgs)
 
         Try
             Dim thiSender As TextBox = CType(sender, TextBox)

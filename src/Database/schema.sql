@@ -24,7 +24,7 @@ CREATE TABLE [billPrintLog] (
 CREATE TABLE [customerLoyalty] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [t_charge] float NULL,
-    [t_charge_how] float NULL,
+    [t_charge_how] nvarchar(255) NULL,
     [t_customerID] int NULL,
     [t_date] datetime NULL,
     [t_invoice] int NULL,
@@ -43,12 +43,12 @@ CREATE TABLE [customers] (
     [t_company] nvarchar(255) NULL,
     [t_country_1] nvarchar(255) NULL,
     [t_date] datetime NULL,
-    [t_day] nvarchar(255) NULL,
+    [t_day] int NULL,
     [t_email] nvarchar(255) NULL,
     [t_loyaltyDiscount] float NULL,
     [t_loyaltyID] int NULL,
     [t_mobile] nvarchar(255) NULL,
-    [t_month] nvarchar(255) NULL,
+    [t_month] int NULL,
     [t_name] nvarchar(255) NULL,
     [t_phone] nvarchar(255) NULL,
     [t_postcode_1] nvarchar(255) NULL,
@@ -56,7 +56,7 @@ CREATE TABLE [customers] (
     [t_salut] nvarchar(255) NULL,
     [t_show] int NULL,
     [t_surname] nvarchar(255) NULL,
-    [t_year] nvarchar(255) NULL
+    [t_year] int NULL
 );
 
 CREATE TABLE [deletedOrders] (
@@ -77,7 +77,7 @@ CREATE TABLE [deliveryAddress] (
 CREATE TABLE [docketOffers] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [isEnabled] int NULL,
-    [t_expiry] datetime NULL,
+    [t_expiry] int NULL,
     [t_message] nvarchar(max) NULL,
     [t_value] float NULL
 );
@@ -116,7 +116,8 @@ CREATE TABLE [floorMapName] (
 );
 
 CREATE TABLE [giftVouchers] (
-    [t_charge_how] float NULL,
+    [t_staffID] int NULL,
+    [t_charge_how] nvarchar(255) NULL,
     [t_date] datetime NULL,
     [t_name] nvarchar(255) NULL,
     [t_show] int NULL,
@@ -127,26 +128,27 @@ CREATE TABLE [giftVouchers] (
 
 CREATE TABLE [happyHour] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [t_12] nvarchar(255) NULL,
-    [t_12_half] nvarchar(255) NULL,
-    [t_13] nvarchar(255) NULL,
-    [t_13_half] nvarchar(255) NULL,
-    [t_14] nvarchar(255) NULL,
-    [t_14_half] nvarchar(255) NULL,
-    [t_15] nvarchar(255) NULL,
-    [t_15_half] nvarchar(255) NULL,
-    [t_16] nvarchar(255) NULL,
-    [t_16_half] nvarchar(255) NULL,
-    [t_17] nvarchar(255) NULL,
-    [t_17_half] nvarchar(255) NULL,
-    [t_18] nvarchar(255) NULL,
-    [t_18_half] nvarchar(255) NULL,
-    [t_19] nvarchar(255) NULL,
-    [t_day] nvarchar(255) NULL
+    [t_12] int NULL,
+    [t_12_half] int NULL,
+    [t_13] int NULL,
+    [t_13_half] int NULL,
+    [t_14] int NULL,
+    [t_14_half] int NULL,
+    [t_15] int NULL,
+    [t_15_half] int NULL,
+    [t_16] int NULL,
+    [t_16_half] int NULL,
+    [t_17] int NULL,
+    [t_17_half] int NULL,
+    [t_18] int NULL,
+    [t_18_half] int NULL,
+    [t_19] int NULL,
+    [t_day] int NULL
 );
 
 CREATE TABLE [keys] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [simplyKey] nvarchar(255) NULL,
     [theKey] nvarchar(255) NULL
 );
 
@@ -164,40 +166,40 @@ CREATE TABLE [kitchenDisplay] (
 
 CREATE TABLE [onlineBooking] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [t_10] nvarchar(255) NULL,
-    [t_10_half] nvarchar(255) NULL,
-    [t_11] nvarchar(255) NULL,
-    [t_11_half] nvarchar(255) NULL,
-    [t_12] nvarchar(255) NULL,
-    [t_12_half] nvarchar(255) NULL,
-    [t_13] nvarchar(255) NULL,
-    [t_13_half] nvarchar(255) NULL,
-    [t_14] nvarchar(255) NULL,
-    [t_14_half] nvarchar(255) NULL,
-    [t_15] nvarchar(255) NULL,
-    [t_15_half] nvarchar(255) NULL,
-    [t_16] nvarchar(255) NULL,
-    [t_16_half] nvarchar(255) NULL,
-    [t_17] nvarchar(255) NULL,
-    [t_17_half] nvarchar(255) NULL,
-    [t_18] nvarchar(255) NULL,
-    [t_18_half] nvarchar(255) NULL,
-    [t_19] nvarchar(255) NULL,
-    [t_19_half] nvarchar(255) NULL,
-    [t_20] nvarchar(255) NULL,
-    [t_20_half] nvarchar(255) NULL,
-    [t_21] nvarchar(255) NULL,
-    [t_21_half] nvarchar(255) NULL,
-    [t_22] nvarchar(255) NULL,
-    [t_22_half] nvarchar(255) NULL,
-    [t_23] nvarchar(255) NULL,
-    [t_23_half] nvarchar(255) NULL,
-    [t_7] nvarchar(255) NULL,
-    [t_7_half] nvarchar(255) NULL,
-    [t_8] nvarchar(255) NULL,
-    [t_8_half] nvarchar(255) NULL,
-    [t_9] nvarchar(255) NULL,
-    [t_9_half] nvarchar(255) NULL,
+    [t_10] int NULL,
+    [t_10_half] int NULL,
+    [t_11] int NULL,
+    [t_11_half] int NULL,
+    [t_12] int NULL,
+    [t_12_half] int NULL,
+    [t_13] int NULL,
+    [t_13_half] int NULL,
+    [t_14] int NULL,
+    [t_14_half] int NULL,
+    [t_15] int NULL,
+    [t_15_half] int NULL,
+    [t_16] int NULL,
+    [t_16_half] int NULL,
+    [t_17] int NULL,
+    [t_17_half] int NULL,
+    [t_18] int NULL,
+    [t_18_half] int NULL,
+    [t_19] int NULL,
+    [t_19_half] int NULL,
+    [t_20] int NULL,
+    [t_20_half] int NULL,
+    [t_21] int NULL,
+    [t_21_half] int NULL,
+    [t_22] int NULL,
+    [t_22_half] int NULL,
+    [t_23] int NULL,
+    [t_23_half] int NULL,
+    [t_7] int NULL,
+    [t_7_half] int NULL,
+    [t_8] int NULL,
+    [t_8_half] int NULL,
+    [t_9] int NULL,
+    [t_9_half] int NULL,
     [t_covers] nvarchar(255) NULL,
     [t_message] nvarchar(max) NULL,
     [t_session] nvarchar(255) NULL
@@ -206,9 +208,9 @@ CREATE TABLE [onlineBooking] (
 CREATE TABLE [onlineBookingBlock] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [sessionName] nvarchar(255) NULL,
-    [t_day] nvarchar(255) NULL,
-    [t_month] nvarchar(255) NULL,
-    [t_year] nvarchar(255) NULL
+    [t_day] int NULL,
+    [t_month] int NULL,
+    [t_year] int NULL
 );
 
 CREATE TABLE [onlineOrderItems] (
@@ -255,7 +257,7 @@ CREATE TABLE [onlineOrders] (
     [t_localCustomerID] int NULL,
     [t_mobile] nvarchar(255) NULL,
     [t_notes] nvarchar(max) NULL,
-    [t_paid] float NULL,
+    [t_paid] nvarchar(50) NULL,
     [t_pickupOrDelivery] int NULL,
     [t_subTotal] float NULL,
     [t_suburb] nvarchar(255) NULL,
@@ -268,12 +270,12 @@ CREATE TABLE [options] (
     [customerDisplay] int NULL,
     [isPCEftpos] int NULL,
     [isTyro] int NULL,
-    [outOfStockReminder] float NULL,
+    [outOfStockReminder] int NULL,
     [PopulateCart] int NULL,
     [printer] int NULL,
     [reLogout] int NULL,
-    [staffDiscountNote] float NULL,
-    [stockReminder] float NULL,
+    [staffDiscountNote] int NULL,
+    [stockReminder] int NULL,
     [t_isTakeOut] int NULL,
     [t_pass] nvarchar(255) NULL
 );
@@ -330,6 +332,7 @@ CREATE TABLE [orderItemsTemp] (
 -- NOTE: isPrinted/tableName seen next to orders are derived aliases (billPrintLog / CAST(t_orderNotes)).
 CREATE TABLE [orders] (
     [t_orderID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [isPrinted] int NULL,
     [fromMobile] int NULL,
     [numberOfPeople] int NULL,
     [t_change] float NULL,
@@ -360,7 +363,7 @@ CREATE TABLE [ordersTraining] (
 
 CREATE TABLE [otherSettings] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [t_cash_drawer] nvarchar(255) NULL,
+    [t_cash_drawer] int NULL,
     [t_downstairs] nvarchar(255) NULL,
     [t_font] int NULL,
     [t_inside] nvarchar(255) NULL,
@@ -383,8 +386,8 @@ CREATE TABLE [partialPay] (
 
 CREATE TABLE [payments] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [cashDrawer] nvarchar(255) NULL,
-    [paidBy] int NULL,
+    [cashDrawer] nvarchar(50) NOT NULL DEFAULT (N''),
+    [paidBy] int NOT NULL DEFAULT ((0)),
     [t_datePaid] datetime NULL,
     [t_orderID] int NULL,
     [t_paid] float NULL,
@@ -673,56 +676,56 @@ CREATE TABLE [reservations] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [isOnline] int NULL,
     [t_date] datetime NULL,
-    [t_day] nvarchar(255) NULL,
+    [t_day] int NULL,
     [t_duration] float NULL,
     [t_isArrived] int NULL,
     [t_isSeated] int NULL,
     [t_kitchenNotes] nvarchar(max) NULL,
-    [t_month] nvarchar(255) NULL,
+    [t_month] int NULL,
     [t_notes] nvarchar(max) NULL,
     [t_show] int NULL,
     [t_staffID] int NULL,
-    [t_year] nvarchar(255) NULL,
+    [t_year] int NULL,
     [tableID] int NULL
 );
 
 CREATE TABLE [reservationTime] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [reservationID] int NULL,
-    [t_10] nvarchar(255) NULL,
-    [t_10_half] nvarchar(255) NULL,
-    [t_11] nvarchar(255) NULL,
-    [t_11_half] nvarchar(255) NULL,
-    [t_12] nvarchar(255) NULL,
-    [t_12_half] nvarchar(255) NULL,
-    [t_13] nvarchar(255) NULL,
-    [t_13_half] nvarchar(255) NULL,
-    [t_14] nvarchar(255) NULL,
-    [t_14_half] nvarchar(255) NULL,
-    [t_15] nvarchar(255) NULL,
-    [t_15_half] nvarchar(255) NULL,
-    [t_16] nvarchar(255) NULL,
-    [t_16_half] nvarchar(255) NULL,
-    [t_17] nvarchar(255) NULL,
-    [t_17_half] nvarchar(255) NULL,
-    [t_18] nvarchar(255) NULL,
-    [t_18_half] nvarchar(255) NULL,
-    [t_19] nvarchar(255) NULL,
-    [t_19_half] nvarchar(255) NULL,
-    [t_20] nvarchar(255) NULL,
-    [t_20_half] nvarchar(255) NULL,
-    [t_21] nvarchar(255) NULL,
-    [t_21_half] nvarchar(255) NULL,
-    [t_22] nvarchar(255) NULL,
-    [t_22_half] nvarchar(255) NULL,
-    [t_23] nvarchar(255) NULL,
-    [t_23_half] nvarchar(255) NULL,
-    [t_7] nvarchar(255) NULL,
-    [t_7_half] nvarchar(255) NULL,
-    [t_8] nvarchar(255) NULL,
-    [t_8_half] nvarchar(255) NULL,
-    [t_9] nvarchar(255) NULL,
-    [t_9_half] nvarchar(255) NULL
+    [t_10] int NULL,
+    [t_10_half] int NULL,
+    [t_11] int NULL,
+    [t_11_half] int NULL,
+    [t_12] int NULL,
+    [t_12_half] int NULL,
+    [t_13] int NULL,
+    [t_13_half] int NULL,
+    [t_14] int NULL,
+    [t_14_half] int NULL,
+    [t_15] int NULL,
+    [t_15_half] int NULL,
+    [t_16] int NULL,
+    [t_16_half] int NULL,
+    [t_17] int NULL,
+    [t_17_half] int NULL,
+    [t_18] int NULL,
+    [t_18_half] int NULL,
+    [t_19] int NULL,
+    [t_19_half] int NULL,
+    [t_20] int NULL,
+    [t_20_half] int NULL,
+    [t_21] int NULL,
+    [t_21_half] int NULL,
+    [t_22] int NULL,
+    [t_22_half] int NULL,
+    [t_23] int NULL,
+    [t_23_half] int NULL,
+    [t_7] int NULL,
+    [t_7_half] int NULL,
+    [t_8] int NULL,
+    [t_8_half] int NULL,
+    [t_9] int NULL,
+    [t_9_half] int NULL
 );
 
 CREATE TABLE [roster] (
@@ -734,13 +737,13 @@ CREATE TABLE [roster] (
 
 CREATE TABLE [scale] (
     [isActive] int NULL,
-    [t_baudRate] nvarchar(255) NULL,
-    [t_dataBits] nvarchar(255) NULL,
-    [t_parity] nvarchar(255) NULL,
+    [t_baudRate] int NULL,
+    [t_dataBits] int NULL,
+    [t_parity] int NULL,
     [t_portName] nvarchar(255) NULL,
-    [t_readTimeout] nvarchar(255) NULL,
-    [t_stopBits] nvarchar(255) NULL,
-    [t_writeTimeout] nvarchar(255) NULL
+    [t_readTimeout] int NULL,
+    [t_stopBits] int NULL,
+    [t_writeTimeout] int NULL
 );
 
 CREATE TABLE [simplyTouch] (
@@ -758,12 +761,12 @@ CREATE TABLE [staff] (
     [t_cat] int NULL,
     [t_cat_2] int NULL,
     [t_date] datetime NULL,
-    [t_day] nvarchar(255) NULL,
+    [t_day] int NULL,
     [t_default] int NULL,
     [t_from] int NULL,
     [t_from_2] int NULL,
     [t_genius] int NULL,
-    [t_month] nvarchar(255) NULL,
+    [t_month] int NULL,
     [t_name] nvarchar(255) NULL,
     [t_pass] nvarchar(255) NULL,
     [t_phone] nvarchar(255) NULL,
@@ -775,7 +778,7 @@ CREATE TABLE [staff] (
     [t_until] int NULL,
     [t_until_2] int NULL,
     [t_wages] float NULL,
-    [t_year] nvarchar(255) NULL
+    [t_year] int NULL
 );
 
 CREATE TABLE [staffClockInOut] (
@@ -840,7 +843,7 @@ CREATE TABLE [tillReportPrintLog] (
 
 CREATE TABLE [tips] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [t_cash_drawer] nvarchar(255) NULL,
+    [t_cash_drawer] nvarchar(50) NULL,
     [t_orderID] int NULL,
     [t_tip] float NULL
 );
@@ -856,3 +859,109 @@ CREATE TABLE [tyroTransactions] (
     [t_trans_ref] nvarchar(255) NULL
 );
 
+-- What the program needs to start: one row of settings (setAllSettings joins options, simplyTouch,
+-- otherSettings and the eight printerNames rows), and an administrator who logs in with PIN 1234.
+INSERT INTO [options] ([t_isTakeOut], [isPCEftpos], [customerDisplay], [reLogout], [PopulateCart], [alwaysPrint], [staffDiscountNote], [isTyro], [t_pass], [stockReminder], [outOfStockReminder], [printer]) VALUES (0, 0, 0, 0, 0, 0, 0, 0, '', 0, 0, 0);
+INSERT INTO [simplyTouch] ([posType], [t_businessName], [t_abn], [t_address], [t_phone], [t_school]) VALUES (0, '', '', '', '', '');
+INSERT INTO [otherSettings] ([t_page_1], [t_page_2], [t_page_3], [t_page_4], [t_font], [t_cash_drawer], [t_inside], [t_outside], [t_upstairs], [t_downstairs], [t_orderOrTakeaway]) VALUES ('1', '2', '3', '4', 12, 1, 'Inside', 'Outside', 'Upstairs', 'Downstairs', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (1, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (2, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (3, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (4, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (5, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (6, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (7, '', 0);
+INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (8, '', 0);
+INSERT INTO [staff] ([t_name], [t_position], [t_pass], [t_admin], [t_default], [t_show], [t_priority], [t_date]) VALUES ('Admin', 'Manager', '1234', 1, 0, 1, 0, '2024-01-01');
+
+
+-- tables of the customer, cache, popup, pizza, ingredient and dashboard DAOs
+-- what CustomerDAOImpl keeps of a gift voucher besides its giftVouchers row (joined on t_voucherID); ID is the voucher's ID
+CREATE TABLE [giftVoucherDetails] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_voucherID] nvarchar(255) NULL,
+    [t_from] nvarchar(255) NULL,
+    [t_phone] nvarchar(255) NULL,
+    [t_expiresIn] int NULL,
+    [t_deposit] nvarchar(255) NULL
+);
+
+CREATE TABLE [usuals] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_customerID] int NULL,
+    [t_orderID] int NULL,
+    [t_name] nvarchar(255) NULL,
+    [t_date] datetime NULL
+);
+
+CREATE TABLE [customerFavorites] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [customerID] int NULL,
+    [productID1] int NULL, [productDescription1] nvarchar(255) NULL, [productPrice1] float NULL,
+    [productID2] int NULL, [productDescription2] nvarchar(255) NULL, [productPrice2] float NULL,
+    [productID3] int NULL, [productDescription3] nvarchar(255) NULL, [productPrice3] float NULL,
+    [productID4] int NULL, [productDescription4] nvarchar(255) NULL, [productPrice4] float NULL,
+    [productID5] int NULL, [productDescription5] nvarchar(255) NULL, [productPrice5] float NULL,
+    [productID6] int NULL, [productDescription6] nvarchar(255) NULL, [productPrice6] float NULL,
+    [productID7] int NULL, [productDescription7] nvarchar(255) NULL, [productPrice7] float NULL,
+    [productID8] int NULL, [productDescription8] nvarchar(255) NULL, [productPrice8] float NULL,
+    [productID9] int NULL, [productDescription9] nvarchar(255) NULL, [productPrice9] float NULL
+);
+
+CREATE TABLE [loyaltyPoints] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_customerID] int NULL,
+    [t_points] float NULL,
+    [t_date] datetime NULL
+);
+
+CREATE TABLE [popups] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_name] nvarchar(255) NULL
+);
+
+CREATE TABLE [popupCategories] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [popupID] int NULL,
+    [t_name] nvarchar(255) NULL,
+    [t_loop] int NULL
+);
+
+CREATE TABLE [popupSubCategories] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [popupCatID] int NULL,
+    [t_name] nvarchar(255) NULL,
+    [t_extraCharge] float NULL,
+    [t_productID] int NULL,
+    [t_color] int NULL
+);
+
+CREATE TABLE [ingredients] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_name] nvarchar(255) NULL,
+    [t_unit] nvarchar(50) NULL,
+    [t_stock] float NULL,
+    [t_cost] float NULL
+);
+
+CREATE TABLE [ingredientLinks] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [productID] int NULL,
+    [ingID] int NULL,
+    [t_usage] float NULL
+);
+
+CREATE TABLE [ingredientLogs] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [ingID] int NULL,
+    [t_orderID] int NULL,
+    [t_productID] int NULL,
+    [t_usage] float NULL,
+    [t_date] datetime NULL
+);
+
+CREATE TABLE [itemLabour] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [productID] int NULL,
+    [t_labour] float NULL
+);

@@ -26,7 +26,7 @@ Namespace DAO.OnlineOrdering
         Dim DBConnection As New SqlConnection(Constants.dbConnectionString)
 
         'Online DB
-        Dim DBConnection1 As New SqlConnection("Data Source=203.0.113.10\SQLExpress,8888;Initial Catalog=iTakeOut;Persist Security Info=True;User ID=dbuser;Password=YOUR_PASSWORD")
+        Dim DBConnection1 As New SqlConnection(System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString"))
 
 #Region "Notify"
 
@@ -49,7 +49,7 @@ Namespace DAO.OnlineOrdering
                     If (CheckForInternetConnection() = False) Then
                         Exit Function
                     Else
-                        Dim connString1 As String = "Data Source=203.0.113.10\SQLExpress,8888;Initial Catalog=iTakeOut;Persist Security Info=True;User ID=dbuser;Password=YOUR_PASSWORD"
+                        Dim connString1 As String = System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString")
 
                         Dim cmd As New SqlCommand
 
@@ -1612,7 +1612,7 @@ Namespace DAO.OnlineOrdering
                 Dim returnInt As Integer
                 Dim mvarCustomerID As Integer
 
-                Dim connString1 As String = "Data Source=203.0.113.10\SQLExpress,8888;Initial Catalog=iTakeOut;Persist Security Info=True;User ID=dbuser;Password=YOUR_PASSWORD"
+                Dim connString1 As String = System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString")
 
                 Dim selectSQL As String = "select ISNULL(t_customerID, 0 ) as t_customerID from customerAccounts where t_show = 1 and t_storeID = " & Constants.iTakeOut & " and t_localCustomerID = " & customerID
 
@@ -1695,7 +1695,7 @@ Namespace DAO.OnlineOrdering
                 Dim returnInt As Integer
                 Dim mvarCount As Integer
 
-                Dim connString1 As String = "Data Source=203.0.113.10\SQLExpress,8888;Initial Catalog=iTakeOut;Persist Security Info=True;User ID=dbuser;Password=YOUR_PASSWORD"
+                Dim connString1 As String = System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString")
 
                 Dim selectSQL As String = "Select count(*) as totalCount from orders where storeID = " & Constants.iTakeOut & " and customerID = " & customerID
 

@@ -308,7 +308,7 @@ Partial Public Class orderDAOImpl
     Public Function getLastTakeawayID() As String Implements orderDAO.getLastTakeawayID
         ' The date is built from the client clock. The result is the notes of today's newest
         ' visible takeaway order, or an empty string if there is none.
-        Dim SELECTsql As String = "Select top 1 isnull(t_orderNotes,'') as t_orderNotes from orders where t_show = 1 and t_orderNotes like '%TAKEAWAY: %' and year(t_date) = '" & Year(Now) & "' and month(t_date) = '" & Month(Now) & "' and day(t_date) = '" & Day(Now) & "' order by t_orderID DESC"
+        Dim SELECTsql As String = "Select top 1 isnull(t_orderNotes,'') as t_orderNotes from orders where t_show = 1 and t_orderNotes like '%TAKEAWAY: %' and year(t_date) = '" & Year(Now) & "' and month(t_date) = '" & Month(Now) & "' and day(t_date) = '" & Now.Day & "' order by t_orderID DESC"
         Dim theSelectCommand As New SqlCommand(SELECTsql, DBConnection)
         Dim theSQLDataReader As SqlDataReader
         Dim resultString As String = ""
@@ -342,7 +342,7 @@ Partial Public Class orderDAOImpl
         SELECTsql += vbCrLf & ") A left join "
         ' Keeps only the newest billPrintLog row per table name, and only when it was printed
         ' today by the client date.
-        SELECTsql += vbCrLf & "(SELECT DISTINCT ID, datePrinted, tableName as isPrinted FROM billPrintLog t1 WHERE year(datePrinted) = " & Year(Now) & " and month(datePrinted) = " & Month(Now) & " and day(datePrinted) = " & Day(Now) & " and ID IN (SELECT TOP 1 ID FROM billPrintLog t2 WHERE t2.tableName = t1.tableName ORDER BY ID DESC)) B"
+        SELECTsql += vbCrLf & "(SELECT DISTINCT ID, datePrinted, tableName as isPrinted FROM billPrintLog t1 WHERE year(datePrinted) = " & Year(Now) & " and month(datePrinted) = " & Month(Now) & " and day(datePrinted) = " & Now.Day & " and ID IN (SELECT TOP 1 ID FROM billPrintLog t2 WHERE t2.tableName = t1.tableName ORDER BY ID DESC)) B"
         ' A print counts only if it happened after the order date, so a bill printed for an
         ' earlier sitting at the same table does not mark a new order as printed.
         SELECTsql += vbCrLf & "on A.tableName COLLATE DATABASE_DEFAULT = B.isPrinted COLLATE DATABASE_DEFAULT and CAST(A.t_date AS datetime) < CAST(B.datePrinted AS datetime)"

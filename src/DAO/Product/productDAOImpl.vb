@@ -1223,7 +1223,7 @@ Public Class ProductDAOImpl
         ' Compares the year, month and day of t_date with this machine's clock, not the server's.
         ' Counts order lines for the product, not quantities. The Double result is converted to
         ' Integer on return.
-        Dim sqlQuery As String = "Select count(*) as totalCount from orderItems where t_productID = " & productID & " and t_orderID in (select t_orderID from orders where year(t_date) = " & Year(Now()) & " and month(t_date) = " & Month(Now()) & " and day(t_date) = " & Day(Now()) & ")"
+        Dim sqlQuery As String = "Select count(*) as totalCount from orderItems where t_productID = " & productID & " and t_orderID in (select t_orderID from orders where year(t_date) = " & Year(Now()) & " and month(t_date) = " & Month(Now()) & " and day(t_date) = " & Now.Day & ")"
         Dim objCommand As SqlCommand = New SqlCommand(sqlQuery, DBConnection)
         Dim objDataReader As SqlDataReader
         Dim theValue As Double = 0.0

@@ -21,7 +21,7 @@ Namespace DAO.Reservations
             ' Only dateFrom filters the bookings, matched on the separate year, month and day
             ' columns. CDate parses dateFrom with the current culture. This line is outside the
             ' Try, so an unparseable value throws to the caller.
-            qrStr &= vbCrLf & " (Select CAST(CAST(t_year AS varchar) + '-' + CAST(t_month AS varchar) + '-' + CAST(t_day AS varchar) AS DATETIME) as theDate, ID, t_staffID, tableID, t_notes, isnull(t_kitchenNotes, '') as t_kitchenNotes, t_duration from reservations where t_show = 1 and t_year = " & Year(CDate(dateFrom)) & " and t_month = " & Month(CDate(dateFrom)) & " and t_day = " & Day(CDate(dateFrom)) & ") X,"
+            qrStr &= vbCrLf & " (Select CAST(CAST(t_year AS varchar) + '-' + CAST(t_month AS varchar) + '-' + CAST(t_day AS varchar) AS DATETIME) as theDate, ID, t_staffID, tableID, t_notes, isnull(t_kitchenNotes, '') as t_kitchenNotes, t_duration from reservations where t_show = 1 and t_year = " & Year(CDate(dateFrom)) & " and t_month = " & Month(CDate(dateFrom)) & " and t_day = " & CDate(dateFrom).Day & ") X,"
             qrStr &= vbCrLf & " (Select reservationID, t_name, t_contact, t_email, t_covers from reservationContacts) Y,"
             qrStr &= vbCrLf & " (SELECT [t_staffID],[t_name] FROM[staff]) Z,"
             qrStr &= vbCrLf & " (SELECT [tableNumber],[tableName] FROM [tableRename]) ZZ,"

@@ -246,7 +246,7 @@ Public Class staffDAOImpl
         Return staffExists
     End Function
     Public Function checkClock(ByVal staffID As Integer) As Integer Implements DAO.Staff.staffDAO.checkClock
-        Dim objCmd As SqlCommand = New SqlCommand("select top 1 isnull(t_in_out, '0') as t_in_out from staffClockInOut where t_staffID = " & staffID & " and year(t_date) = '" & Year(Now) & "' and month(t_date) = '" & Month(Now) & "' and day(t_date) = '" & Day(Now) & "' order by ID desc", DBConnection)
+        Dim objCmd As SqlCommand = New SqlCommand("select top 1 isnull(t_in_out, '0') as t_in_out from staffClockInOut where t_staffID = " & staffID & " and year(t_date) = '" & Year(Now) & "' and month(t_date) = '" & Month(Now) & "' and day(t_date) = '" & Now.Day & "' order by ID desc", DBConnection)
         Dim objDr As SqlDataReader
         Dim in_out As Integer = 0
         Try

@@ -1,0 +1,38 @@
+Namespace DTO.Page1
+''' <summary>
+''' One product of the dashboard's top products: name, quantity sold and sales.
+''' </summary>
+Public Class page1TopProduct
+
+    Private t_product As String
+    Public Property t_productProperty() As String
+        Get
+            Return t_product
+        End Get
+        Set(ByVal Value As String)
+            t_product = Value
+        End Set
+    End Property
+
+    Private t_qty As Double
+    Public Property t_qtyProperty() As Double
+        Get
+            Return t_qty
+        End Get
+        Set(ByVal Value As Double)
+            t_qty = Value
+        End Set
+    End Property
+
+    Private t_total As String
+    Public Property t_totalProperty() As String
+        Get
+            Return t_total
+        End Get
+        Set(ByVal Value As String)
+            t_total = Value
+        End Set
+    End Property
+
+End Class
+End Namespace
