@@ -171,7 +171,7 @@ Partial Public Class frmMain
         lblPrinterLogsRightByTable.Text = ""
         If Common.Constants.screenSize >= 1280 Then
             Dim theKitchenDisplayDAO As New DAO.KitchenDisplay.kitchenDisplayDAOImpl
-            Dim theLogs As List(Of DTO.Order.kitchenDisplayGetDTO) = theKitchenDisplayDAO.getKitchenDisplay(0, theTableName)
+            Dim theLogs As List(Of DTO.KitchenDisplay.kitchenDisplayGetDTO) = theKitchenDisplayDAO.getKitchenDisplay(0, theTableName)
             For i As Integer = 0 To theLogs.Count - 1
                 lblPrinterLogsRightByTable.Text = lblPrinterLogsRightByTable.Text & theLogs(i).tableNameProperty & " (" & theLogs(i).dateNowProperty.ToString("HH:mm") & ")" & vbNewLine & "=====================" & vbNewLine & theLogs(i).orderItemsProperty.ToString.Replace("\r\n", vbNewLine) & vbNewLine & vbNewLine
             Next
@@ -223,7 +223,6 @@ Partial Public Class frmMain
         XXallPayments = New List(Of DTO.Order.paymentDTO)
         XXchangeFromSplit = 0
         XXlblTotal = 0
-        partialPaidSoFarDTO = New List(Of DTO.Order.splitPayDTO)
         setTableOrderLabels()
     End Sub
 
@@ -285,7 +284,6 @@ Partial Public Class frmMain
         btnSendThenPay.Visible = True
 
         xPanel_covers.Location = New Point(5000, 5000)
-        xPanel_TableOptions.Location = New Point(5000, 5000)
         showMainPanel()
     End Sub
 
@@ -502,7 +500,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub refreshPrinterLogsRight()
         Dim theKitchenDisplayDAO As New DAO.KitchenDisplay.kitchenDisplayDAOImpl
-        Dim theLogs As List(Of DTO.Order.kitchenDisplayGetDTO) = theKitchenDisplayDAO.getKitchenDisplay(0, "")
+        Dim theLogs As List(Of DTO.KitchenDisplay.kitchenDisplayGetDTO) = theKitchenDisplayDAO.getKitchenDisplay(0, "")
         Dim theText As String = ""
         For i As Integer = 0 To theLogs.Count - 1
             theText = theText & theLogs(i).tableNameProperty & " (" & theLogs(i).dateNowProperty.ToString("HH:mm") & ")" & vbNewLine & "=====================" & vbNewLine & theLogs(i).orderItemsProperty.ToString.Replace("\r\n", vbNewLine) & vbNewLine & vbNewLine

@@ -419,7 +419,7 @@ Public Class frmMaintainGiftVouchers
                         ' This branch only starts the terminal transaction. It does not call
                         ' doProcessVoucher itself.
                         Try
-                            pcEftpos.whereFrom = 2
+                            pcEftpos.whereFrom = 4
                             pcEftpos.AxCsdEft1.CutReceipt = False
                             pcEftpos.AxCsdEft1.ReceiptAutoPrint = False
                             ' RandomNumber swaps the bounds, so the reference falls between 1000

@@ -111,10 +111,14 @@ Public Class SqlStore
             For Each p In parameters : vars(p.Key) = p.Value : Next
         End If
         SyncLock Me
+            ' one SQLite transaction per batch, committed whatever happens: each statement still counts on its own
+            Dim batch = Conn.BeginTransaction()
             Try
                 RunBatch(sql, vars, New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase), results)
             Catch ex As Exception
                 results.Add(New StatementResult With {.ErrorText = ex.Message.Replace("SQLite error", "").Trim()})
+            Finally
+                batch.Commit()
             End Try
         End SyncLock
         Return results
@@ -168,8 +172,11 @@ Public Class SqlStore
     Private Function Run(sql As String, vars As Dictionary(Of String, Object)) As StatementResult
         Dim result As New StatementResult
         Using cmd As New SqliteCommand(sql, Conn)
-            For Each v In vars
-                If sql.IndexOf(v.Key, StringComparison.OrdinalIgnoreCase) >= 0 Then cmd.Parameters.AddWithValue(v.Key, If(v.Value, DBNull.Value))
+            ' bound under the spelling the statement uses: T-SQL names are case-insensitive, SQLite's are not
+            Dim bound As New HashSet(Of String)
+            For Each name As Match In Regex.Matches(sql, "@\w+")
+                Dim value As Object = Nothing
+                If bound.Add(name.Value) AndAlso vars.TryGetValue(name.Value, value) Then cmd.Parameters.AddWithValue(name.Value, If(value, DBNull.Value))
             Next
             Dim declared As New List(Of String)
             Using r = cmd.ExecuteReader()

@@ -32,7 +32,14 @@ Public Class TdsSession
                     Case &H1
                         Dim start = CInt(BitConverter.ToUInt32(message, 0))
                         Send(Batch(Encoding.Unicode.GetString(message, start, message.Length - start), Nothing, False))
-                    Case &H3 : Send(Rpc(message))
+                    Case &H3
+                        Dim reply As Byte()
+                        Try
+                            reply = Rpc(message)
+                        Catch ex As Exception
+                            reply = Failure(ex.Message, 0)
+                        End Try
+                        Send(reply)
                     Case &H6
                         Dim w As New Writer
                         w.Done(&HFD, &H20, 0, 0)

@@ -144,12 +144,12 @@ Public Class ingredientDAOImpl
     End Function
 
     ''' <summary>Logs what the order used, takes it off the ingredients' stock and runs the
-    ''' product stock updates the till built.</summary>
+    ''' product stock updates the till built. Returns how many uses were logged.</summary>
     Public Function saveLog(ByVal logDTO As List(Of ingredientLogDTO), ByVal updateStockSQL As String) As Integer Implements ingredientDAO.saveLog
         Dim saved As Integer = 0
         For Each used As ingredientLogDTO In logDTO
-            saved += daoCommand.execute("IN18", "insert into ingredientLogs (ingID, t_orderID, t_productID, t_usage, t_date) values (@p0, @p1, @p2, @p3, {fn now()}); update ingredients set t_stock = isnull(t_stock, 0) - @p3 where ID = @p0", _
-                used.ingIDProperty, used.t_orderIDProperty, used.t_productIDProperty, used.t_usageProperty)
+            If daoCommand.execute("IN18", "insert into ingredientLogs (ingID, t_orderID, t_productID, t_usage, t_date) values (@p0, @p1, @p2, @p3, {fn now()}); update ingredients set t_stock = isnull(t_stock, 0) - @p3 where ID = @p0", _
+                used.ingIDProperty, used.t_orderIDProperty, used.t_productIDProperty, used.t_usageProperty) > 0 Then saved += 1
         Next
         If If(updateStockSQL, "").Trim <> "" Then
             daoCommand.execute("IN19", updateStockSQL)

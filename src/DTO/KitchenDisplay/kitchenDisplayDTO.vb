@@ -1,6 +1,6 @@
 Namespace DTO.KitchenDisplay
 ''' <summary>
-''' One docket sent to a kitchen monitor.
+''' One docket sent to a kitchen monitor (t_monitor), or shown in the printer preview.
 ''' </summary>
 Public Class kitchenDisplayDTO
 
@@ -51,6 +51,26 @@ Public Class kitchenDisplayDTO
         End Get
         Set(ByVal Value As String)
             staffName = Value
+        End Set
+    End Property
+
+    Private dateNow As Date
+    Public Property dateNowProperty() As Date
+        Get
+            Return dateNow
+        End Get
+        Set(ByVal Value As Date)
+            dateNow = Value
+        End Set
+    End Property
+
+    Private t_monitor As Integer
+    Public Property t_monitorProperty() As Integer
+        Get
+            Return t_monitor
+        End Get
+        Set(ByVal Value As Integer)
+            t_monitor = Value
         End Set
     End Property
 
