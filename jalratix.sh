@@ -43,7 +43,7 @@ case "${1:-}" in
     start_standins "$DATA"
     trap stop_standins EXIT
     RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    xvfb-run -a -s "-screen 0 1920x1080x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -xml "$OUT/results.xml"
+    xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -xml "$OUT/results.xml"
     rc=$?
     python3 - "$OUT/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
@@ -60,6 +60,6 @@ PY
     start_standins "${JALRATIX_DATA:-$HOME/.jalratix}"
     trap stop_standins EXIT
     if [ -n "${DISPLAY:-}" ]; then mono "$OUT/app/JALRATIX.exe"
-    else xvfb-run -a -s "-screen 0 1920x1080x24" mono "$OUT/app/JALRATIX.exe"; fi ;;
+    else xvfb-run -a -s "-screen 0 1366x768x24" mono "$OUT/app/JALRATIX.exe"; fi ;;
   *) echo "usage: bash jalratix.sh test|start"; exit 2 ;;
 esac

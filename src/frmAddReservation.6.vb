@@ -173,9 +173,8 @@ Partial Public Class frmAddReservation
         ' label.
         frmMaintainGiftVouchers.lbl_deposit.Text = "Table " & lblTableName.Text & " on " & FormatDateTime(theCheck, DateFormat.LongDate) & " @ " & lblStarting.Text
 
-        ' The voucher form opens non-modally inside frmBack, and this form stays open behind it.
-        frmMaintainGiftVouchers.MdiParent = frmBack
-        frmMaintainGiftVouchers.Show()
+        ' The voucher form opens over this form, which stays open behind it.
+        frmMaintainGiftVouchers.ShowDialog()
 
     End Sub
 
