@@ -64,16 +64,15 @@ Partial Class frmMaintainProduts
     Friend WithEvents Label50 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' A class-level Dim is private to this class. It holds Nothing until assigned, so a member
-    ''' call made before assignment raises NullReferenceException.
+    ''' A class-level Dim is private to this class. It is created with the form.
     ''' </summary>
-    Dim mainFunctions As JALRATIX.Common.mainFunctions
+    Dim mainFunctions As New JALRATIX.Common.mainFunctions
 
     ''' <summary>
-    ''' Private and Nothing until assigned, like mainFunctions, so it must be set before any data
-    ''' access goes through it.
+    ''' Private and created with the form, like mainFunctions; the form's data access goes
+    ''' through it.
     ''' </summary>
-    Dim productDAO As JALRATIX.DAO.Product.ProductDAOImpl
+    Dim productDAO As New JALRATIX.DAO.Product.ProductDAOImpl
 
     ''' <summary>
     ''' Shared, so there is one ProductID for the whole application rather than one per open form.

@@ -152,10 +152,9 @@ Partial Public Class frmOptions
 #Region "For simplyTouch For Takeaway Option Table"
 
     ''' <summary>
-    ''' optionDAO and optionDTO are declared but not created here, so both are Nothing until
-    ''' assigned. Any member access before that throws a NullReferenceException.
+    ''' optionDAO is created with the form. optionDTO is Nothing until Load reads the options.
     ''' </summary>
-    Private optionDAO As JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
+    Private optionDAO As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
     Private optionDTO As JALRATIX.DTO.SimplyTouchForTakeaway.optionsDTO
 
     ''' <summary>
