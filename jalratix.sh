@@ -34,12 +34,60 @@ start_standins() {
   done
 }
 
+# The till's machine settings (what the installer's frmInstall.createAllRegistry writes to HKLM\Software\POS Inc.),
+# with the printers set to the CUPS queues below; Mono keeps that registry under MONO_REGISTRY_PATH.
+machine_settings() {
+  export MONO_REGISTRY_PATH=$1/registry
+  local key="$MONO_REGISTRY_PATH/LocalMachine/software/pos inc."
+  [ -f "$key/values.xml" ] && return 0
+  mkdir -p "$key"
+  { echo "<values>"
+    while read -r name value; do echo "<value name=\"$name\" type=\"string\">$value</value>"; done <<'VALUES'
+installationStep 2
+isSQL 1
+cashDrawer Receipt
+display 1
+exe_path wilplda.dll
+interval 300
+isHoliday 0
+isHolidayBy 0
+isMobile 0
+onlineID 7500
+printer1 Receipt
+printer2 Bar
+printer3 Pizza
+printerA PrinterA
+printerB PrinterB
+printerC PrinterC
+printerD PrinterD
+printerE PrinterE
+reIns 0
+report 54321
+serverIP
+storeID 0
+tillFloat 0
+tIp .
+VALUES
+    echo "</values>"; } > "$key/values.xml"
+}
+
+# Every printer name is a CUPS queue that writes a PDF file (cups-pdf: ~/PDF), so a printout can be read.
+printers() {
+  command -v lpadmin >/dev/null || return 0
+  lpstat -r >/dev/null 2>&1 || { cupsd; sleep 1; }
+  for q in Receipt Bar Pizza PrinterA PrinterB PrinterC PrinterD PrinterE; do
+    lpstat -p "$q" >/dev/null 2>&1 || lpadmin -p "$q" -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
+  done
+  lpstat -d 2>/dev/null | grep -q Receipt || lpadmin -d Receipt
+}
+
 stop_standins() { [ -n "${PIDS:-}" ] && kill $PIDS 2>/dev/null; true; }
 
 case "${1:-}" in
   test)
     build || { echo "0 passed, 1 failed"; exit 1; }
     DATA=$(mktemp -d)
+    printers; machine_settings "$DATA"
     start_standins "$DATA"
     trap stop_standins EXIT
     RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
@@ -58,9 +106,11 @@ PY
     exit $rc ;;
   start)
     build && dotnet build src/JALRATIX.vbproj -c Release -o "$OUT/app" -v:q -nologo || exit 1
+    printers; machine_settings "${JALRATIX_DATA:-$HOME/.jalratix}"
     start_standins "${JALRATIX_DATA:-$HOME/.jalratix}"
     trap stop_standins EXIT
-    if [ -n "${DISPLAY:-}" ]; then mono "$OUT/app/JALRATIX.exe"
-    else xvfb-run -a -s "-screen 0 1366x768x24" mono "$OUT/app/JALRATIX.exe"; fi ;;
+    cd "$OUT/app"
+    if [ -n "${DISPLAY:-}" ]; then mono JALRATIX.exe
+    else xvfb-run -a -s "-screen 0 1366x768x24" mono JALRATIX.exe; fi ;;
   *) echo "usage: bash jalratix.sh test|start"; exit 2 ;;
 esac

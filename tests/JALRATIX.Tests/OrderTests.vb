@@ -1,0 +1,95 @@
+Imports JALRATIX.DAO.Order
+Imports JALRATIX.DTO.Order
+
+Public Class OrderTests
+    ''' <summary>An order as frmMain.processOrder writes it: header, lines, payment.</summary>
+    Friend Shared Function NewOrder(notes As String, productID As Integer, name As String, price As Double, qty As Integer, paid As Double) As Integer
+        Dim dao As New orderDAOImpl
+        Dim o As New orderDTO With {.t_customerProperty = "Cash Sale", .t_customerIDProperty = 1000, .t_staffProperty = 1, .t_staffStringProperty = "Admin",
+            .t_soldTo1Property = "Cash Sale", .t_soldTo2Property = "", .t_soldTo3Property = "", .t_deliveredTo1Property = "", .t_deliveredTo2Property = "",
+            .t_deliveredTo3Property = "", .t_orderNotesProperty = notes, .t_gstProperty = Math.Round(price * qty / 11, 2), .t_discountProperty = 0,
+            .t_orderTotalProperty = price * qty, .t_givenProperty = paid, .t_changeProperty = 0, .NumberOfPeopleProperty = 2, .t_showProperty = 1}
+        Dim id = dao.createOrder(o)
+        Assert.True(id > 0)
+        Dim item As New orderItemsDTO With {.t_orderIDProperty = id, .t_productIDProperty = productID, .t_dscaProperty = name,
+            .t_amtaProperty = price / 1.1 * qty, .t_coprProperty = 1.5, .t_qanaProperty = qty, .t_taxProperty = 10}
+        Assert.Equal(2, dao.createOrderItems(New List(Of orderItemsDTO) From {item}, New List(Of orderItemsDTO) From {item}))
+        If paid > 0 Then
+            Assert.Equal(1, dao.addPayment(New paymentDTO With {.t_orderIDProperty = id, .t_paymentMethodProperty = "Cash", .paidProperty = paid, .t_datePaidProperty = Now}, ""))
+        End If
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub OrderWithItemsAndPaymentIsReadBack()
+        Db.Ready()
+        Dim since = Db.LastError()
+        Dim name = Db.Unique("Flat White")
+        Dim productID = Products.Add(name, "Coffee", 4.4)
+        Dim id = NewOrder("TAKEAWAY: 100", productID, name, 4.4, 2, 8.8)
+        Dim dao As New orderDAOImpl
+        Dim o = dao.getOrders(id)
+        Assert.Equal(id, o.t_orderIDProperty)
+        Assert.Equal(8.8, o.t_orderTotalProperty, 2)
+        Assert.Equal(Now.Date, o.t_dateProperty.Date)
+        Dim items = dao.getOrderItems(id, 0)
+        Assert.Single(items)
+        Assert.Equal(name, items(0).t_dscaProperty)
+        Assert.Equal(2.0, items(0).t_qanaProperty)
+        Dim payments = dao.getPayments(id)
+        Assert.Single(payments)
+        Assert.Equal("Cash", payments(0).t_paymentMethodProperty)
+        Assert.Equal(8.8, payments(0).paidProperty, 2)
+        Assert.Equal("", Db.ErrorsSince(since))
+    End Sub
+
+    ''' <summary>A table order stays open until paid; reopening its invoice makes it open again.</summary>
+    <Fact>
+    Public Sub TableOrderIsOpenUntilPaidAndReopens()
+        Db.Ready()
+        Dim since = Db.LastError()
+        Dim name = Db.Unique("Steak")
+        Dim productID = Products.Add(name, "Mains", 33)
+        Dim table = "TABLE: " & Db.Unique("T")
+        Dim id = NewOrder(table, productID, name, 33, 1, 0)
+        Dim dao As New orderDAOImpl
+        Dim open = dao.getRestaurantTotalOrder(table, 0)
+        Assert.Single(open)
+        Assert.Equal(33.0, open(0).OrderRemainingProperty, 2)
+        Assert.Contains(dao.getOpenRestaurantOrders(), Function(x) x.TableNameProperty = table)
+        Assert.Single(dao.getOpenRestaurantOrdersForTable(table))
+
+        dao.addPayment(New paymentDTO With {.t_orderIDProperty = id, .t_paymentMethodProperty = "EFTPOS", .paidProperty = 33}, "")
+        Assert.Empty(dao.getRestaurantTotalOrder(table, 0))
+        Assert.DoesNotContain(dao.getOpenRestaurantOrders(), Function(x) x.TableNameProperty = table)
+
+        Assert.True(dao.reOpenInvoice(id) > 0)
+        Assert.Empty(dao.getPayments(id))
+        Assert.Single(dao.getRestaurantTotalOrder(table, 0))
+        Assert.Equal("", Db.ErrorsSince(since))
+    End Sub
+End Class
+
+Public Class PrintTests
+    ''' <summary>frmMain.printAllReports: today's product sales report holds the sale just made.</summary>
+    <Fact>
+    Public Sub SalesReportShowsTheSaleJustMade()
+        Db.Ready()
+        Dim since = Db.LastError()
+        Dim name = Db.Unique("Latte")
+        Dim productID = Products.Add(name, "Coffee", 5.5)
+        OrderTests.NewOrder("TAKEAWAY: 100", productID, name, 5.5, 3, 16.5)
+        Dim st As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
+        Dim today As String
+        If st.getSQLDate("DECLARE @dt DATETIME SET @dt = '1/31/2011' SELECT @dt as test") = 1 Then
+            today = Now.Month & "/" & Now.Day & "/" & Now.Year
+        Else
+            today = Now.Day & "/" & Now.Month & "/" & Now.Year
+        End If
+        Dim report = New JALRATIX.DAO.Printing.printDAOImpl().printSalesReport(today & " 00:00:01 AM", today & " 11:59:59 PM", 0)
+        Dim row = report.Single(Function(r) r.t_productProperty = name)
+        Assert.Equal(3.0, CDbl(row.t_quantityProperty))
+        Assert.Equal(16.5, CDbl(row.t_valueProperty), 2)
+        Assert.Equal("", Db.ErrorsSince(since))
+    End Sub
+End Class

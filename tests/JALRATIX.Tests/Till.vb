@@ -1,0 +1,154 @@
+Imports System.Threading
+Imports System.Runtime.ExceptionServices
+Imports JALRATIX.My
+
+''' <summary>
+''' The till as the program runs it: frmStartup's cache load, frmMain shown, the trial notice
+''' dismissed and a staff login on the keypad. The program's default instances belong to the thread
+''' that makes them, so every test runs its steps through Run on one UI thread that pumps messages
+''' (the print thread hands its work to the form through Invoke). Dialogs the program shows
+''' modally are closed by a timer, and what they said is kept in Dialogs.
+''' </summary>
+Public Module Till
+    Private uiThread As Thread
+    Private invoker As Control
+    Private ready As New ManualResetEvent(False)
+    Private opened As Boolean
+    Private WithEvents closer As System.Windows.Forms.Timer
+
+    ''' <summary>Name and label texts of each modal dialog closed since the last ClearDialogs.</summary>
+    Public ReadOnly Dialogs As New List(Of String)
+
+    Public ReadOnly Property Main As JALRATIX.frmMain
+        Get
+            Return MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Private Sub uiLoop()
+        invoker = New Control()
+        invoker.CreateControl()
+        Dim h As IntPtr = invoker.Handle
+        ready.Set()
+        System.Windows.Forms.Application.Run()
+    End Sub
+
+    ''' <summary>Runs the steps on the UI thread and rethrows what they throw.</summary>
+    Public Sub Run(ByVal steps As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(AddressOf uiLoop)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+            ready.WaitOne()
+        End If
+        Dim failure As ExceptionDispatchInfo = Nothing
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 openTill()
+                                                 steps()
+                                                 Pump()
+                                             Catch ex As Exception
+                                                 failure = ExceptionDispatchInfo.Capture(ex)
+                                             End Try
+                                         End Sub))
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    Private Sub openTill()
+        If opened Then Return
+        opened = True
+        Program.Start()
+        closer = New System.Windows.Forms.Timer()
+        closer.Interval = 100
+        closer.Start()
+        MyProject.Forms.frmStartup.doLoadCache()
+        Main.Show()
+        Pump()
+        ' The free version shows its notice first; "Okay, got it" loads the till.
+        If Main.xPanel_Trial.Location.X < 1000 Then Click(Main.btnOkayGotIt)
+        Pump()
+    End Sub
+
+    Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal Then
+                Dim texts As New List(Of String)
+                collectTexts(f, texts)
+                Dialogs.Add(f.Name & ": " & String.Join(" | ", texts))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Sub collectTexts(ByVal c As Control, ByVal texts As List(Of String))
+        For Each child As Control In c.Controls
+            If TypeOf child Is Label AndAlso child.Text <> "" Then texts.Add(child.Text)
+            collectTexts(child, texts)
+        Next
+    End Sub
+
+    Public Sub ClearDialogs()
+        Dialogs.Clear()
+    End Sub
+
+    ''' <summary>Lets queued messages and the print thread finish.</summary>
+    Public Sub Pump()
+        Dim until As Date = Now.AddSeconds(20)
+        Do
+            System.Windows.Forms.Application.DoEvents()
+            Dim printing As Thread = JALRATIX.frmMain.doPrintThread
+            If printing Is Nothing OrElse Not printing.IsAlive Then Exit Do
+            Thread.Sleep(10)
+        Loop While Now < until
+        For i As Integer = 1 To 5
+            System.Windows.Forms.Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>A tap on the button: its Click handlers run if the button is enabled.</summary>
+    Public Function Click(ByVal btn As Control) As Boolean
+        If Not btn.Enabled Then Return False
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(btn, New Object() {EventArgs.Empty})
+        Pump()
+        Return True
+    End Function
+
+    ''' <summary>A tap on a button whose handler asks which button has the focus.</summary>
+    Public Sub Tap(ByVal btn As Button)
+        btn.Focus()
+        btn.Select()
+        Click(btn)
+    End Sub
+
+    ''' <summary>Logs the admin in on the start keypad (PIN 1234), which opens the floor.</summary>
+    Public Sub Login()
+        If JALRATIX.Common.Constants.isLoggedIn = 1 Then
+            Main.showFloorMap()
+            Return
+        End If
+        Main.showNumpad()
+        Click(Main.btnClear_Login_New)
+        Click(Main.btn_1_Login_New)
+        Click(Main.btn_2_Login_New)
+        Click(Main.btn_3_Login_New)
+        Click(Main.btn_4_Login_New)
+        Click(Main.btnLogin_Login_New)
+    End Sub
+
+    ''' <summary>The product caches filled again, as the maintenance screens do after a change.</summary>
+    Public Sub ReloadCache()
+        MyProject.Forms.frmStartup.doLoadCache()
+    End Sub
+
+    Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
+            Dim cmd As New System.Data.SqlClient.SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+End Module
