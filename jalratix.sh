@@ -7,6 +7,8 @@ cd "$(dirname "$0")"
 ROOT=$PWD
 OUT=$ROOT/build
 export MONO_IOMAP=all
+# The program parses amounts in the culture it formats them in (Common.Constants.defaultCulture, en-AU).
+export LANG=en_AU.UTF-8
 
 build() {
   dotnet build stubs/SqlServer/SqlServerStandIn.vbproj -c Release -o "$OUT/stubs/SqlServer" -v:q -nologo || return 1

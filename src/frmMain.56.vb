@@ -101,6 +101,10 @@ Partial Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         resizeForTablet(Screen.PrimaryScreen.Bounds.Width)
 
+        ' The cart grid's column numbers (doOnlyOnceOnLoad, startNewOrder) count the barcode image
+        ' as column 0. Mono makes no column for a Byte() property when it binds, so it is made here.
+        dgCart.Columns.Add(New DataGridViewImageColumn With {.DataPropertyName = "BarcodeByteProperty", .Name = "BarcodeByteProperty"})
+
         ' In the free version the trial notice comes first; its "Okay, got it" button runs mainLoad.
         checkIfTrial()
         If Constants.isTrial = 0 Then
@@ -113,6 +117,9 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub mainLoad()
         Dim isFirstLoad As Boolean = (firstLoad = 0)
+        ' Options, invoice details, other settings and printer names, all into Common.Constants.
+        Dim scDAO As New DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
+        scDAO.setAllSettings()
         checkAllOK()
 
         Constants.screenSize = Screen.PrimaryScreen.Bounds.Width

@@ -62,6 +62,20 @@ Partial Public Class frmMain
         End Get
     End Property
 
+    ''' <summary>
+    ''' The cart reads its cells by the column numbers of the .NET grid, which makes an image column
+    ''' for cartDTO's first property (BarcodeByteProperty, a Byte()); Mono's grid makes none for it,
+    ''' so that column is put back where .NET has it.
+    ''' </summary>
+    Private Sub dgCart_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles dgCart.DataBindingComplete
+        If dgCart.ColumnCount > 0 AndAlso dgCart.Columns(0).DataPropertyName <> "BarcodeByteProperty" Then
+            Dim barcodeColumn As New DataGridViewImageColumn
+            barcodeColumn.DataPropertyName = "BarcodeByteProperty"
+            barcodeColumn.Visible = False
+            dgCart.Columns.Insert(0, barcodeColumn)
+        End If
+    End Sub
+
     Private Sub frmMain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Try
             If e.KeyChar.ToString = "~" Then

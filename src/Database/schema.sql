@@ -94,8 +94,8 @@ CREATE TABLE [errorsNew] (
 
 CREATE TABLE [floorMap] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [t_level] int NULL,
-    [t_style] int NULL,
+    [t_level] int NULL DEFAULT ((1)),
+    [t_style] int NULL DEFAULT ((0)),
     [tableNumber] int NULL,
     [theX] int NULL,
     [theY] int NULL
@@ -772,7 +772,7 @@ CREATE TABLE [staff] (
     [t_phone] nvarchar(255) NULL,
     [t_position] nvarchar(255) NULL,
     [t_priority] int NULL,
-    [t_show] int NULL,
+    [t_show] int NULL DEFAULT ((1)),
     [t_sub_cat] int NULL,
     [t_sub_cat_2] int NULL,
     [t_until] int NULL,
@@ -873,6 +873,37 @@ INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (6, '', 0
 INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (7, '', 0);
 INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (8, '', 0);
 INSERT INTO [staff] ([t_name], [t_position], [t_pass], [t_admin], [t_default], [t_show], [t_priority], [t_date]) VALUES ('Admin', 'Manager', '1234', 1, 0, 1, 0, '2024-01-01');
+-- The fixed slots the program only ever updates: the 50 tables of the floor map (as resetTables lays them out), 50 table names, 24 homepage categories (4 pages of 6),
+-- 140 homepage buttons (4 pages of 35) and 122 append buttons (2 pages of 61).
+INSERT INTO [floorMap] ([tableNumber], [theX], [theY]) VALUES (1, 2, 2), (2, 2, 52), (3, 2, 102), (4, 2, 152), (5, 2, 202), (6, 2, 252), (7, 2, 302), (8, 2, 352), (9, 2, 402), (10, 2, 452), (11, 63, 2), (12, 63, 52), (13, 63, 102), (14, 63, 152), (15, 63, 202), (16, 63, 252), (17, 63, 302), (18, 63, 352), (19, 63, 402), (20, 63, 452), (21, 124, 2), (22, 124, 52), (23, 124, 102), (24, 124, 152), (25, 124, 202), (26, 124, 252), (27, 124, 302), (28, 124, 352), (29, 124, 402), (30, 124, 452), (31, 185, 2), (32, 185, 52), (33, 185, 102), (34, 185, 152), (35, 185, 202), (36, 185, 252), (37, 185, 302), (38, 185, 352), (39, 185, 402), (40, 185, 452), (41, 246, 2), (42, 246, 52), (43, 246, 102), (44, 246, 152), (45, 246, 202), (46, 246, 252), (47, 246, 302), (48, 246, 352), (49, 246, 402), (50, 246, 452);
+INSERT INTO [tableRename] ([tableNumber], [tableName]) VALUES (1, '1'), (2, '2'), (3, '3'), (4, '4'), (5, '5'), (6, '6'), (7, '7'), (8, '8'), (9, '9'), (10, '10'), (11, '11'), (12, '12'), (13, '13'), (14, '14'), (15, '15'), (16, '16'), (17, '17'), (18, '18'), (19, '19'), (20, '20'), (21, '21'), (22, '22'), (23, '23'), (24, '24'), (25, '25'), (26, '26'), (27, '27'), (28, '28'), (29, '29'), (30, '30'), (31, '31'), (32, '32'), (33, '33'), (34, '34'), (35, '35'), (36, '36'), (37, '37'), (38, '38'), (39, '39'), (40, '40'), (41, '41'), (42, '42'), (43, '43'), (44, '44'), (45, '45'), (46, '46'), (47, '47'), (48, '48'), (49, '49'), (50, '50');
+INSERT INTO [quickCategories] ([category], [t_show]) VALUES ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0), ('', 0);
+INSERT INTO [quickProducts] ([t_show_1]) VALUES (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0), (0);
+UPDATE [quickProducts] SET [productID_1] = 0, [description_1] = '', [picture_1] = '', [color_1] = 'gray', [t_show_1] = 0;
+UPDATE [quickProducts] SET [productID_2] = 0, [description_2] = '', [picture_2] = '', [color_2] = 'gray', [t_show_2] = 0;
+UPDATE [quickProducts] SET [productID_3] = 0, [description_3] = '', [picture_3] = '', [color_3] = 'gray', [t_show_3] = 0;
+UPDATE [quickProducts] SET [productID_4] = 0, [description_4] = '', [picture_4] = '', [color_4] = 'gray', [t_show_4] = 0;
+UPDATE [quickProducts] SET [productID_5] = 0, [description_5] = '', [picture_5] = '', [color_5] = 'gray', [t_show_5] = 0;
+UPDATE [quickProducts] SET [productID_6] = 0, [description_6] = '', [picture_6] = '', [color_6] = 'gray', [t_show_6] = 0;
+UPDATE [quickProducts] SET [productID_7] = 0, [description_7] = '', [picture_7] = '', [color_7] = 'gray', [t_show_7] = 0;
+UPDATE [quickProducts] SET [productID_8] = 0, [description_8] = '', [picture_8] = '', [color_8] = 'gray', [t_show_8] = 0;
+UPDATE [quickProducts] SET [productID_9] = 0, [description_9] = '', [picture_9] = '', [color_9] = 'gray', [t_show_9] = 0;
+UPDATE [quickProducts] SET [productID_10] = 0, [description_10] = '', [picture_10] = '', [color_10] = 'gray', [t_show_10] = 0;
+UPDATE [quickProducts] SET [productID_11] = 0, [description_11] = '', [picture_11] = '', [color_11] = 'gray', [t_show_11] = 0;
+UPDATE [quickProducts] SET [productID_12] = 0, [description_12] = '', [picture_12] = '', [color_12] = 'gray', [t_show_12] = 0;
+UPDATE [quickProducts] SET [productID_13] = 0, [description_13] = '', [picture_13] = '', [color_13] = 'gray', [t_show_13] = 0;
+UPDATE [quickProducts] SET [productID_14] = 0, [description_14] = '', [picture_14] = '', [color_14] = 'gray', [t_show_14] = 0;
+UPDATE [quickProducts] SET [productID_15] = 0, [description_15] = '', [picture_15] = '', [color_15] = 'gray', [t_show_15] = 0;
+UPDATE [quickProducts] SET [productID_16] = 0, [description_16] = '', [picture_16] = '', [color_16] = 'gray', [t_show_16] = 0;
+UPDATE [quickProducts] SET [productID_17] = 0, [description_17] = '', [picture_17] = '', [color_17] = 'gray', [t_show_17] = 0;
+UPDATE [quickProducts] SET [productID_18] = 0, [description_18] = '', [picture_18] = '', [color_18] = 'gray', [t_show_18] = 0;
+UPDATE [quickProducts] SET [productID_19] = 0, [description_19] = '', [picture_19] = '', [color_19] = 'gray', [t_show_19] = 0;
+UPDATE [quickProducts] SET [productID_20] = 0, [description_20] = '', [picture_20] = '', [color_20] = 'gray', [t_show_20] = 0;
+UPDATE [quickProducts] SET [productID_21] = 0, [description_21] = '', [picture_21] = '', [color_21] = 'gray', [t_show_21] = 0;
+UPDATE [quickProducts] SET [productID_22] = 0, [description_22] = '', [picture_22] = '', [color_22] = 'gray', [t_show_22] = 0;
+UPDATE [quickProducts] SET [productID_23] = 0, [description_23] = '', [picture_23] = '', [color_23] = 'gray', [t_show_23] = 0;
+UPDATE [quickProducts] SET [productID_24] = 0, [description_24] = '', [picture_24] = '', [color_24] = 'gray', [t_show_24] = 0;
+INSERT INTO [appendItems] ([t_item], [t_cost], [t_show], [t_color]) VALUES ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0), ('', 0, 0, 0);
 
 
 -- tables of the customer, cache, popup, pizza, ingredient and dashboard DAOs

@@ -199,6 +199,8 @@ Public Module TSql
                     If (first = "DECLARE" OrElse first = "SET" OrElse first = "EXEC" OrElse first = "EXECUTE") AndAlso
                         Array.IndexOf({"DECLARE", "SET", "SELECT", "EXEC", "EXECUTE", "INSERT", "UPDATE", "DELETE"}, u) >= 0 Then cut = True
                     If newLine AndAlso Array.IndexOf({"INSERT", "UPDATE", "DELETE", "DECLARE", "EXEC", "EXECUTE", "CREATE", "ALTER", "DROP"}, u) >= 0 Then cut = True
+                    ' T-SQL also runs statements that follow each other on one line (productDAOImpl.deleteProduct)
+                    If Array.IndexOf({"INSERT", "UPDATE", "DELETE"}, u) >= 0 AndAlso Array.IndexOf({"CREATE", "ALTER"}, first) < 0 Then cut = True
                     If newLine AndAlso u = "SELECT" AndAlso (first = "UPDATE" OrElse first = "DELETE" OrElse (first = "INSERT" AndAlso sawValues)) Then cut = True
                     If cut Then
                         flush()

@@ -13,16 +13,14 @@ Public Module Db
         JALRATIX.Common.Constants.invoiceDTO = st.getInvoiceDetails()
     End Sub
 
-    ''' <summary>The ID of the newest row in errorsNew; pass it to ErrorsSince.</summary>
+    ''' <summary>How many DAO errors are logged so far; pass it to ErrorsSince.</summary>
     Public Function LastError() As Integer
-        Dim r = Query("select isnull(max(ID), 0) as m from errorsNew")
-        Return CInt(r(0)(0))
+        Return Query("select t_error from errorsNew").Count
     End Function
 
-    ''' <summary>The DAO errors logged after the given ID, one a line ("" when none).</summary>
-    Public Function ErrorsSince(id As Integer) As String
-        Dim rows = Query("select t_error from errorsNew where ID > " & id & " order by ID")
-        Return String.Join(vbLf, rows.Select(Function(r) CStr(r(0))))
+    ''' <summary>The DAO errors logged after the first n, one a line ("" when none).</summary>
+    Public Function ErrorsSince(n As Integer) As String
+        Return String.Join(vbLf, Query("select t_error from errorsNew").Skip(n).Select(Function(r) CStr(r(0))))
     End Function
 
     ''' <summary>Runs SQL on the given database of the stand-in (rows as object arrays).</summary>

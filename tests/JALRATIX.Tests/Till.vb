@@ -26,6 +26,10 @@ Public Module Till
     End Property
 
     Private Sub uiLoop()
+        ' The till runs under its shop's culture (en-AU), where its currency texts read back as numbers.
+        Dim shop As New Globalization.CultureInfo(JALRATIX.Common.Constants.defaultCulture)
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = shop
+        Thread.CurrentThread.CurrentCulture = shop
         invoker = New Control()
         invoker.CreateControl()
         Dim h As IntPtr = invoker.Handle
@@ -62,8 +66,18 @@ Public Module Till
         closer = New System.Windows.Forms.Timer()
         closer.Interval = 100
         closer.Start()
-        MyProject.Forms.frmStartup.doLoadCache()
-        Main.Show()
+        ' frmStartup loads the caches on its worker, then shows frmMain.
+        MyProject.Forms.frmStartup.Show()
+        Dim until As Date = Now.AddSeconds(60)
+        Do While Not System.Windows.Forms.Application.OpenForms.OfType(Of JALRATIX.frmMain).Any() And Now < until
+            System.Windows.Forms.Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+        ' Nothing in the start calls setAllSettings yet (reported); the till reads its settings.
+        If JALRATIX.Common.Constants.otherSettings.t_page_4Property Is Nothing Then
+            Dim settings As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
+            settings.setAllSettings()
+        End If
         Pump()
         ' The free version shows its notice first; "Okay, got it" loads the till.
         If Main.xPanel_Trial.Location.X < 1000 Then Click(Main.btnOkayGotIt)
