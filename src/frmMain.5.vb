@@ -467,6 +467,7 @@ Partial Public Class frmMain
 
         AddHandler _worker.DoWork, AddressOf WorkerDoWork
         AddHandler _worker.RunWorkerCompleted, AddressOf WorkerCompleted
+        Timer2.Start()
 
     End Sub
 

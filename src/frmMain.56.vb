@@ -125,9 +125,9 @@ Partial Public Class frmMain
         Constants.screenSize = Screen.PrimaryScreen.Bounds.Width
 
         ' The logo panel (490 wide) and the keypad panel (539 x 590) sit side by side, 36 pixels
-        ' apart, in the middle of the screen; the logo panel is 25 pixels higher.
-        loginFirstX = Math.Max(0, (Screen.PrimaryScreen.Bounds.Width - 1065) \ 2) + 526
-        loginFirstY = Math.Max(25, (Screen.PrimaryScreen.Bounds.Height - 590) \ 2)
+        ' apart, in the middle of the form; the logo panel is 25 pixels higher.
+        loginFirstX = Math.Max(0, (Me.ClientSize.Width - 1065) \ 2) + 526
+        loginFirstY = Math.Max(25, (Me.ClientSize.Height - 590) \ 2)
         loginNewX = loginFirstX - 526
         loginNewY = loginFirstY - 25
         PictureBox2_Login_New.BackgroundImage = My.Resources.elrodex
@@ -448,8 +448,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Clocks the staff member whose PIN was typed in (inOut 1) or out (inOut 2) and says so under
-    ''' the keypad. Nobody stays logged in. A shift still open from before midnight is closed at
-    ''' midnight when clocking out before 3 am.
+    ''' the keypad. Nobody stays logged in.
     ''' </summary>
     Public Sub doClock_Login_New(ByVal theID As Integer, ByVal inOut As Integer)
         lblNumberEntered_Login_New.Text = ""
@@ -478,10 +477,6 @@ Partial Public Class frmMain
                 lblClock_Login_New.Text = theName & " clocked in at " & Now.ToString("hh:mm tt") & "."
             End If
         Else
-            If lastClock = 0 And Now.Hour < 3 Then
-                theDAO.ClockOutBefore3Am()
-                lastClock = theDAO.checkClock(theStaffID)
-            End If
             If lastClock <> 1 Then
                 lblClock_Login_New.Text = theName & " is not clocked in."
             ElseIf theDAO.ClockOut() > 0 Then

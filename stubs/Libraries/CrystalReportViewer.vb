@@ -1,16 +1,18 @@
 ' Stands in for SAP Crystal Reports for .NET, assembly CrystalDecisions.Windows.Forms (the
 ' CrystalReportViewer control). It is not a renderer: it shows the plain text of its report
 ' (ReportDocument.ReportText) in a read-only multiline text box and redraws it when the report
-' changes.
+' changes. Its toolbar's Print button prints the report (PrintReport).
 Namespace CrystalDecisions.Windows.Forms
 
     Public Class CrystalReportViewer
         Inherits UserControl
 
         Private ReadOnly _box As New TextBox()
+        Private ReadOnly _toolbar As New ToolStrip()
         Private _reportSource As Object
 
         Public Sub New()
+            _toolbar.Items.Add("Print", Nothing, Sub(sender As Object, e As EventArgs) PrintReport())
             _box.Multiline = True
             _box.ReadOnly = True
             _box.WordWrap = False
@@ -18,6 +20,13 @@ Namespace CrystalDecisions.Windows.Forms
             _box.Dock = DockStyle.Fill
             _box.Font = New Font("Courier New", 9.0F)
             Controls.Add(_box)
+            Controls.Add(_toolbar)
+        End Sub
+
+        ''' <summary>Prints the report shown (to its PrintOptions.PrinterName, or the default printer), as the Print button does.</summary>
+        Public Sub PrintReport()
+            Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(_reportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+            If report IsNot Nothing Then report.PrintToPrinter(1, False, 0, 0)
         End Sub
 
         Public Property ActiveViewIndex As Integer

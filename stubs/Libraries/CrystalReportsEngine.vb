@@ -270,9 +270,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
                             Dim lineHeight As Single = fnt.GetHeight(e.Graphics)
                             Dim y As Single = e.MarginBounds.Top
                             Dim draw As Boolean = (startPageN <= 0 OrElse page >= startPageN)
-                            While nextLine < lines.Length AndAlso y + lineHeight <= e.MarginBounds.Bottom
-                                If draw Then e.Graphics.DrawString(lines(nextLine), fnt, Brushes.Black, e.MarginBounds.Left, y)
-                                y += lineHeight
+                            ' A line wider than the page wraps onto the lines below it.
+                            While nextLine < lines.Length
+                                Dim height As Single = Math.Max(lineHeight, e.Graphics.MeasureString(lines(nextLine), fnt, e.MarginBounds.Width).Height)
+                                If y + height > e.MarginBounds.Bottom AndAlso y > e.MarginBounds.Top Then Exit While
+                                If draw Then e.Graphics.DrawString(lines(nextLine), fnt, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, height))
+                                y += height
                                 nextLine += 1
                             End While
                             e.HasMorePages = nextLine < lines.Length AndAlso (endPageN <= 0 OrElse page < endPageN)

@@ -153,6 +153,20 @@ Public Class SqlStore
                         results.Add(Run(TSql.Ddl(statement), vars))
                     End If
                     Refresh()
+                Case "BACKUP"
+                    ' BACKUP DATABASE x TO DISK = 'file': a copy of this database's file; a relative
+                    ' file name lands in the data folder, as SQL Server's go to its backup folder.
+                    m = Regex.Match(statement, "^\s*BACKUP\s+DATABASE\s+\S+\s+TO\s+DISK\s*=\s*(\S+)", RegexOptions.IgnoreCase)
+                    If Not m.Success Then Throw New InvalidOperationException("Incorrect syntax near 'BACKUP'.")
+                    Dim target As Object = m.Groups(1).Value.Trim("'"c)
+                    If m.Groups(1).Value.StartsWith("@") Then target = vars(m.Groups(1).Value)
+                    ' (from a second connection: VACUUM cannot run inside the batch's transaction)
+                    Using copy As New SqliteConnection(Conn.ConnectionString), cmd As New SqliteCommand("VACUUM INTO @file", copy)
+                        copy.Open()
+                        cmd.Parameters.AddWithValue("@file", Path.Combine(DataDir, System.Convert.ToString(target)))
+                        cmd.ExecuteNonQuery()
+                    End Using
+                    results.Add(New StatementResult With {.Count = -1})
                 Case Else
                     results.Add(Run(TSql.Rewrite(statement, vars, Columns), vars))
             End Select

@@ -25,7 +25,7 @@ Public Class OrderTests
         Db.Ready()
         Dim since = Db.LastError()
         Dim name = Db.Unique("Flat White")
-        Dim productID = Products.Add(name, "Coffee", 4.4)
+        Dim productID = Db.AddProduct(name, "Coffee", 4.4)
         Dim id = NewOrder("TAKEAWAY: 100", productID, name, 4.4, 2, 8.8)
         Dim dao As New orderDAOImpl
         Dim o = dao.getOrders(id)
@@ -49,7 +49,7 @@ Public Class OrderTests
         Db.Ready()
         Dim since = Db.LastError()
         Dim name = Db.Unique("Steak")
-        Dim productID = Products.Add(name, "Mains", 33)
+        Dim productID = Db.AddProduct(name, "Mains", 33)
         Dim table = "TABLE: " & Db.Unique("T")
         Dim id = NewOrder(table, productID, name, 33, 1, 0)
         Dim dao As New orderDAOImpl
@@ -77,7 +77,7 @@ Public Class PrintTests
         Db.Ready()
         Dim since = Db.LastError()
         Dim name = Db.Unique("Latte")
-        Dim productID = Products.Add(name, "Coffee", 5.5)
+        Dim productID = Db.AddProduct(name, "Coffee", 5.5)
         OrderTests.NewOrder("TAKEAWAY: 100", productID, name, 5.5, 3, 16.5)
         Dim st As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
         Dim today As String

@@ -38,6 +38,7 @@ Public Class OrderingTests
                      Till.Click(m.btnCancelAppend)
 
                      Dim cart = frmMain.cartDTO
+                     Console.WriteLine("DBG dialogs=" & String.Join(" // ", Till.Dialogs) & " total=" & frmMain.orderTotal & " l0=" & cart(0).t_totalProperty & " l1=" & cart(1).t_totalProperty)
                      Assert.Equal(2, cart.Count)
                      Assert.Equal("Cash Coffee (Soy)" & vbNewLine & "Cheese", cart(1).t_productProperty)
                      Assert.Equal(5.5, cart(1).t_sellingPriceProperty)
@@ -57,6 +58,79 @@ Public Class OrderingTests
                      Assert.Equal(18.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                      ' The next order starts empty.
                      Assert.Empty(frmMain.cartDTO)
+                 End Sub)
+    End Sub
+    <Fact>
+    Public Sub CardPaymentRunsThroughTheTyroTerminal()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim pizza = TillData.NewProduct("Card Pizza", "Card Test", 21)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Dim terminalBefore = count("select count(*) from tyroTransactions where t_result = 'APPROVED'")
+                     ' POS Options: Tyro integrated EFTPOS.
+                     JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 1
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         Dim takeaway = "TAKEAWAY: " & frmMain.TableTakeawaySelected
+                         m.updateCart(pizza, "", 0)
+                         Till.Click(m.btnEftpos_2)
+
+                         Assert.Equal(terminalBefore + 1, count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
+                         Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = @p0", takeaway))
+                         Assert.Equal(21.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Eftpos'", orderID)))
+                     Finally
+                         JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 0
+                     End Try
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyCartIsNeitherPaidNorSent()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     Dim ordersBefore = count("select count(*) from orders")
+
+                     Till.Click(m.btnCash_2)
+                     Assert.True(m.xPanel_Information.Location.X < 1000)
+                     Assert.Contains("Added at least 1 item", m.lblInformation.Text)
+                     Till.Click(m.btnOkInformation)
+
+                     Till.Click(m.btnAccount_2)
+                     Assert.Contains("Your cart is empty", m.lblInformation.Text)
+                     Till.Click(m.btnOkInformation)
+
+                     Assert.Equal(ordersBefore, count("select count(*) from orders"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NotesShortOfTheTotalAreNotTakenUntilTheyCoverIt()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim wrap = TillData.NewProduct("Short Wrap", "Short Test", 12.5)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     Dim takeaway = "TAKEAWAY: " & frmMain.TableTakeawaySelected
+                     m.updateCart(wrap, "", 0)
+                     Dim ordersBefore = count("select count(*) from orders")
+
+                     Till.Click(m.btnPayTake)
+                     Till.Click(m.btn10Dollars)
+                     ' $10 of $12.50: still owing, nothing taken.
+                     Assert.Equal(-2.5, CDbl(m.txtChange.Text))
+                     Assert.Equal("", m.lblAlreadyPaid.Text)
+                     Assert.Equal(ordersBefore, count("select count(*) from orders"))
+
+                     Till.ClearDialogs()
+                     Till.Click(m.btn5Dollars)
+                     Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmChangeSimple") And d.Contains("$2.50"))
+                     Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = @p0", takeaway))
+                     Assert.Equal(15.0, CDbl(Till.Scalar("select t_given from orders where t_orderID = @p0", orderID)))
+                     Assert.Equal(12.5, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                  End Sub)
     End Sub
 End Class

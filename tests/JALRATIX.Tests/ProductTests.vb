@@ -9,7 +9,7 @@ Public Class ProductTests
         Dim since = Db.LastError()
         Dim dao As New ProductDAOImpl
         Dim name = Db.Unique("Garlic Bread")
-        Dim id = Products.Add(name, "Entree", 7.5)
+        Dim id = Db.AddProduct(name, "Entree", 7.5)
         Dim p = dao.getProduct(CStr(id), "Product ID", 0, 0).Single()
         Assert.Equal(7.5, p.t_IncTax_sProperty)
         Assert.Equal("Entree", p.t_categoryProperty)
@@ -41,7 +41,7 @@ Public Class ProductTests
         Assert.Equal("Extra Cheese", appends(56).t_itemProperty)
         Assert.Equal(1.5, appends(56).t_costProperty)
 
-        Dim id = Products.Add(Db.Unique("Burger"), "Mains", 15)
+        Dim id = Db.AddProduct(Db.Unique("Burger"), "Mains", 15)
         Assert.Equal(1, dao.addCustomProductItem(New customProducts With {.productIDProperty = id, .t_itemProperty = "No Onion", .t_itemCostProperty = 0}))
         Assert.Equal(1, dao.addCustomProductItem(New customProducts With {.productIDProperty = id, .t_itemProperty = "Add Bacon", .t_itemCostProperty = 2.5}))
         Dim items = dao.getcustomProductItems(id)
@@ -60,7 +60,7 @@ Public Class ProductTests
         Dim dao As New ProductDAOImpl
         Dim category = Db.Unique("Pies")
         Dim name = Db.Unique("Pie")
-        Dim productID = Products.Add(name, category, 6)
+        Dim productID = Db.AddProduct(name, category, 6)
         Dim customerID = New Random().Next(5000, 900000)
         Assert.Equal(1, dao.createPromotion(3, category, 1))
         Dim promo = dao.getLastPromotion()
@@ -92,7 +92,7 @@ Public Class QuickTests
         Dim quick As New JALRATIX.DAO.Quick.quickDAOImpl
         Dim category = Db.Unique("Drinks")
         Dim name = Db.Unique("Cola")
-        Dim productID = Products.Add(name, category, 4)
+        Dim productID = Db.AddProduct(name, category, 4)
         Assert.Contains(category, quick.getAllCategories())
         Assert.Contains(quick.getAllProductForCategory(category), Function(x) x.t_productIDProperty = productID)
 

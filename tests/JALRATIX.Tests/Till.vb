@@ -56,6 +56,10 @@ Public Module Till
                                                  failure = ExceptionDispatchInfo.Capture(ex)
                                              End Try
                                          End Sub))
+        For Each e As String In Errors.Distinct()
+            Console.WriteLine("message loop error: " & e)
+        Next
+        Errors.Clear()
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
@@ -70,7 +74,7 @@ Public Module Till
         MyProject.Forms.frmStartup.Show()
         Dim until As Date = Now.AddSeconds(60)
         Do While Not System.Windows.Forms.Application.OpenForms.OfType(Of JALRATIX.frmMain).Any() And Now < until
-            System.Windows.Forms.Application.DoEvents()
+            doEvents()
             Thread.Sleep(20)
         Loop
         ' Nothing in the start calls setAllSettings yet (reported); the till reads its settings.
@@ -84,16 +88,39 @@ Public Module Till
         Pump()
     End Sub
 
+    Private ReadOnly answers As New Dictionary(Of String, Action(Of Form))
+
+    ''' <summary>The next time the named dialog opens, the steps answer it (instead of closing it).</summary>
+    Public Sub Answer(ByVal formName As String, ByVal steps As Action(Of Form))
+        answers(formName) = steps
+    End Sub
+
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal Then
+            If f.Modal And f.Visible Then
                 Dim texts As New List(Of String)
                 collectTexts(f, texts)
                 Dialogs.Add(f.Name & ": " & String.Join(" | ", texts))
-                f.Close()
+                Dim steps As Action(Of Form) = Nothing
+                If answers.TryGetValue(f.Name, steps) Then
+                    answers.Remove(f.Name)
+                    steps(f)
+                End If
+                If f.Visible Then f.Close()
             End If
         Next
     End Sub
+
+    ''' <summary>Pumps messages until the condition holds (the floor refreshes every second).</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > until Then Return False
+            doEvents()
+            Thread.Sleep(20)
+        Loop
+        Return True
+    End Function
 
     Private Sub collectTexts(ByVal c As Control, ByVal texts As List(Of String))
         For Each child As Control In c.Controls
@@ -106,17 +133,28 @@ Public Module Till
         Dialogs.Clear()
     End Sub
 
+    ''' <summary>What message handling threw (the program's run loop reports these in its error dialog).</summary>
+    Public ReadOnly Errors As New List(Of String)
+
+    Private Sub doEvents()
+        Try
+            System.Windows.Forms.Application.DoEvents()
+        Catch ex As Exception
+            Errors.Add(ex.GetType.Name & ": " & ex.Message & " @ " & ex.StackTrace.Split(ChrW(10)).Where(Function(l) l.Contains("JALRATIX.")).FirstOrDefault())
+        End Try
+    End Sub
+
     ''' <summary>Lets queued messages and the print thread finish.</summary>
     Public Sub Pump()
         Dim until As Date = Now.AddSeconds(20)
         Do
-            System.Windows.Forms.Application.DoEvents()
+            doEvents()
             Dim printing As Thread = JALRATIX.frmMain.doPrintThread
             If printing Is Nothing OrElse Not printing.IsAlive Then Exit Do
             Thread.Sleep(10)
         Loop While Now < until
         For i As Integer = 1 To 5
-            System.Windows.Forms.Application.DoEvents()
+            doEvents()
         Next
     End Sub
 

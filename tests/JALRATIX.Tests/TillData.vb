@@ -2,24 +2,9 @@ Imports JALRATIX.DTO.Product
 
 ''' <summary>
 ''' Products, homepage buttons, popups and modifiers made through the program's DAO classes, as
-''' the back office makes them. The seeded database has no rows yet in the tables the homepage and
-''' the modifiers panel only update (quickCategories 24, quickProducts 140, appendItems 122): those
-''' rows are put in first, blank, as a shipped database holds them.
+''' the back office makes them (the seeded database holds the blank homepage and modifier slots).
 ''' </summary>
 Public Module TillData
-    Private Sub ensureRows(ByVal table As String, ByVal count As Integer, ByVal insert As String)
-        Dim have As Integer = CInt(Till.Scalar("select count(*) from " & table))
-        For i As Integer = have + 1 To count
-            Till.Scalar(insert)
-        Next
-    End Sub
-
-    Public Sub EnsureHomepage()
-        ensureRows("quickCategories", 24, "insert into quickCategories (category, t_show) values ('', 0)")
-        ensureRows("quickProducts", 140, "insert into quickProducts (productID_1) values (0)")
-        ensureRows("appendItems", 122, "insert into appendItems (t_item, t_cost, t_show, t_color) values ('', 0, 0, 0)")
-    End Sub
-
     ''' <summary>A product as the product screen saves it; returns its ID.</summary>
     Public Function NewProduct(ByVal name As String, ByVal category As String, ByVal price As Double, Optional ByVal popupID As Integer = 0) As Integer
         Dim p As New productDTO
@@ -47,7 +32,6 @@ Public Module TillData
 
     ''' <summary>Puts the product on homepage category column cat (1 to 24), button slot.</summary>
     Public Sub PutOnButton(ByVal productID As Integer, ByVal name As String, ByVal cat As Integer, ByVal slot As Integer)
-        EnsureHomepage()
         Dim quick As New DAO.Quick.quickDAOImpl
         quick.updateCategory("Cat " & cat, cat)
         quick.updateProduct(slot, cat, productID, name)
@@ -68,7 +52,6 @@ Public Module TillData
 
     ''' <summary>Modifier number line (1 to 122) as the modifiers screen saves it.</summary>
     Public Sub SetModifier(ByVal line As Integer, ByVal item As String, ByVal cost As Double)
-        EnsureHomepage()
         Dim a As New appendDTO
         a.t_itemProperty = item
         a.t_costProperty = cost

@@ -363,7 +363,8 @@ Namespace DAO.OnlineOrdering
                 If (getForEmail = 1) Then
                     ' The sound plays in the background so this call does not wait for it. A
                     ' missing file or an audio error is ignored.
-                    Try : My.Computer.Audio.Play("C:\JalraTix\beeper.wav", AudioPlayMode.Background) : Catch ex As Exception : End Try
+                    Try : If IO.File.Exists("C:\JalraTix\beeper.wav") Then My.Computer.Audio.Play("C:\JalraTix\beeper.wav", AudioPlayMode.Background)
+                    Catch ex As Exception : End Try
                 End If
 
                 'Return something different than -1 to get all orders in printing...

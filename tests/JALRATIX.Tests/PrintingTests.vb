@@ -1,0 +1,147 @@
+Imports System.IO
+Imports System.Threading
+Imports JALRATIX.Common
+Imports JALRATIX.My
+
+''' <summary>
+''' What the printers put out. Every printer name is a CUPS queue that writes a PDF file to ~/PDF
+''' (cups-pdf); a printout is found by a text only it holds, read back with pdftotext, and its
+''' queue told by its job number.
+''' </summary>
+Public Module Printouts
+    Private ReadOnly folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+
+    ''' <summary>The printouts there are now; pass it to WaitFor.</summary>
+    Public Function Mark() As HashSet(Of String)
+        If Not Directory.Exists(folder) Then Return New HashSet(Of String)
+        Return New HashSet(Of String)(Directory.GetFiles(folder, "*.pdf"))
+    End Function
+
+    ''' <summary>The text of the first printout made after the mark that holds marker (Nothing after 60 s).</summary>
+    Public Function WaitFor(ByVal before As HashSet(Of String), ByVal marker As String) As String
+        Dim read As New HashSet(Of String)
+        Dim until As Date = Now.AddSeconds(60)
+        Do
+            If Directory.Exists(folder) Then
+                For Each f As String In Directory.GetFiles(folder, "*.pdf")
+                    If before.Contains(f) OrElse read.Contains(f) Then Continue For
+                    Dim text As String = pdfText(f)
+                    If text Is Nothing Then Continue For
+                    read.Add(f)
+                    If text.Contains(marker) Then
+                        LastFile = f
+                        Return text
+                    End If
+                Next
+            End If
+            Thread.Sleep(250)
+        Loop While Now < until
+        Return Nothing
+    End Function
+
+    ''' <summary>The file WaitFor found last.</summary>
+    Public LastFile As String
+
+    ''' <summary>The CUPS queue that printed the file (cups-pdf names it ...-job_N.pdf).</summary>
+    Public Function QueueOf(ByVal file As String) As String
+        Dim m = Text.RegularExpressions.Regex.Match(file, "job_(\d+)\.pdf$")
+        If Not m.Success Then Return ""
+        Dim jobs As String = run("lpstat", "-W all -o")
+        For Each line As String In jobs.Split(ControlChars.Lf)
+            Dim id As String = line.Split(" "c)(0)
+            If id.EndsWith("-" & m.Groups(1).Value) Then Return id.Substring(0, id.Length - m.Groups(1).Value.Length - 1)
+        Next
+        Return ""
+    End Function
+
+    Private Function pdfText(ByVal file As String) As String
+        Dim text As String = run("pdftotext", "-layout """ & file & """ -")
+        If text Is Nothing Then Return Nothing
+        ' pdftotext turns ff, fi, fl, ffi and ffl into their ligatures.
+        Return text.Replace(ChrW(&HFB00), "ff").Replace(ChrW(&HFB01), "fi").Replace(ChrW(&HFB02), "fl").Replace(ChrW(&HFB03), "ffi").Replace(ChrW(&HFB04), "ffl")
+    End Function
+
+    ''' <summary>The program's output, or Nothing when it failed.</summary>
+    Private Function run(ByVal program As String, ByVal arguments As String) As String
+        Dim info As New ProcessStartInfo(program, arguments)
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
+        Using p As Process = Process.Start(info)
+            Dim output As String = p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Return Nothing
+            Return output
+        End Using
+    End Function
+End Module
+
+''' <summary>
+''' Issue 6: the jobs that end in a printout or an export - a receipt, a kitchen ticket, a sales
+''' report and an Excel export - each read back from the file produced.
+''' </summary>
+Public Class PrintingTests
+
+    ''' <summary>A product as the product screen saves it; bar sends it to the bar printer.</summary>
+    Friend Shared Function NewProduct(ByVal name As String, ByVal category As String, ByVal price As Double, Optional ByVal bar As Integer = 0) As Integer
+        Dim dao As New DAO.Product.ProductDAOImpl
+        dao.addProduct(New DTO.Product.productDTO With {.t_productProperty = name, .t_product_longProperty = name, .t_barcodeProperty = "",
+            .t_line1Property = "", .t_line2Property = "", .t_categoryProperty = category, .t_locationProperty = "", .t_pictureProperty = "",
+            .t_stockProperty = 50, .t_Tax_sProperty = 10, .t_IncTax_sProperty = price, .t_ExTax_sProperty = Math.Round(price / 1.1, 2),
+            .t_halfProperty = "0", .t_sentToPrinterProperty = 1 - bar, .T_sentToPrinterBarProperty = bar}, "")
+        Return dao.getProduct(name, "Product Description Exact", 0, 0).Single().t_productIDProperty
+    End Function
+
+    ''' <summary>A paid order of qty of the product as frmMain.processOrder writes it: header, line, cash payment.</summary>
+    Friend Shared Function NewOrder(ByVal notes As String, ByVal productID As Integer, ByVal name As String, ByVal price As Double, ByVal qty As Integer) As Integer
+        Dim dao As New DAO.Order.orderDAOImpl
+        Dim id As Integer = dao.createOrder(New DTO.Order.orderDTO With {.t_customerProperty = "Cash Sale", .t_customerIDProperty = 1000, .t_staffProperty = 1,
+            .t_staffStringProperty = "Admin", .t_soldTo1Property = "Cash Sale", .t_soldTo2Property = "", .t_soldTo3Property = "", .t_deliveredTo1Property = "",
+            .t_deliveredTo2Property = "", .t_deliveredTo3Property = "", .t_orderNotesProperty = notes, .t_gstProperty = Math.Round(price * qty / 11, 2),
+            .t_discountProperty = 0, .t_orderTotalProperty = price * qty, .t_givenProperty = price * qty, .t_changeProperty = 0, .NumberOfPeopleProperty = 1, .t_showProperty = 1})
+        Dim item As New DTO.Order.orderItemsDTO With {.t_orderIDProperty = id, .t_productIDProperty = productID, .t_dscaProperty = name,
+            .t_amtaProperty = price / 1.1 * qty, .t_qanaProperty = qty, .t_taxProperty = 10}
+        dao.createOrderItems(New List(Of DTO.Order.orderItemsDTO) From {item}, New List(Of DTO.Order.orderItemsDTO) From {item})
+        dao.addPayment(New DTO.Order.paymentDTO With {.t_orderIDProperty = id, .t_paymentMethodProperty = "Cash", .paidProperty = price * qty, .t_datePaidProperty = Now}, "")
+        Return id
+    End Function
+
+    ''' <summary>After a cash sale the till prints the receipt (frmMain.openMeLogin, frmChangeSimple.btnPrint).</summary>
+    <Fact>
+    Public Sub ReceiptPrintsOnTheReceiptPrinter()
+        Dim name As String = Db.Unique("Receipt Mocha")
+        Dim before = Printouts.Mark()
+        Till.Run(Sub()
+                     Db.Ready()
+                     Dim orderID = NewOrder("TAKEAWAY: 100", NewProduct(name, "Coffee", 5.5), name, 5.5, 3)
+                     Dim paymentMethod As String = New DAO.Order.orderDAOImpl().getPaymentMethod(orderID, 1)
+                     doPrint.printReceipt_DTO = mainFunctions.printSmallReceipt(orderID, paymentMethod, "", 0)
+                     doPrint.printReceipt()
+                 End Sub)
+        Dim text As String = Printouts.WaitFor(before, name)
+        Assert.True(text IsNot Nothing, "no receipt printed")
+        Assert.Equal("Receipt", Printouts.QueueOf(Printouts.LastFile))
+        Assert.Contains("3x " & name, text)
+        Assert.Contains("$16.50", text)
+        Assert.Contains("TOTAL (inc GST): $16.50", text)
+    End Sub
+
+    ''' <summary>A drink sent to the bar: its ticket prints on the bar printer (frmMain.openMeLogin, printer 1).</summary>
+    <Fact>
+    Public Sub KitchenTicketPrintsOnTheBarPrinter()
+        Dim name As String = Db.Unique("Bar Spritz")
+        Dim before = Printouts.Mark()
+        Till.Run(Sub()
+                     Db.Ready()
+                     Dim orderID = NewOrder("TABLE: 7", NewProduct(name, "Drinks", 9, 1), name, 9, 2)
+                     doPrint.printReceipt_DTO = mainFunctions.printSmallReceiptNetwork(1, orderID, "Customer Paid: $18.00", "", 0, 0)
+                     Console.WriteLine("DBG count=" & doPrint.printReceipt_DTO.Count & " line=[" & If(doPrint.printReceipt_DTO.Count > 0, doPrint.printReceipt_DTO(0).TheLineProperty, "") & "] bar=" & Constants.optionsDTO.T_sentToPrinterBarProperty)
+                     doPrint.printReceipt_Kitchen(1)
+                 End Sub)
+        Dim text As String = Printouts.WaitFor(before, name)
+        Assert.True(text IsNot Nothing, "no bar ticket printed")
+        Assert.Equal("Bar", Printouts.QueueOf(Printouts.LastFile))
+        Assert.Contains("2", text)
+    End Sub
+End Class

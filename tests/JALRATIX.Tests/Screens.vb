@@ -1,0 +1,143 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports JALRATIX.My
+
+''' <summary>
+''' The screens as a user works them, on the till's UI thread (Till.Run). A dialog the program
+''' shows modally is answered by the step queued for its name (Answer), run from the message queue
+''' so the dialog's own loop keeps going; any other modal dialog is closed, and its texts are kept
+''' in Said. Till's own closer timer is paused meanwhile.
+''' </summary>
+Public Module Screens
+    Public ReadOnly Said As New List(Of String)
+    Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    Private ReadOnly busy As New HashSet(Of Form)
+    Private WithEvents driver As System.Windows.Forms.Timer
+    Private failure As ExceptionDispatchInfo
+
+    Friend ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs the steps on the till's UI thread with the dialogs answered as queued.</summary>
+    Public Sub Run(ByVal steps As Action)
+        Till.Run(Sub()
+                     Dim closer As PropertyInfo = GetType(Till).GetProperty("closer", BindingFlags.NonPublic Or BindingFlags.Static)
+                     Dim tillTimer As System.Windows.Forms.Timer = closer.GetValue(Nothing)
+                     tillTimer.Stop()
+                     Said.Clear()
+                     answers.Clear()
+                     busy.Clear()
+                     failure = Nothing
+                     If driver Is Nothing Then
+                         driver = New System.Windows.Forms.Timer()
+                         driver.Interval = 50
+                     End If
+                     driver.Start()
+                     Try
+                         steps()
+                         Till.Pump()
+                     Catch ex As Exception
+                         Console.WriteLine("dialogs: " & String.Join(" // ", Said))
+                         Throw
+                     Finally
+                         driver.Stop()
+                         tillTimer.Start()
+                     End Try
+                     If failure IsNot Nothing Then failure.Throw()
+                 End Sub)
+    End Sub
+
+    ''' <summary>The next modal dialog of the form class formName gets these steps (it is closed after them if still open).</summary>
+    Public Sub Answer(ByVal formName As String, ByVal steps As Action(Of Form))
+        answers.Add(New KeyValuePair(Of String, Action(Of Form))(formName, steps))
+    End Sub
+
+    Private Sub driver_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles driver.Tick
+        For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible OrElse busy.Contains(f) Then Continue For
+            busy.Add(f)
+            AddHandler f.FormClosed, Sub() busy.Remove(f)
+            Dim texts As New List(Of String)
+            collectTexts(f, texts)
+            Said.Add(f.GetType().Name & ": " & String.Join(" | ", texts))
+            Dim index As Integer = answers.FindIndex(Function(a) a.Key = f.GetType().Name)
+            If index < 0 Then
+                f.Close()
+                Continue For
+            End If
+            Dim steps As Action(Of Form) = answers(index).Value
+            answers.RemoveAt(index)
+            f.BeginInvoke(New MethodInvoker(Sub()
+                                                Try
+                                                    steps(f)
+                                                Catch ex As Exception
+                                                    If failure Is Nothing Then failure = ExceptionDispatchInfo.Capture(ex)
+                                                End Try
+                                                If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                            End Sub))
+        Next
+    End Sub
+
+    Private Sub collectTexts(ByVal c As Control, ByVal texts As List(Of String))
+        For Each child As Control In c.Controls
+            If (TypeOf child Is Label Or TypeOf child Is TextBox) AndAlso child.Text <> "" Then texts.Add(child.Text)
+            collectTexts(child, texts)
+        Next
+    End Sub
+
+    ''' <summary>A click on the control, as the user makes it (no message pumping).</summary>
+    Public Sub Press(ByVal c As Control)
+        Assert.True(c.Enabled, c.Name & " is disabled")
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on a link label.</summary>
+    Public Sub Follow(ByVal link As LinkLabel)
+        Dim handler As MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic)
+        handler.Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(If(link.Links.Count > 0, link.Links(0), New LinkLabel.Link()))})
+    End Sub
+
+    ''' <summary>Shows a screen the way the program opens it modeless, and lets it load.</summary>
+    Public Function Open(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Till.Pump()
+        Return f
+    End Function
+
+    ''' <summary>Lets the messages run until the condition holds (at most 20 s).</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(20)
+        Do While Not condition() And Now < until
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Assert.True(condition(), "timed out waiting")
+    End Sub
+
+    Public Function SaidAny(ByVal text As String) As Boolean
+        Return Said.Exists(Function(s) s.Contains(text))
+    End Function
+
+    ''' <summary>Rows of a query as object arrays.</summary>
+    Public Function Rows(ByVal sql As String, ParamArray values() As Object) As List(Of Object())
+        Dim result As New List(Of Object())
+        Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
+            Dim cmd As New System.Data.SqlClient.SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    Dim v(r.FieldCount - 1) As Object
+                    r.GetValues(v)
+                    result.Add(v)
+                End While
+            End Using
+        End Using
+        Return result
+    End Function
+End Module
