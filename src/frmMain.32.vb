@@ -331,7 +331,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else

@@ -635,7 +635,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btn_1_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_1_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_1_i.Click
 
         If Not barcodeFlag = 1 Then
 
@@ -677,7 +677,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btn_4_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_4_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_4_i.Click
 
         If Not barcodeFlag = 1 Then
 
@@ -691,7 +691,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btn_5_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_5_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_5_i.Click
 
         If Not barcodeFlag = 1 Then
 
@@ -705,7 +705,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btn_6_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_6_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_6_i.Click
 
         If Not barcodeFlag = 1 Then
 
@@ -747,7 +747,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btn_9_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_9_i_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_9_i.Click
 
         If Not barcodeFlag = 1 Then
 

@@ -169,7 +169,7 @@ Partial Public Class frmMain
     End Sub
 #End Region
    
-    Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
 
 
         If (barcodeFlag = 1) Then

@@ -529,7 +529,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Logs in from the panel showLogin opened and carries on with what asked for the login
     ''' (goBackAfterLogin): 1 seat a table, 2 new takeaway, 9 tips, 10 table discount, 11 covers,
-    ''' 13 change a table item, 15 open a tab.
+    ''' 12 order for a table, 13 change a table item, 14 merge a table, 15 open a tab.
     ''' </summary>
     Public Sub doLogin(ByVal theID As Integer)
         lblNumberEntered.Text = ""
@@ -559,8 +559,12 @@ Partial Public Class frmMain
             btnDiscountOrder_Click(btnDiscountOrder, EventArgs.Empty)
         ElseIf goBackTo = 11 Then
             btnCovers_Click(btnCovers, EventArgs.Empty)
+        ElseIf goBackTo = 12 Then
+            btnAddToTable_Click(btnAddToTable, EventArgs.Empty)
         ElseIf goBackTo = 13 Then
             dgTableCart_DoubleClick(dgTableCart, EventArgs.Empty)
+        ElseIf goBackTo = 14 Then
+            btnMerge_Click(btnMerge, EventArgs.Empty)
         ElseIf goBackTo = 15 Then
             showTap()
         End If
@@ -595,14 +599,12 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Opens the POS options (a back office screen) for administrators.
+    ''' Opens the POS options for administrators (the back office, which also opens them, takes only
+    ''' administrators, see frmBackLogin).
     ''' </summary>
     Private Sub btnPOSSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPOSSettings.Click
         If barcodeFlag = 1 Then
             enterKeyPressed()
-        ElseIf Constants.isTrial = 1 Then
-            frmInformation.lblInformation.Text = "This option is not available to ""trial"" users."
-            hideThenShow(1)
         ElseIf Constants.isAdmin <> 1 Then
             frmInformation.lblInformation.Text = "Only Administrators can change the POS settings!"
             hideThenShow(1)

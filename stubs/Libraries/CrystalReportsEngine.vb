@@ -256,7 +256,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 _printed.Add(New PrintedReport With {.PrinterName = settings.PrinterName, .Copies = settings.Copies, .Text = text})
             End SyncLock
 
-            Dim lines As String() = text.Split(New String() {vbCrLf}, StringSplitOptions.None)
+            Dim lines As New List(Of String)(text.Split(New String() {vbCrLf}, StringSplitOptions.None))
             Dim nextLine As Integer = 0
             Dim page As Integer = 0
             Using doc As New PrintDocument()
@@ -270,20 +270,38 @@ Namespace CrystalDecisions.CrystalReports.Engine
                             Dim lineHeight As Single = fnt.GetHeight(e.Graphics)
                             Dim y As Single = e.MarginBounds.Top
                             Dim draw As Boolean = (startPageN <= 0 OrElse page >= startPageN)
-                            ' A line wider than the page wraps onto the lines below it.
-                            While nextLine < lines.Length
-                                Dim height As Single = Math.Max(lineHeight, e.Graphics.MeasureString(lines(nextLine), fnt, e.MarginBounds.Width).Height)
-                                If y + height > e.MarginBounds.Bottom AndAlso y > e.MarginBounds.Top Then Exit While
-                                If draw Then e.Graphics.DrawString(lines(nextLine), fnt, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, height))
-                                y += height
+                            ' Mono's printer graphics draw in points (1/72 inch) while the page bounds
+                            ' come in hundredths of an inch: 72 % of the margins keeps the text on the page.
+                            Dim right As Single = e.MarginBounds.Right * 0.72F
+                            Dim bottom As Single = e.MarginBounds.Bottom * 0.72F
+                            While nextLine < lines.Count AndAlso y + lineHeight <= bottom
+                                ' A line wider than the page goes on in the line below it.
+                                Dim fit As Integer = FittingLength(e.Graphics, lines(nextLine), fnt, right - e.MarginBounds.Left)
+                                If fit < lines(nextLine).Length Then
+                                    lines.Insert(nextLine + 1, lines(nextLine).Substring(fit))
+                                    lines(nextLine) = lines(nextLine).Substring(0, fit)
+                                End If
+                                If draw Then e.Graphics.DrawString(lines(nextLine), fnt, Brushes.Black, e.MarginBounds.Left, y)
+                                y += lineHeight
                                 nextLine += 1
                             End While
-                            e.HasMorePages = nextLine < lines.Length AndAlso (endPageN <= 0 OrElse page < endPageN)
+                            e.HasMorePages = nextLine < lines.Count AndAlso (endPageN <= 0 OrElse page < endPageN)
                         End Sub
                     doc.Print()
                 End Using
             End Using
         End Sub
+
+        ''' <summary>How many of the line's first characters fit in the width.</summary>
+        Private Shared Function FittingLength(ByVal g As Graphics, ByVal line As String, ByVal fnt As Font, ByVal width As Single) As Integer
+            Dim n As Integer = line.Length
+            Dim measured As Single = g.MeasureString(line, fnt).Width
+            While n > 1 AndAlso measured > width
+                n = Math.Max(1, Math.Min(n - 1, CInt(Math.Floor(n * width / measured))))
+                measured = g.MeasureString(line.Substring(0, n), fnt).Width
+            End While
+            Return n
+        End Function
     End Class
 
     Public Class ReportClass

@@ -78,6 +78,7 @@ Public Class OrderingTests
 
                          Assert.Equal(terminalBefore + 1, count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
                          Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = @p0", takeaway))
+                         Console.WriteLine("DBG " & takeaway & " order=" & orderID & " pays=" & CStr(Till.Scalar("select count(*) from payments where t_orderID = @p0", orderID)) & " method=" & CStr(Till.Scalar("select top 1 t_paymentMethod from payments where t_orderID = @p0", orderID)) & " orders=" & Till.Rows("select t_orderID, t_orderNotes, t_orderTotal from orders") & " dialogs=" & String.Join(" // ", Till.Dialogs))
                          Assert.Equal(21.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Eftpos'", orderID)))
                      Finally
                          JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 0

@@ -13,11 +13,11 @@ Public Class PaymentTests
     End Function
 
     ''' <summary>Opens the takeaway board from the till and taps the slot; each frmPayOrder that opens gets the next steps.</summary>
-    Friend Shared Sub PayFromBoard(ByVal slot As Integer, ByVal ParamArray payOrder() As Action(Of JALRATIX.frmPayOrder))
+    Friend Shared Sub PayFromBoard(ByVal slot As Func(Of JALRATIX.floorPlanTakeaway, Button), ByVal ParamArray payOrder() As Action(Of JALRATIX.frmPayOrder))
         Till.Login()
         Screens.Answer("floorPlanTakeaway", Sub(f)
                                                 Dim board = CType(f, JALRATIX.floorPlanTakeaway)
-                                                Dim slotButton = CType(board.Controls.Find("tbl" & slot, True)(0), Button)
+                                                Dim slotButton = slot(board)
                                                 Screens.WaitFor(Function() slotButton.Name.Contains("Min."))
                                                 Screens.Press(slotButton)
                                             End Sub)
@@ -44,7 +44,7 @@ Public Class PaymentTests
                                                       Screens.Press(t.btn_5)
                                                       Screens.Press(t.btnOK)
                                                   End Sub)
-                        PayFromBoard(97, Sub(p) Screens.Press(p.btnDiscount),
+                        PayFromBoard(Function(b) b.tbl97, Sub(p) Screens.Press(p.btnDiscount),
                                          Sub(p) Screens.Press(p.btnTips),
                                          Sub(p) Screens.Press(p.btnCash))
                         Dim dao As New orderDAOImpl
@@ -69,7 +69,7 @@ Public Class PaymentTests
                                                            Assert.Equal("20.00", s.t_amount.Text)
                                                            Screens.Press(s.btnVisa)
                                                        End Sub)
-                        PayFromBoard(96, Sub(p) Screens.Press(p.btnSplit))
+                        PayFromBoard(Function(b) b.tbl96, Sub(p) Screens.Press(p.btnSplit))
                         Dim payments = New orderDAOImpl().getPayments(id)
                         Assert.Equal({"Cash:10", "Visa:20"}, payments.Select(Function(x) x.t_paymentMethodProperty & ":" & x.paidProperty).OrderBy(Function(x) x).ToArray())
                     End Sub)

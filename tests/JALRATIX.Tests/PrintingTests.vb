@@ -136,12 +136,12 @@ Public Class PrintingTests
                      Db.Ready()
                      Dim orderID = NewOrder("TABLE: 7", NewProduct(name, "Drinks", 9, 1), name, 9, 2)
                      doPrint.printReceipt_DTO = mainFunctions.printSmallReceiptNetwork(1, orderID, "Customer Paid: $18.00", "", 0, 0)
-                     Console.WriteLine("DBG count=" & doPrint.printReceipt_DTO.Count & " line=[" & If(doPrint.printReceipt_DTO.Count > 0, doPrint.printReceipt_DTO(0).TheLineProperty, "") & "] bar=" & Constants.optionsDTO.T_sentToPrinterBarProperty)
                      doPrint.printReceipt_Kitchen(1)
                  End Sub)
-        Dim text As String = Printouts.WaitFor(before, name)
+        ' The kitchen reads its tickets in capitals.
+        Dim text As String = Printouts.WaitFor(before, name.ToUpper())
         Assert.True(text IsNot Nothing, "no bar ticket printed")
         Assert.Equal("Bar", Printouts.QueueOf(Printouts.LastFile))
-        Assert.Contains("2", text)
+        Assert.Contains("2X " & name.ToUpper(), text)
     End Sub
 End Class

@@ -41,6 +41,7 @@ Public Module Screens
                          Till.Pump()
                      Catch ex As Exception
                          Console.WriteLine("dialogs: " & String.Join(" // ", Said))
+                         If failure IsNot Nothing Then Console.WriteLine("dialog step failed: " & failure.SourceException.ToString())
                          Throw
                      Finally
                          driver.Stop()

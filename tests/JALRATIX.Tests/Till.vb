@@ -50,6 +50,7 @@ Public Module Till
         invoker.Invoke(New MethodInvoker(Sub()
                                              Try
                                                  openTill()
+                                                 Dialogs.Clear()
                                                  steps()
                                                  Pump()
                                              Catch ex As Exception
@@ -192,6 +193,22 @@ Public Module Till
     Public Sub ReloadCache()
         MyProject.Forms.frmStartup.doLoadCache()
     End Sub
+
+    Public Function Rows(ByVal sql As String) As String
+        Dim text As New System.Text.StringBuilder
+        Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
+            Dim cmd As New System.Data.SqlClient.SqlCommand(sql, conn)
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    For i As Integer = 0 To r.FieldCount - 1
+                        text.Append(r(i)).Append(If(i < r.FieldCount - 1, "|", "; "))
+                    Next
+                End While
+            End Using
+        End Using
+        Return text.ToString
+    End Function
 
     Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
         Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
