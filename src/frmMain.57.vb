@@ -715,8 +715,13 @@ Partial Public Class frmMain
         btn5.BackColor = Color.FromArgb(0, 173, 238)
         CType(sender, Button).BackColor = Color.FromArgb(243, 73, 74)
 
-        For table_Id As Integer = 101 To 150
-            xPanel_Floor.Controls("tbl" & table_Id).Visible = (levelSelected = 5)
+        ' The buttons are taken by field, not by name: populateTap renames a tab that has orders.
+        Dim allTables() As Button = {tbl1, tbl2, tbl3, tbl4, tbl5, tbl6, tbl7, tbl8, tbl9, tbl10, tbl11, tbl12, tbl13, tbl14, tbl15, tbl16, tbl17, tbl18, tbl19, tbl20, tbl21, tbl22, tbl23, tbl24, tbl25, _
+                                     tbl26, tbl27, tbl28, tbl29, tbl30, tbl31, tbl32, tbl33, tbl34, tbl35, tbl36, tbl37, tbl38, tbl39, tbl40, tbl41, tbl42, tbl43, tbl44, tbl45, tbl46, tbl47, tbl48, tbl49, tbl50}
+        Dim allTabs() As Button = {tbl101, tbl102, tbl103, tbl104, tbl105, tbl106, tbl107, tbl108, tbl109, tbl110, tbl111, tbl112, tbl113, tbl114, tbl115, tbl116, tbl117, tbl118, tbl119, tbl120, tbl121, tbl122, tbl123, tbl124, tbl125, _
+                                   tbl126, tbl127, tbl128, tbl129, tbl130, tbl131, tbl132, tbl133, tbl134, tbl135, tbl136, tbl137, tbl138, tbl139, tbl140, tbl141, tbl142, tbl143, tbl144, tbl145, tbl146, tbl147, tbl148, tbl149, tbl150}
+        For Each theTab As Button In allTabs
+            theTab.Visible = (levelSelected = 5)
         Next
 
         If levelSelected = 5 Then
@@ -726,7 +731,7 @@ Partial Public Class frmMain
             Dim floorMapDTO As List(Of DTO.SimplyTouchForTakeaway.floorMapDTO) = cacheDAOImpl.getFloorMapCache()
             For i As Integer = 1 To Math.Min(floorMapDTO.Count, 50)
                 'the spot at (612, 602) stays hidden, as when the floor is first drawn
-                xPanel_Floor.Controls("tbl" & i).Visible = (floorMapDTO(i - 1).t_levelProperty = levelSelected) And Not (floorMapDTO(i - 1).theXProperty = 612 And floorMapDTO(i - 1).theYProperty = 602)
+                allTables(i - 1).Visible = (floorMapDTO(i - 1).t_levelProperty = levelSelected) And Not (floorMapDTO(i - 1).theXProperty = 612 And floorMapDTO(i - 1).theYProperty = 602)
             Next
         End If
     End Sub

@@ -220,6 +220,9 @@ Public Class SqlStore
                 result.Count = result.Rows.Count
                 result.Kinds = New String(result.Names.Count - 1) {}
                 For i As Integer = 0 To result.Names.Count - 1
+                    Dim col = i
+                    If String.IsNullOrEmpty(declared(i)) AndAlso result.Rows.TrueForAll(Function(row) TypeOf row(col) Is DBNull OrElse (TypeOf row(col) Is String AndAlso CStr(row(col)) = "")) AndAlso
+                        IsAggregate(sql, result.Names(i)) Then declared(i) = "FLOAT"
                     result.Kinds(i) = SetColumnType(result.Rows, i, declared(i))
                 Next
             Else
@@ -232,6 +235,29 @@ Public Class SqlStore
             End If
         End Using
         Return result
+    End Function
+
+    ''' <summary>Whether the statement makes a column of that name from SUM, COUNT or AVG (in the
+    ''' column itself or in a subquery it reads): SQL Server gives such a column a number type even
+    ''' where a left join leaves it empty (isnull(Y.totalQty, '') is 0 there).</summary>
+    Private Shared Function IsAggregate(sql As String, name As String) As Boolean
+        For Each m As Match In Regex.Matches(sql, "\bas\s+\[?" & Regex.Escape(name) & "\]?(?=\s*(,|\)|\bfrom\b|$))", RegexOptions.IgnoreCase)
+            ' the column's expression: back from "as" to the comma or SELECT that starts it
+            Dim depth = 0, start = m.Index
+            While start > 0
+                Dim c = sql(start - 1)
+                If c = ")"c Then depth += 1
+                If c = "("c Then
+                    If depth = 0 Then Exit While
+                    depth -= 1
+                End If
+                If depth = 0 AndAlso c = ","c Then Exit While
+                If depth = 0 AndAlso start >= 6 AndAlso String.Compare(sql.Substring(start - 6, 6), "select", True) = 0 Then Exit While
+                start -= 1
+            End While
+            If Regex.IsMatch(sql.Substring(start, m.Index - start), "\b(sum|count|avg)\s*\(", RegexOptions.IgnoreCase) Then Return True
+        Next
+        Return False
     End Function
 
     ''' <summary>Picks the column's type (from its declared type, else from its values) and converts

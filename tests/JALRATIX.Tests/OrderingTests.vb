@@ -10,6 +10,13 @@ Public Class OrderingTests
         Return CInt(Till.Scalar(sql, values))
     End Function
 
+    ''' <summary>The order just sent: takeaways get their number (TAKEAWAY: 51 to 100) when the order is made.</summary>
+    Private Shared Function lastOrder() As Integer
+        Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders"))
+        Assert.StartsWith("TAKEAWAY: ", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = @p0", orderID)))
+        Return orderID
+    End Function
+
     <Fact>
     Public Sub TakeawayWithPopupAndModifierIsPaidInCashWithChange()
         Till.Run(Sub()
@@ -38,7 +45,6 @@ Public Class OrderingTests
                      Till.Click(m.btnCancelAppend)
 
                      Dim cart = frmMain.cartDTO
-                     Console.WriteLine("DBG dialogs=" & String.Join(" // ", Till.Dialogs) & " total=" & frmMain.orderTotal & " l0=" & cart(0).t_totalProperty & " l1=" & cart(1).t_totalProperty)
                      Assert.Equal(2, cart.Count)
                      Assert.Equal("Cash Coffee (Soy)" & vbNewLine & "Cheese", cart(1).t_productProperty)
                      Assert.Equal(5.5, cart(1).t_sellingPriceProperty)
@@ -48,10 +54,9 @@ Public Class OrderingTests
                      Till.ClearDialogs()
                      Till.Click(m.btnPayTake)
                      Till.Click(m.btn20Dollars)
-                     Console.WriteLine("dialogs=" & String.Join(" // ", Till.Dialogs) & " lblChange=" & m.lblChange.Text)
                      Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmChangeSimple") And d.Contains("$2.00"))
 
-                     Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = 'TAKEAWAY: 51'"))
+                     Dim orderID = lastOrder()
                      Assert.Equal(18.0, CDbl(Till.Scalar("select t_orderTotal from orders where t_orderID = @p0", orderID)))
                      Assert.Equal(2, count("select count(*) from orderItems where t_orderID = @p0", orderID))
                      Assert.Equal(1, count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, coffee))
@@ -72,13 +77,11 @@ Public Class OrderingTests
                      JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 1
                      Try
                          Till.Click(m.btnGetTakeaway)
-                         Dim takeaway = "TAKEAWAY: " & frmMain.TableTakeawaySelected
                          m.updateCart(pizza, "", 0)
                          Till.Click(m.btnEftpos_2)
 
                          Assert.Equal(terminalBefore + 1, count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
-                         Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = @p0", takeaway))
-                         Console.WriteLine("DBG " & takeaway & " order=" & orderID & " pays=" & CStr(Till.Scalar("select count(*) from payments where t_orderID = @p0", orderID)) & " method=" & CStr(Till.Scalar("select top 1 t_paymentMethod from payments where t_orderID = @p0", orderID)) & " orders=" & Till.Rows("select t_orderID, t_orderNotes, t_orderTotal from orders") & " dialogs=" & String.Join(" // ", Till.Dialogs))
+                         Dim orderID = lastOrder()
                          Assert.Equal(21.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Eftpos'", orderID)))
                      Finally
                          JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 0
@@ -115,7 +118,6 @@ Public Class OrderingTests
                      Till.ReloadCache()
                      Till.Login()
                      Till.Click(m.btnGetTakeaway)
-                     Dim takeaway = "TAKEAWAY: " & frmMain.TableTakeawaySelected
                      m.updateCart(wrap, "", 0)
                      Dim ordersBefore = count("select count(*) from orders")
 
@@ -129,7 +131,7 @@ Public Class OrderingTests
                      Till.ClearDialogs()
                      Till.Click(m.btn5Dollars)
                      Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmChangeSimple") And d.Contains("$2.50"))
-                     Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders where t_orderNotes = @p0", takeaway))
+                     Dim orderID = lastOrder()
                      Assert.Equal(15.0, CDbl(Till.Scalar("select t_given from orders where t_orderID = @p0", orderID)))
                      Assert.Equal(12.5, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                  End Sub)

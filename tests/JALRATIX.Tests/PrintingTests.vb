@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.IO.Compression
 Imports System.Threading
 Imports JALRATIX.Common
 Imports JALRATIX.My
@@ -143,5 +144,66 @@ Public Class PrintingTests
         Assert.True(text IsNot Nothing, "no bar ticket printed")
         Assert.Equal("Bar", Printouts.QueueOf(Printouts.LastFile))
         Assert.Contains("2X " & name.ToUpper(), text)
+    End Sub
+    ''' <summary>frmReports: today's product sales report opens in the report viewer, whose Print button prints it.</summary>
+    <Fact>
+    Public Sub SalesReportPrintsFromTheReportViewer()
+        Dim name As String = Db.Unique("Report Chai")
+        Dim before = Printouts.Mark()
+        Dim shown As String = Nothing
+        Till.Run(Sub()
+                     Db.Ready()
+                     NewOrder("TAKEAWAY: 100", NewProduct(name, "Tea", 4.5), name, 4.5, 4)
+                     Dim reports = MyProject.Forms.frmReports
+                     reports.Show()
+                     Till.Click(reports.btn_report_product)
+                     Dim printIt As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                       Dim viewer = CType(sender, printController).CrystalReportViewer1
+                                                       shown = CType(viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ReportText
+                                                       viewer.PrintReport()
+                                                   End Sub
+                     AddHandler MyProject.Forms.printController.Shown, printIt
+                     Try
+                         Till.Click(reports.bt_export_pdf)
+                     Finally
+                         RemoveHandler MyProject.Forms.printController.Shown, printIt
+                         reports.Close()
+                     End Try
+                 End Sub)
+        Assert.True(shown IsNot Nothing, "the report viewer did not open")
+        Assert.Contains(name, shown)
+        Dim text As String = Printouts.WaitFor(before, name)
+        Assert.True(text IsNot Nothing, "no sales report printed")
+        Assert.Contains("Sales Report", text)
+    End Sub
+
+    ''' <summary>frmReports: today's product sales exported to Excel (clsExcelReport.openExcelReport) make a workbook in Documents.</summary>
+    <Fact>
+    Public Sub SalesExportMakesAWorkbook()
+        Dim name As String = Db.Unique("Export Bagel")
+        Dim started As Date = Now.AddSeconds(-1)
+        Till.Run(Sub()
+                     Db.Ready()
+                     NewOrder("TAKEAWAY: 100", NewProduct(name, "Bakery", 6), name, 6, 2)
+                     Dim reports = MyProject.Forms.frmReports
+                     reports.Show()
+                     Try
+                         Till.Click(reports.btn_report_product)
+                         Till.Click(reports.bt_export_excel)
+                     Finally
+                         reports.Close()
+                     End Try
+                 End Sub)
+        Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim workbook As String = Directory.GetFiles(documents, "frmReports_dgSales_*.xlsx").Where(Function(f) File.GetLastWriteTime(f) >= started).OrderBy(Function(f) File.GetLastWriteTime(f)).LastOrDefault()
+        Assert.True(workbook IsNot Nothing, "no workbook in " & documents)
+        Dim unpacked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        ZipFile.ExtractToDirectory(workbook, unpacked)
+        Dim sheet As String = File.ReadAllText(Path.Combine(unpacked, "xl", "worksheets", "sheet1.xml"))
+        Directory.Delete(unpacked, True)
+        File.Delete(workbook)
+        Assert.Contains(">Product<", sheet)
+        Assert.Contains(">Gross_Sales<", sheet)
+        Assert.Contains(">" & name & "<", sheet)
     End Sub
 End Class

@@ -27,8 +27,7 @@ Public Class ReservationTests
         Assert.Equal("Admin", booked.t_staffProperty)
 
         Dim found = dao.searchReservations(name.Substring(6).ToUpper())
-        Assert.True(found.Count = 1, Db.ErrorsSince(since))
-        Dim hit = found(0)
+        Dim hit = Assert.Single(found)
         Assert.Equal(id, hit.t_reservationIDProperty)
         Assert.Equal(JALRATIX.Common.Constants.tableNames(2).tableNameProperty, hit.t_tableProperty)
 

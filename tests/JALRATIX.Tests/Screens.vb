@@ -77,7 +77,7 @@ Public Module Screens
                                                 Catch ex As Exception
                                                     If failure Is Nothing Then failure = ExceptionDispatchInfo.Capture(ex)
                                                 End Try
-                                                If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                                If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
                                             End Sub))
         Next
     End Sub
@@ -94,6 +94,39 @@ Public Module Screens
         Assert.True(c.Enabled, c.Name & " is disabled")
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
+
+    ''' <summary>A click on a menu item.</summary>
+    Public Sub Menu(ByVal item As ToolStripItem)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A tap on a button whose handler asks which button has the focus.</summary>
+    Public Sub Tap(ByVal c As Control)
+        c.Focus()
+        c.Select()
+        Press(c)
+    End Sub
+
+    ''' <summary>A control of the form by its field name (row and cell buttons numbered in their names).</summary>
+    Public Function Member(Of T)(ByVal owner As Object, ByVal name As String) As T
+        Return CType(owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(owner), T)
+    End Function
+
+    ''' <summary>The next InputBox (a plain Form) is answered with text and OK.</summary>
+    Public Sub Reply(ByVal text As String)
+        Answer("Form", Sub(f)
+                           f.Controls.OfType(Of TextBox)().First().Text = text
+                           f.DialogResult = DialogResult.OK
+                       End Sub)
+    End Sub
+
+    ''' <summary>Spreadsheets the program saved (in My Documents) while the steps ran.</summary>
+    Public Function NewSpreadsheets(ByVal steps As Action) As List(Of String)
+        Dim folder As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim before As New HashSet(Of String)(If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.xlsx"), New String() {}))
+        steps()
+        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.xlsx"), New String() {}).Where(Function(x) Not before.Contains(x)).ToList()
+    End Function
 
     ''' <summary>A click on a link label.</summary>
     Public Sub Follow(ByVal link As LinkLabel)

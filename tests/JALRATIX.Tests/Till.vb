@@ -177,7 +177,8 @@ Public Module Till
     ''' <summary>Logs the admin in on the start keypad (PIN 1234), which opens the floor.</summary>
     Public Sub Login()
         If JALRATIX.Common.Constants.isLoggedIn = 1 Then
-            Main.showFloorMap()
+            ' Home: what an earlier test left in the cart is dropped and the floor comes back.
+            Click(Main.btnShowFloor)
             Return
         End If
         Main.showNumpad()

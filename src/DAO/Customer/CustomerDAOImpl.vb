@@ -181,8 +181,10 @@ Public Class CustomerDAOImpl
         Return readUsuals("CU21", "select ID, t_customerID, t_orderID, isnull(t_name, '') as t_name, t_date from usuals where t_customerID = @p0 order by t_name asc", customerID)
     End Function
 
+    ''' <summary>The callers (frmMain, frmOrganizeUsuals) hand the name with its quotes doubled for
+    ''' SQL text; as a parameter it is kept as typed.</summary>
     Public Function saveUsual(ByVal customerID As Integer, ByVal t_orderID As Integer, ByVal t_name As String) As Integer Implements customerDAO.saveUsual
-        Return daoCommand.execute("CU22", "insert into usuals (t_customerID, t_orderID, t_name, t_date) values (@p0, @p1, @p2, {fn now()})", customerID, t_orderID, If(t_name, "").Trim)
+        Return daoCommand.execute("CU22", "insert into usuals (t_customerID, t_orderID, t_name, t_date) values (@p0, @p1, @p2, {fn now()})", customerID, t_orderID, If(t_name, "").Trim.Replace("''", "'"))
     End Function
 
     Public Function deleteUsual(ByVal ID As Integer) As Integer Implements customerDAO.deleteUsual
@@ -199,7 +201,7 @@ Public Class CustomerDAOImpl
     End Function
 
     Public Function checkUsualName(ByVal customerID As Integer, ByVal t_name As String) As Integer Implements customerDAO.checkUsualName
-        Return CInt(If(daoCommand.value("CU26", "select count(*) from usuals where t_customerID = @p0 and t_name = @p1", customerID, If(t_name, "").Trim), 0))
+        Return CInt(If(daoCommand.value("CU26", "select count(*) from usuals where t_customerID = @p0 and t_name = @p1", customerID, If(t_name, "").Trim.Replace("''", "'")), 0))
     End Function
 
     ''' <summary>The customer's favourites; customerID stays 0 when the customer has none.</summary>
