@@ -196,4 +196,33 @@ Public Class FormJobTests
                         Assert.Equal(22.0, p.t_IncTax_hProperty, 2)
                     End Sub)
     End Sub
+
+    ''' <summary>frmUpdateProduct from frmQuickSetup (Product > Setup Homepage): a button of category 6 gets a product, its text and colour.</summary>
+    <Fact>
+    Public Sub HomepageButtonIsSetThroughUpdateProduct()
+        Screens.Run(Sub()
+                        Dim back = BackOfficeTests.Enter()
+                        Dim category = Db.Unique("Juices")
+                        Dim name = Db.Unique("Orange Juice")
+                        Dim productID = Products.Add(name, category, 5)
+                        Screens.Menu(back.SetupHomepageToolStripMenuItem)
+                        Dim q = Screens.Forms.frmQuickSetup
+                        Screens.Press(q.btn_cat_6)
+                        Screens.Answer("frmUpdateProduct", Sub(u)
+                                                               Dim upd = CType(u, JALRATIX.frmUpdateProduct)
+                                                               upd.cboCategory.SelectedItem = category
+                                                               upd.cboProduct.SelectedIndex = 0
+                                                               upd.cboColor.SelectedItem = "red"
+                                                               Screens.Press(upd.btnSave)
+                                                           End Sub)
+                        Screens.Tap(q.btn_pro_35)
+                        Dim slot = New ProductDAOImpl().getHomegeTextFor(35, 6)
+                        Assert.Equal(productID, slot.productIDProperty)
+                        Assert.Equal(name, slot.descriptionProperty)
+                        Assert.Equal("red", slot.colorProperty)
+                        Assert.Equal(1, slot.t_showProperty)
+                        Assert.Equal(name, q.btn_pro_35.Text)
+                        q.Close()
+                    End Sub)
+    End Sub
 End Class
