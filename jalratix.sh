@@ -94,7 +94,8 @@ case "${1:-}" in
     trap stop_standins EXIT
     RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
     export JALRATIX_DATA="$DATA"
-    xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -xml "$OUT/results.xml" "${@:2}"
+    rm -f "$OUT/results.xml"
+    timeout 3000 xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results.xml" "${@:2}"
     rc=$?
     python3 - "$OUT/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET

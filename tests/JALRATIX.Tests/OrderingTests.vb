@@ -136,4 +136,34 @@ Public Class OrderingTests
                      Assert.Equal(12.5, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                  End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CartLineIsEditedInTheLineEditor()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim soup = TillData.NewProduct("Edit Soup", "Edit Test", 7)
+                     Dim bread = TillData.NewProduct("Edit Bread", "Edit Test", 5)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     m.updateCart(soup, "", 0)
+                     m.updateCart(bread, "", 0)
+
+                     ' The first line is touched: the line editor opens on it.
+                     m.dgCart.ClearSelection()
+                     m.dgCart.Rows(0).Selected = True
+                     Till.Click(m.dgCart)
+                     Assert.True(m.xPanel_Customize.Location.X < 1000)
+                     Assert.Equal("Edit Soup", m.t_old_description.Text)
+                     m.t_qty.Text = "3"
+                     m.customize_t_product.Text = "no salt"
+                     Till.Click(m.customize_btnOK)
+
+                     Dim cart = frmMain.cartDTO
+                     Assert.Equal("Edit Soup" & vbCrLf & " •• no salt", cart(0).t_productProperty)
+                     Assert.Equal(3.0, cart(0).t_qtyProperty)
+                     Assert.Equal("Edit Bread", cart(1).t_productProperty)
+                     Assert.Equal(26.0, frmMain.orderTotal)
+                 End Sub)
+    End Sub
 End Class

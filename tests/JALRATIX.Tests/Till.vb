@@ -5,14 +5,14 @@ Imports JALRATIX.My
 ''' <summary>
 ''' The till as the program runs it: frmStartup's cache load, frmMain shown, the trial notice
 ''' dismissed and a staff login on the keypad. The program's default instances belong to the thread
-''' that makes them, so every test runs its steps through Run on one UI thread that pumps messages
-''' (the print thread hands its work to the form through Invoke). Dialogs the program shows
-''' modally are closed by a timer, and what they said is kept in Dialogs.
+''' that makes them, so every test runs its steps through Run on one UI thread of its own, which
+''' handles messages only while a test runs (the print thread hands its work to the form through
+''' Invoke). Dialogs the program shows modally are closed by a timer, and what they said is kept
+''' in Dialogs.
 ''' </summary>
 Public Module Till
     Private uiThread As Thread
-    Private invoker As Control
-    Private ready As New ManualResetEvent(False)
+    Private ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private opened As Boolean
     Private WithEvents closer As System.Windows.Forms.Timer
 
@@ -30,11 +30,9 @@ Public Module Till
         Dim shop As New Globalization.CultureInfo(JALRATIX.Common.Constants.defaultCulture)
         Globalization.CultureInfo.DefaultThreadCurrentCulture = shop
         Thread.CurrentThread.CurrentCulture = shop
-        invoker = New Control()
-        invoker.CreateControl()
-        Dim h As IntPtr = invoker.Handle
-        ready.Set()
-        System.Windows.Forms.Application.Run()
+        For Each steps As Action In work.GetConsumingEnumerable()
+            steps()
+        Next
     End Sub
 
     ''' <summary>Runs the steps on the UI thread and rethrows what they throw.</summary>
@@ -44,19 +42,30 @@ Public Module Till
             uiThread.IsBackground = True
             uiThread.SetApartmentState(ApartmentState.STA)
             uiThread.Start()
-            ready.WaitOne()
         End If
         Dim failure As ExceptionDispatchInfo = Nothing
-        invoker.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 openTill()
-                                                 Dialogs.Clear()
-                                                 steps()
-                                                 Pump()
-                                             Catch ex As Exception
-                                                 failure = ExceptionDispatchInfo.Capture(ex)
-                                             End Try
-                                         End Sub))
+        Dim done As New ManualResetEvent(False)
+        work.Add(Sub()
+                     Try
+                         openTill()
+                         closer.Start()
+                         Dialogs.Clear()
+                         steps()
+                         Pump()
+                     Catch ex As Exception
+                         failure = ExceptionDispatchInfo.Capture(ex)
+                     Finally
+                         ' What the floor's threads still hand to the form is handled before the test ends.
+                         Dim settle As Date = Now.AddMilliseconds(200)
+                         Do While Now < settle
+                             doEvents()
+                             Thread.Sleep(10)
+                         Loop
+                         If closer IsNot Nothing Then closer.Stop()
+                         done.Set()
+                     End Try
+                 End Sub)
+        done.WaitOne()
         For Each e As String In Errors.Distinct()
             Console.WriteLine("message loop error: " & e)
         Next
@@ -74,7 +83,7 @@ Public Module Till
         ' frmStartup loads the caches on its worker, then shows frmMain.
         MyProject.Forms.frmStartup.Show()
         Dim until As Date = Now.AddSeconds(60)
-        Do While Not System.Windows.Forms.Application.OpenForms.OfType(Of JALRATIX.frmMain).Any() And Now < until
+        Do While Not Main.Visible And Now < until
             doEvents()
             Thread.Sleep(20)
         Loop
@@ -98,7 +107,7 @@ Public Module Till
 
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal And f.Visible Then
+            If f.Modal And f.Visible And Not f.InvokeRequired Then
                 Dim texts As New List(Of String)
                 collectTexts(f, texts)
                 Dialogs.Add(f.Name & ": " & String.Join(" | ", texts))

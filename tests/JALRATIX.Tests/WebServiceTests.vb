@@ -226,8 +226,8 @@ Public Class WebServiceTests
         Dim bookingID As Integer
         Till.Run(Sub() AsStore(store, Sub()
                                           Db.Ready()
-                                          ' The customer books in the app.
-                                          Dim app As New iTakeOutWS.iTakeOutSoapClient()
+                                          ' The customer books in the app (the program's client, reached late-bound: its WCF base is not referenced here).
+                                          Dim app As Object = Activator.CreateInstance(GetType(JALRATIX.frmMain).Assembly.GetType("JALRATIX.iTakeOutWS.iTakeOutSoapClient"))
                                           bookingID = app.doAddBooking(0, 0, store, day.ToString("ddd d MMM yyyy") & ", 7:30 PM", name, "Smith",
                                                                        "app@example.com", "0400987654", "Window please", day.Year, day.Month, day.Day, 4)
                                           Dim bookings = MyProject.Forms.frmAppBookings
