@@ -461,7 +461,8 @@ Public Class frmBack
             Dim startArray As String() = Split(Environment.GetFolderPath(Environment.SpecialFolder.System), ":")
             Dim driveLetter = startArray(0)
             If Not System.IO.Directory.Exists(driveLetter + ":\JalraTix\UpdateTemp") Then
-                System.IO.Directory.CreateDirectory(driveLetter + ":\JalraTix\UpdateTemp")
+                ' "/" so that the folder is the one the file calls below reach under Mono too.
+                System.IO.Directory.CreateDirectory((driveLetter + ":\JalraTix\UpdateTemp").Replace("\", "/"))
             End If
 
             Dim pstrReturnMessage As String = ""

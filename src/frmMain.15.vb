@@ -429,7 +429,8 @@ Partial Public Class frmMain
             Dim drivePath As String = Split(workingDir, ":")(0)
 
             If Not Directory.Exists(drivePath & ":\JalraTix\UpdateTemp") Then
-                Directory.CreateDirectory(drivePath & ":\JalraTix\UpdateTemp")
+                ' "/" so that the folder is the one the file calls below reach under Mono too.
+                Directory.CreateDirectory((drivePath & ":\JalraTix\UpdateTemp").Replace("\", "/"))
             End If
             'get version from ftp
             Dim msgVar As String = ""

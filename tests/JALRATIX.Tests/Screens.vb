@@ -12,6 +12,7 @@ Public Module Screens
     Public ReadOnly Said As New List(Of String)
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly busy As New HashSet(Of Form)
+    Private ReadOnly hidden As New Dictionary(Of Form, Integer)
     Private WithEvents driver As System.Windows.Forms.Timer
     Private failure As ExceptionDispatchInfo
 
@@ -30,6 +31,7 @@ Public Module Screens
                      Said.Clear()
                      answers.Clear()
                      busy.Clear()
+                     hidden.Clear()
                      failure = Nothing
                      If driver Is Nothing Then
                          driver = New System.Windows.Forms.Timer()
@@ -58,9 +60,20 @@ Public Module Screens
 
     Private Sub driver_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles driver.Tick
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse busy.Contains(f) Then Continue For
+            If Not f.Modal OrElse busy.Contains(f) Then Continue For
+            ' A dialog whose Load failed stays modal but never shows: it is closed after a few ticks.
+            If Not f.Visible Then
+                hidden(f) = If(hidden.ContainsKey(f), hidden(f), 0) + 1
+                If hidden(f) > 4 Then
+                    hidden.Remove(f)
+                    Said.Add(f.GetType().Name & ": (not shown)")
+                    f.Close()
+                End If
+                Continue For
+            End If
             busy.Add(f)
             AddHandler f.FormClosed, Sub() busy.Remove(f)
+            AddHandler f.VisibleChanged, Sub() If Not f.Visible Then busy.Remove(f)
             Dim texts As New List(Of String)
             collectTexts(f, texts)
             Said.Add(f.GetType().Name & ": " & String.Join(" | ", texts))

@@ -19,9 +19,10 @@ Public Module Till
     ''' <summary>Name and label texts of each modal dialog closed since the last ClearDialogs.</summary>
     Public ReadOnly Dialogs As New List(Of String)
 
+    ''' <summary>frmMain's default instance of the UI thread (call it inside Run).</summary>
     Public ReadOnly Property Main As JALRATIX.frmMain
         Get
-            Return MyProject.Forms.frmMain
+            Return Program.Main
         End Get
     End Property
 
@@ -87,11 +88,6 @@ Public Module Till
             doEvents()
             Thread.Sleep(20)
         Loop
-        ' Nothing in the start calls setAllSettings yet (reported); the till reads its settings.
-        If JALRATIX.Common.Constants.otherSettings.t_page_4Property Is Nothing Then
-            Dim settings As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
-            settings.setAllSettings()
-        End If
         Pump()
         ' The free version shows its notice first; "Okay, got it" loads the till.
         If Main.xPanel_Trial.Location.X < 1000 Then Click(Main.btnOkayGotIt)
@@ -203,22 +199,6 @@ Public Module Till
     Public Sub ReloadCache()
         MyProject.Forms.frmStartup.doLoadCache()
     End Sub
-
-    Public Function Rows(ByVal sql As String) As String
-        Dim text As New System.Text.StringBuilder
-        Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
-            Dim cmd As New System.Data.SqlClient.SqlCommand(sql, conn)
-            conn.Open()
-            Using r = cmd.ExecuteReader()
-                While r.Read()
-                    For i As Integer = 0 To r.FieldCount - 1
-                        text.Append(r(i)).Append(If(i < r.FieldCount - 1, "|", "; "))
-                    Next
-                End While
-            End Using
-        End Using
-        Return text.ToString
-    End Function
 
     Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
         Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)

@@ -77,6 +77,35 @@ Public Module StandIns
 End Module
 
 ''' <summary>
+''' The texts of the message boxes (MsgBox) the program shows while the steps run. Mono draws a
+''' message box's text itself, so it is read from the box before the till's timer closes it.
+''' </summary>
+Public Module Messages
+    Private ReadOnly said As New List(Of String)
+    Private ReadOnly seen As New HashSet(Of Form)
+
+    Public Function Watch(ByVal steps As Action) As List(Of String)
+        said.Clear()
+        seen.Clear()
+        AddHandler System.Windows.Forms.Application.Idle, AddressOf look
+        Try
+            steps()
+            Till.Pump()
+        Finally
+            RemoveHandler System.Windows.Forms.Application.Idle, AddressOf look
+        End Try
+        Return New List(Of String)(said)
+    End Function
+
+    Private Sub look(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+            Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If text IsNot Nothing AndAlso seen.Add(f) Then said.Add(CStr(text.GetValue(f)))
+        Next
+    End Sub
+End Module
+
+''' <summary>
 ''' Issue 14: the jobs that go through the SMS and iTakeOut web services, the iTakeOut database and
 ''' the update server, each from the till's own screens.
 ''' </summary>
@@ -97,12 +126,10 @@ Public Class WebServiceTests
     <Fact>
     Public Sub InviteWithoutCreditIsNotSent()
         Dim mobile As String = NewMobile()
-        Till.Run(Sub() WithCredit(0, Sub() AsStore(NewStore(), Sub()
-                                                                   Till.ClearDialogs()
-                                                                   sendInvite(mobile)
-                                                               End Sub)))
+        Dim said As List(Of String) = Nothing
+        Till.Run(Sub() WithCredit(0, Sub() AsStore(NewStore(), Sub() said = Messages.Watch(Sub() sendInvite(mobile)))))
         Assert.DoesNotContain(Outbox(), Function(l) l.StartsWith(mobile.Substring(1) & vbTab))
-        Assert.Contains(Till.Dialogs, Function(d) d.Contains("can't send SMS"))
+        Assert.Contains(said, Function(d) d.Contains("can't send SMS"))
     End Sub
 
     Private Shared Sub sendInvite(ByVal mobile As String)
@@ -201,19 +228,20 @@ Public Class WebServiceTests
     <Fact>
     Public Sub SmsMarketingMessageTooShortIsNotSent()
         Dim mobile As String = NewMobile()
+        Dim said As List(Of String) = Nothing
         Till.Run(Sub()
                      Db.Ready()
                      Db.Query("insert into customers (t_name, t_mobile, t_show) values ('" & Db.Unique("Short") & "', '" & mobile & "', 1)")
                      WithSetting("smsPro", "1", Sub()
-                                                    Till.ClearDialogs()
                                                     Dim sms = MyProject.Forms.frmSMSPro
                                                     sms.Show()
                                                     sms.t_sms.Text = "Pizza tonight"
-                                                    Till.Click(sms.btnSendSMS)
+                                                    said = Messages.Watch(Sub() Till.Click(sms.btnSendSMS))
+                                                    Assert.False(sms.IsDisposed)
                                                     sms.Close()
                                                 End Sub)
                  End Sub)
-        Assert.Contains(Till.Dialogs, Function(d) d.Contains("SMS is too short"))
+        Assert.Contains(said, Function(d) d.Contains("SMS is too short"))
         Assert.DoesNotContain(Outbox(), Function(l) l.StartsWith(mobile & vbTab))
     End Sub
 
