@@ -46,9 +46,9 @@ Public Class frmChangeDateReservation
     End Sub
 
     Private Sub frmChangeDateReservation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' theOriginalDate must be in a form the date picker can parse under the current culture.
+        ' theOriginalDate must be a date CDate can parse under the current culture.
         ' The picker then opens on the reservation's existing day.
-        dateFrom.Text = theOriginalDate
+        dateFrom.Value = CDate(theOriginalDate)
         ' This preselects 7:00 AM so t_time.Text is never empty when Update is pressed.
         t_time.SelectedIndex = 0
     End Sub

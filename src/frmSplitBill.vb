@@ -118,6 +118,11 @@ Public Class frmSplitBill
         t_amount.Text = Format(YYremainingTotal, "0.00")
 
         If YYremainingTotal <= 0 Then
+            ' Loyalty parts come off the customer's credit, as a loyalty payment at the till does.
+            Dim customerDAO As New DAO.Customer.CustomerDAOImpl
+            For Each part As DTO.Order.paymentDTO In payments
+                If part.t_paymentMethodProperty = "Loyalty" Then customerDAO.recordTransaction(YYcustomerID, frmPayOrder.orderID, part.paidProperty)
+            Next
             frmPayOrder.allPayments = payments
             frmPayOrder.changeFromSplit = change
             isFinished = 1
