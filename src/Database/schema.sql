@@ -34,7 +34,7 @@ CREATE TABLE [customerLoyalty] (
 );
 
 CREATE TABLE [customers] (
-    [t_customerID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [t_customerID] int IDENTITY(1002,1) NOT NULL PRIMARY KEY,
     [t_account] float NULL,
     [t_add1_1] nvarchar(255) NULL,
     [t_add2_1] nvarchar(255) NULL,

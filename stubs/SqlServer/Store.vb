@@ -151,6 +151,9 @@ Public Class SqlStore
                         Run("CREATE TRIGGER [tsql_id_" & t.Trim("["c, "]"c) & "] AFTER INSERT ON " & t & " BEGIN UPDATE " & t & " SET " & c & " = NEW.rowid WHERE rowid = NEW.rowid; END", vars)
                     Else
                         results.Add(Run(TSql.Ddl(statement), vars))
+                        ' IDENTITY(seed, 1): the first row gets the seed
+                        m = Regex.Match(statement, "^\s*CREATE\s+TABLE\s+\[?(\w+)\]?.*?\bIDENTITY\s*\(\s*(\d+)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+                        If m.Success AndAlso CLng(m.Groups(2).Value) > 1 Then Run("INSERT INTO sqlite_sequence (name, seq) VALUES ('" & m.Groups(1).Value & "', " & (CLng(m.Groups(2).Value) - 1) & ")", vars)
                     End If
                     Refresh()
                 Case "BACKUP"

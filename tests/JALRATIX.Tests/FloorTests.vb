@@ -6,6 +6,18 @@ Imports JALRATIX.DAO.Reservations
 ''' </summary>
 Public Class FloorTests
 
+    ''' <summary>
+    ''' The shop's database holds the walk-in customers 1000 (Cash Sale) and 1001, which the program
+    ''' gives no loyalty; customers added after them get higher IDs.
+    ''' </summary>
+    Friend Shared Sub WalkInCustomers()
+        For Each id In {1000, 1001}
+            If CInt(Till.Scalar("select count(*) from customers where t_customerID = @p0", id)) = 0 Then
+                Till.Scalar("insert into customers (t_customerID, t_name, t_surname, t_show) values (@p0, @p1, '', 1)", id, If(id = 1000, "Cash Sale", "Walk-In"))
+            End If
+        Next
+    End Sub
+
     ''' <summary>The search screen for bookings: type the name, search, pick the booking.</summary>
     Private Shared Sub pickBooking(ByVal f As Form, ByVal name As String, ByVal id As Integer)
         Dim s = CType(f, JALRATIX.frmSearchReservation)
@@ -26,6 +38,7 @@ Public Class FloorTests
     Public Sub ReservationIsAddedFoundMovedAndSeated()
         Screens.Run(Sub()
                         Dim m = Till.Main
+                        Dim since = Db.LastError()
                         Till.Login()
                         Dim name = Db.Unique("Harper")
                         Dim day = Now.Date.AddDays(2)
@@ -63,7 +76,8 @@ Public Class FloorTests
                         booking = dao.searchReservations(name).Single()
                         Assert.Equal(moved, New Date(booking.t_yearProperty, booking.t_monthProperty, booking.t_dayProperty))
                         Assert.Equal(1, dao.isAvailable(moved.Year, moved.Month, moved.Day, 12, "where (t_20 = 1)"))
-                        Assert.Contains(dao.getReservations(moved.Year, moved.Month, moved.Day), Function(r) r.t_nameProperty = name)
+                        Dim listed = dao.getReservations(moved.Year, moved.Month, moved.Day)
+                        Assert.True(listed.Exists(Function(r) r.t_nameProperty = name), String.Join(", ", listed.Select(Function(r) r.t_bookingIDProperty & ":" & r.t_nameProperty)) & " " & Db.ErrorsSince(since))
 
                         Screens.Answer("frmSearchReservation", Sub(f) pickBooking(f, name, id))
                         Screens.Answer("frmUpdateReservation", Sub(f) Screens.Press(CType(f, JALRATIX.frmUpdateReservation).btnSeated))
@@ -93,7 +107,7 @@ Public Class FloorTests
                             dao.addReservationTime("insert into reservationTime (reservationID, " & booking.slot & ") values (" & id & ", 1)")
                         Next
                         Till.Login()
-                        Assert.True(Till.WaitFor(Function() m.tbl44.BackColor = Color.FromArgb(51, 51, 51) Or m.tbl44.BackColor = Color.FromArgb(245, 152, 41)))
+                        Assert.True(Till.WaitFor(Function() m.tbl44.BackColor = Color.FromArgb(51, 51, 51) Or m.tbl44.BackColor = Color.FromArgb(245, 152, 41)), m.tbl44.BackColor.ToString() & " visible " & m.tbl44.Visible)
 
                         Screens.Answer("frmTableBooked", Sub(f) Screens.Press(CType(f, JALRATIX.frmTableBooked).btnCancel))
                         Screens.Tap(m.tbl44)
@@ -150,6 +164,7 @@ Public Class FloorTests
     Public Sub LoyaltyCreditIsRechargedAndUsed()
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
+                        WalkInCustomers()
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
                         Dim name = Db.Unique("Loyal")
                         customers.addCustomer(New JALRATIX.DTO.Customer.customerDTO With {.t_nameProperty = name, .t_surnameProperty = "", .t_companyProperty = "", .t_salutProperty = "",
