@@ -1017,10 +1017,10 @@ Public Class frmSearch
                 ElseIf isCustomer > 0 Then
 
                     If isCustomerMain = 1 Then
-                        frmMain.selectCustomer = dg_Search.SelectedRows(0).Cells(0).Value
+                        frmMain.selectCustomer = dg_Search.SelectedRows(0).Cells("t_customerIDProperty").Value
                         Me.Close()
                     Else
-                        frmMaintainCustomers.customerID = dg_Search.SelectedRows(0).Cells(0).Value
+                        frmMaintainCustomers.customerID = dg_Search.SelectedRows(0).Cells("t_customerIDProperty").Value
                     End If
 
                     Me.Close()

@@ -74,6 +74,8 @@ Module Program
         End Try
         Dim bytes As Byte() = New UTF8Encoding(False).GetBytes(reply)
         context.Response.StatusCode = status
+        ' One request per connection: Mono's client can wait forever on a reused keep-alive connection.
+        context.Response.KeepAlive = False
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)

@@ -158,15 +158,16 @@ Public Class PrintingTests
                      reports.Show()
                      Till.Click(reports.btn_report_product)
                      Dim printIt As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                       If Not CType(sender, Form).Visible Then Return
                                                        Dim viewer = CType(sender, printController).CrystalReportViewer1
                                                        shown = CType(viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ReportText
                                                        viewer.PrintReport()
                                                    End Sub
-                     AddHandler MyProject.Forms.printController.Shown, printIt
+                     AddHandler MyProject.Forms.printController.VisibleChanged, printIt
                      Try
                          Till.Click(reports.bt_export_pdf)
                      Finally
-                         RemoveHandler MyProject.Forms.printController.Shown, printIt
+                         RemoveHandler MyProject.Forms.printController.VisibleChanged, printIt
                          reports.Close()
                      End Try
                  End Sub)
@@ -205,5 +206,32 @@ Public Class PrintingTests
         Assert.Contains(">Product<", sheet)
         Assert.Contains(">Gross_Sales<", sheet)
         Assert.Contains(">" & name & "<", sheet)
+    End Sub
+    ''' <summary>frmReports: a second report opened in the same session shows its own figures, not the first report's.</summary>
+    <Fact>
+    Public Sub EachReportOpensWithItsOwnFigures()
+        Dim shown As New List(Of String)
+        Till.Run(Sub()
+                     Db.Ready()
+                     Dim reports = MyProject.Forms.frmReports
+                     reports.Show()
+                     Dim keep As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                    If Not CType(sender, Form).Visible Then Return
+                                                    shown.Add(CType(CType(sender, printController).CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ReportText)
+                                                End Sub
+                     AddHandler MyProject.Forms.printController.VisibleChanged, keep
+                     Try
+                         Till.Click(reports.btn_report_product)
+                         Till.Click(reports.bt_export_pdf)
+                         Till.Click(reports.btn_report_payment)
+                         Till.Click(reports.bt_export_pdf)
+                     Finally
+                         RemoveHandler MyProject.Forms.printController.VisibleChanged, keep
+                         reports.Close()
+                     End Try
+                 End Sub)
+        Assert.Equal(2, shown.Count)
+        Assert.StartsWith("Sales Report", shown(0))
+        Assert.StartsWith("Payment Type Report", shown(1))
     End Sub
 End Class

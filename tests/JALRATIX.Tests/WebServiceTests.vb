@@ -78,29 +78,35 @@ End Module
 
 ''' <summary>
 ''' The texts of the message boxes (MsgBox) the program shows while the steps run. Mono draws a
-''' message box's text itself, so it is read from the box before the till's timer closes it.
+''' message box's text itself, so the box is read and closed here, with the till's own closer
+''' paused meanwhile.
 ''' </summary>
 Public Module Messages
     Private ReadOnly said As New List(Of String)
-    Private ReadOnly seen As New HashSet(Of Form)
+    Private WithEvents reader As System.Windows.Forms.Timer
 
     Public Function Watch(ByVal steps As Action) As List(Of String)
+        Dim closer As System.Windows.Forms.Timer = CType(GetType(Till).GetProperty("closer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing, Nothing), System.Windows.Forms.Timer)
         said.Clear()
-        seen.Clear()
-        AddHandler System.Windows.Forms.Application.Idle, AddressOf look
+        If reader Is Nothing Then reader = New System.Windows.Forms.Timer With {.Interval = 50}
+        closer.Stop()
+        reader.Start()
         Try
             steps()
             Till.Pump()
         Finally
-            RemoveHandler System.Windows.Forms.Application.Idle, AddressOf look
+            reader.Stop()
+            closer.Start()
         End Try
         Return New List(Of String)(said)
     End Function
 
-    Private Sub look(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub reader_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reader.Tick
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal Then Continue For
             Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If text IsNot Nothing AndAlso seen.Add(f) Then said.Add(CStr(text.GetValue(f)))
+            said.Add(If(text Is Nothing, f.Name, CStr(text.GetValue(f))))
+            f.Close()
         Next
     End Sub
 End Module
