@@ -6,18 +6,6 @@ Imports JALRATIX.DAO.Reservations
 ''' </summary>
 Public Class FloorTests
 
-    ''' <summary>
-    ''' The shop's database holds the walk-in customers 1000 (Cash Sale) and 1001, which the program
-    ''' gives no loyalty; customers added after them get higher IDs.
-    ''' </summary>
-    Friend Shared Sub WalkInCustomers()
-        For Each id In {1000, 1001}
-            If CInt(Till.Scalar("select count(*) from customers where t_customerID = @p0", id)) = 0 Then
-                Till.Scalar("insert into customers (t_customerID, t_name, t_surname, t_show) values (@p0, @p1, '', 1)", id, If(id = 1000, "Cash Sale", "Walk-In"))
-            End If
-        Next
-    End Sub
-
     ''' <summary>The search screen for bookings: type the name, search, pick the booking.</summary>
     Private Shared Sub pickBooking(ByVal f As Form, ByVal name As String, ByVal id As Integer)
         Dim s = CType(f, JALRATIX.frmSearchReservation)
@@ -94,6 +82,7 @@ Public Class FloorTests
     Public Sub BookedTableWarnsWhenOpened()
         Screens.Run(Sub()
                         Dim m = Till.Main
+                        m.Activate()
                         Dim dao As New reservationDAOImpl
                         Dim nowSlot = "t_" & Now.Hour & If(Now.Minute >= 30, "_half", "")
                         Dim nextSlot = If(Now.Minute < 30, "t_" & Now.Hour & "_half", "t_" & (Now.Hour + 1))
@@ -164,7 +153,6 @@ Public Class FloorTests
     Public Sub LoyaltyCreditIsRechargedAndUsed()
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
-                        WalkInCustomers()
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
                         Dim name = Db.Unique("Loyal")
                         customers.addCustomer(New JALRATIX.DTO.Customer.customerDTO With {.t_nameProperty = name, .t_surnameProperty = "", .t_companyProperty = "", .t_salutProperty = "",
@@ -172,7 +160,7 @@ Public Class FloorTests
                             .t_city_1Property = "", .t_postcode_1Property = "", .t_region_1Property = "", .t_country_1Property = "", .t_showProperty = 1, .t_dayProperty = 1, .t_monthProperty = 1, .t_yearProperty = 1980}, "")
                         Dim id = customers.getCustomer(name, "Name / Phone Number", 0, 0).Single().t_customerIDProperty
 
-                        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id))
+                        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id, "t_customerIDProperty"))
                         Screens.Menu(back.ModifyToolStripMenuItem1)
                         Dim c = Screens.Forms.frmMaintainCustomers
                         Screens.Answer("frmRechargeLoyalty", Sub(f)
@@ -214,6 +202,7 @@ Public Class FloorTests
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
                         Assert.Equal(50.0, customers.searchVoucherToUse(voucher).Single().t_remainingProperty, 2)
 
+                        m.Activate()
                         Dim cake = TillData.NewProduct("Voucher Cake", "Voucher Test", 12)
                         TillData.PutOnButton(cake, "Voucher Cake", 4, 3)
                         Till.ReloadCache()

@@ -7,16 +7,19 @@ Imports JALRATIX.DAO.Product
 Public Class FormJobTests
 
     ''' <summary>The search screen as the user works it: type, search, pick the row whose first cell is id.</summary>
-    Friend Shared Sub Pick(ByVal f As Form, ByVal text As String, ByVal id As Integer)
+    Friend Shared Sub Pick(ByVal f As Form, ByVal text As String, ByVal id As Integer, Optional ByVal idColumn As Object = 0)
         Dim search = CType(f, JALRATIX.frmSearch)
         search.t_search_customer.Text = text
         Screens.Press(search.btnSearch_customer)
+        Dim found As Boolean = False
         For Each row As DataGridViewRow In search.dg_Search.Rows
-            If CInt(row.Cells(0).Value) = id Then
+            If CInt(row.Cells(idColumn).Value) = id Then
                 search.dg_Search.CurrentCell = row.Cells(0)
                 row.Selected = True
+                found = True
             End If
         Next
+        Assert.True(found, "no search row for " & text)
         Screens.Press(search.btnSelect_Search)
     End Sub
 

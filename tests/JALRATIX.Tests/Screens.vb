@@ -48,6 +48,11 @@ Public Module Screens
                      Finally
                          driver.Stop()
                          tillTimer.Start()
+                         ' The back office is put away so the till is the active window again.
+                         For Each back In System.Windows.Forms.Application.OpenForms.OfType(Of JALRATIX.frmBack)().ToList()
+                             back.Hide()
+                         Next
+                         Till.Main.Activate()
                      End Try
                      If failure IsNot Nothing Then failure.Throw()
                  End Sub)
@@ -60,6 +65,7 @@ Public Module Screens
 
     Private Sub driver_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles driver.Tick
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso Environment.GetEnvironmentVariable("SCREENS_TRACE") IsNot Nothing Then Console.WriteLine("modal " & f.GetType().Name & " visible=" & f.Visible & " busy=" & busy.Contains(f))
             If Not f.Modal OrElse busy.Contains(f) Then Continue For
             ' A dialog whose Load failed stays modal but never shows: it is closed after a few ticks.
             If Not f.Visible Then

@@ -26,11 +26,43 @@ Public Module Till
         End Get
     End Property
 
+    ''' <summary>
+    ''' Mono's WindowsFormsSynchronizationContext hands every Post to the thread that made the first
+    ''' control of the process; where an earlier test made one on the test runner's thread, what
+    ''' the till's BackgroundWorkers hand back (frmStartup opening frmMain) would wait there for ever.
+    ''' While a test runs, the till's thread keeps this context of its own instead.
+    ''' </summary>
+    Private NotInheritable Class UiContext
+        Inherits SynchronizationContext
+        Private ReadOnly target As Control
+
+        Public Sub New(ByVal target As Control)
+            Me.target = target
+        End Sub
+
+        Public Overrides Sub Post(ByVal d As SendOrPostCallback, ByVal state As Object)
+            target.BeginInvoke(d, New Object() {state})
+        End Sub
+
+        Public Overrides Sub Send(ByVal d As SendOrPostCallback, ByVal state As Object)
+            If target.InvokeRequired Then target.Invoke(d, New Object() {state}) Else d(state)
+        End Sub
+
+        Public Overrides Function CreateCopy() As SynchronizationContext
+            Return Me
+        End Function
+    End Class
+
+    Private context As UiContext
+
     Private Sub uiLoop()
         ' The till runs under its shop's culture (en-AU), where its currency texts read back as numbers.
         Dim shop As New Globalization.CultureInfo(JALRATIX.Common.Constants.defaultCulture)
         Globalization.CultureInfo.DefaultThreadCurrentCulture = shop
         Thread.CurrentThread.CurrentCulture = shop
+        Dim poster As New Control()
+        poster.CreateControl()
+        context = New UiContext(poster)
         For Each steps As Action In work.GetConsumingEnumerable()
             steps()
         Next
@@ -47,6 +79,9 @@ Public Module Till
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim done As New ManualResetEvent(False)
         work.Add(Sub()
+                     ' Controls made meanwhile leave the till's context in place.
+                     WindowsFormsSynchronizationContext.AutoInstall = False
+                     SynchronizationContext.SetSynchronizationContext(context)
                      Try
                          openTill()
                          closer.Start()
@@ -63,6 +98,7 @@ Public Module Till
                              Thread.Sleep(10)
                          Loop
                          If closer IsNot Nothing Then closer.Stop()
+                         WindowsFormsSynchronizationContext.AutoInstall = True
                          done.Set()
                      End Try
                  End Sub)

@@ -312,6 +312,32 @@ Public Class WebServiceTests
         Assert.Contains("2* " & item.ToUpper(), text)
     End Sub
 
+    ''' <summary>frmMain's online-orders log: a downloaded order not yet printed prints on the printer its box names, and is marked printed.</summary>
+    <Fact>
+    Public Sub DownloadedOnlineOrderPrintsOnThePrinterItsBoxNames()
+        Dim item As String = Db.Unique("Online Ramen")
+        Dim orderID As Integer = 9000000 + NewStore()
+        Dim before = Printouts.Mark()
+        Dim named As String = Nothing
+        Till.Run(Sub() AsStore(NewStore(), Sub()
+                                                Db.Ready()
+                                                ' As downloadNewOrders stores it: the order, and its item for printer flag 1.
+                                                Db.Query("insert into onlineOrders (onlineOrderID, customerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_notes, t_delivery_year, t_delivery_month, t_delivery_day) values (" &
+                                                         orderID & ", 0, getdate(), getdate(), 0, 0, 0, 'Pickup at 6:30 PM', 'Kim', 'Lee', '', " & Now.Year & ", " & Now.Month & ", " & Now.Day & ")")
+                                                Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
+                                                         orderID & ", 2, '" & item & "', 'Extra egg', 14, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                Till.Login()
+                                                Till.Click(Till.Main.btnRefresh_OnlineLogs)
+                                                Assert.Equal("Online ID #:" & orderID, Till.Main.lbl_inv_1_OnlineLogs.Text)
+                                                named = Till.Main.lbl_printer_1_OnlineLogs.Text
+                                            End Sub))
+        Assert.Equal(1, CInt(Db.Query("select t_isProcessedInStore from onlineOrders where onlineOrderID = " & orderID)(0)(0)))
+        Dim text As String = Printouts.WaitFor(before, item)
+        Assert.True(text IsNot Nothing, "no kitchen ticket printed")
+        Assert.Contains("2* " & item, text)
+        Assert.Equal(named, Printouts.QueueOf(Printouts.LastFile))
+    End Sub
+
     ''' <summary>frmMain.checkNewerFile (F12 / the update screen): a newer version on the update server is found.</summary>
     <Fact>
     Public Sub UpdateCheckFindsANewerVersion()
