@@ -35,10 +35,10 @@ Public Class OrderingTests
                      Till.Tap(m.btn_pro_1)
                      Till.Tap(m.btn_pro_2)
                      ' The coffee's popup asks for the milk; soy adds 50 cents.
-                     Assert.True(m.xPanel_popup.Location.X < 1000)
+                     Assert.True(m.xPanel_popup.Location.X < 1000, Till.State())
                      Assert.Equal("Soy", m.x_btn_pro_1.Text)
                      Till.Tap(m.x_btn_pro_1)
-                     Assert.True(m.xPanel_popup.Location.X > 1000)
+                     Assert.True(m.xPanel_popup.Location.X > 1000, Till.State())
                      ' Cheese goes on the last line as a modifier, for a dollar more.
                      Till.Click(m.btnAppendTakeaway)
                      Till.Tap(m.btn_append_pro_1)
@@ -98,7 +98,7 @@ Public Class OrderingTests
                      Dim ordersBefore = count("select count(*) from orders")
 
                      Till.Click(m.btnCash_2)
-                     Assert.True(m.xPanel_Information.Location.X < 1000)
+                     Assert.True(m.xPanel_Information.Location.X < 1000, Till.State())
                      Assert.Contains("Added at least 1 item", m.lblInformation.Text)
                      Till.Click(m.btnOkInformation)
 
@@ -153,7 +153,7 @@ Public Class OrderingTests
                      m.dgCart.ClearSelection()
                      m.dgCart.Rows(0).Selected = True
                      Till.Click(m.dgCart)
-                     Assert.True(m.xPanel_Customize.Location.X < 1000)
+                     Assert.True(m.xPanel_Customize.Location.X < 1000, Till.State())
                      Assert.Equal("Edit Soup", m.t_old_description.Text)
                      m.t_qty.Text = "3"
                      m.customize_t_product.Text = "no salt"

@@ -55,6 +55,11 @@ Public Module Printouts
         Return ""
     End Function
 
+    ''' <summary>How many jobs the CUPS queue has taken so far.</summary>
+    Public Function JobCount(ByVal queue As String) As Integer
+        Return run("lpstat", "-W all -o " & queue).Split(ControlChars.Lf).Count(Function(l) l.StartsWith(queue & "-"))
+    End Function
+
     Private Function pdfText(ByVal file As String) As String
         Dim text As String = run("pdftotext", "-layout """ & file & """ -")
         If text Is Nothing Then Return Nothing
@@ -108,18 +113,23 @@ Public Class PrintingTests
         Return id
     End Function
 
-    ''' <summary>After a cash sale the till prints the receipt (frmMain.openMeLogin, frmChangeSimple.btnPrint).</summary>
+    ''' <summary>After a cash sale the till opens the drawer and prints the receipt (frmMain.openMeLogin).</summary>
     <Fact>
     Public Sub ReceiptPrintsOnTheReceiptPrinter()
         Dim name As String = Db.Unique("Receipt Mocha")
+        Dim jobs As Integer
         Dim before = Printouts.Mark()
         Till.Run(Sub()
                      Db.Ready()
                      Dim orderID = NewOrder("TAKEAWAY: 100", NewProduct(name, "Coffee", 5.5), name, 5.5, 3)
                      Dim paymentMethod As String = New DAO.Order.orderDAOImpl().getPaymentMethod(orderID, 1)
                      doPrint.printReceipt_DTO = mainFunctions.printSmallReceipt(orderID, paymentMethod, "", 0)
+                     jobs = Printouts.JobCount("Receipt")
+                     mainFunctions.opendrawer()
                      doPrint.printReceipt()
                  End Sub)
+        ' The drawer's kick and the receipt both went to the receipt printer.
+        Assert.Equal(jobs + 2, Printouts.JobCount("Receipt"))
         Dim text As String = Printouts.WaitFor(before, name)
         Assert.True(text IsNot Nothing, "no receipt printed")
         Assert.Equal("Receipt", Printouts.QueueOf(Printouts.LastFile))
@@ -145,6 +155,31 @@ Public Class PrintingTests
         Assert.Equal("Bar", Printouts.QueueOf(Printouts.LastFile))
         Assert.Contains("2X " & name.ToUpper(), text)
     End Sub
+    ''' <summary>A ticket for a printer the machine does not have: the till says the order may not have printed, and logs why.</summary>
+    <Fact>
+    Public Sub KitchenTicketForAMissingPrinterIsReported()
+        Dim name As String = Db.Unique("Lost Negroni")
+        Dim since As Integer
+        Dim said As New List(Of String)
+        Till.Run(Sub()
+                     Db.Ready()
+                     since = Db.LastError()
+                     Dim orderID = NewOrder("TABLE: 8", NewProduct(name, "Drinks", 12, 1), name, 12, 1)
+                     Dim bar As String = Constants.optionsDTO.T_sentToPrinterBarProperty
+                     Constants.optionsDTO.T_sentToPrinterBarProperty = "Bar Upstairs"
+                     Try
+                         doPrint.printReceipt_DTO = mainFunctions.printSmallReceiptNetwork(1, orderID, "Customer Paid: $12.00", "", 0, 0)
+                         doPrint.printReceipt_Kitchen(1)
+                         Till.Pump()
+                         said.AddRange(Till.Dialogs)
+                     Finally
+                         Constants.optionsDTO.T_sentToPrinterBarProperty = bar
+                     End Try
+                 End Sub)
+        Assert.Contains(said, Function(d) d.StartsWith("frmError") AndAlso d.Contains("critical printing error"))
+        Assert.Contains("KITCHEN PRINTING ERROR: Invalid printer specified: Bar Upstairs", Db.ErrorsSince(since))
+    End Sub
+
     ''' <summary>frmReports: today's product sales report opens in the report viewer, whose Print button prints it.</summary>
     <Fact>
     Public Sub SalesReportPrintsFromTheReportViewer()

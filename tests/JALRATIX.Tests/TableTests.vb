@@ -21,11 +21,11 @@ Public Class TableTests
                      Till.ReloadCache()
                      Till.Login()
                      Till.Click(m.btn1)
-                     Assert.True(Till.WaitFor(Function() m.tbl5.BackColor = free))
+                     Assert.True(Till.WaitFor(Function() m.tbl5.BackColor = free), Till.State() & "; tbl5 " & m.tbl5.BackColor.ToString() & If(m.tbl5.Visible, "", " hidden"))
 
                      ' A free table asks for its covers, then opens for ordering.
                      Till.Tap(m.tbl5)
-                     Assert.True(m.xPanel_covers.Location.X < 1000)
+                     Assert.True(m.xPanel_covers.Location.X < 1000, Till.State())
                      Assert.Equal("Table 5", m.lblTableForCovers.Text)
                      Till.Click(m.btn_4_covers)
                      Assert.Equal("TABLE: 5", m.btnSelectTable.Text)
@@ -38,7 +38,7 @@ Public Class TableTests
                      Assert.Equal(1, count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, steak))
 
                      ' The floor shows the table taken; touching it opens what it has ordered.
-                     Assert.True(Till.WaitFor(Function() m.tbl5.BackColor = taken))
+                     Assert.True(Till.WaitFor(Function() m.tbl5.BackColor = taken), Till.State() & "; tbl5 " & m.tbl5.BackColor.ToString() & If(m.tbl5.Visible, "", " hidden"))
                      Till.Tap(m.tbl5)
                      Assert.Equal("TABLE: 5", m.lblTableNumber.Text)
                      Assert.Equal("Covers: 4", m.btnCovers.Text)
@@ -65,7 +65,7 @@ Public Class TableTests
                      Till.Click(m.btnCash_2_2)
                      Assert.Equal(30.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                      Assert.Contains(Till.Dialogs, Function(d) d.Contains("Change Due: $20.00"))
-                     Assert.True(Till.WaitFor(Function() m.tbl6.BackColor = free))
+                     Assert.True(Till.WaitFor(Function() m.tbl6.BackColor = free), Till.State() & "; tbl6 " & m.tbl6.BackColor.ToString() & If(m.tbl6.Visible, "", " hidden"))
                  End Sub)
     End Sub
 
@@ -85,7 +85,7 @@ Public Class TableTests
     ''' <summary>The customer search at the till: the text typed finds the customer, Save takes it.</summary>
     Private Shared Sub findCustomer(ByVal m As frmMain, ByVal text As String)
         Till.Click(m.btnMyCustomer)
-        Assert.True(m.xPanel_Customer.Location.X < 1000)
+        Assert.True(m.xPanel_Customer.Location.X < 1000, Till.State())
         m.cboSearchOption_customer.Text = "Name / Phone Number"
         m.t_search_customer.Text = text
         Assert.Equal(1, m.dgSearchResults.RowCount)
@@ -109,7 +109,7 @@ Public Class TableTests
                      Dim customersBefore = count("select count(*) from customers")
                      Till.Click(m.btnMyCustomer)
                      Till.Click(m.btnAddNewCustomer)
-                     Assert.True(m.xPanel_AddCustomer.Location.X < 1000)
+                     Assert.True(m.xPanel_AddCustomer.Location.X < 1000, Till.State())
                      m.t_nameNewCustomer.Text = "Adam"
                      m.t_surname.Text = "Added"
                      m.t_mobile.Text = "0400999888"
@@ -176,10 +176,10 @@ Public Class TableTests
                      bookings.addReservationTime("insert into reservationTime (reservationID,t_19) values (" & bookingID & ", 1)")
 
                      Till.Click(m.btnFloorMapDGVisible)
-                     Assert.True(m.dgReservations.Visible)
+                     Assert.True(m.dgReservations.Visible, Till.State())
                      Dim names = m.dgReservations.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).ToList
                      Assert.Contains("Bella Booking", names)
-                     Assert.True(CInt(m.lblReservation3.Text) >= 3)
+                     Assert.True(CInt(m.lblReservation3.Text) >= 3, Till.State())
                  End Sub)
     End Sub
 
@@ -192,23 +192,23 @@ Public Class TableTests
                      Till.Login()
                      ' Level 5 holds the tabs; a free tab asks for a name, then opens for ordering.
                      Till.Click(m.btn5)
-                     Assert.True(m.tbl101.Visible)
+                     Assert.True(m.tbl101.Visible, Till.State())
                      Till.Tap(m.tbl101)
-                     Assert.True(m.xPanel_Tap.Location.X < 1000)
+                     Assert.True(m.xPanel_Tap.Location.X < 1000, Till.State())
                      m.t_name.Text = "Tom"
                      Till.Click(m.btnGo)
                      Assert.Equal("TABLE: 101", m.btnSelectTable.Text)
                      m.updateCart(beer, "", 0)
                      Till.Click(m.btnAccount_2)
                      Assert.Equal("TABLE: 101", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = (select max(t_orderID) from orders)")))
-                     Assert.True(Till.WaitFor(Function() m.tbl101.BackColor = taken))
+                     Assert.True(Till.WaitFor(Function() m.tbl101.BackColor = taken), Till.State() & "; tbl101 " & m.tbl101.BackColor.ToString() & If(m.tbl101.Visible, "", " hidden"))
 
                      ' The floor redraws the open tab; the levels still switch.
                      Till.Click(m.btn1)
                      Assert.False(m.tbl101.Visible)
-                     Assert.True(m.tbl5.Visible)
+                     Assert.True(m.tbl5.Visible, Till.State())
                      Till.Click(m.btn5)
-                     Assert.True(m.tbl101.Visible)
+                     Assert.True(m.tbl101.Visible, Till.State())
                      Assert.False(m.tbl5.Visible)
                  End Sub)
     End Sub

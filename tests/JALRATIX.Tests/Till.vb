@@ -171,6 +171,15 @@ Public Module Till
         Next
     End Sub
 
+    ''' <summary>Where the till is, for an assertion's message.</summary>
+    Public Function State() As String
+        Dim m = Main
+        Return String.Format("main visible {0} enabled {1}; floor visible {2} at {3}; order panel visible {4}; keypad at {5}; logged in {6} staff {7} admin {8}; open forms: {9}",
+                             m.Visible, m.Enabled, m.xPanel_Floor.Visible, m.xPanel_Floor.Location, m.xPanel_Main.Visible, m.xPanel_LoginFirst.Location,
+                             JALRATIX.Common.Constants.isLoggedIn, JALRATIX.frmMain.theStaffID, JALRATIX.Common.Constants.isAdmin,
+                             String.Join(", ", System.Windows.Forms.Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & If(f.Visible, "", " (hidden)"))))
+    End Function
+
     Public Sub ClearDialogs()
         Dialogs.Clear()
     End Sub
