@@ -94,17 +94,28 @@ case "${1:-}" in
     trap stop_standins EXIT
     RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
     export JALRATIX_DATA="$DATA"
-    rm -f "$OUT/results.xml"
-    timeout 3000 xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results.xml" "${@:2}"
-    rc=$?
-    python3 - "$OUT/results.xml" <<'PY'
+    rm -rf "$OUT/results"; mkdir -p "$OUT/results"
+    # Each test class runs in a process of its own (the forms' default instances and the shared settings start
+    # anew), with a time limit, so one class can't hold up or upset the others. Arguments after "test" go to
+    # the runner in one process instead.
+    if [ $# -gt 1 ]; then sets=("${*:2}")
+    else mapfile -t sets < <(awk '/^Public (NotInheritable )?Class /{c=$NF} /<Fact/ && c!=""{print "-class JALRATIX.Tests." c; c=""}' tests/JALRATIX.Tests/*.vb); fi
+    rc=0; n=0
+    for set in "${sets[@]}"; do
+      n=$((n+1))
+      timeout 900 xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set || rc=1
+      [ -f "$OUT/results/$n.xml" ] || { echo "$set: no result (stopped after 900 s)"; echo "<assemblies><assembly passed='0' failed='1'/></assemblies>" > "$OUT/results/$n.xml"; }
+    done
+    python3 - "$OUT"/results/*.xml <<'PY'
 import sys, xml.etree.ElementTree as ET
-try:
-    r = ET.parse(sys.argv[1]).getroot()
-    p = sum(int(a.get('passed', 0)) for a in r.iter('assembly')); f = sum(int(a.get('failed', 0)) + int(a.get('errors', 0)) for a in r.iter('assembly'))
-    print(f"{p} passed, {f} failed")
-except Exception:
-    print("0 passed, 1 failed")
+p = f = 0
+for name in sys.argv[1:]:
+    try:
+        r = ET.parse(name).getroot()
+        p += sum(int(a.get('passed', 0)) for a in r.iter('assembly')); f += sum(int(a.get('failed', 0)) + int(a.get('errors', 0)) for a in r.iter('assembly'))
+    except Exception:
+        f += 1
+print(f"{p} passed, {f} failed")
 PY
     exit $rc ;;
   start)

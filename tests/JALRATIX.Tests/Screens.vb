@@ -91,6 +91,8 @@ Public Module Screens
             Dim steps As Action(Of Form) = answers(index).Value
             answers.RemoveAt(index)
             f.BeginInvoke(New MethodInvoker(Sub()
+                                                ' Mono keeps the result of the dialog's last showing; the steps start from none.
+                                                f.DialogResult = DialogResult.None
                                                 Try
                                                     steps(f)
                                                 Catch ex As Exception

@@ -83,8 +83,8 @@ Public Module Till
                      WindowsFormsSynchronizationContext.AutoInstall = False
                      SynchronizationContext.SetSynchronizationContext(context)
                      Try
+                         If opened Then Console.WriteLine("till at start: " & State())
                          openTill()
-                         closer.Start()
                          Dialogs.Clear()
                          steps()
                          Pump()
@@ -110,24 +110,40 @@ Public Module Till
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
+    ''' <summary>
+    ''' The till as the program starts it, so that no test depends on what the tests before it
+    ''' left: the first time frmStartup opens frmMain; later the start is run again over what is
+    ''' there (frmStartup.doLaunchPOS reads the settings and caches, frmMain's Load checks the
+    ''' licence and mainLoad puts up a new order and the keypad). The admin then logs in.
+    ''' </summary>
     Private Sub openTill()
-        If opened Then Return
-        opened = True
-        Program.Start()
-        closer = New System.Windows.Forms.Timer()
-        closer.Interval = 100
-        closer.Start()
-        ' frmStartup loads the caches on its worker, then shows frmMain.
-        MyProject.Forms.frmStartup.Show()
-        Dim until As Date = Now.AddSeconds(60)
-        Do While Not Main.Visible And Now < until
-            doEvents()
-            Thread.Sleep(20)
-        Loop
-        Pump()
+        If Not opened Then
+            opened = True
+            Program.Start()
+            closer = New System.Windows.Forms.Timer()
+            closer.Interval = 100
+            closer.Start()
+            ' frmStartup loads the caches on its worker, then shows frmMain.
+            MyProject.Forms.frmStartup.Show()
+            Dim until As Date = Now.AddSeconds(60)
+            Do While Not Main.Visible And Now < until
+                doEvents()
+                Thread.Sleep(20)
+            Loop
+            Pump()
+        Else
+            closer.Start()
+            MyProject.Forms.frmStartup.doLaunchPOS()
+            If Not Main.Visible Then Main.Show()
+        End If
         ' The free version shows its notice first; "Okay, got it" loads the till.
-        If Main.xPanel_Trial.Location.X < 1000 Then Click(Main.btnOkayGotIt)
+        If Main.xPanel_Trial.Location.X < 1000 Then
+            Click(Main.btnOkayGotIt)
+        Else
+            Main.mainLoad()
+        End If
         Pump()
+        Login()
     End Sub
 
     Private ReadOnly answers As New Dictionary(Of String, Action(Of Form))
@@ -195,6 +211,8 @@ Public Module Till
         End Try
     End Sub
 
+    Private dumped As Boolean
+
     ''' <summary>Lets queued messages and the print thread finish.</summary>
     Public Sub Pump()
         Dim until As Date = Now.AddSeconds(20)
@@ -204,6 +222,12 @@ Public Module Till
             If printing Is Nothing OrElse Not printing.IsAlive Then Exit Do
             Thread.Sleep(10)
         Loop While Now < until
+        If Now >= until AndAlso Not dumped Then
+            dumped = True
+            Console.WriteLine("DIAG: print thread still alive after 20 s; " & State())
+            Process.Start("kill", "-QUIT " & Process.GetCurrentProcess().Id).WaitForExit()
+            Thread.Sleep(2000)
+        End If
         For i As Integer = 1 To 5
             doEvents()
         Next
@@ -226,7 +250,8 @@ Public Module Till
 
     ''' <summary>Logs the admin in on the start keypad (PIN 1234), which opens the floor.</summary>
     Public Sub Login()
-        If JALRATIX.Common.Constants.isLoggedIn = 1 Then
+        ' Logging out (showNumpad) clears the staff member but leaves isLoggedIn as it was.
+        If JALRATIX.Common.Constants.isLoggedIn = 1 AndAlso JALRATIX.frmMain.theStaffID > 0 AndAlso Main.xPanel_LoginFirst.Location.X >= 1000 Then
             ' Home: what an earlier test left in the cart is dropped and the floor comes back.
             Click(Main.btnShowFloor)
             Return
