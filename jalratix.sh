@@ -103,7 +103,11 @@ case "${1:-}" in
     rc=0; n=0
     for set in "${sets[@]}"; do
       n=$((n+1))
-      timeout 900 xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set || rc=1
+      # (the runner writes its results before Mono winds the process down, which can hang: it is ended then)
+      xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -noappdomain -parallel none -verbose -xml "$OUT/results/$n.xml" $set &
+      run=$!
+      for _ in $(seq 900); do [ -f "$OUT/results/$n.xml" ] && ! kill -0 $run 2>/dev/null && break; [ -f "$OUT/results/$n.xml" ] && { sleep 3; break; }; kill -0 $run 2>/dev/null || break; sleep 1; done
+      pkill -P $run 2>/dev/null; kill $run 2>/dev/null; pkill -f "xunit.console.exe $OUT/tests/JALRATIX.Tests.dll.*results/$n.xml" 2>/dev/null; wait $run 2>/dev/null
       [ -f "$OUT/results/$n.xml" ] || { echo "$set: no result (stopped after 900 s)"; echo "<assemblies><assembly passed='0' failed='1'/></assemblies>" > "$OUT/results/$n.xml"; }
     done
     python3 - "$OUT"/results/*.xml <<'PY'
@@ -116,8 +120,9 @@ for name in sys.argv[1:]:
     except Exception:
         f += 1
 print(f"{p} passed, {f} failed")
+sys.exit(1 if f or not p else 0)
 PY
-    exit $rc ;;
+    exit $? ;;
   start)
     build && dotnet build src/JALRATIX.vbproj -c Release -o "$OUT/app" -v:q -nologo || exit 1
     printers; machine_settings "${JALRATIX_DATA:-$HOME/.jalratix}"

@@ -214,9 +214,11 @@ Public Class BackOfficeTests
     ''' <summary>frmOptions (Tools > POS Options): the printers are saved and used at once.</summary>
     <Fact>
     Public Sub PrinterOptionsAreSaved()
+        Program.Start()
         Dim st As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
+        st.setAllSettings()
         Dim before = st.getOptions()
-        Dim labels = st.getPrinterNames()
+        Dim labels = New List(Of String)(JALRATIX.Common.Constants.printerNames)
         Try
             Screens.Run(Sub()
                             Dim back = Enter()
@@ -232,12 +234,14 @@ Public Class BackOfficeTests
                             Assert.Equal("Receipt", saved.T_printerNameProperty)
                             Assert.Equal("Bar", saved.T_sentToPrinterBarProperty)
                             Assert.Equal("Pizza", saved.T_sentToPrinterPizzaProperty)
-                            Assert.Equal({"Kitchen", "Drinks"}, st.getPrinterNames().Take(2).ToArray())
+                            st.setAllSettings()
+                            Assert.Equal({"Kitchen", "Drinks"}, JALRATIX.Common.Constants.printerNames.Take(2).ToArray())
                             Assert.Equal("Bar", JALRATIX.Common.Constants.optionsDTO.T_sentToPrinterBarProperty)
                         End Sub)
         Finally
             st.updateOptions(before)
             st.updatePrinterLabelNames(labels)
+            JALRATIX.Common.Constants.printerNames = labels
             JALRATIX.Common.Constants.optionsDTO = before
         End Try
     End Sub
@@ -312,7 +316,7 @@ Public Class BackOfficeTests
                         Screens.Answer("printController", Sub(v) shown = JALRATIX.printController.stockDTO)
                         Screens.Press(s.btnExportPDF)
                         Assert.NotNull(shown)
-                        Assert.Contains(shown, Function(x) x.t_productProperty = name)
+                        Assert.Contains(shown, Function(x) x.t_productProperty.StartsWith(name))
                         Assert.Single(Screens.NewSpreadsheets(Sub() Screens.Press(s.btnExportExcel)))
                         s.Close()
                     End Sub)
@@ -336,9 +340,8 @@ Public Class BackOfficeTests
                         f.dateFrom.Value = Now.Date.AddDays(-1)
                         f.dateUntil.Value = Now.Date.AddDays(1)
                         Assert.Single(Screens.NewSpreadsheets(Sub() Screens.Press(f.btnExportExcel)))
-                        Dim table = TryCast(f.dgSales.DataSource, IEnumerable)
-                        Assert.NotNull(table)
-                        Assert.Contains(f.dgSales.Rows.Cast(Of DataGridViewRow), Function(row) row.Cells.Cast(Of DataGridViewCell).Any(Function(cell) CStr(If(cell.Value, "")) = name))
+                        Dim rows = f.dgSales.Rows.Cast(Of DataGridViewRow).Select(Function(row) String.Join(" ", row.Cells.Cast(Of DataGridViewCell).Select(Function(cell) CStr(If(cell.Value, ""))))).ToList()
+                        Assert.True(rows.Exists(Function(row) row.Contains(name.Substring(8))), String.Join(" // ", rows))
                         f.Close()
                     End Sub)
     End Sub

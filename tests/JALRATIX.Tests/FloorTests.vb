@@ -115,6 +115,7 @@ Public Class FloorTests
     ''' <summary>frmFloorMap (Tools > Floor Map Setup): table 41 moved and the layout saved under a name; frmRenameTables names it.</summary>
     <Fact>
     Public Sub FloorMapLayoutAndTableNamesAreSaved()
+        Program.Start()
         Dim st As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
         Dim names = st.getTableNames()
         Try

@@ -101,6 +101,7 @@ Public Class FormJobTests
     ''' <summary>frmInvoice (back office, Invoice): the receipt header is saved and used at once.</summary>
     <Fact>
     Public Sub ReceiptHeaderIsSaved()
+        Program.Start()
         Dim st As New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
         Dim before = st.getInvoiceDetails()
         Try
