@@ -103,12 +103,18 @@ case "${1:-}" in
     rc=0; n=0
     for set in "${sets[@]}"; do
       n=$((n+1))
-      # (the runner writes its results before Mono winds the process down, which can hang: it is ended then)
-      xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -noappdomain -parallel none -verbose -xml "$OUT/results/$n.xml" $set &
+      # (Mono may hang winding the test process down after the last test: the run is ended once its runner
+      # says it has finished, and counted from its lines)
+      xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set > "$OUT/results/$n.log" 2>&1 &
       run=$!
-      for _ in $(seq 900); do [ -f "$OUT/results/$n.xml" ] && ! kill -0 $run 2>/dev/null && break; [ -f "$OUT/results/$n.xml" ] && { sleep 3; break; }; kill -0 $run 2>/dev/null || break; sleep 1; done
-      pkill -P $run 2>/dev/null; kill $run 2>/dev/null; pkill -f "xunit.console.exe $OUT/tests/JALRATIX.Tests.dll.*results/$n.xml" 2>/dev/null; wait $run 2>/dev/null
-      [ -f "$OUT/results/$n.xml" ] || { echo "$set: no result (stopped after 900 s)"; echo "<assemblies><assembly passed='0' failed='1'/></assemblies>" > "$OUT/results/$n.xml"; }
+      for _ in $(seq 900); do kill -0 $run 2>/dev/null || break; grep -q "^  Finished: " "$OUT/results/$n.log" && { sleep 3; break; }; sleep 1; done
+      pkill -P $run 2>/dev/null; kill $run 2>/dev/null; wait $run 2>/dev/null
+      cat "$OUT/results/$n.log"
+      if [ ! -f "$OUT/results/$n.xml" ]; then
+        fin=$(grep -c "\[FINISHED\]" "$OUT/results/$n.log"); fail=$(grep -c "\[FAIL\]" "$OUT/results/$n.log")
+        grep -q "^  Finished: " "$OUT/results/$n.log" || { echo "$set: stopped after 900 s"; fail=$((fail+1)); }
+        echo "<assemblies><assembly passed='$((fin-fail > 0 ? fin-fail : 0))' failed='$fail'/></assemblies>" > "$OUT/results/$n.xml"
+      fi
     done
     python3 - "$OUT"/results/*.xml <<'PY'
 import sys, xml.etree.ElementTree as ET

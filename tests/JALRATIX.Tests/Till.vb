@@ -90,6 +90,7 @@ Public Module Till
                          Pump()
                      Catch ex As Exception
                          failure = ExceptionDispatchInfo.Capture(ex)
+                         Console.WriteLine("till after the failure: " & State() & "; information: " & Main.lblInformation.Text.Replace(vbNewLine, " ") & "; dialogs: " & String.Join(" // ", Dialogs))
                      Finally
                          ' What the floor's threads still hand to the form is handled before the test ends.
                          Dim settle As Date = Now.AddMilliseconds(200)
