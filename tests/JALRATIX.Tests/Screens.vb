@@ -141,12 +141,16 @@ Public Module Screens
                        End Sub)
     End Sub
 
-    ''' <summary>Spreadsheets the program saved (in My Documents) while the steps ran.</summary>
+    ''' <summary>The non-empty spreadsheets the program saved (in My Documents) while the steps ran; they are removed.</summary>
     Public Function NewSpreadsheets(ByVal steps As Action) As List(Of String)
         Dim folder As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Dim before As New HashSet(Of String)(If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.xlsx"), New String() {}))
         steps()
-        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.xlsx"), New String() {}).Where(Function(x) Not before.Contains(x)).ToList()
+        Dim saved = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.xlsx"), New String() {}).Where(Function(x) Not before.Contains(x) AndAlso New IO.FileInfo(x).Length > 0).ToList()
+        For Each file In saved
+            IO.File.Delete(file)
+        Next
+        Return saved
     End Function
 
     ''' <summary>A click on a link label.</summary>
