@@ -76,7 +76,7 @@ VALUES
 # Every printer name is a CUPS queue that writes a PDF file (cups-pdf: ~/PDF), so a printout can be read.
 printers() {
   command -v lpadmin >/dev/null || return 0
-  lpstat -r >/dev/null 2>&1 || { cupsd; sleep 1; }
+  lpstat -r 2>/dev/null | grep -q "scheduler is running" || { cupsd; sleep 1; }
   for q in Receipt Bar Pizza PrinterA PrinterB PrinterC PrinterD PrinterE; do
     lpstat -p "$q" >/dev/null 2>&1 || lpadmin -p "$q" -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
   done
@@ -100,19 +100,26 @@ case "${1:-}" in
     # the runner in one process instead.
     if [ $# -gt 1 ]; then sets=("${*:2}")
     else mapfile -t sets < <(awk '/^Public (NotInheritable )?Class /{c=$NF} /<Fact/ && c!=""{print "-class JALRATIX.Tests." c; c=""}' tests/JALRATIX.Tests/*.vb); fi
-    rc=0; n=0
+    # One X display (Xvfb) for the whole run.
+    if [ -z "${DISPLAY:-}" ]; then
+      d=90; while [ -e /tmp/.X$d-lock ] || [ -e /tmp/.X11-unix/X$d ]; do d=$((d+1)); done
+      Xvfb :$d -screen 0 1366x768x24 -nolisten tcp > "$DATA/xvfb.log" 2>&1 &
+      PIDS="$PIDS $!"; export DISPLAY=:$d
+      for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$d ] && break; sleep 0.2; done
+    fi
+    n=0
     for set in "${sets[@]}"; do
       n=$((n+1))
       # (Mono may hang winding the test process down after the last test: the run is ended once its runner
       # says it has finished, and counted from its lines)
-      xvfb-run -a -s "-screen 0 1366x768x24" mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set > "$OUT/results/$n.log" 2>&1 &
+      mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set > "$OUT/results/$n.log" 2>&1 &
       run=$!
       for _ in $(seq 900); do kill -0 $run 2>/dev/null || break; grep -q "^  Finished: " "$OUT/results/$n.log" && { sleep 3; break; }; sleep 1; done
-      pkill -P $run 2>/dev/null; kill $run 2>/dev/null; wait $run 2>/dev/null
+      kill $run 2>/dev/null; wait $run 2>/dev/null
       cat "$OUT/results/$n.log"
       if [ ! -f "$OUT/results/$n.xml" ]; then
         fin=$(grep -c "\[FINISHED\]" "$OUT/results/$n.log"); fail=$(grep -c "\[FAIL\]" "$OUT/results/$n.log")
-        grep -q "^  Finished: " "$OUT/results/$n.log" || { echo "$set: stopped after 900 s"; fail=$((fail+1)); }
+        grep -q "^  Finished: " "$OUT/results/$n.log" || { echo "$set: the runner did not finish"; fail=$((fail+1)); }
         echo "<assemblies><assembly passed='$((fin-fail > 0 ? fin-fail : 0))' failed='$fail'/></assemblies>" > "$OUT/results/$n.xml"
       fi
     done

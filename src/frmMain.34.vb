@@ -455,7 +455,8 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' theIndex picks which box's label text and printer ID are printed. orderID travels in
-    ''' ServerByProperty, where the reprint path puts the staff name.
+    ''' ServerByProperty, where the reprint path puts the staff name. The stored printer ID is one
+    ''' above the printer's number, as displayPrinter_OnlineLogs and downloadNewOrders read it.
     ''' </summary>
     Public Sub printThenSetAsPrinted(theIndex As Integer, orderID As Integer)
 
@@ -463,7 +464,7 @@ Partial Public Class frmMain
         If theIndex = 1 Then
             Dim thePrinterID As Integer
             Dim theLineLbl As New Label
-            thePrinterID = CInt(lbl_printer_id_1_OnlineLogs.Text)
+            thePrinterID = CInt(lbl_printer_id_1_OnlineLogs.Text) - 1
             theLineLbl = Me.lbl_1_OnlineLogs
 
             Dim theList As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -484,7 +485,7 @@ Partial Public Class frmMain
         ElseIf theIndex = 2 Then
             Dim thePrinterID As Integer
             Dim theLineLbl As New Label
-            thePrinterID = CInt(lbl_printer_id_2_OnlineLogs.Text)
+            thePrinterID = CInt(lbl_printer_id_2_OnlineLogs.Text) - 1
             theLineLbl = Me.lbl_2_OnlineLogs
 
             Dim theList As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -503,7 +504,7 @@ Partial Public Class frmMain
         ElseIf theIndex = 3 Then
             Dim thePrinterID As Integer
             Dim theLineLbl As New Label
-            thePrinterID = CInt(lbl_printer_id_3_OnlineLogs.Text)
+            thePrinterID = CInt(lbl_printer_id_3_OnlineLogs.Text) - 1
             theLineLbl = Me.lbl_3_OnlineLogs
 
             Dim theList As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -522,7 +523,7 @@ Partial Public Class frmMain
         ElseIf theIndex = 4 Then
             Dim thePrinterID As Integer
             Dim theLineLbl As New Label
-            thePrinterID = CInt(lbl_printer_id_4_OnlineLogs.Text)
+            thePrinterID = CInt(lbl_printer_id_4_OnlineLogs.Text) - 1
             theLineLbl = Me.lbl_4_OnlineLogs
 
             Dim theList As New List(Of DTO.Printing.printOrderSmallDTO)

@@ -24,7 +24,7 @@ Partial Public Class frmMain
             Dim labelID As New Label
             ' The label text is converted implicitly to Integer, so empty or non-numeric text
             ' throws here.
-            Dim printerID As Integer = lbl_printer_id_1_OnlineLogs.Text
+            Dim printerID As Integer = lbl_printer_id_1_OnlineLogs.Text - 1
             labelID = lbl_1_OnlineLogs
 
             Dim theDTOList_Receipt As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -62,7 +62,7 @@ Partial Public Class frmMain
             End If
 
             Dim labelID As New Label
-            Dim printerID As Integer = lbl_printer_id_2_OnlineLogs.Text
+            Dim printerID As Integer = lbl_printer_id_2_OnlineLogs.Text - 1
             labelID = lbl_2_OnlineLogs
 
             Dim theDTOList_Receipt As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -94,7 +94,7 @@ Partial Public Class frmMain
             End If
 
             Dim labelID As New Label
-            Dim printerID As Integer = lbl_printer_id_3_OnlineLogs.Text
+            Dim printerID As Integer = lbl_printer_id_3_OnlineLogs.Text - 1
             labelID = lbl_3_OnlineLogs
 
             Dim theDTOList_Receipt As New List(Of DTO.Printing.printOrderSmallDTO)
@@ -126,7 +126,7 @@ Partial Public Class frmMain
             End If
 
             Dim labelID As New Label
-            Dim printerID As Integer = lbl_printer_id_4_OnlineLogs.Text
+            Dim printerID As Integer = lbl_printer_id_4_OnlineLogs.Text - 1
             labelID = lbl_4_OnlineLogs
 
             Dim theDTOList_Receipt As New List(Of DTO.Printing.printOrderSmallDTO)

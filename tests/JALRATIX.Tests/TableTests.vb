@@ -183,7 +183,7 @@ Public Class TableTests
                  End Sub)
     End Sub
 
-    <Fact(Skip:="Fails in the full run; open for the next session")>
+    <Fact>
     Public Sub FloorLevelsStillSwitchOnceATabHasOrders()
         Till.Run(Sub()
                      Dim m = Till.Main

@@ -282,7 +282,7 @@ Public Class WebServiceTests
     End Sub
 
     ''' <summary>An order placed online (iTakeOut database) comes down with the online-orders refresh, prints in the kitchen and is marked printed.</summary>
-    <Fact(Skip:="Fails in the full run; open for the next session")>
+    <Fact>
     Public Sub OnlineOrderIsDownloadedPrintedAndMarked()
         Dim item As String = Db.Unique("Online Gyoza")
         Dim store As Integer = NewStore()
@@ -301,19 +301,21 @@ Public Class WebServiceTests
                                           Db.Query("insert into orderItems (orderID, t_productID, t_qty, t_product, t_productPrice, t_productExtras, t_productExtrasPrice) values (" &
                                                    orderID & ", " & productID & ", 2, '" & item & "', 6, 'Chilli sauce $0.50', 0.5)", online)
                                           Till.Login()
-                                          Till.Click(Till.Main.btnRefresh_OnlineLogs)
+                                          Using Internet.Up()
+                                              Till.Click(Till.Main.btnRefresh_OnlineLogs)
+                                          End Using
                                       End Sub))
         Assert.Equal(1, CInt(Db.Query("select t_isProcessedInStore from orders where orderID = " & orderID, online)(0)(0)))
         Dim local = Db.Query("select t_isProcessedInStore from onlineOrders where onlineOrderID = " & orderID)
         Assert.Single(local)
         Assert.Equal(1, CInt(local(0)(0)))
-        Dim text As String = Printouts.WaitFor(before, item.ToUpper())
+        Dim text As String = Printouts.WaitFor(before, item)
         Assert.True(text IsNot Nothing, "no kitchen ticket printed")
-        Assert.Contains("2* " & item.ToUpper(), text)
+        Assert.Contains("2* " & item, text)
     End Sub
 
     ''' <summary>frmMain's online-orders log: a downloaded order not yet printed prints on the printer its box names, and is marked printed.</summary>
-    <Fact(Skip:="Fails in the full run; open for the next session")>
+    <Fact>
     Public Sub DownloadedOnlineOrderPrintsOnThePrinterItsBoxNames()
         Dim item As String = Db.Unique("Online Ramen")
         Dim orderID As Integer = 9000000 + NewStore()
