@@ -88,12 +88,14 @@ Public Class FloorTests
                         Dim nextSlot = If(Now.Minute < 30, "t_" & Now.Hour & "_half", "t_" & (Now.Hour + 1))
                         Dim nowName = Db.Unique("Booked Now")
                         Dim nextName = Db.Unique("Booked Next")
+                        Dim ids As New List(Of Integer)
                         For Each booking In {New With {.table = 44, .slot = nowSlot, .name = nowName}, New With {.table = 43, .slot = nextSlot, .name = nextName}}
                             Dim id = dao.addReservation(New JALRATIX.DTO.Reservations.reservationDTO With {.t_staffIDProperty = 1, .tableIDProperty = booking.table,
                                 .t_yearProperty = Now.Year, .t_monthProperty = Now.Month, .t_dayProperty = Now.Day, .t_durationProperty = 0.5, .t_notesProperty = "", .t_KitchenNotesProperty = ""})
                             dao.addReservationContact(New JALRATIX.DTO.Reservations.reservationContactDTO With {.reservationIDProperty = id, .t_nameProperty = booking.name,
                                 .t_contactProperty = "0400000000", .t_emailProperty = "", .t_coversProperty = "2"})
                             dao.addReservationTime("insert into reservationTime (reservationID, " & booking.slot & ") values (" & id & ", 1)")
+                            ids.Add(id)
                         Next
                         Till.Login()
                         Assert.True(Till.WaitFor(Function() m.tbl44.BackColor = Color.FromArgb(51, 51, 51) Or m.tbl44.BackColor = Color.FromArgb(245, 152, 41)), m.tbl44.BackColor.ToString() & " visible " & m.tbl44.Visible)
@@ -109,6 +111,11 @@ Public Class FloorTests
                         Assert.True(Screens.SaidAny("This table is booked"), String.Join(" // ", Screens.Said))
                         Assert.True(m.xPanel_covers.Location.X < 1000)
                         Till.Login()
+                        ' Bookings for the hour it is now may fall before the first hour the booking screens
+                        ' show (7 AM): they are marked seated, which takes them off the lists.
+                        For Each id In ids
+                            Db.Query("update reservations set t_isSeated = 1 where ID = " & id)
+                        Next
                     End Sub)
     End Sub
 

@@ -55,9 +55,18 @@ Public Module Printouts
         Return ""
     End Function
 
-    ''' <summary>How many jobs the CUPS queue has taken so far.</summary>
-    Public Function JobCount(ByVal queue As String) As Integer
-        Return run("lpstat", "-W all -o " & queue).Split(ControlChars.Lf).Count(Function(l) l.StartsWith(queue & "-"))
+    ''' <summary>The queue's jobs numbered above after (CUPS keeps only its latest jobs, so older ones drop out of a count).</summary>
+    Public Function JobCount(ByVal queue As String, Optional ByVal after As Integer = 0) As Integer
+        Return jobNumbers(queue).Where(Function(n) n > after).Count()
+    End Function
+
+    Public Function LastJob(ByVal queue As String) As Integer
+        Return jobNumbers(queue).DefaultIfEmpty(0).Max()
+    End Function
+
+    Private Function jobNumbers(ByVal queue As String) As List(Of Integer)
+        Return run("lpstat", "-W all -o " & queue).Split(ControlChars.Lf).Where(Function(l) l.StartsWith(queue & "-")).
+            Select(Function(l) CInt(l.Split(" "c)(0).Substring(queue.Length + 1))).ToList()
     End Function
 
     Private Function pdfText(ByVal file As String) As String
@@ -124,12 +133,12 @@ Public Class PrintingTests
                      Dim orderID = NewOrder("TAKEAWAY: 100", NewProduct(name, "Coffee", 5.5), name, 5.5, 3)
                      Dim paymentMethod As String = New DAO.Order.orderDAOImpl().getPaymentMethod(orderID, 1)
                      doPrint.printReceipt_DTO = mainFunctions.printSmallReceipt(orderID, paymentMethod, "", 0)
-                     jobs = Printouts.JobCount("Receipt")
+                     jobs = Printouts.LastJob("Receipt")
                      mainFunctions.opendrawer()
                      doPrint.printReceipt()
                  End Sub)
         ' The drawer's kick and the receipt both went to the receipt printer.
-        Assert.Equal(jobs + 2, Printouts.JobCount("Receipt"))
+        Assert.Equal(2, Printouts.JobCount("Receipt", jobs))
         Dim text As String = Printouts.WaitFor(before, name)
         Assert.True(text IsNot Nothing, "no receipt printed")
         Assert.Equal("Receipt", Printouts.QueueOf(Printouts.LastFile))

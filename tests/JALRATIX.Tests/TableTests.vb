@@ -200,7 +200,7 @@ Public Class TableTests
                      Assert.Equal("TABLE: 101", m.btnSelectTable.Text)
                      m.updateCart(beer, "", 0)
                      Till.Click(m.btnAccount_2)
-                     Assert.Equal("TABLE: 101", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = (select max(t_orderID) from orders)")))
+                     Assert.Equal("TABLE: 101", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = (select max(t_orderID) from orderItems where t_productID = @p0)", beer)))
                      Assert.True(Till.WaitFor(Function() m.tbl101.BackColor = taken), Till.State() & "; tbl101 " & m.tbl101.BackColor.ToString() & If(m.tbl101.Visible, "", " hidden"))
 
                      ' The floor redraws the open tab; the levels still switch.

@@ -251,6 +251,8 @@ Public Module Till
 
     ''' <summary>Logs the admin in on the start keypad (PIN 1234), which opens the floor.</summary>
     Public Sub Login()
+        ' The offer to keep a customer's order as a usual, left open by an earlier test, is declined.
+        If Main.xPanel_Usuals.Location.X < 1000 Then Click(Main.btnCancel_Usuals)
         ' Logging out (showNumpad) clears the staff member but leaves isLoggedIn as it was.
         If JALRATIX.Common.Constants.isLoggedIn = 1 AndAlso JALRATIX.frmMain.theStaffID > 0 AndAlso Main.xPanel_LoginFirst.Location.X >= 1000 Then
             ' Home: what an earlier test left in the cart is dropped and the floor comes back.
