@@ -103,7 +103,7 @@ case "${1:-}" in
     # One X display (Xvfb) for the whole run.
     if [ -z "${DISPLAY:-}" ]; then
       d=90; while [ -e /tmp/.X$d-lock ] || [ -e /tmp/.X11-unix/X$d ]; do d=$((d+1)); done
-      Xvfb :$d -screen 0 1366x768x24 -nolisten tcp > "$DATA/xvfb.log" 2>&1 &
+      Xvfb :$d -screen 0 1366x768x24 -nolisten tcp -noreset > "$DATA/xvfb.log" 2>&1 &
       PIDS="$PIDS $!"; export DISPLAY=:$d
       for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$d ] && break; sleep 0.2; done
     fi
