@@ -114,7 +114,7 @@ case "${1:-}" in
       # says it has finished, and counted from its lines)
       mono "$RUNNER" "$OUT/tests/JALRATIX.Tests.dll" -noshadow -parallel none -verbose -xml "$OUT/results/$n.xml" $set > "$OUT/results/$n.log" 2>&1 &
       run=$!
-      for _ in $(seq 900); do kill -0 $run 2>/dev/null || break; grep -q "^  Finished: " "$OUT/results/$n.log" && { sleep 3; break; }; sleep 1; done
+      for _ in $(seq 300); do kill -0 $run 2>/dev/null || break; grep -q "^  Finished: " "$OUT/results/$n.log" && { sleep 3; break; }; sleep 1; done
       kill $run 2>/dev/null; wait $run 2>/dev/null
       cat "$OUT/results/$n.log"
       if [ ! -f "$OUT/results/$n.xml" ]; then
