@@ -89,7 +89,9 @@ Public Class FloorTests
                         Dim nowName = Db.Unique("Booked Now")
                         Dim nextName = Db.Unique("Booked Next")
                         Dim ids As New List(Of Integer)
-                        For Each booking In {New With {.table = 44, .slot = nowSlot, .name = nowName}, New With {.table = 43, .slot = nextSlot, .name = nextName}}
+                        ' From 23:30 the next half hour is tomorrow's: only the booking for now is made.
+                        Dim nextToday As Boolean = nextSlot <> "t_24"
+                        For Each booking In {New With {.table = 44, .slot = nowSlot, .name = nowName}, New With {.table = 43, .slot = nextSlot, .name = nextName}}.Take(If(nextToday, 2, 1))
                             Dim id = dao.addReservation(New JALRATIX.DTO.Reservations.reservationDTO With {.t_staffIDProperty = 1, .tableIDProperty = booking.table,
                                 .t_yearProperty = Now.Year, .t_monthProperty = Now.Month, .t_dayProperty = Now.Day, .t_durationProperty = 0.5, .t_notesProperty = "", .t_KitchenNotesProperty = ""})
                             dao.addReservationContact(New JALRATIX.DTO.Reservations.reservationContactDTO With {.reservationIDProperty = id, .t_nameProperty = booking.name,
@@ -106,10 +108,12 @@ Public Class FloorTests
                         Assert.True(Screens.SaidAny(nowName))
                         Assert.True(m.xPanel_covers.Location.X >= 1000)
 
-                        Till.Login()
-                        Screens.Tap(m.tbl43)
-                        Assert.True(Screens.SaidAny("This table is booked"), String.Join(" // ", Screens.Said))
-                        Assert.True(m.xPanel_covers.Location.X < 1000)
+                        If nextToday Then
+                            Till.Login()
+                            Screens.Tap(m.tbl43)
+                            Assert.True(Screens.SaidAny("This table is booked"), String.Join(" // ", Screens.Said))
+                            Assert.True(m.xPanel_covers.Location.X < 1000)
+                        End If
                         Till.Login()
                         ' Bookings for the hour it is now may fall before the first hour the booking screens
                         ' show (7 AM): they are marked seated, which takes them off the lists.
