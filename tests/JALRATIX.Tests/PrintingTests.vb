@@ -28,11 +28,12 @@ Public Module Printouts
                     If before.Contains(f) OrElse read.Contains(f) Then Continue For
                     Dim text As String = pdfText(f)
                     If text Is Nothing Then Continue For
-                    read.Add(f)
                     If text.Contains(marker) Then
                         LastFile = f
                         Return text
                     End If
+                    ' A file cups-pdf is still writing may read as part of its text: it is read again until it has stood a while.
+                    If (Now - File.GetLastWriteTime(f)).TotalSeconds > 3 Then read.Add(f)
                 Next
             End If
             Thread.Sleep(250)
