@@ -82,6 +82,7 @@ Public Module Printouts
         Dim info As New ProcessStartInfo(program, arguments)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
+        info.StandardOutputEncoding = Text.Encoding.UTF8
         info.RedirectStandardError = True
         Using p As Process = Process.Start(info)
             Dim output As String = p.StandardOutput.ReadToEnd()
