@@ -2194,12 +2194,11 @@ Public Class printDAOImpl
         Else
             theMethod = "TABLE"
         End If
-        ' Unlike getTillReportCovers, this uses the literal drawer 'Till 1' and not the configured
-        ' drawer setting.
-        theString = theString & " [payments] Where (cashDrawer = '' or cashDrawer = 'Till 1') and ID > " & paymentID & " and t_paymentMethod <> 'Account' and"
+        theString = theString & " [payments] Where (cashDrawer = '' or cashDrawer = @cashDrawer) and ID > " & paymentID & " and t_paymentMethod <> 'Account' and"
         theString = theString & " t_orderID in (SELECT [t_orderID] FROM [orders] where t_show = 1 and t_orderNotes like '%" & theMethod & ":%')"
 
         Dim cmd As New SqlCommand(theString, DBConnection)
+        cmd.Parameters.AddWithValue("@cashDrawer", If(Common.Constants.optionsDTO.T_cashDrawerProperty, ""))
         Dim mReader As SqlDataReader
         Try
             cmd.Connection.Open()
