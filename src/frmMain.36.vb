@@ -456,7 +456,7 @@ Partial Public Class frmMain
             If (t_till_reason.Text.Trim() = "") Then
                 sDTO.t_reasonProperty = "--"
             Else
-                sDTO.t_reasonProperty = t_till_reason.Text.Replace("'", "''").Replace(vbNewLine, ". ")
+                sDTO.t_reasonProperty = t_till_reason.Text.Replace(vbNewLine, ". ")
             End If
             simplyTouchDAO.addTillHistory(sDTO)
         End If

@@ -205,17 +205,18 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        ' Line breaks are removed and apostrophes doubled. An empty note is stored as "** no note
-        ' **", so the order always gets some note.
-        discountNote = t_name_DiscountNote.Text.Replace(vbNewLine, "").Replace("'", "''")
+        ' Line breaks are removed; addDiscountNotesToOrder passes the note as a parameter. An empty
+        ' note is stored as "** no note **", so the order always gets some note.
+        discountNote = t_name_DiscountNote.Text.Replace(vbNewLine, "")
         If discountNote = "" Then
             discountNote = "** no note **"
         End If
 
+        ' doHideDiscountNote creates the order, which sets theNewOrderID; the note goes on that order.
+        doHideDiscountNote()
+
         Dim orderDao As New DAO.Order.orderDAOImpl()
         orderDao.addDiscountNotesToOrder(theNewOrderID, discountNote)
-
-        doHideDiscountNote()
     End Sub
 
     Private Sub btnCancelDiscountForTA_Click(sender As System.Object, e As System.EventArgs) Handles btnCancelDiscountForTA.Click

@@ -305,7 +305,9 @@ Partial Public Class frmMain
     Sub setLoggedInStaff(ByVal theDTO As DTO.Staff.staffDTO)
         theStaffID = theDTO.t_staffIDProperty
         theStaffName = theDTO.t_nameProperty
-        Constants.isAdmin = theDTO.t_adminProperty
+        ' restrictAccess sets Constants.isAdmin and the buttons the staff member's level allows.
+        Dim theMainFunctions As mainFunctions = New mainFunctions
+        theMainFunctions.restrictAccess(theDTO.t_adminProperty)
         Constants.isLoggedIn = 1
         showStaffDefaultPage()
     End Sub

@@ -233,9 +233,8 @@ Public Class FrontLoginTests
                      Try
                          typePin(pin)
                          Till.Click(m.btnLogin_Login_New)
-                         Till.ClearDialogs()
-                         Till.Click(m.btnPOSSettings)
-                         Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmInformation") And d.Contains("Only Administrators"))
+                         ' mainFunctions.restrictAccess takes the POS settings from a waiter's till.
+                         Assert.False(m.btnPOSSettings.Enabled)
                      Finally
                          adminBack()
                      End Try
