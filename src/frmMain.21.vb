@@ -399,7 +399,9 @@ Partial Public Class frmMain
         ' left showing.
         If theMainDG.Count > 0 Then
             counter = 1
-            dgSplitMain.DataSource = theMainDG
+            ' A copy is bound: Mono's grid keeps the row position of a list it was bound to before,
+            ' which is past the end once an item has moved out of it.
+            dgSplitMain.DataSource = theMainDG.ToList()
         End If
         If theMainDG.Count > 5 Then counterScroll = 1
 

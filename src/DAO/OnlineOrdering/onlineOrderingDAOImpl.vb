@@ -1151,7 +1151,7 @@ Namespace DAO.OnlineOrdering
                                 ' Rounds the price down to a multiple of 5 cents. 12.37 becomes
                                 ' 1237 cents, \ 5 gives 247, and / 20 gives 12.35. CLng first
                                 ' rounds to whole cents using banker's rounding.
-                                thePriceString = String.Format("{0:C}", (CLng(((theCartList.Item(y).t_sellingPriceProperty * (1 + theCartList.Item(y).t_taxProperty / 100)) * 100)) \ 5 / 20))
+                                thePriceString = String.Format("{0:C}", (CLng(((theCartList.Item(y).t_sellingPriceProperty * (1 + theCartList.Item(y).t_taxProperty / 100)) * 100)) \ 5) / 20)
                             Else
                                 theString = "     " & Trim(theLineAddToOrder)
                                 thePriceString = " "
@@ -1170,7 +1170,7 @@ Namespace DAO.OnlineOrdering
                                     If (adiv = 0) Then
                                         theString = Trim(theLineAddToOrder).Substring(0, 31)
                                         theLineAddToOrder = theLineAddToOrder.Substring(31, theLineAddToOrder.Length - 31)
-                                        thePriceString = String.Format("{0:C}", (CLng(((theCartList.Item(y).t_sellingPriceProperty * (1 + theCartList.Item(y).t_taxProperty / 100)) * 100)) \ 5 / 20))
+                                        thePriceString = String.Format("{0:C}", (CLng(((theCartList.Item(y).t_sellingPriceProperty * (1 + theCartList.Item(y).t_taxProperty / 100)) * 100)) \ 5) / 20)
                                     Else
                                         theString = "  " & Trim(theLineAddToOrder).Substring(0, 31)
                                         theLineAddToOrder = theLineAddToOrder.Substring(31, theLineAddToOrder.Length - 31)

@@ -1,0 +1,197 @@
+Imports JALRATIX
+
+''' <summary>
+''' The till's other ways to take an order or its money, through frmMain's own panels: part of a
+''' table's bill paid from the split screen, an online order paid from the online-orders log, and
+''' a pizza made up in the pizza panel.
+''' </summary>
+Public Class TillPaymentExtrasTests
+
+    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
+        Return CInt(Till.Scalar(sql, values))
+    End Function
+
+    Private Shared ReadOnly taken As Color = Color.FromArgb(0, 173, 238)
+    Private Shared ReadOnly free As Color = Color.FromArgb(51, 51, 51)
+
+    ''' <summary>A touch on the grid's row: it becomes the current row and the grid's CellMouseClick runs.</summary>
+    Private Shared Sub touchRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        grid.Rows(row).Selected = True
+        Dim args As New DataGridViewCellMouseEventArgs(1, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {args})
+        Till.Pump()
+    End Sub
+
+    ''' <summary>A touch on the control: it takes the focus and its Click runs (a check box or option button changes).</summary>
+    Private Shared Sub touch(ByVal c As Control)
+        c.Focus()
+        Till.Click(c)
+    End Sub
+
+    ''' <summary>Job 45: the wine of a table's bill is paid on its own (split screen, partial cash); the table stays open with the steak owing, which then pays it off.</summary>
+    <Fact>
+    Public Sub PartOfATableIsPaidAndTheRestStaysOwing()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim steakName = Db.Unique("Part Steak")
+                     Dim wineName = Db.Unique("Part Wine")
+                     Dim steak = TillData.NewProduct(steakName, "Partial Test", 30)
+                     Dim wine = TillData.NewProduct(wineName, "Partial Test", 12)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btn1)
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = free), Till.State() & "; tbl17 " & m.tbl17.BackColor.ToString())
+                     Till.Tap(m.tbl17)
+                     Till.Click(m.btn_2_covers)
+                     m.updateCart(steak, "", 0)
+                     m.updateCart(wine, "", 0)
+                     Till.Click(m.btnAccount_2)
+                     Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orderItems where t_productID = @p0", wine))
+                     Dim wineItem As Integer = CInt(Till.Scalar("select ID from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, wine))
+
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = taken), Till.State())
+                     Till.Tap(m.tbl17)
+                     Till.Click(m.btnPayTableOrder)
+                     Assert.Equal(42.0, CDbl(m.txtTotal_2.Text))
+
+                     ' The split screen: the wine goes to bill 1, which is paid in cash on its own.
+                     Till.Click(m.btnSplit)
+                     Assert.True(m.xPanel_Split.Location.X < 1000, Till.State())
+                     Dim wineRow = m.dgSplitMain.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value).Contains(wineName)).Index
+                     touchRow(m.dgSplitMain, wineRow)
+                     Assert.Equal(12.0, CDbl(m.lblSplitSelectedBill.Text))
+                     Assert.True(m.btnPartialPay.Visible)
+                     Till.Click(m.btnPartialPay)
+                     Assert.Equal(1, count("select count(*) from partialPay where t_orderItemID = @p0 and t_paidBy = 0", wineItem))
+                     Assert.Equal(0, count("select count(*) from partialPay where t_orderItemID in (select ID from orderItems where t_orderID = @p0 and t_productID = @p1)", orderID, steak))
+                     Assert.Equal(30.0, CDbl(m.txtTotal_2.Text))
+
+                     ' Nothing is settled yet: the table stays open and, opened again, owes the steak.
+                     Till.Click(m.btnCancelTablePay)
+                     Assert.Equal(0, count("select count(*) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID))
+                     Till.Click(m.btnShowFloor)
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = taken), Till.State())
+                     Till.Tap(m.tbl17)
+                     Till.Click(m.btnPayTableOrder)
+                     Assert.Equal(30.0, CDbl(m.txtTotal_2.Text))
+
+                     ' $50 pays the rest: $20 change, and the table is free.
+                     Till.Click(m.btn_5_2)
+                     Till.Click(m.btn_0_2)
+                     Till.ClearDialogs()
+                     Till.Click(m.btnCash_2_2)
+                     Assert.Contains(Till.Dialogs, Function(d) d.Contains("Change Due: $20.00"))
+                     Assert.Equal(42.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = free), Till.State())
+                 End Sub)
+    End Sub
+
+    ''' <summary>Job 88: an online order opened from the online-orders log is printed for the customer and paid in notes and coins; the change is shown.</summary>
+    <Fact>
+    Public Sub OnlineOrderIsPrintedAndPaidAtTheTill()
+        Dim item As String = Db.Unique("Online Udon")
+        ' Below the numbers the other online-order tests use, so that their orders stay first in the log.
+        Dim orderID As Integer = 8900000 + StandIns.NewStore()
+        Dim before = Printouts.Mark()
+        Till.Run(Sub() StandIns.AsStore(StandIns.NewStore(), Sub()
+                                                               Dim m = Till.Main
+                                                               ' As downloadNewOrders stores it (already sent to the kitchen): the order and its item.
+                                                               Db.Query("insert into onlineOrders (onlineOrderID, customerID, t_localCustomerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_mobile, t_email, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute) values (" &
+                                                                        orderID & ", 0, 0, getdate(), getdate(), 1, 1, 0, 'Pickup at 6:30 PM', 'Uma', 'Ueda', '0400 222 333', '', '', '', '', '', '', 'Cash', 23.5, 0, 23.5, 0, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", 18, 30)")
+                                                               Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
+                                                                        orderID & ", 2, '" & item & "', 'Extra egg', 11, 0.75, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                               Till.Login()
+                                                               Till.Click(m.btnGetTakeaway)
+                                                               Till.Click(m.btnOnlineOrdering)
+                                                               Assert.Equal(147, m.xPanel_OnlineLogs.Location.X)
+                                                               Dim boxes = {m.lbl_inv_1_OnlineLogs, m.lbl_inv_2_OnlineLogs, m.lbl_inv_3_OnlineLogs, m.lbl_inv_4_OnlineLogs}
+                                                               Dim pay = {m.btnPrintOrder_1_OnlineLogs, m.btnPrintOrder_2_OnlineLogs, m.btnPrintOrder_3_OnlineLogs, m.btnPrintOrder_4_OnlineLogs}
+                                                               Dim box = Array.FindIndex(boxes, Function(l) l.Text = "Online ID #:" & orderID)
+                                                               Assert.True(box >= 0, "the order is not in the log: " & String.Join(", ", boxes.Select(Function(l) l.Text)))
+
+                                                               Till.Click(pay(box))
+                                                               Assert.Equal(147, m.xPanel_PayiTakeOut.Location.X)
+                                                               Assert.Equal("$23.50", m.lblTotal_2_i.Text)
+                                                               Till.Click(m.btnPrint)
+
+                                                               ' $20, $2, $1, 20c: still short; 50c more covers it and the cash is taken.
+                                                               Till.Click(m.btn20Dollars_i)
+                                                               Till.Click(m.btn2Dollars_i)
+                                                               Till.Click(m.btn1Dollar_i)
+                                                               Till.Click(m.btn20Cents_i)
+                                                               Assert.Equal(147, m.xPanel_PayiTakeOut.Location.X)
+                                                               Assert.Equal("$0.30", m.txtTotal_i.Text)
+                                                               Till.Click(m.btn50Cents_i)
+                                                               Assert.Equal(5000, m.xPanel_PayiTakeOut.Location.X)
+                                                               Assert.Equal(147, m.xPanel_Change.Location.X)
+                                                               Assert.Equal("$0.20", m.lblChange.Text)
+                                                               Till.Click(m.btnOK)
+                                                               Assert.Equal(147, m.xPanel_OnlineLogs.Location.X)
+                                                               Till.Click(m.btnCloseiTakeOut)
+                                                           End Sub))
+        Dim text As String = Printouts.WaitFor(before, "Inv #" & orderID)
+        Assert.True(text IsNot Nothing, "no receipt printed")
+        Assert.Contains("2x " & item, text)
+        Assert.Contains("$23.50", text)
+        Assert.Contains("TOTAL (inc GST): $23.50", text)
+    End Sub
+
+    ''' <summary>Job 13: a pizza tapped at the till opens the pizza panel; large, thin, no olives, extra bacon, half/half: the line and its price land in the cart.</summary>
+    <Fact>
+    Public Sub PizzaMadeUpAtTheTillLandsInTheCart()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim name = Db.Unique("Till Pizza")
+                     Dim id = TillData.NewProduct(name, "Pizza Test", 20)
+                     ' The product screen's pizza options: a pizza with half/half at $3.
+                     Dim products As New DAO.Product.ProductDAOImpl
+                     Dim p = products.getProduct(CStr(id), "Product ID", 0, 0).Single()
+                     p.isPizzaProperty = 1
+                     p.t_halfProperty = 3
+                     products.updateProduct(p, "")
+                     Dim pizza As New DAO.Pizza.pizzaDAOImpl
+                     Dim opt = Function(n As String, c As Double) New DTO.Product.customProducts With {.productIDProperty = id, .t_itemProperty = n, .t_itemCostProperty = c}
+                     pizza.addPizzaSize(opt("Regular", 0))
+                     pizza.addPizzaSize(opt("Large", 5))
+                     pizza.addPizzaBase(opt("Standard", 0))
+                     pizza.addPizzaBase(opt("Thin", 1))
+                     pizza.addPizzaTopping(opt("Olives", 0))
+                     pizza.addPizzaAdditional(opt("Bacon", 2))
+                     TillData.PutOnButton(id, name, 3, 7)
+                     Till.ReloadCache()
+                     Till.Login()
+
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         Till.Click(m.btn_cat_3)
+                         Till.Tap(m.btn_pro_7)
+                         Assert.True(m.xPanel_Pizza.Location.X < 1000, Till.State())
+                         Assert.Equal("Large ($5.00).", m.rd2_CustomPizza.Text)
+                         Assert.Equal("Half/Half ($3.00).", m.rd5_CustomPizza.Text)
+                         touch(m.rd2_CustomPizza)
+                         touch(m.rd7_CustomPizza)
+                         m.TabControl1_CustomPizza.SelectedTab = m.TabPage1
+                         touch(m.chk_topping_CustomPizza_1)
+                         m.TabControl1_CustomPizza.SelectedTab = m.TabPage2
+                         touch(m.chk_additional_CustomPizza_1)
+                         Assert.Equal(28.0, CDbl(m.lblTotal_CustomPizza.Text))
+                         ' Half of the pizza and its extras, plus the half/half charge.
+                         touch(m.rd5_CustomPizza)
+                         Assert.Equal(17.0, CDbl(m.lblTotal_CustomPizza.Text))
+                         Till.Click(m.btnOK_CustomPizza)
+
+                         Assert.True(m.xPanel_Pizza.Location.X > 1000, Till.State())
+                         Dim line = frmMain.cartDTO.Single()
+                         Assert.Equal(id, line.t_productIDProperty)
+                         Assert.Equal(name & vbNewLine & "** Large (Half/Half) | Thin " & vbNewLine & "(-) Olives" & vbNewLine & "(+) Bacon ", line.t_productProperty)
+                         Assert.Equal(17.0, line.t_sellingPriceProperty)
+                         Assert.Equal(17.0, frmMain.orderTotal)
+                     Finally
+                         ' A panel left open would keep the till from the next test.
+                         If m.xPanel_Pizza.Location.X < 1000 Then Till.Click(m.btnCancel_CustomPizza)
+                     End Try
+                 End Sub)
+    End Sub
+End Class
+
