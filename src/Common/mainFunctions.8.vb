@@ -113,7 +113,8 @@ Partial Public Class mainFunctions
 
     ''' <summary>
     ''' Prints a customer's points on the till printer: the balance shown on the customer form,
-    ''' then each entry of the points log (customerDAO.getCustomerPointsLog).
+    ''' then each entry of the points log (customerDAO.getCustomerPointsLog), shown like the balance
+    ''' at ten times the stored value.
     ''' </summary>
     Public Shared Sub printCustomerPoints(ByVal customerID As Integer, ByVal customerName As String, ByVal thePoints As String)
         Dim allStatements As New List(Of String)
@@ -132,7 +133,7 @@ Partial Public Class mainFunctions
         Dim prices As String = ""
         For d = 0 To pointsLog.Count - 1
             ordertypes = ordertypes + pointsLog.Item(d).PaymentTypeProperty + "\r\n"
-            prices = prices + pointsLog.Item(d).ExpectedProperty + "\r\n"
+            prices = prices + CStr(CDbl(pointsLog.Item(d).ExpectedProperty) * 10) + "\r\n"
         Next
         ordertypes = ordertypes + "\r\n\r\n============="
         ordertypes = ordertypes + "\r\nPOINTS: " + thePoints

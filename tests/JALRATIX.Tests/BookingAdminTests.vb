@@ -1,0 +1,125 @@
+Imports JALRATIX.DAO.Reservations
+
+''' <summary>
+''' Bookings after they are made: frmUpdateReservation's buttons and the reservation report of
+''' the back office. Each booking is for
+''' 7 pm on a day some weeks ahead, under a name of its own.
+''' </summary>
+Public Class BookingAdminTests
+    Private Shared ReadOnly random As New Random()
+
+    ''' <summary>A day some weeks ahead (another for each call, most likely).</summary>
+    Private Shared Function aheadDay() As Date
+        SyncLock random
+            Return Now.Date.AddDays(random.Next(28, 330))
+        End SyncLock
+    End Function
+
+    ''' <summary>frmMain's Add Reservation: the table at 7 pm of the day, one hour, as the user books it; returns the booking's ID.</summary>
+    Private Shared Function book(ByVal name As String, ByVal contact As String, ByVal day As Date, ByVal table As Func(Of JALRATIX.frmFloorReservation, Button)) As Integer
+        Screens.Answer("frmAddReservation", Sub(f)
+                                                Dim a = CType(f, JALRATIX.frmAddReservation)
+                                                a.t_name.Text = name
+                                                a.t_contact.Text = contact
+                                                a.t_covers.Text = "2"
+                                                a.t_duration.SelectedItem = "1 Hour"
+                                                Screens.Press(a.btnSave)
+                                            End Sub)
+        Screens.Answer("frmFloorReservation", Sub(f)
+                                                  Dim r = CType(f, JALRATIX.frmFloorReservation)
+                                                  r.cboDate.Value = day
+                                                  Screens.Press(r.Button36)
+                                                  Screens.Press(table(r))
+                                              End Sub)
+        Screens.Press(Till.Main.lnkAddReservation)
+        Return New reservationDAOImpl().searchReservations(name).Single().t_reservationIDProperty
+    End Function
+
+    ''' <summary>frmMain's Search Bookings: the booking found by name and opened in frmUpdateReservation, where the steps run.</summary>
+    Private Shared Sub update(ByVal name As String, ByVal id As Integer, ByVal steps As Action(Of JALRATIX.frmUpdateReservation))
+        Screens.Answer("frmSearchReservation", Sub(f)
+                                                   Dim s = CType(f, JALRATIX.frmSearchReservation)
+                                                   s.t_search_customer.Text = name
+                                                   Screens.Press(s.btnSearch_customer)
+                                                   For Each row As DataGridViewRow In s.dg_Search.Rows
+                                                       If CInt(row.Cells(0).Value) = id Then s.dg_Search.CurrentCell = row.Cells(0)
+                                                   Next
+                                                   Screens.Press(s.btnSelect_Search)
+                                               End Sub)
+        Screens.Answer("frmUpdateReservation", Sub(f) steps(CType(f, JALRATIX.frmUpdateReservation)))
+        Screens.Press(Till.Main.lnkSearchBookings)
+    End Sub
+
+    ''' <summary>frmUpdateReservation.btnArrived ticks the booking as arrived.</summary>
+    <Fact>
+    Public Sub ArrivedIsTicked()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim name = Db.Unique("Arriving")
+                        Dim id = book(name, "0400111222", aheadDay(), Function(r) r.tbl15)
+                        Assert.Equal(0, CInt(Till.Scalar("select t_isArrived from reservations where ID = @p0", id)))
+                        update(name, id, Sub(u) Screens.Press(u.btnArrived))
+                        Assert.Equal(1, CInt(Till.Scalar("select t_isArrived from reservations where ID = @p0", id)))
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' frmUpdateReservation.btnTableReady: the table-ready SMS is offered only to the restaurants
+    ''' it is activated for; this till's restaurant is told so and nothing is sent.
+    ''' </summary>
+    <Fact>
+    Public Sub TableReadyIsNotSentWhereNotActivated()
+        Dim mobile = StandIns.NewMobile()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim name = Db.Unique("Ready")
+                        Dim id = book(name, mobile, aheadDay(), Function(r) r.tbl16)
+                        update(name, id, Sub(u)
+                                             Assert.Equal(mobile, u.t_contact.Text)
+                                             Screens.Press(u.btnTableReady)
+                                         End Sub)
+                        Assert.True(Screens.SaidAny("Option not available to your restaurant"), String.Join(" // ", Screens.Said))
+                    End Sub)
+        Assert.DoesNotContain(StandIns.Outbox(), Function(l) l.StartsWith(mobile.Substring(1) & vbTab))
+    End Sub
+
+    ''' <summary>frmUpdateReservation.btnDelete takes the booking off the day's list.</summary>
+    <Fact>
+    Public Sub DeletedBookingLeavesTheDay()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim name = Db.Unique("Cancelling")
+                        Dim day = aheadDay()
+                        Dim id = book(name, "0400333444", day, Function(r) r.tbl17)
+                        Dim dao As New reservationDAOImpl
+                        Assert.Contains(dao.getReservations(day.Year, day.Month, day.Day), Function(r) r.t_nameProperty = name)
+                        update(name, id, Sub(u) Screens.Press(u.btnDelete))
+                        Assert.DoesNotContain(dao.getReservations(day.Year, day.Month, day.Day), Function(r) r.t_nameProperty = name)
+                    End Sub)
+    End Sub
+
+    ''' <summary>frmReservationReports (Report > Reservation): the report of a booking's day holds the booking.</summary>
+    <Fact>
+    Public Sub ReservationReportOfTheDayHoldsTheBooking()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim since = Db.LastError()
+                        Dim name = Db.Unique("Reported")
+                        Dim day = aheadDay()
+                        book(name, "0400555666", day, Function(r) r.tbl18)
+                        Dim back = BackOfficeTests.Enter()
+                        Screens.Menu(back.ReservationToolStripMenuItem)
+                        Dim f = Screens.Forms.frmReservationReports
+                        f.dateFromReal.Value = day
+                        f.dateFrom.Value = day
+                        Screens.Press(f.btnNext)
+                        Dim shown As List(Of String) = Nothing
+                        Screens.Answer("printController", Sub(v) shown = New List(Of String)(JALRATIX.printController.receiptToPrintTill))
+                        Screens.Press(f.bt_export_pdf)
+                        f.Close()
+                        Assert.NotNull(shown)
+                        Assert.Contains("Reservation Report", shown)
+                        Assert.True(shown.Exists(Function(l) l.Contains(name & " (0400555666)")), String.Join(" | ", shown) & " errors " & Db.ErrorsSince(since))
+                    End Sub)
+    End Sub
+End Class
