@@ -227,6 +227,7 @@ Partial Public Class frmMain
                             Me.lbl_1_OnlineLogs.Text = theOrderCollection(0).t_etaProperty + vbNewLine + "=====================" + vbNewLine
                             Me.lbl_sent_by_1_OnlineLogs.Text = theOrderCollection(0).t_firstnameProperty
                             Me.btnReprint_1_OnlineLogs.Enabled = True
+                            Me.btnPrint_1_OnlineLogs.Enabled = theOrderCollection(0).t_isProcessedProperty = 0
                             Me.lbl_time_1_OnlineLogs.Text = theOrderCollection(0).t_onlineDateProperty
                             displayPrinter_OnlineLogs(theOrderCollection(0).t_printerIDProperty, 1)
                             Me.lbl_printer_id_1_OnlineLogs.Text = theOrderCollection(0).t_printerIDProperty
@@ -275,6 +276,7 @@ Partial Public Class frmMain
                             Me.lbl_2_OnlineLogs.Text = theOrderCollection(0).t_etaProperty + vbNewLine + "=====================" + vbNewLine
                             Me.lbl_sent_by_2_OnlineLogs.Text = theOrderCollection(0).t_firstnameProperty
                             Me.btnReprint_2_OnlineLogs.Enabled = True
+                            Me.btnPrint_2_OnlineLogs.Enabled = theOrderCollection(0).t_isProcessedProperty = 0
                             Me.lbl_time_2_OnlineLogs.Text = theOrderCollection(0).t_onlineDateProperty
                             displayPrinter_OnlineLogs(theOrderCollection(0).t_printerIDProperty, 2)
                             Me.lbl_printer_id_2_OnlineLogs.Text = theOrderCollection(0).t_printerIDProperty
@@ -312,6 +314,7 @@ Partial Public Class frmMain
                             Me.lbl_3_OnlineLogs.Text = theOrderCollection(0).t_etaProperty + vbNewLine + "=====================" + vbNewLine
                             Me.lbl_sent_by_3_OnlineLogs.Text = theOrderCollection(0).t_firstnameProperty
                             Me.btnReprint_3_OnlineLogs.Enabled = True
+                            Me.btnPrint_3_OnlineLogs.Enabled = theOrderCollection(0).t_isProcessedProperty = 0
                             Me.lbl_time_3_OnlineLogs.Text = theOrderCollection(0).t_onlineDateProperty
                             displayPrinter_OnlineLogs(theOrderCollection(0).t_printerIDProperty, 3)
                             Me.lbl_printer_id_3_OnlineLogs.Text = theOrderCollection(0).t_printerIDProperty
@@ -349,6 +352,7 @@ Partial Public Class frmMain
                             Me.lbl_4_OnlineLogs.Text = theOrderCollection(0).t_etaProperty + vbNewLine + "=====================" + vbNewLine
                             Me.lbl_sent_by_4_OnlineLogs.Text = theOrderCollection(0).t_firstnameProperty
                             Me.btnReprint_4_OnlineLogs.Enabled = True
+                            Me.btnPrint_4_OnlineLogs.Enabled = theOrderCollection(0).t_isProcessedProperty = 0
                             Me.lbl_time_4_OnlineLogs.Text = theOrderCollection(0).t_onlineDateProperty
                             displayPrinter_OnlineLogs(theOrderCollection(0).t_printerIDProperty, 4)
                             Me.lbl_printer_id_4_OnlineLogs.Text = theOrderCollection(0).t_printerIDProperty
@@ -389,6 +393,7 @@ Partial Public Class frmMain
         Me.lbl_sent_by_1_OnlineLogs.Text = ""
         Me.lbl_printer_1_OnlineLogs.Text = ""
         Me.btnReprint_1_OnlineLogs.Enabled = False
+        Me.btnPrint_1_OnlineLogs.Enabled = False
 
         Me.lbl_inv_2_OnlineLogs.Text = ""
         Me.lbl_2_OnlineLogs.Text = ""
@@ -396,6 +401,7 @@ Partial Public Class frmMain
         Me.lbl_sent_by_2_OnlineLogs.Text = ""
         Me.lbl_printer_2_OnlineLogs.Text = ""
         Me.btnReprint_2_OnlineLogs.Enabled = False
+        Me.btnPrint_2_OnlineLogs.Enabled = False
 
         Me.lbl_inv_3_OnlineLogs.Text = ""
         Me.lbl_3_OnlineLogs.Text = ""
@@ -403,6 +409,7 @@ Partial Public Class frmMain
         Me.lbl_sent_by_3_OnlineLogs.Text = ""
         Me.lbl_printer_3_OnlineLogs.Text = ""
         Me.btnReprint_3_OnlineLogs.Enabled = False
+        Me.btnPrint_3_OnlineLogs.Enabled = False
 
         Me.lbl_inv_4_OnlineLogs.Text = ""
         Me.lbl_4_OnlineLogs.Text = ""
@@ -410,6 +417,7 @@ Partial Public Class frmMain
         Me.lbl_sent_by_4_OnlineLogs.Text = ""
         Me.lbl_printer_4_OnlineLogs.Text = ""
         Me.btnReprint_4_OnlineLogs.Enabled = False
+        Me.btnPrint_4_OnlineLogs.Enabled = False
 
     End Sub
     Public Sub displayPrinter_OnlineLogs(printerID As Integer, fromBox As Integer)
