@@ -132,7 +132,8 @@ Public Class TillPaymentExtrasTests
                                                            End Sub))
         Dim text As String = Printouts.WaitFor(before, "Inv #" & orderID)
         Assert.True(text IsNot Nothing, "no receipt printed")
-        Assert.Contains("2x " & item, text)
+        ' The receipt starts each word of a product's name with a capital.
+        Assert.Contains(("2x " & item).ToUpper(), text.ToUpper())
         Assert.Contains("$23.50", text)
         Assert.Contains("TOTAL (inc GST): $23.50", text)
     End Sub
