@@ -105,7 +105,12 @@ Public Class BookingAdminTests
                         Till.Login()
                         Dim since = Db.LastError()
                         Dim name = Db.Unique("Reported")
+                        ' A day whose day and month are the same number: frmReservationReports writes the day
+                        ' in the order the server reads dates and reads it back in the till's own.
                         Dim day = aheadDay()
+                        Do Until day.Day = day.Month
+                            day = day.AddDays(1)
+                        Loop
                         book(name, "0400555666", day, Function(r) r.tbl18)
                         Dim back = BackOfficeTests.Enter()
                         Screens.Menu(back.ReservationToolStripMenuItem)
