@@ -37,15 +37,7 @@ Public Class BookingAdminTests
 
     ''' <summary>frmMain's Search Bookings: the booking found by name and opened in frmUpdateReservation, where the steps run.</summary>
     Private Shared Sub update(ByVal name As String, ByVal id As Integer, ByVal steps As Action(Of JALRATIX.frmUpdateReservation))
-        Screens.Answer("frmSearchReservation", Sub(f)
-                                                   Dim s = CType(f, JALRATIX.frmSearchReservation)
-                                                   s.t_search_customer.Text = name
-                                                   Screens.Press(s.btnSearch_customer)
-                                                   For Each row As DataGridViewRow In s.dg_Search.Rows
-                                                       If CInt(row.Cells(0).Value) = id Then s.dg_Search.CurrentCell = row.Cells(0)
-                                                   Next
-                                                   Screens.Press(s.btnSelect_Search)
-                                               End Sub)
+        Screens.Answer("frmSearchReservation", Sub(f) FloorTests.pickBooking(f, name, id))
         Screens.Answer("frmUpdateReservation", Sub(f) steps(CType(f, JALRATIX.frmUpdateReservation)))
         Screens.Press(Till.Main.lnkSearchBookings)
     End Sub

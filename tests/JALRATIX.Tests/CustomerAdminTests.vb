@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.IO.Compression
 Imports JALRATIX.DAO.Customer
 Imports JALRATIX.DTO.Customer
 
@@ -9,21 +7,6 @@ Imports JALRATIX.DTO.Customer
 ''' account linked.
 ''' </summary>
 Public Class CustomerAdminTests
-
-    ''' <summary>The first sheet of the workbook the steps save in Documents under the pattern (the workbook is removed).</summary>
-    Private Shared Function savedSheet(ByVal pattern As String, ByVal steps As Action) As String
-        Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        Dim started As Date = Now.AddSeconds(-1)
-        steps()
-        Dim workbook As String = If(Directory.Exists(documents), Directory.GetFiles(documents, pattern).Where(Function(f) File.GetLastWriteTime(f) >= started).OrderBy(Function(f) File.GetLastWriteTime(f)).LastOrDefault(), Nothing)
-        Assert.True(workbook IsNot Nothing, "no workbook in " & documents)
-        Dim unpacked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        ZipFile.ExtractToDirectory(workbook, unpacked)
-        Dim sheet As String = File.ReadAllText(Path.Combine(unpacked, "xl", "worksheets", "sheet1.xml"))
-        Directory.Delete(unpacked, True)
-        File.Delete(workbook)
-        Return sheet
-    End Function
 
     ''' <summary>Customer > Modify, the customer picked on frmSearch; the steps work the customer's screen, which is closed after them.</summary>
     Private Shared Sub onCustomer(ByVal back As JALRATIX.frmBack, ByVal name As String, ByVal id As Integer, ByVal steps As Action(Of JALRATIX.frmMaintainCustomers))
@@ -49,7 +32,7 @@ Public Class CustomerAdminTests
                         Dim name = Db.Unique("Statement")
                         Dim id = CustomerTests.NewCustomer(name)
                         orderID = OrderTests.NewOrder("TAKEAWAY: 97", Products.Add(product, "Bakery", 11), product, 11, 3, 33, id)
-                        onCustomer(back, name, id, Sub(c) sheet = savedSheet("frmMaintainCustomers_dgSales_*.xlsx", Sub() Screens.Follow(c.lnkExportCompanyExcel)))
+                        onCustomer(back, name, id, Sub(c) sheet = Printouts.SavedSheet("frmMaintainCustomers_dgSales_*.xlsx", Sub() Screens.Follow(c.lnkExportCompanyExcel)))
                     End Sub)
         Assert.Contains(">Item_Description<", sheet)
         Assert.Contains(">" & product & "<", sheet)
@@ -125,7 +108,7 @@ Public Class CustomerAdminTests
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
                         Assert.Equal(1, New CustomerDAOImpl().addVoucher(New giftVoucherDTO With {.t_voucherIDProperty = voucher, .t_nameProperty = holder, .t_valueProperty = 65, .t_staffIDProperty = 1, .expiresInProperty = 365}, "Cash"))
-                        Screens.Answer("frmSearch", Sub(s) sheet = savedSheet("frmSearch_dgSales_*.xlsx", Sub() Screens.Press(CType(s, JALRATIX.frmSearch).bt_export_excel)))
+                        Screens.Answer("frmSearch", Sub(s) sheet = Printouts.SavedSheet("frmSearch_dgSales_*.xlsx", Sub() Screens.Press(CType(s, JALRATIX.frmSearch).bt_export_excel)))
                         Screens.Menu(back.ModifyVoucherToolStripMenuItem)
                     End Sub)
         Assert.True(sheet IsNot Nothing, "frmSearch did not open")

@@ -7,7 +7,7 @@ Imports JALRATIX.DAO.Reservations
 Public Class FloorTests
 
     ''' <summary>The search screen for bookings: type the name, search, pick the booking.</summary>
-    Private Shared Sub pickBooking(ByVal f As Form, ByVal name As String, ByVal id As Integer)
+    Friend Shared Sub pickBooking(ByVal f As Form, ByVal name As String, ByVal id As Integer)
         Dim s = CType(f, JALRATIX.frmSearchReservation)
         s.t_search_customer.Text = name
         Screens.Press(s.btnSearch_customer)

@@ -6,12 +6,8 @@ Imports JALRATIX
 ''' </summary>
 Public Class OrderingTests
 
-    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
-        Return CInt(Till.Scalar(sql, values))
-    End Function
-
     ''' <summary>The order just sent: takeaways get their number (TAKEAWAY: 51 to 100) when the order is made.</summary>
-    Private Shared Function lastOrder() As Integer
+    Friend Shared Function lastOrder() As Integer
         Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders"))
         Assert.StartsWith("TAKEAWAY: ", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = @p0", orderID)))
         Return orderID
@@ -58,8 +54,8 @@ Public Class OrderingTests
 
                      Dim orderID = lastOrder()
                      Assert.Equal(18.0, CDbl(Till.Scalar("select t_orderTotal from orders where t_orderID = @p0", orderID)))
-                     Assert.Equal(2, count("select count(*) from orderItems where t_orderID = @p0", orderID))
-                     Assert.Equal(1, count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, coffee))
+                     Assert.Equal(2, Till.Count("select count(*) from orderItems where t_orderID = @p0", orderID))
+                     Assert.Equal(1, Till.Count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, coffee))
                      Assert.Equal(18.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                      ' The next order starts empty.
                      Assert.Empty(frmMain.cartDTO)
@@ -72,7 +68,7 @@ Public Class OrderingTests
                      Dim pizza = TillData.NewProduct("Card Pizza", "Card Test", 21)
                      Till.ReloadCache()
                      Till.Login()
-                     Dim terminalBefore = count("select count(*) from tyroTransactions where t_result = 'APPROVED'")
+                     Dim terminalBefore = Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED'")
                      ' POS Options: Tyro integrated EFTPOS.
                      JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 1
                      Try
@@ -80,7 +76,7 @@ Public Class OrderingTests
                          m.updateCart(pizza, "", 0)
                          Till.Click(m.btnEftpos_2)
 
-                         Assert.Equal(terminalBefore + 1, count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
+                         Assert.Equal(terminalBefore + 1, Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
                          Dim orderID = lastOrder()
                          Assert.Equal(21.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Eftpos'", orderID)))
                      Finally
@@ -95,7 +91,7 @@ Public Class OrderingTests
                      Dim m = Till.Main
                      Till.Login()
                      Till.Click(m.btnGetTakeaway)
-                     Dim ordersBefore = count("select count(*) from orders")
+                     Dim ordersBefore = Till.Count("select count(*) from orders")
 
                      Till.Click(m.btnCash_2)
                      Assert.True(m.xPanel_Information.Location.X < 1000, Till.State())
@@ -106,7 +102,7 @@ Public Class OrderingTests
                      Assert.Contains("Your cart is empty", m.lblInformation.Text)
                      Till.Click(m.btnOkInformation)
 
-                     Assert.Equal(ordersBefore, count("select count(*) from orders"))
+                     Assert.Equal(ordersBefore, Till.Count("select count(*) from orders"))
                  End Sub)
     End Sub
 
@@ -119,14 +115,14 @@ Public Class OrderingTests
                      Till.Login()
                      Till.Click(m.btnGetTakeaway)
                      m.updateCart(wrap, "", 0)
-                     Dim ordersBefore = count("select count(*) from orders")
+                     Dim ordersBefore = Till.Count("select count(*) from orders")
 
                      Till.Click(m.btnPayTake)
                      Till.Click(m.btn10Dollars)
                      ' $10 of $12.50: still owing, nothing taken.
                      Assert.Equal(-2.5, CDbl(m.txtChange.Text))
                      Assert.Equal("", m.lblAlreadyPaid.Text)
-                     Assert.Equal(ordersBefore, count("select count(*) from orders"))
+                     Assert.Equal(ordersBefore, Till.Count("select count(*) from orders"))
 
                      Till.ClearDialogs()
                      Till.Click(m.btn5Dollars)

@@ -41,6 +41,21 @@ Public Module Printouts
         Return Nothing
     End Function
 
+    ''' <summary>The first sheet of the workbook the steps save in Documents under the pattern (the workbook is removed).</summary>
+    Public Function SavedSheet(ByVal pattern As String, ByVal steps As Action) As String
+        Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim started As Date = Now.AddSeconds(-1)
+        steps()
+        Dim workbook As String = If(Directory.Exists(documents), Directory.GetFiles(documents, pattern).Where(Function(f) File.GetLastWriteTime(f) >= started).OrderBy(Function(f) File.GetLastWriteTime(f)).LastOrDefault(), Nothing)
+        Assert.True(workbook IsNot Nothing, "no workbook in " & documents)
+        Dim unpacked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        ZipFile.ExtractToDirectory(workbook, unpacked)
+        Dim sheet As String = File.ReadAllText(Path.Combine(unpacked, "xl", "worksheets", "sheet1.xml"))
+        Directory.Delete(unpacked, True)
+        File.Delete(workbook)
+        Return sheet
+    End Function
+
     ''' <summary>The file WaitFor found last.</summary>
     Public LastFile As String
 
@@ -228,7 +243,7 @@ Public Class PrintingTests
     <Fact>
     Public Sub SalesExportMakesAWorkbook()
         Dim name As String = Db.Unique("Export Bagel")
-        Dim started As Date = Now.AddSeconds(-1)
+        Dim sheet As String = Nothing
         Till.Run(Sub()
                      Db.Ready()
                      NewOrder("TAKEAWAY: 100", NewProduct(name, "Bakery", 6), name, 6, 2)
@@ -236,19 +251,11 @@ Public Class PrintingTests
                      reports.Show()
                      Try
                          Till.Click(reports.btn_report_product)
-                         Till.Click(reports.bt_export_excel)
+                         sheet = Printouts.SavedSheet("frmReports_dgSales_*.xlsx", Sub() Till.Click(reports.bt_export_excel))
                      Finally
                          reports.Close()
                      End Try
                  End Sub)
-        Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        Dim workbook As String = Directory.GetFiles(documents, "frmReports_dgSales_*.xlsx").Where(Function(f) File.GetLastWriteTime(f) >= started).OrderBy(Function(f) File.GetLastWriteTime(f)).LastOrDefault()
-        Assert.True(workbook IsNot Nothing, "no workbook in " & documents)
-        Dim unpacked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        ZipFile.ExtractToDirectory(workbook, unpacked)
-        Dim sheet As String = File.ReadAllText(Path.Combine(unpacked, "xl", "worksheets", "sheet1.xml"))
-        Directory.Delete(unpacked, True)
-        File.Delete(workbook)
         Assert.Contains(">Product<", sheet)
         Assert.Contains(">Gross_Sales<", sheet)
         Assert.Contains(">" & name & "<", sheet)

@@ -6,12 +6,8 @@ Imports JALRATIX
 ''' </summary>
 Public Class TableTests
 
-    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
-        Return CInt(Till.Scalar(sql, values))
-    End Function
-
-    Private Shared ReadOnly taken As Color = Color.FromArgb(0, 173, 238)
-    Private Shared ReadOnly free As Color = Color.FromArgb(51, 51, 51)
+    Friend Shared ReadOnly taken As Color = Color.FromArgb(0, 173, 238)
+    Friend Shared ReadOnly free As Color = Color.FromArgb(51, 51, 51)
 
     <Fact>
     Public Sub TableIsOpenedWithCoversSentMovedBilledAndPaid()
@@ -35,7 +31,7 @@ Public Class TableTests
                      Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders"))
                      Assert.Equal("TABLE: 5", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = @p0", orderID)))
                      Assert.Equal(4, CInt(Till.Scalar("select numberOfPeople from orders where t_orderID = @p0", orderID)))
-                     Assert.Equal(1, count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, steak))
+                     Assert.Equal(1, Till.Count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, steak))
 
                      ' The floor shows the table taken; touching it opens what it has ordered.
                      Assert.True(Till.WaitFor(Function() m.tbl5.BackColor = taken), Till.State() & "; tbl5 " & m.tbl5.BackColor.ToString() & If(m.tbl5.Visible, "", " hidden"))
@@ -52,9 +48,9 @@ Public Class TableTests
                      Assert.Equal("TABLE: 6", m.lblTableNumber.Text)
 
                      ' The bill prints (no printer here: the program reports it) and is logged.
-                     Dim billsBefore = count("select count(*) from billPrintLog where tableName = 'TABLE: 6'")
+                     Dim billsBefore = Till.Count("select count(*) from billPrintLog where tableName = 'TABLE: 6'")
                      Till.Click(m.btnPrintBill)
-                     Assert.Equal(billsBefore + 1, count("select count(*) from billPrintLog where tableName = 'TABLE: 6'"))
+                     Assert.Equal(billsBefore + 1, Till.Count("select count(*) from billPrintLog where tableName = 'TABLE: 6'"))
 
                      ' Paid with a $50 note: $20 change.
                      Till.Click(m.btnPayTableOrder)
@@ -106,7 +102,7 @@ Public Class TableTests
                      Assert.Equal(fiona, frmMain.customerID)
                      Assert.Equal("Fiona Found", m.btnMyCustomer.Text)
 
-                     Dim customersBefore = count("select count(*) from customers")
+                     Dim customersBefore = Till.Count("select count(*) from customers")
                      Till.Click(m.btnMyCustomer)
                      Till.Click(m.btnAddNewCustomer)
                      Assert.True(m.xPanel_AddCustomer.Location.X < 1000, Till.State())
@@ -114,7 +110,7 @@ Public Class TableTests
                      m.t_surname.Text = "Added"
                      m.t_mobile.Text = "0400999888"
                      Till.Click(m.btnDoAddNewCustomer)
-                     Assert.Equal(customersBefore + 1, count("select count(*) from customers"))
+                     Assert.Equal(customersBefore + 1, Till.Count("select count(*) from customers"))
                      Assert.Equal(CInt(Till.Scalar("select max(t_customerID) from customers where t_name = 'Adam' and t_surname = 'Added'")), frmMain.customerID)
                      Assert.Equal("Adam Added", m.btnMyCustomer.Text)
                  End Sub)

@@ -273,6 +273,10 @@ Public Module Till
         MyProject.Forms.frmStartup.doLoadCache()
     End Sub
 
+    Public Function Count(ByVal sql As String, ParamArray values() As Object) As Integer
+        Return CInt(Scalar(sql, values))
+    End Function
+
     Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
         Using conn As New System.Data.SqlClient.SqlConnection(JALRATIX.Common.Constants.dbConnectionString)
             Dim cmd As New System.Data.SqlClient.SqlCommand(sql, conn)

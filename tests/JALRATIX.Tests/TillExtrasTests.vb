@@ -6,17 +6,6 @@ Imports JALRATIX
 ''' </summary>
 Public Class TillExtrasTests
 
-    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
-        Return CInt(Till.Scalar(sql, values))
-    End Function
-
-    ''' <summary>The order just paid (a takeaway gets its number when the order is made).</summary>
-    Private Shared Function lastOrder() As Integer
-        Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orders"))
-        Assert.StartsWith("TAKEAWAY: ", CStr(Till.Scalar("select t_orderNotes from orders where t_orderID = @p0", orderID)))
-        Return orderID
-    End Function
-
     ''' <summary>Job 15: the MISC. button asks for a price on its keypad and adds a line at that price.</summary>
     <Fact>
     Public Sub MiscItemIsSoldAtThePriceKeyedIn()
@@ -47,7 +36,7 @@ Public Class TillExtrasTests
                      Assert.Equal(12.5, frmMain.orderTotal)
 
                      Till.Click(m.btnCash_2)
-                     Dim orderID = lastOrder()
+                     Dim orderID = OrderingTests.lastOrder()
                      Assert.Equal(12.5, Math.Round(CDbl(Till.Scalar("select t_amta * (1 + t_tax / 100) from orderItems where t_orderID = @p0 and t_productID = @p1 and t_dsca = 'MISC.'", orderID, misc)), 2))
                      Assert.Equal(12.5, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                  End Sub)
@@ -86,8 +75,8 @@ Public Class TillExtrasTests
                          m.t_name_DiscountNote.Text = note
                          Till.Click(m.btnApply_DiscountNote)
 
-                         Dim orderID = lastOrder()
-                         Assert.Equal(1, count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, platter))
+                         Dim orderID = OrderingTests.lastOrder()
+                         Assert.Equal(1, Till.Count("select count(*) from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, platter))
                          Assert.Equal(2.0, CDbl(Till.Scalar("select t_discount from orders where t_orderID = @p0", orderID)))
                          Assert.Equal(18.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                          Assert.Equal(note, CStr(Till.Scalar("select t_discount_note from orders where t_orderID = @p0", orderID)))
@@ -146,7 +135,7 @@ Public Class TillExtrasTests
                      Till.Click(m.btnNoSale)
 
                      Assert.True(m.xPanel_OpenTill.Location.X > 1000, Till.State())
-                     Assert.Equal(1, count("select count(*) from tillHistory where t_reason = @p0 and staffName = 'Admin'", reason))
+                     Assert.Equal(1, Till.Count("select count(*) from tillHistory where t_reason = @p0 and staffName = 'Admin'", reason))
                      ' The drawer hangs off the receipt printer: its kick is a raw job there.
                      Assert.Equal(1, Printouts.JobCount("Receipt", jobs))
                  End Sub)

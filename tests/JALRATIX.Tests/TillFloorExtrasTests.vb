@@ -6,10 +6,6 @@ Imports JALRATIX
 ''' </summary>
 Public Class TillFloorExtrasTests
 
-    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
-        Return CInt(Till.Scalar(sql, values))
-    End Function
-
     ''' <summary>Job 23: Expense on the floor, an amount on its keypad, a note and Wages ticked: the expense is stored as wages and the drawer kicked.</summary>
     <Fact>
     Public Sub WagesPaidFromTheTillAreStoredAndKickTheDrawer()
@@ -31,7 +27,7 @@ Public Class TillFloorExtrasTests
                      Till.Click(m.btnOK_TillExpenses)
 
                      Assert.True(m.xPanel_TillExpenses.Location.X > 1000, Till.State())
-                     Assert.Equal(1, count("select count(*) from tillExpenses where t_notes = @p0 and t_staff = 'Admin' and t_total = 42.5 and t_wages = 1", note))
+                     Assert.Equal(1, Till.Count("select count(*) from tillExpenses where t_notes = @p0 and t_staff = 'Admin' and t_total = 42.5 and t_wages = 1", note))
                      ' The drawer hangs off the receipt printer: its kick is a raw job there.
                      Assert.Equal(1, Printouts.JobCount("Receipt", jobs))
                  End Sub)
@@ -63,7 +59,7 @@ Public Class TillFloorExtrasTests
                         Till.Click(m.btnAccount_2)
                         Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orderItems where t_productID = @p0", steak))
                         Assert.Equal(2, CInt(Till.Scalar("select t_qana from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, steak)))
-                        Assert.Equal(1, count("select count(*) from kitchenDisplay where orderID = @p0", orderID))
+                        Assert.Equal(1, Till.Count("select count(*) from kitchenDisplay where orderID = @p0", orderID))
 
                         ' The table's items: the steak line is set to 1 in the quantity dialog.
                         Assert.True(Till.WaitFor(Function() m.tbl14.BackColor = Color.FromArgb(0, 173, 238)), Till.State())

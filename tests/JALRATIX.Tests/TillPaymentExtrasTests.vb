@@ -7,13 +7,6 @@ Imports JALRATIX
 ''' </summary>
 Public Class TillPaymentExtrasTests
 
-    Private Shared Function count(ByVal sql As String, ParamArray values() As Object) As Integer
-        Return CInt(Till.Scalar(sql, values))
-    End Function
-
-    Private Shared ReadOnly taken As Color = Color.FromArgb(0, 173, 238)
-    Private Shared ReadOnly free As Color = Color.FromArgb(51, 51, 51)
-
     ''' <summary>A touch on the grid's row: it becomes the current row and the grid's CellMouseClick runs.</summary>
     Private Shared Sub touchRow(ByVal grid As DataGridView, ByVal row As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(1)
@@ -41,7 +34,7 @@ Public Class TillPaymentExtrasTests
                      Till.ReloadCache()
                      Till.Login()
                      Till.Click(m.btn1)
-                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = free), Till.State() & "; tbl17 " & m.tbl17.BackColor.ToString())
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = TableTests.free), Till.State() & "; tbl17 " & m.tbl17.BackColor.ToString())
                      Till.Tap(m.tbl17)
                      Till.Click(m.btn_2_covers)
                      m.updateCart(steak, "", 0)
@@ -50,7 +43,7 @@ Public Class TillPaymentExtrasTests
                      Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orderItems where t_productID = @p0", wine))
                      Dim wineItem As Integer = CInt(Till.Scalar("select ID from orderItems where t_orderID = @p0 and t_productID = @p1", orderID, wine))
 
-                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = taken), Till.State())
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = TableTests.taken), Till.State())
                      Till.Tap(m.tbl17)
                      Till.Click(m.btnPayTableOrder)
                      Assert.Equal(42.0, CDbl(m.txtTotal_2.Text))
@@ -63,15 +56,15 @@ Public Class TillPaymentExtrasTests
                      Assert.Equal(12.0, CDbl(m.lblSplitSelectedBill.Text))
                      Assert.True(m.btnPartialPay.Visible)
                      Till.Click(m.btnPartialPay)
-                     Assert.Equal(1, count("select count(*) from partialPay where t_orderItemID = @p0 and t_paidBy = 0", wineItem))
-                     Assert.Equal(0, count("select count(*) from partialPay where t_orderItemID in (select ID from orderItems where t_orderID = @p0 and t_productID = @p1)", orderID, steak))
+                     Assert.Equal(1, Till.Count("select count(*) from partialPay where t_orderItemID = @p0 and t_paidBy = 0", wineItem))
+                     Assert.Equal(0, Till.Count("select count(*) from partialPay where t_orderItemID in (select ID from orderItems where t_orderID = @p0 and t_productID = @p1)", orderID, steak))
                      Assert.Equal(30.0, CDbl(m.txtTotal_2.Text))
 
                      ' Nothing is settled yet: the table stays open and, opened again, owes the steak.
                      Till.Click(m.btnCancelTablePay)
-                     Assert.Equal(0, count("select count(*) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID))
+                     Assert.Equal(0, Till.Count("select count(*) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID))
                      Till.Click(m.btnShowFloor)
-                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = taken), Till.State())
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = TableTests.taken), Till.State())
                      Till.Tap(m.tbl17)
                      Till.Click(m.btnPayTableOrder)
                      Assert.Equal(30.0, CDbl(m.txtTotal_2.Text))
@@ -83,7 +76,7 @@ Public Class TillPaymentExtrasTests
                      Till.Click(m.btnCash_2_2)
                      Assert.Contains(Till.Dialogs, Function(d) d.Contains("Change Due: $20.00"))
                      Assert.Equal(42.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
-                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = free), Till.State())
+                     Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = TableTests.free), Till.State())
                  End Sub)
     End Sub
 

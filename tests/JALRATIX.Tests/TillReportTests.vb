@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.IO.Compression
 Imports JALRATIX.DAO.Order
 Imports JALRATIX.DTO.Order
 
@@ -98,25 +97,13 @@ Public Class TillReportTests
     <Fact>
     Public Sub DetailedTransactionsMakeAWorkbook()
         Dim product = Db.Unique("Export Pie")
-        Dim started As Date = Now.AddSeconds(-1)
-        Dim saved As List(Of String) = Nothing
         Dim sheet As String = Nothing
         Till.Run(Sub()
                      paidOrder(product, 8.8, "Cash")
                      Till.Click(Till.Main.btnTillReport_Main)
-                     saved = Screens.NewSpreadsheets(Sub()
-                                                         Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-                                                         Till.Click(Till.Main.btnDetailed_TillReport)
-                                                         Dim workbook = Directory.GetFiles(documents, "frmMain_dgSales_TillReport_*.xlsx").FirstOrDefault(Function(f) File.GetLastWriteTime(f) >= started)
-                                                         If workbook Is Nothing Then Return
-                                                         Dim unpacked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-                                                         ZipFile.ExtractToDirectory(workbook, unpacked)
-                                                         sheet = File.ReadAllText(Path.Combine(unpacked, "xl", "worksheets", "sheet1.xml"))
-                                                         Directory.Delete(unpacked, True)
-                                                     End Sub)
+                     sheet = Printouts.SavedSheet("frmMain_dgSales_TillReport_*.xlsx", Sub() Till.Click(Till.Main.btnDetailed_TillReport))
                      Till.Click(Till.Main.btnCloseTillReport)
                  End Sub)
-        Assert.True(sheet IsNot Nothing, "no workbook saved: " & String.Join(", ", saved))
         Assert.Contains(">Order_ID<", sheet)
         Assert.Contains(">Description<", sheet)
         Assert.Contains(">1 * " & product & ": $8.80<", sheet)
