@@ -242,6 +242,14 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub btnClearSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearSale.Click
+        If barcodeFlag = 1 Then
+            enterKeyPressed()
+        Else
+            startNewOrder()
+        End If
+    End Sub
+
     Private Sub btn_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_1.Click
 
         If barcodeFlag = 1 Then

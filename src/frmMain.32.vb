@@ -275,7 +275,7 @@ Partial Public Class frmMain
         End Try
 
     End Sub
-    Private Sub lnkValidate_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub lnkValidate_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkValidate.LinkClicked
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
@@ -304,7 +304,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub lnkPopulateStreets_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub lnkPopulateStreets_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkPopulateStreets.LinkClicked
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else

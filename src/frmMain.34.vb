@@ -136,7 +136,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            theIndex_PrinterLogs = theIndex_PrinterLogs + 4
+            theIndex_PrinterLogs = theIndex_PrinterLogs + 5
             doRefresh_PrinterLogs()
         End If
     End Sub

@@ -133,9 +133,10 @@ Partial Public Class frmMain
         rd2_CustomPizza.Visible = False
         rd3_CustomPizza.Visible = False
         rd4_CustomPizza.Visible = False
-        ' rd5_CustomPizza is declared as a CheckBox, so only its visibility is reset here. Its
-        ' Checked state stays as the last order left it.
+        ' rd5_CustomPizza is declared as a CheckBox; it is also unticked (its CheckedChanged clears
+        ' the half credit), so the next pizza starts whole.
         rd5_CustomPizza.Visible = False
+        rd5_CustomPizza.Checked = False
         rd6_CustomPizza.Visible = False
         rd7_CustomPizza.Visible = False
         rd8_CustomPizza.Visible = False

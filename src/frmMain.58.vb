@@ -229,6 +229,7 @@ Partial Public Class frmMain
     Public Sub showSplitBill()
         xPanel_PayTable.Location = New Point(5000, 5000)
         xPanel_Split.Location = New Point(15, 20)
+        pnlHideSplit.Visible = False
     End Sub
 
     ''' <summary>

@@ -109,10 +109,21 @@ Public Class TableTests
                      m.t_nameNewCustomer.Text = "Adam"
                      m.t_surname.Text = "Added"
                      m.t_mobile.Text = "0400999888"
+                     ' Validate! lists the postcode's suburbs, Populate Streets! the suburb's streets; the address is made of them.
+                     Db.Query("insert into deliveryAddress (t_postcode, t_suburb, t_street) values ('2099', 'Dee Why', 'Pittwater Rd'), ('2099', 'Dee Why', 'Oaks Ave'), ('2099', 'Cromer', 'Fisher Rd')")
+                     m.t_postcode.Text = "2099"
+                     Screens.Follow(m.lnkValidate)
+                     Assert.Equal({"Cromer", "Dee Why"}, m.cboSuburb.Items.Cast(Of String).OrderBy(Function(x) x).ToArray())
+                     m.cboSuburb.SelectedItem = "Dee Why"
+                     Screens.Follow(m.lnkPopulateStreets)
+                     Assert.Equal({"Oaks Ave", "Pittwater Rd"}, m.cboStreet.Items.Cast(Of String).OrderBy(Function(x) x).ToArray())
+                     m.cboStreet.SelectedItem = "Oaks Ave"
+                     m.t_no.Text = "12"
                      Till.Click(m.btnDoAddNewCustomer)
                      Assert.Equal(customersBefore + 1, Till.Count("select count(*) from customers"))
                      Assert.Equal(CInt(Till.Scalar("select max(t_customerID) from customers where t_name = 'Adam' and t_surname = 'Added'")), frmMain.customerID)
                      Assert.Equal("Adam Added", m.btnMyCustomer.Text)
+                     Assert.Equal("12 Oaks Ave ST|Dee Why 2099", CStr(Till.Scalar("select t_add1_1 + '|' + t_city_1 from customers where t_customerID = @p0", frmMain.customerID)))
                  End Sub)
     End Sub
 

@@ -51,6 +51,8 @@ Public Class TillPaymentExtrasTests
                      ' The split screen: the wine goes to bill 1, which is paid in cash on its own.
                      Till.Click(m.btnSplit)
                      Assert.True(m.xPanel_Split.Location.X < 1000, Till.State())
+                     ' Nothing covers the split screen: a touch on the bill's grid reaches it.
+                     Assert.Same(m.dgSplitMain, m.dgSplitMain.Parent.GetChildAtPoint(m.dgSplitMain.Location + New Size(5, 5), GetChildAtPointSkip.Invisible))
                      Dim wineRow = m.dgSplitMain.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value).Contains(wineName)).Index
                      touchRow(m.dgSplitMain, wineRow)
                      Assert.Equal(12.0, CDbl(m.lblSplitSelectedBill.Text))
@@ -181,6 +183,11 @@ Public Class TillPaymentExtrasTests
                          Assert.Equal(name & vbNewLine & "** Large (Half/Half) | Thin " & vbNewLine & "(-) Olives" & vbNewLine & "(+) Bacon ", line.t_productProperty)
                          Assert.Equal(17.0, line.t_sellingPriceProperty)
                          Assert.Equal(17.0, frmMain.orderTotal)
+
+                         ' The next pizza starts whole, at its own price.
+                         Till.Tap(m.btn_pro_7)
+                         Assert.False(m.rd5_CustomPizza.Checked)
+                         Assert.Equal(20.0, CDbl(m.lblTotal_CustomPizza.Text))
                      Finally
                          ' A panel left open would keep the till from the next test.
                          If m.xPanel_Pizza.Location.X < 1000 Then Till.Click(m.btnCancel_CustomPizza)

@@ -1,0 +1,50 @@
+Imports JALRATIX
+
+''' <summary>
+''' Issue 17: the order screen's Clear Order and the printer logs' Previous, through frmMain's own
+''' buttons.
+''' </summary>
+Public Class TillScreensTests
+
+    ''' <summary>Clear Order drops what the cart holds and starts a new order.</summary>
+    <Fact>
+    Public Sub ClearOrderEmptiesTheCart()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim soup = TillData.NewProduct(Db.Unique("Clear Soup"), "Clear Test", 9)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     m.updateCart(soup, "", 0)
+                     Assert.Equal(9.0, frmMain.orderTotal)
+
+                     Till.Click(m.btnClearSale)
+                     Assert.Empty(frmMain.cartDTO)
+                     Assert.Equal(0, m.dgCart.RowCount)
+                     Assert.Equal(0.0, frmMain.orderTotal)
+                     Assert.Equal("$0.00", m.txtTotal.Text)
+                 End Sub)
+    End Sub
+
+    ''' <summary>Six tickets logged: Printer Logs shows the newest four, Next the two before them, Previous the newest four again.</summary>
+    <Fact>
+    Public Sub PrinterLogsPreviousShowsThePageBefore()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim logs As New DAO.KitchenDisplay.kitchenDisplayDAOImpl
+                     For order As Integer = 101 To 106
+                         logs.addLog(New DTO.KitchenDisplay.kitchenDisplayDTO With {.dateSentProperty = Now.ToString("HH:mm"), .tableNameProperty = "TAKEAWAY",
+                                     .orderItemsProperty = "1 x Log Soup", .orderIDProperty = order, .staffNameProperty = "Admin"}, 1)
+                     Next
+                     Dim page = Function() String.Join(" ", {m.lbl_inv_1_PrinterLogs, m.lbl_inv_2_PrinterLogs, m.lbl_inv_3_PrinterLogs, m.lbl_inv_4_PrinterLogs}.Select(Function(l) l.Text))
+
+                     Till.Click(m.btnPrinterLogs)
+                     Assert.Equal("#106 #105 #104 #103", page())
+                     Till.Click(m.btnNext_PrinterLogs)
+                     Assert.StartsWith("#102 #101", page())
+                     Till.Click(m.btnPrevious_PrinterLogs)
+                     Assert.Equal("#106 #105 #104 #103", page())
+                     Till.Click(m.btnClose_PrinterLogs)
+                 End Sub)
+    End Sub
+End Class
