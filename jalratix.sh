@@ -25,13 +25,13 @@ start_standins() {
   mono "$OUT/stubs/SqlServer/SqlServerStandIn.exe" --port 14330 --data "$data" \
        --schema "$ROOT/src/Database/schema.sql" --schema-iTakeOut "$ROOT/src/Database/iTakeOut.sql" > "$data/sqlserver.log" 2>&1 &
   PIDS="$!"
-  # The two SOAP services (127.0.0.1:8091 and :8092) and the update server (FTP on 127.0.0.1:2121).
+  # The two SOAP services (127.0.0.1:8091 and :8092) with the web proxy (:8093) and the update server (FTP on 127.0.0.1:2121).
   mkdir -p "$data/ws" "$data/updates"
   mono "$OUT/stubs/WebServices/WebServicesStandIn.exe" --data "$data/ws" > "$data/ws.log" 2>&1 &
   PIDS="$PIDS $!"
   mono "$OUT/stubs/Ftp/FtpStandIn.exe" --port 2121 --root "$data/updates" > "$data/ftp.log" 2>&1 &
   PIDS="$PIDS $!"
-  for port in 14330 8091 8092 2121; do
+  for port in 14330 8091 8092 8093 2121; do
     for _ in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
   done
 }

@@ -1,6 +1,8 @@
 ' Stand-in for the two SOAP 1.1 web services the program calls through its WCF clients:
 ' the SMS service (renvelixWS.JALRATIX_WSSoapClient, http://127.0.0.1:8091/JALRATIX_WS.asmx) and
 ' the iTakeOut app service (iTakeOutWS.iTakeOutSoapClient, http://127.0.0.1:8092/iTakeOut.asmx).
+' It is also the web proxy on port 8093 that App.config's defaultProxy names: it answers a request for any
+' page (an absolute http URL, such as onlineOrderingDAOImpl.CheckForInternetConnection's) with a small page.
 ' It serves only the operations the program calls (Services.vb) and keeps everything in files in DIR:
 '   outbox.txt    every SMS "sent", one line per message: number TAB text TAB operation
 '   credit.txt    the SMS credit left (100 when the file does not exist yet), one less per message
@@ -19,6 +21,7 @@ Module Program
     Const SoapNs As String = "http://schemas.xmlsoap.org/soap/envelope/"
     Const SmsPort As Integer = 8091
     Const TakeOutPort As Integer = 8092
+    Const ProxyPort As Integer = 8093
 
     Function Main(args As String()) As Integer
         For i As Integer = 0 To args.Length - 2
@@ -32,12 +35,18 @@ Module Program
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:" & SmsPort & "/")
         listener.Prefixes.Add("http://127.0.0.1:" & TakeOutPort & "/")
+        ' Any host: a proxy's requests name the page's host, not the proxy's.
+        listener.Prefixes.Add("http://*:" & ProxyPort & "/")
         listener.Start()
-        Console.WriteLine("Web services stand-in listening on 127.0.0.1:" & SmsPort & " and 127.0.0.1:" & TakeOutPort & ", data in " & Path.GetFullPath(Services.DataDir))
+        Console.WriteLine("Web services stand-in listening on 127.0.0.1:" & SmsPort & " and 127.0.0.1:" & TakeOutPort & ", web proxy on :" & ProxyPort & ", data in " & Path.GetFullPath(Services.DataDir))
         Do
             Dim context As HttpListenerContext = listener.GetContext()
             Try
-                Answer(context)
+                If context.Request.Url.Port = ProxyPort Then
+                    AnswerPage(context)
+                Else
+                    Answer(context)
+                End If
             Catch ex As Exception
                 Console.Error.WriteLine(ex.ToString())
             End Try
@@ -80,6 +89,17 @@ Module Program
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
         context.Response.OutputStream.Close()
+    End Sub
+
+    ' A page asked for through the proxy: a small HTML page naming it, as the web would answer.
+    Sub AnswerPage(context As HttpListenerContext)
+        Dim bytes As Byte() = New UTF8Encoding(False).GetBytes("<html><body>" & WebUtility.HtmlEncode(context.Request.RawUrl) & "</body></html>")
+        context.Response.KeepAlive = False
+        context.Response.ContentType = "text/html; charset=utf-8"
+        context.Response.ContentLength64 = bytes.Length
+        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        context.Response.OutputStream.Close()
+        Console.WriteLine(context.Request.HttpMethod & " " & context.Request.RawUrl & " -> ok")
     End Sub
 
     Function FaultXml(message As String) As String

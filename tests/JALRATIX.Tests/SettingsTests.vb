@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
 Imports JALRATIX.DAO.simplyTouchForTakeaway
 Imports JALRATIX.DTO.SimplyTouchForTakeaway
 
@@ -137,9 +135,7 @@ Public Class OnlineOrderingTests
         Db.Query("insert into orderItems (orderID, t_productID, t_qty, t_product, t_productPrice, t_productExtras, t_productExtrasPrice) values (" & onlineID & ", " & productID & ", 2, '" & product & "', 9, '', 0)", site)
 
         Dim dao As New JALRATIX.DAO.OnlineOrdering.onlineOrderingDAOImpl
-        Using Internet.Up()
-            Assert.Equal(1, dao.downloadNewOrders())
-        End Using
+        Assert.Equal(1, dao.downloadNewOrders())
         Assert.Equal(1, CInt(Db.Query("select t_isProcessedInStore from orders where orderID = " & onlineID, site)(0)(0)))
         Assert.Equal(18.0, dao.getOnlineOrderTotal(onlineID))
         Dim dockets = dao.getOnlineOrdersKitchenLogs().Where(Function(l) l(0).onlineOrderIDProperty = onlineID).ToList()
@@ -150,47 +146,5 @@ Public Class OnlineOrderingTests
         Assert.Equal(1, dao.setOrderAsPrinted(onlineID))
         Assert.All(dao.getOnlineOrdersKitchenLogs().Where(Function(l) l(0).onlineOrderIDProperty = onlineID), Sub(l) Assert.Equal(1, l(0).t_isPrintedProperty))
         Assert.Equal("", Db.ErrorsSince(since))
-    End Sub
-End Class
-
-''' <summary>
-''' downloadNewOrders first checks the internet by fetching a public page; here every web request
-''' goes through a local proxy that answers it, as a working connection would.
-''' </summary>
-Public Class Internet
-    Implements IDisposable
-    Private ReadOnly listener As TcpListener
-    Private ReadOnly saved As IWebProxy
-
-    Public Shared Function Up() As Internet
-        Return New Internet()
-    End Function
-
-    Private Sub New()
-        listener = New TcpListener(IPAddress.Loopback, 0)
-        listener.Start()
-        Dim t As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
-        t.Start()
-        saved = WebRequest.DefaultWebProxy
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
-    End Sub
-
-    Private Sub Serve()
-        Try
-            Do
-                Using client = listener.AcceptTcpClient(), stream = client.GetStream()
-                    Dim buffer(4095) As Byte
-                    stream.Read(buffer, 0, buffer.Length)
-                    Dim reply = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: 2" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & "ok")
-                    stream.Write(reply, 0, reply.Length)
-                End Using
-            Loop
-        Catch
-        End Try
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        WebRequest.DefaultWebProxy = saved
-        listener.Stop()
     End Sub
 End Class

@@ -301,9 +301,7 @@ Public Class WebServiceTests
                                           Db.Query("insert into orderItems (orderID, t_productID, t_qty, t_product, t_productPrice, t_productExtras, t_productExtrasPrice) values (" &
                                                    orderID & ", " & productID & ", 2, '" & item & "', 6, 'Chilli sauce $0.50', 0.5)", online)
                                           Till.Login()
-                                          Using Internet.Up()
-                                              Till.Click(Till.Main.btnRefresh_OnlineLogs)
-                                          End Using
+                                          Till.Click(Till.Main.btnRefresh_OnlineLogs)
                                       End Sub))
         Assert.Equal(1, CInt(Db.Query("select t_isProcessedInStore from orders where orderID = " & orderID, online)(0)(0)))
         Dim local = Db.Query("select t_isProcessedInStore from onlineOrders where onlineOrderID = " & orderID)
