@@ -145,6 +145,8 @@ CREATE TABLE [happyHour] (
     [t_19] int NULL,
     [t_day] int NULL
 );
+-- The happy-hour grid's seven days, which Settings only updates (by t_day).
+INSERT INTO [happyHour] ([t_day]) VALUES (1), (2), (3), (4), (5), (6), (7);
 
 CREATE TABLE [keys] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -204,6 +206,8 @@ CREATE TABLE [onlineBooking] (
     [t_message] nvarchar(max) NULL,
     [t_session] nvarchar(255) NULL
 );
+-- The online reservation app's sessions, which its screen only updates (by ID): three, unnamed until set.
+INSERT INTO [onlineBooking] ([t_session], [t_covers], [t_message]) VALUES ('', 0, ''), ('', 0, ''), ('', 0, '');
 
 CREATE TABLE [onlineBookingBlock] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -759,6 +763,8 @@ CREATE TABLE [scale] (
     [t_stopBits] int NULL,
     [t_writeTimeout] int NULL
 );
+-- The scale's settings, which Settings only updates.
+INSERT INTO [scale] ([isActive]) VALUES (0);
 
 CREATE TABLE [simplyTouch] (
     [posType] int NULL,

@@ -126,22 +126,25 @@ Public Class FormJobTests
         End Try
     End Sub
 
-    ''' <summary>frmOnlineBooking (back office): a session's name, covers, bookable times and the message are saved.</summary>
+    ''' <summary>frmOnlineBooking (back office, Tools > Online Reservation App): a session's name, covers, bookable times and the message are saved.</summary>
     <Fact>
     Public Sub OnlineBookingSessionIsSaved()
         Screens.Run(Sub()
-                        ' The shop's database holds its sessions; the screen edits them.
-                        Till.Scalar("insert into onlineBooking (t_session, t_covers, t_message) values ('Lunch', '10', '')")
-                        Dim id = CInt(Till.Scalar("select max(ID) from onlineBooking"))
-                        Dim f = Screens.Open(Screens.Forms.frmOnlineBooking)
-                        Dim row = f.dgSessions.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id)
-                        row.Cells(1).Value = "Dinner"
-                        row.Cells(2).Value = "24"
-                        row.Cells("t_19").Value = True
-                        row.Cells("t_19_half").Value = True
-                        f.t_message.Text = "Book online for dinner"
-                        Screens.Press(f.btnSave)
-                        f.Close()
+                        Dim back = BackOfficeTests.Enter()
+                        ' The shop's database ships its sessions; the screen names and edits them.
+                        Dim id As Integer
+                        Screens.Answer("frmOnlineBooking", Sub(d)
+                                                               Dim f = CType(d, JALRATIX.frmOnlineBooking)
+                                                               Dim row = f.dgSessions.Rows(0)
+                                                               id = CInt(row.Cells(0).Value)
+                                                               row.Cells(1).Value = "Dinner"
+                                                               row.Cells(2).Value = "24"
+                                                               row.Cells("t_19").Value = True
+                                                               row.Cells("t_19_half").Value = True
+                                                               f.t_message.Text = "Book online for dinner"
+                                                               Screens.Press(f.btnSave)
+                                                           End Sub)
+                        Screens.Menu(back.OnlineReservationAppToolStripMenuItem1)
                         Dim session = New JALRATIX.DAO.Reservations.reservationDAOImpl().getOnlineBooking().Single(Function(s) s.IDProperty = id)
                         Assert.Equal("Dinner", session.t_sessionProperty)
                         Assert.Equal("24", CStr(session.t_coversProperty))
