@@ -345,15 +345,15 @@ Partial Public Class frmOptions
         ' CInt needs numeric text in cboFont and throws otherwise. This happens before Constants
         ' or the database are touched.
         settings.t_fontProperty = CInt(cboFont.Text)
-        ' Single quotes are doubled, so "Kid's Room" becomes "Kid''s Room" in the DTO.
-        settings.t_insideProperty = t_inside.Text.Replace("'", "''")
-        settings.t_outsideProperty = t_outside.Text.Replace("'", "''")
-        settings.t_upstairsProperty = t_upstairs.Text.Replace("'", "''")
-        settings.t_downstairsProperty = t_downstairs.Text.Replace("'", "''")
-        settings.t_page_1Property = t_page_1.Text.Replace("'", "''")
-        settings.t_page_2Property = t_page_2.Text.Replace("'", "''")
-        settings.t_page_3Property = t_page_3.Text.Replace("'", "''")
-        settings.t_page_4Property = t_page_4.Text.Replace("'", "''")
+        ' Names are kept as typed; the DAO doubles their quotes in its SQL.
+        settings.t_insideProperty = t_inside.Text
+        settings.t_outsideProperty = t_outside.Text
+        settings.t_upstairsProperty = t_upstairs.Text
+        settings.t_downstairsProperty = t_downstairs.Text
+        settings.t_page_1Property = t_page_1.Text
+        settings.t_page_2Property = t_page_2.Text
+        settings.t_page_3Property = t_page_3.Text
+        settings.t_page_4Property = t_page_4.Text
 
         ' Constants are updated before the DAO call, so the running program keeps the new values
         ' even if the database write fails.
