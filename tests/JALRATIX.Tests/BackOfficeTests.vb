@@ -234,6 +234,12 @@ Public Class BackOfficeTests
                             Assert.Equal("Receipt", saved.T_printerNameProperty)
                             Assert.Equal("Bar", saved.T_sentToPrinterBarProperty)
                             Assert.Equal("Pizza", saved.T_sentToPrinterPizzaProperty)
+                            ' Opened again, the screen shows the label names saved, and a second Save keeps them.
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            f = Screens.Forms.frmOptions
+                            Assert.Equal("Kitchen", f.t_printer1.Text)
+                            Assert.Equal("Drinks", f.t_printer2.Text)
+                            Screens.Press(f.btnOK)
                             st.setAllSettings()
                             Assert.Equal({"Kitchen", "Drinks"}, JALRATIX.Common.Constants.printerNames.Take(2).ToArray())
                             Assert.Equal("Bar", JALRATIX.Common.Constants.optionsDTO.T_sentToPrinterBarProperty)
