@@ -1,6 +1,6 @@
 Namespace DTO.Page1
 ''' <summary>
-''' One product of the dashboard's top products: name, quantity sold and sales.
+''' One product of the dashboard's top products: name, sales and quantity sold (the columns of its grid).
 ''' </summary>
 Public Class page1TopProduct
 
@@ -14,16 +14,6 @@ Public Class page1TopProduct
         End Set
     End Property
 
-    Private t_qty As Double
-    Public Property t_qtyProperty() As Double
-        Get
-            Return t_qty
-        End Get
-        Set(ByVal Value As Double)
-            t_qty = Value
-        End Set
-    End Property
-
     Private t_total As String
     Public Property t_totalProperty() As String
         Get
@@ -31,6 +21,16 @@ Public Class page1TopProduct
         End Get
         Set(ByVal Value As String)
             t_total = Value
+        End Set
+    End Property
+
+    Private t_qty As Double
+    Public Property t_qtyProperty() As Double
+        Get
+            Return t_qty
+        End Get
+        Set(ByVal Value As Double)
+            t_qty = Value
         End Set
     End Property
 

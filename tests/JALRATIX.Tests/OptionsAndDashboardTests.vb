@@ -1,0 +1,87 @@
+Imports JALRATIX.DAO.simplyTouchForTakeaway
+
+''' <summary>
+''' Issue 18: the POS options (back office, Tools > POS Options) kept as saved, and the dashboard's
+''' top products and categories under their headings.
+''' </summary>
+Public Class OptionsAndDashboardTests
+
+    ''' <summary>Settings: two happy-hour boxes and the scale (Yes, COM3, 9600) saved are shown ticked and set when Settings is opened again.</summary>
+    <Fact>
+    Public Sub HappyHourAndScaleAreKept()
+        Dim st As New simplyTouchDAOImpl
+        Screens.Run(Sub()
+                        Dim back = BackOfficeTests.Enter()
+                        Dim hours = st.getHappyHour(0)
+                        Dim scale = st.getScaleSettings()
+                        Try
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            Dim f = Screens.Forms.frmOptions
+                            f.chk_1_1.Checked = True
+                            f.chk_3_15.Checked = True
+                            f.cboScale.SelectedItem = "Yes"
+                            f.t_portName.Text = "COM3"
+                            f.t_baudRate.Text = "9600"
+                            Screens.Press(f.btnOK)
+
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            f = Screens.Forms.frmOptions
+                            Assert.True(f.chk_1_1.Checked)
+                            Assert.True(f.chk_3_15.Checked)
+                            Assert.False(f.chk_2_1.Checked)
+                            Assert.Equal("Yes", f.cboScale.SelectedItem)
+                            Assert.Equal("COM3", f.t_portName.Text)
+                            Assert.Equal("9600", f.t_baudRate.Text)
+                            f.Close()
+                        Finally
+                            If hours.Count = 7 Then st.updateHappyHour(hours)
+                            If scale.Count = 1 Then st.updateScaleSettings(scale(0))
+                            JALRATIX.Common.Constants.isScaleEnabled = 0
+                        End Try
+                    End Sub)
+    End Sub
+
+    ''' <summary>Settings: a page name with an apostrophe is stored and shown as typed.</summary>
+    <Fact>
+    Public Sub PageNameKeepsItsApostrophe()
+        Dim st As New simplyTouchDAOImpl
+        Screens.Run(Sub()
+                        Dim back = BackOfficeTests.Enter()
+                        Dim before = st.getOtherSettings()
+                        Try
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            Dim f = Screens.Forms.frmOptions
+                            f.t_page_1.Text = "Chef's Specials"
+                            Screens.Press(f.btnOK)
+                            Assert.Equal("Chef's Specials", st.getOtherSettings().t_page_1Property)
+
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            f = Screens.Forms.frmOptions
+                            Assert.Equal("Chef's Specials", f.t_page_1.Text)
+                            f.Close()
+                        Finally
+                            st.updateOtherSettings(before)
+                            JALRATIX.Common.Constants.otherSettings = before
+                        End Try
+                    End Sub)
+    End Sub
+
+    ''' <summary>Dashboard: a sale of two at $11 reads $22.00 under Total and 2 under Quantity, for its product and its category.</summary>
+    <Fact>
+    Public Sub TopProductAndCategoryReadTotalThenQuantity()
+        Screens.Run(Sub()
+                        Dim category = Db.Unique("Desserts")
+                        Dim name = Db.Unique("Tiramisu")
+                        OrderTests.NewOrder("TAKEAWAY: 100", Products.Add(name, category, 11), name, 11, 2, 22)
+                        ' The dashboard reads today's sales when it opens, at the back office login.
+                        BackOfficeTests.Enter()
+                        Dim d = Screens.Forms.frmDashboard
+                        Dim rowOf = Function(grid As DataGridView, first As String) grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(0).Value) = first)
+                        Screens.WaitFor(Function() rowOf(d.dg_Product, name) IsNot Nothing AndAlso rowOf(d.dg_Category, category) IsNot Nothing)
+                        For Each row In {rowOf(d.dg_Product, name), rowOf(d.dg_Category, category)}
+                            Assert.Equal(String.Format("{0:C}", 22), CStr(row.Cells(1).Value))
+                            Assert.Equal(2.0, CDbl(row.Cells(2).Value))
+                        Next
+                    End Sub)
+    End Sub
+End Class
