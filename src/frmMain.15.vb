@@ -509,7 +509,7 @@ Partial Public Class frmMain
 
     Public Function runProcessWithElevatedPriv(ByVal programName As String, ByVal parameters As String) As String
         Dim pSI As New ProcessStartInfo()
-        pSI.UseShellExecute = False
+        pSI.UseShellExecute = True
         pSI.CreateNoWindow = True
 
         pSI.WorkingDirectory = System.Environment.CurrentDirectory

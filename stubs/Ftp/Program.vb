@@ -1,7 +1,8 @@
 ' Stand-in for the update server (FTP) that frmMain and frmBack check for updates with their own
 ' ftpCreate/FTPDownLoad client (App.config: updateServer, updatePort). It serves the files in a
 ' folder (e.g. versionHospitality.txt, versionHospitalityBack.txt and the update files), answering
-' the commands that client sends: USER and PASS (any name and password), PASV, TYPE and RETR.
+' the commands that client sends: USER and PASS (any name and password), PASV, TYPE and RETR, and
+' NLST, with which the updater stand-in (stubs/Updater) lists the update files of its folder.
 ' Usage: mono FtpStandIn.exe --port 2121 --root DIR
 Imports System.IO
 Imports System.Net
@@ -60,16 +61,18 @@ Module Program
                             passive.Start()
                             Dim dataPort As Integer = CType(passive.LocalEndpoint, IPEndPoint).Port
                             Reply(stream, "227 Entering Passive Mode (127,0,0,1," & (dataPort \ 256) & "," & (dataPort Mod 256) & ").")
-                        Case "RETR"
+                        Case "RETR", "NLST"
                             Dim file As String = Path.Combine(root, argument.TrimStart("/"c))
                             If passive Is Nothing Then
                                 Reply(stream, "425 Use PASV first")
-                            ElseIf Not IO.File.Exists(file) Then
+                            ElseIf Not If(command = "RETR", IO.File.Exists(file), Directory.Exists(file)) Then
                                 Reply(stream, "550 " & argument & ": no such file")
                             Else
                                 Reply(stream, "150 Opening BINARY mode data connection for " & argument)
                                 Using data As TcpClient = passive.AcceptTcpClient()
-                                    Dim bytes As Byte() = IO.File.ReadAllBytes(file)
+                                    ' NLST sends the names of the folder's files, one a line.
+                                    Dim bytes As Byte() = If(command = "RETR", IO.File.ReadAllBytes(file),
+                                                             Encoding.ASCII.GetBytes(String.Concat(Directory.GetFiles(file).Select(Function(f) Path.GetFileName(f) & vbCrLf))))
                                     data.GetStream().Write(bytes, 0, bytes.Length)
                                 End Using
                                 Reply(stream, "226 Transfer complete")

@@ -363,4 +363,47 @@ Public Class WebServiceTests
         Assert.Equal(version, File.ReadAllText(downloaded))
         Directory.Delete(work, True)
     End Sub
+
+    ''' <summary>
+    ''' "Update Now" with a newer version on the update server: frmMain.checkForUpdates copies the
+    ''' updater from the program's folder to its work folder and runs it, which fetches the new
+    ''' version's files into the program's folder and starts the till again. checkForUpdates then
+    ''' ends the program (End), which would end this test run too, so its steps are taken here.
+    ''' </summary>
+    <Fact>
+    Public Sub UpdateNowFetchesTheNewVersionAndStartsTheTillAgain()
+        Dim version As String = "9." & NewStore()
+        File.WriteAllText(Path.Combine(Data, "updates", "versionHospitality.txt"), version)
+        Directory.CreateDirectory(Path.Combine(Data, "updates", "JalraTix"))
+        File.WriteAllText(Path.Combine(Data, "updates", "JalraTix", "ReleaseNotes.txt"), "Version " & version)
+        Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim restarted As Process = Nothing
+        Till.Run(Sub()
+                     Dim before As String = Environment.CurrentDirectory
+                     Environment.CurrentDirectory = folder
+                     Try
+                         Assert.True(Till.Main.checkNewerFile(0))
+                         File.Copy("updateJalraTix.exe", ":\JalraTix\UpdateTemp\updateJalraTix.exe", True)
+                         Till.Main.runProcessWithElevatedPriv(":\JalraTix\UpdateTemp\updateJalraTix.exe", "")
+                     Finally
+                         Environment.CurrentDirectory = before
+                     End Try
+                     ' The till the updater starts again is closed once it has started.
+                     Till.WaitFor(Function()
+                                      For Each p As Process In Process.GetProcesses()
+                                          Try
+                                              If File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(Path.Combine(folder, "JALRATIX.exe")) Then restarted = p
+                                          Catch ex As IOException
+                                              ' It has ended meanwhile.
+                                          End Try
+                                      Next
+                                      Return restarted IsNot Nothing
+                                  End Function, 30)
+                 End Sub)
+        Assert.True(restarted IsNot Nothing, "the till was not started again")
+        restarted.Kill()
+        Assert.Equal("Version " & version, File.ReadAllText(Path.Combine(folder, "ReleaseNotes.txt")))
+        File.Delete(Path.Combine(folder, "ReleaseNotes.txt"))
+        Directory.Delete(Path.Combine(folder, ":"), True)
+    End Sub
 End Class
