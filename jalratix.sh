@@ -83,6 +83,17 @@ printers() {
   lpstat -d 2>/dev/null | grep -q Receipt || lpadmin -d Receipt
 }
 
+# Where there is no display: an X display of its own (Xvfb) with a window manager on it, as on a desktop
+# (matchbox-window-manager: the till's main window fills the screen and gets the focus back after a dialog).
+xvfb() {
+  d=90; while [ -e /tmp/.X$d-lock ] || [ -e /tmp/.X11-unix/X$d ]; do d=$((d+1)); done
+  Xvfb :$d -screen 0 1366x768x24 -nolisten tcp -noreset > "$1/xvfb.log" 2>&1 &
+  PIDS="$PIDS $!"; export DISPLAY=:$d
+  for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$d ] && break; sleep 0.2; done
+  matchbox-window-manager > "$1/wm.log" 2>&1 &
+  PIDS="$PIDS $!"
+}
+
 stop_standins() { [ -n "${PIDS:-}" ] && kill $PIDS 2>/dev/null; true; }
 
 case "${1:-}" in
@@ -101,12 +112,7 @@ case "${1:-}" in
     if [ $# -gt 1 ]; then sets=("${*:2}")
     else mapfile -t sets < <(awk '/^Public (NotInheritable )?Class /{c=$NF} /<Fact/ && c!=""{print "-class JALRATIX.Tests." c; c=""}' tests/JALRATIX.Tests/*.vb); fi
     # One X display (Xvfb) for the whole run.
-    if [ -z "${DISPLAY:-}" ]; then
-      d=90; while [ -e /tmp/.X$d-lock ] || [ -e /tmp/.X11-unix/X$d ]; do d=$((d+1)); done
-      Xvfb :$d -screen 0 1366x768x24 -nolisten tcp -noreset > "$DATA/xvfb.log" 2>&1 &
-      PIDS="$PIDS $!"; export DISPLAY=:$d
-      for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$d ] && break; sleep 0.2; done
-    fi
+    [ -n "${DISPLAY:-}" ] || xvfb "$DATA"
     n=0
     for set in "${sets[@]}"; do
       n=$((n+1))
@@ -141,8 +147,8 @@ PY
     printers; machine_settings "${JALRATIX_DATA:-$HOME/.jalratix}"
     start_standins "${JALRATIX_DATA:-$HOME/.jalratix}"
     trap stop_standins EXIT
+    [ -n "${DISPLAY:-}" ] || xvfb "${JALRATIX_DATA:-$HOME/.jalratix}"
     cd "$OUT/app"
-    if [ -n "${DISPLAY:-}" ]; then mono JALRATIX.exe
-    else xvfb-run -a -s "-screen 0 1366x768x24" mono JALRATIX.exe; fi ;;
+    mono JALRATIX.exe ;;
   *) echo "usage: bash jalratix.sh test|start"; exit 2 ;;
 esac
