@@ -149,6 +149,9 @@ PY
     trap stop_standins EXIT
     [ -n "${DISPLAY:-}" ] || xvfb "${JALRATIX_DATA:-$HOME/.jalratix}"
     cd "$OUT/app"
-    mono JALRATIX.exe ;;
+    mono JALRATIX.exe
+    # "Update Now" ends the till once its updater (updateJalraTix.exe) runs, and the updater starts the till again:
+    # the stand-ins and the display stay while either runs.
+    while pgrep -i -g 0 -f "jalratix\.exe" >/dev/null; do sleep 1; done ;;
   *) echo "usage: bash jalratix.sh test|start"; exit 2 ;;
 esac
