@@ -260,7 +260,7 @@ Partial Public Class frmMain
 
 
                         ' Each voucher payment takes the first unused voucher and marks it used.
-                        ' The voucher list is then replaced by a new empty one.
+                        ' The voucher list is replaced by a new empty one after the last payment.
                         If paymentDTO.t_paymentMethodProperty = "Voucher" Then 'IF THE ITEM IS VOUCHER, CHECK WHICH VOUCHER CODE IS USED AND ADD TO PAYMENT
                             Dim voucherID As String = ""
                             For x As Integer = 0 To voucherToUse.Count - 1
@@ -274,7 +274,6 @@ Partial Public Class frmMain
                             ' The result of each addPayment call overwrites added and is not
                             ' checked.
                             added = orderDAOImpl.addPayment(paymentDTO, voucherID)
-                            voucherToUse = New List(Of voucherToUseDTO)
                         Else
                             added = orderDAOImpl.addPayment(paymentDTO, "")
                         End If
@@ -302,6 +301,7 @@ Partial Public Class frmMain
                         End If
 
                 Next
+                voucherToUse = New List(Of voucherToUseDTO)
                 Dim theSql As String = ""
                 For i As Integer = 0 To cartDTO.Count - 1
                     ' Rows flagged to ignore stock and marker rows get no stock update. The

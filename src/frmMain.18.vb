@@ -333,6 +333,7 @@ Partial Public Class frmMain
                 YYprocessIndex = 0
                 ' Tyro takes the amount in cents, so 12.34 becomes 1234. Going through the string
                 ' rounds the double product first.
+                YYEFTPOSOrderTotal = theTotal
                 YYadapter.Purchase(Convert.ToInt32(Double.Parse((theTotal * 100).ToString)), 0)
             Else
                 YYEftposAddTo(0)
@@ -433,6 +434,7 @@ Partial Public Class frmMain
 
             ElseIf optionsDTO.isTyroProperty = 1 Then
                 YYprocessIndex = 1
+                YYEFTPOSOrderTotal = theTotal
                 YYadapter.Purchase(Convert.ToInt32(Double.Parse((theTotal * 100).ToString)), 0)
             Else
                 YYEftposAddTo(1)
@@ -497,6 +499,7 @@ Partial Public Class frmMain
 
             ElseIf optionsDTO.isTyroProperty = 1 Then
                 YYprocessIndex = 2
+                YYEFTPOSOrderTotal = theTotal
                 YYadapter.Purchase(Convert.ToInt32(Double.Parse((theTotal * 100).ToString)), 0)
             Else
                 YYEftposAddTo(2)
@@ -562,6 +565,7 @@ Partial Public Class frmMain
 
             ElseIf optionsDTO.isTyroProperty = 1 Then
                 YYprocessIndex = 3
+                YYEFTPOSOrderTotal = theTotal
                 YYadapter.Purchase(Convert.ToInt32(Double.Parse((theTotal * 100).ToString)), 0)
             Else
                 YYEftposAddTo(3)

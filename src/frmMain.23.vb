@@ -128,6 +128,7 @@ Partial Public Class frmMain
 
                 ' The Tyro amount is in cents: "12.50" gives 1250. Convert.ToInt32 rounds half to
                 ' even, so 1234.5 cents becomes 1234.
+                EFTPOSOrderTotal = CDbl(Me.lblSplitSelectedBill.Text)
                 adapter.Purchase(Convert.ToInt32(Double.Parse(Me.lblSplitSelectedBill.Text * 100)), 0)
             Else
                 doSplitPayAfterEftpos()
@@ -297,6 +298,7 @@ Partial Public Class frmMain
             ElseIf optionsDTO.isTyroProperty = 1 Then
 
                 processIndex = 9
+                EFTPOSOrderTotal = CDbl(Me.lblSplitSelectedBill.Text)
                 adapter.Purchase(Convert.ToInt32(Double.Parse(Me.lblSplitSelectedBill.Text * 100)), 0)
             Else
                 mainFunctions.opendrawer()
@@ -370,6 +372,7 @@ Partial Public Class frmMain
             ElseIf optionsDTO.isTyroProperty = 1 Then
 
                 processIndex = 9
+                EFTPOSOrderTotal = CDbl(Me.lblSplitSelectedBill.Text)
                 adapter.Purchase(Convert.ToInt32(Double.Parse(Me.lblSplitSelectedBill.Text * 100)), 0)
             Else
                 mainFunctions.opendrawer()
@@ -442,6 +445,7 @@ Partial Public Class frmMain
             ElseIf optionsDTO.isTyroProperty = 1 Then
 
                 processIndex = 9
+                EFTPOSOrderTotal = CDbl(Me.lblSplitSelectedBill.Text)
                 adapter.Purchase(Convert.ToInt32(Double.Parse(Me.lblSplitSelectedBill.Text * 100)), 0)
             Else
                 mainFunctions.opendrawer()
@@ -514,6 +518,7 @@ Partial Public Class frmMain
             ElseIf optionsDTO.isTyroProperty = 1 Then
 
                 processIndex = 9
+                EFTPOSOrderTotal = CDbl(Me.lblSplitSelectedBill.Text)
                 adapter.Purchase(Convert.ToInt32(Double.Parse(Me.lblSplitSelectedBill.Text * 100)), 0)
             Else
                 mainFunctions.opendrawer()

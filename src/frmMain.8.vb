@@ -475,9 +475,8 @@ Partial Public Class frmMain
                 ' Display Gift Voucher used in GUI, but make it a list
                 btnGiftVoucher2.Text = "Gift Voucher" & vbNewLine
 
-                ' The payment amount is the sum of the whole voucherToUse list, not only the
-                ' vouchers added in this dialog.
-                For counter = 0 To voucherToUse.Count - 1
+                ' The payment amount is the sum of the vouchers added in this dialog.
+                For counter = countBeforeVoucher To voucherToUse.Count - 1
                     amountAddedByVoucher = amountAddedByVoucher + voucherToUse(counter).t_voucherAmountProperty
                 Next
 
@@ -596,6 +595,7 @@ Partial Public Class frmMain
                         ' Tyro takes the amount in whole cents, for example 19.99 becomes 1999.
                         ' Convert.ToInt32 rounds fractional cents to the nearest value with ties
                         ' to even. The result arrives through the events, not from this call.
+                        EFTPOSOrderTotal = eftposAmount
                         adapter.Purchase(Convert.ToInt32(Double.Parse(eftposAmount * 100)), 0)
 
                     Else

@@ -97,6 +97,7 @@ Partial Public Class frmMain
             processIndex = 1
             ' Tyro takes the amount in cents, for example $12.50 becomes 1250. As with PC-EFTPOS,
             ' eftposSuccess records the payment later.
+            EFTPOSOrderTotal = amount
             adapter.Purchase(Convert.ToInt32(Double.Parse(amount * 100)), 0)
         Else
             EftposAddTo(1)
@@ -202,6 +203,7 @@ Partial Public Class frmMain
 
         ElseIf optionsDTO.isTyroProperty = 1 Then
             processIndex = 2
+            EFTPOSOrderTotal = amount
             adapter.Purchase(Convert.ToInt32(Double.Parse(amount * 100)), 0)
         Else
             EftposAddTo(2)
@@ -275,6 +277,7 @@ Partial Public Class frmMain
 
         ElseIf optionsDTO.isTyroProperty = 1 Then
             processIndex = 3
+            EFTPOSOrderTotal = amount
             adapter.Purchase(Convert.ToInt32(Double.Parse(amount * 100)), 0)
         Else
             EftposAddTo(3)

@@ -447,6 +447,7 @@ Public Class frmMaintainGiftVouchers
                     ' Tyro takes the amount in whole cents, so "25.50" becomes 2550. This branch
                     ' does not save the voucher. The save happens in YYTransactionCompleted, and
                     ' only for an approved result.
+                    YYEFTPOSOrderTotal = CDbl(Me.t_value.Text)
                     YYadapter.Purchase(Convert.ToInt32(Double.Parse(Me.t_value.Text * 100)), 0)
                 Else
                     Call doProcessVoucher()

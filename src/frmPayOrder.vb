@@ -1161,6 +1161,7 @@ Partial Public Class frmPayOrder
             ' Tyro takes the amount in whole cents, so 12.34 becomes 1234. Convert.ToInt32 rounds
             ' to the nearest integer, so a product such as 1233.9999 still gives 1234. The result
             ' arrives later through YYTransactionCompleted, not from this call.
+            YYEFTPOSOrderTotal = CDbl(txtAmountEntered.Text)
             YYadapter.Purchase(Convert.ToInt32(Double.Parse(CStr(CDbl(txtAmountEntered.Text) * 100))), 0)
         Else
             If isMulti = 1 Then
@@ -1343,6 +1344,7 @@ Partial Public Class frmPayOrder
 
             End If
         ElseIf Common.Constants.optionsDTO.isTyroProperty = 1 Then
+            YYEFTPOSOrderTotal = CDbl(txtAmountEntered.Text)
             YYadapter.Purchase(Convert.ToInt32(Double.Parse(CStr(CDbl(txtAmountEntered.Text) * 100))), 0)
         Else
             If isMulti = 1 Then
@@ -1419,6 +1421,7 @@ Partial Public Class frmPayOrder
                 End Try
             End If
         ElseIf Common.Constants.optionsDTO.isTyroProperty = 1 Then
+            YYEFTPOSOrderTotal = CDbl(txtAmountEntered.Text)
             YYadapter.Purchase(Convert.ToInt32(Double.Parse(CStr(CDbl(txtAmountEntered.Text) * 100))), 0)
         Else
             If isMulti = 1 Then
@@ -1495,6 +1498,7 @@ Partial Public Class frmPayOrder
 
             End If
         ElseIf Common.Constants.optionsDTO.isTyroProperty = 1 Then
+            YYEFTPOSOrderTotal = CDbl(txtAmountEntered.Text)
             YYadapter.Purchase(Convert.ToInt32(Double.Parse(CStr(CDbl(txtAmountEntered.Text) * 100))), 0)
         Else
             If isMulti = 1 Then

@@ -251,6 +251,7 @@ Partial Public Class frmRechargeLoyalty
             ' method records it at once.
             If Common.Constants.optionsDTO.isTyroProperty = 1 And payHow = 1 Then
                 ' Tyro takes the amount in cents. For example, 12.5 becomes 1250.
+                EFTPOSOrderTotal = theAmount
                 adapter.Purchase(Convert.ToInt32(Double.Parse(CStr(theAmount * 100))), 0)
             ElseIf Common.Constants.optionsDTO.isPCEftposProperty = 1 And payHow = 1 Then
                 Try

@@ -179,6 +179,7 @@ Public Class frmRechargeLoyaltyFrontend
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If theAmount > 0 Then
             If optionsDTO.isTyroProperty = 1 And payHow = 1 Then
+                EFTPOSOrderTotal = theAmount
                 adapter.Purchase(Convert.ToInt32(Double.Parse(CStr(theAmount * 100))), 0)
             ElseIf optionsDTO.isPCEftposProperty = 1 And payHow = 1 Then
                 Try

@@ -68,7 +68,7 @@ Public Class OrderingTests
                      Dim pizza = TillData.NewProduct("Card Pizza", "Card Test", 21)
                      Till.ReloadCache()
                      Till.Login()
-                     Dim terminalBefore = Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED'")
+                     Dim terminalBefore = Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED' and t_amount = 21")
                      ' POS Options: Tyro integrated EFTPOS.
                      JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 1
                      Try
@@ -76,7 +76,7 @@ Public Class OrderingTests
                          m.updateCart(pizza, "", 0)
                          Till.Click(m.btnEftpos_2)
 
-                         Assert.Equal(terminalBefore + 1, Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED'"))
+                         Assert.Equal(terminalBefore + 1, Till.Count("select count(*) from tyroTransactions where t_result = 'APPROVED' and t_amount = 21"))
                          Dim orderID = lastOrder()
                          Assert.Equal(21.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Eftpos'", orderID)))
                      Finally
