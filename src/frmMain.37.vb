@@ -44,6 +44,7 @@ Partial Public Class frmMain
         End If
 
         If found = 1 Then
+            dg_Search.Visible = True
             If isOrder = 1 Or isOrder = 3 Or isOrder = 4 Then
                 dg_Search.Columns(0).Width = CInt("99")
                 dg_Search.Columns(1).Width = CInt("150")

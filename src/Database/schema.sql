@@ -887,6 +887,10 @@ INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (6, '', 0
 INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (7, '', 0);
 INSERT INTO [printerNames] ([printerID], [t_name], [isDisplay]) VALUES (8, '', 0);
 INSERT INTO [staff] ([t_name], [t_position], [t_pass], [t_admin], [t_default], [t_show], [t_priority], [t_date]) VALUES ('Admin', 'Manager', '1234', 1, 0, 1, 0, '2024-01-01');
+-- The walk-in customers the till falls back on, 1000 (Cash Sale) and 1001 (Walk-In); customers added later start at 1002.
+SET IDENTITY_INSERT [customers] ON;
+INSERT INTO [customers] ([t_customerID], [t_name], [t_surname], [t_show]) VALUES (1000, 'Cash Sale', '', 1), (1001, 'Walk-In', '', 1);
+SET IDENTITY_INSERT [customers] OFF;
 -- The fixed slots the program only ever updates: the 50 tables of the floor map (as resetTables lays them out), 50 table names, 24 homepage categories (4 pages of 6),
 -- 140 homepage buttons (4 pages of 35) and 122 append buttons (2 pages of 61).
 INSERT INTO [floorMap] ([tableNumber], [theX], [theY]) VALUES (1, 2, 2), (2, 2, 52), (3, 2, 102), (4, 2, 152), (5, 2, 202), (6, 2, 252), (7, 2, 302), (8, 2, 352), (9, 2, 402), (10, 2, 452), (11, 63, 2), (12, 63, 52), (13, 63, 102), (14, 63, 152), (15, 63, 202), (16, 63, 252), (17, 63, 302), (18, 63, 352), (19, 63, 402), (20, 63, 452), (21, 124, 2), (22, 124, 52), (23, 124, 102), (24, 124, 152), (25, 124, 202), (26, 124, 252), (27, 124, 302), (28, 124, 352), (29, 124, 402), (30, 124, 452), (31, 185, 2), (32, 185, 52), (33, 185, 102), (34, 185, 152), (35, 185, 202), (36, 185, 252), (37, 185, 302), (38, 185, 352), (39, 185, 402), (40, 185, 452), (41, 246, 2), (42, 246, 52), (43, 246, 102), (44, 246, 152), (45, 246, 202), (46, 246, 252), (47, 246, 302), (48, 246, 352), (49, 246, 402), (50, 246, 452);

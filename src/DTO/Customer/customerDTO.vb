@@ -54,58 +54,6 @@ Public Class customerDTO
     Private t_month As Integer
     Private t_year As Integer
 
-    Public Property t_dayProperty() As Integer
-        Get
-            Return t_day
-        End Get
-        Set(value As Integer)
-            t_day = value
-        End Set
-    End Property
-    Public Property t_monthProperty() As Integer
-        Get
-            Return t_month
-        End Get
-        Set(value As Integer)
-            t_month = value
-        End Set
-    End Property
-    Public Property t_yearProperty() As Integer
-        Get
-            Return t_year
-        End Get
-        Set(value As Integer)
-            t_year = value
-        End Set
-    End Property
-
-    Public Property t_loyaltyDiscountProperty() As Double
-        Get
-            Return t_loyaltyDiscount
-        End Get
-        Set(value As Double)
-            t_loyaltyDiscount = value
-        End Set
-    End Property
-
-    Public Property t_loyaltyIDProperty() As Integer
-        Get
-            Return t_loyaltyID
-        End Get
-        Set(value As Integer)
-            t_loyaltyID = value
-        End Set
-    End Property
-
-    Public Property t_showProperty() As Integer
-        Get
-            Return t_show
-        End Get
-        Set(value As Integer)
-            t_show = value
-        End Set
-    End Property
-
     Public Property t_customerIDProperty() As Integer
         Get
             Return t_customerID
@@ -274,6 +222,58 @@ Public Class customerDTO
         End Get
         Set(value As String)
             t_salut = value
+        End Set
+    End Property
+
+    Public Property t_dayProperty() As Integer
+        Get
+            Return t_day
+        End Get
+        Set(value As Integer)
+            t_day = value
+        End Set
+    End Property
+    Public Property t_monthProperty() As Integer
+        Get
+            Return t_month
+        End Get
+        Set(value As Integer)
+            t_month = value
+        End Set
+    End Property
+    Public Property t_yearProperty() As Integer
+        Get
+            Return t_year
+        End Get
+        Set(value As Integer)
+            t_year = value
+        End Set
+    End Property
+
+    Public Property t_loyaltyDiscountProperty() As Double
+        Get
+            Return t_loyaltyDiscount
+        End Get
+        Set(value As Double)
+            t_loyaltyDiscount = value
+        End Set
+    End Property
+
+    Public Property t_loyaltyIDProperty() As Integer
+        Get
+            Return t_loyaltyID
+        End Get
+        Set(value As Integer)
+            t_loyaltyID = value
+        End Set
+    End Property
+
+    Public Property t_showProperty() As Integer
+        Get
+            Return t_show
+        End Get
+        Set(value As Integer)
+            t_show = value
         End Set
     End Property
 
