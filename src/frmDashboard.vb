@@ -429,14 +429,14 @@ Public Class frmDashboard
     End Function
 
     Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("https://itunes.apple.com/ca/app/elrodex-pos-reports/idYOUR_IOS_APP_ID")
+        Common.mainFunctions.openWebPage("https://itunes.apple.com/ca/app/elrodex-pos-reports/idYOUR_IOS_APP_ID")
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Process.Start("https://play.google.com/store/apps/details?id=YOUR_ANDROID_APP_ID")
+        Common.mainFunctions.openWebPage("https://play.google.com/store/apps/details?id=YOUR_ANDROID_APP_ID")
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Process.Start("https://itunes.apple.com/ca/app/elrodex-pos-reports/idYOUR_IOS_APP_ID")
+        Common.mainFunctions.openWebPage("https://itunes.apple.com/ca/app/elrodex-pos-reports/idYOUR_IOS_APP_ID")
     End Sub
 End Class

@@ -336,7 +336,7 @@ Partial Public Class frmMain
             enterKeyPressed()
         Else
             'open the contact page
-            Process.Start("https://support.example/contact/")
+            Common.mainFunctions.openWebPage("https://support.example/contact/")
         End If
 
     End Sub

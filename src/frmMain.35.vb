@@ -275,7 +275,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             Call enterKeyPressed()
         Else
-            System.Diagnostics.Process.Start("http://itakeout.com.au/")
+            Common.mainFunctions.openWebPage("http://itakeout.com.au/")
         End If
 
     End Sub
@@ -284,7 +284,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             Call enterKeyPressed()
         Else
-            System.Diagnostics.Process.Start("http://itakeout.com.au/order/itakeout-steakhouse-north-sydney/")
+            Common.mainFunctions.openWebPage("http://itakeout.com.au/order/itakeout-steakhouse-north-sydney/")
         End If
 
     End Sub

@@ -183,7 +183,7 @@ Partial Public Class frmMain
     Private Sub lnkBuyNow_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkBuyNow.LinkClicked
 
         If Not barcodeFlag = 1 Then
-            System.Diagnostics.Process.Start("https://pos-vendor.example/shop/software/pos/restaurants/")
+            Common.mainFunctions.openWebPage("https://pos-vendor.example/shop/software/pos/restaurants/")
         Else
 
             Me.enterKeyPressed()

@@ -632,7 +632,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            Process.Start("https://support.example/contact/")
+            Common.mainFunctions.openWebPage("https://support.example/contact/")
         End If
     End Sub
 
@@ -643,7 +643,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            Process.Start("https://itunes.apple.com/app/idYOUR_WAITER_IOS_APP_ID")
+            Common.mainFunctions.openWebPage("https://itunes.apple.com/app/idYOUR_WAITER_IOS_APP_ID")
         End If
     End Sub
 
@@ -651,7 +651,7 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            Process.Start("https://play.google.com/store/apps/details?id=YOUR_WAITER_ANDROID_APP_ID")
+            Common.mainFunctions.openWebPage("https://play.google.com/store/apps/details?id=YOUR_WAITER_ANDROID_APP_ID")
         End If
     End Sub
 

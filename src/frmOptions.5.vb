@@ -273,7 +273,7 @@ Partial Public Class frmOptions
     End Sub
 
     Private Sub lnkTyro_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        System.Diagnostics.Process.Start("http://www.tyro.com/")
+        Common.mainFunctions.openWebPage("http://www.tyro.com/")
     End Sub
 
     Public Sub getOtherSettings()

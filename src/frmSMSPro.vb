@@ -195,7 +195,7 @@ Public Class frmSMSPro
                     Me.Close()
                 Else
                     MsgBox("Error while sending messages please contact ELRODEX Support")
-                    System.Diagnostics.Process.Start("https://elrodex.com.au/support/")
+                    Common.mainFunctions.openWebPage("https://elrodex.com.au/support/")
                     Me.Close()
                 End If
             End If
@@ -241,7 +241,7 @@ Public Class frmSMSPro
     End Sub
 
     Private Sub lnkRecharge_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkRecharge.LinkClicked
-        System.Diagnostics.Process.Start("https://elrodex.com.au/smspro/index.asp")
+        Common.mainFunctions.openWebPage("https://elrodex.com.au/smspro/index.asp")
     End Sub
 
     Private Sub btnSelect1_Click(sender As Object, e As EventArgs) Handles btnSelect1.Click

@@ -113,7 +113,7 @@ Namespace Common
                 ' index 0.
                 frmInformation.lblInformation.Text = "It seems that Crystal Report isn't installed properly (Error: " & ex.Message & "." & vbCrLf & vbCrLf & "Click OK to download/install Crystal Report from the" & vbCrLf & "ELRODEX POS website && fix this problem." & vbCrLf & vbCrLf & "(Exit ELRODEX POS, restart after installation is complete!)"
                 frmInformation.ShowDialog()
-                System.Diagnostics.Process.Start("http://www.pos-vendor.example/pos/CRRuntime_32bit_13_0_1.msi")
+                Common.mainFunctions.openWebPage("http://www.pos-vendor.example/pos/CRRuntime_32bit_13_0_1.msi")
             End Try
         End Sub
 

@@ -172,6 +172,18 @@ Partial Public Class mainFunctions
     End Sub
 
     ''' <summary>
+    ''' Opens a web page in the desktop's browser. Mono's shell execute gives up on a URL before it
+    ''' tries the desktop's opener (xdg-open), so under Mono the opener is run by name.
+    ''' </summary>
+    Public Shared Sub openWebPage(ByVal url As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Process.Start(url)
+        Else
+            Process.Start("xdg-open", url)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Decimal filter. Digits, minus and backspace pass. A point passes only into an empty box or
     ''' one with no point yet. Minus is accepted anywhere in the text, any number of times.
     ''' </summary>

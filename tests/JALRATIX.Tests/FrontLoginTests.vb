@@ -59,6 +59,9 @@ Public Class FrontLoginTests
                          Assert.Equal(1, Constants.isTrial)
                          Assert.True(m.xPanel_Trial.Location.X < 1000)
                          Assert.True(m.lnkBuyNow.Visible)
+                         ' "Buy now" hands the shop's page to the desktop's opener; the till stays up.
+                         Screens.Follow(m.lnkBuyNow)
+                         Assert.True(m.Visible)
                          Till.Click(m.btnOkayGotIt)
                          Assert.True(m.xPanel_Trial.Location.X > 1000)
                          Assert.True(m.xPanel_LoginFirst.Location.X < 1000)
