@@ -355,8 +355,8 @@ Partial Public Class frmOptions
         settings.t_page_3Property = t_page_3.Text
         settings.t_page_4Property = t_page_4.Text
 
-        ' Constants are updated before the DAO call, so the running program keeps the new values
-        ' even if the database write fails.
+        ' Constants are updated before the DAO call; btnOK_Click reads them again from the database
+        ' once every section is saved, so after a failed write it has the stored values again.
         Common.Constants.otherSettings.IDProperty = settings.IDProperty
         Common.Constants.otherSettings.t_fontProperty = settings.t_fontProperty
         Common.Constants.otherSettings.t_cash_drawerProperty = settings.t_cash_drawerProperty
