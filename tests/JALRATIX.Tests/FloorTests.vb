@@ -17,6 +17,26 @@ Public Class FloorTests
         Screens.Press(s.btnSelect_Search)
     End Sub
 
+    ''' <summary>A new customer, recharged from the customer screen (Recharge: the keys and tender pressed, then OK); returns the customer's ID.</summary>
+    Friend Shared Function rechargeNewCustomer(ByVal back As JALRATIX.frmBack, ByVal name As String, ByVal mobile As String, ByVal press As Action(Of JALRATIX.frmRechargeLoyalty)) As Integer
+        Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
+        customers.addCustomer(New JALRATIX.DTO.Customer.customerDTO With {.t_nameProperty = name, .t_surnameProperty = "", .t_companyProperty = "", .t_salutProperty = "",
+            .t_phoneProperty = "", .t_mobileProperty = mobile, .t_emailProperty = "", .t_add1_1Property = "", .t_add2_1Property = "", .t_add3_1Property = "",
+            .t_city_1Property = "", .t_postcode_1Property = "", .t_region_1Property = "", .t_country_1Property = "", .t_showProperty = 1, .t_dayProperty = 1, .t_monthProperty = 1, .t_yearProperty = 1980}, "")
+        Dim id = customers.getCustomer(name, "Name / Phone Number", 0, 0).Single().t_customerIDProperty
+        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id, "t_customerIDProperty"))
+        Screens.Menu(back.ModifyToolStripMenuItem1)
+        Dim c = Screens.Forms.frmMaintainCustomers
+        Screens.Answer("frmRechargeLoyalty", Sub(f)
+                                                 Dim r = CType(f, JALRATIX.frmRechargeLoyalty)
+                                                 press(r)
+                                                 Screens.Press(r.btnOK)
+                                             End Sub)
+        Screens.Follow(c.lnkRecharge)
+        c.Close()
+        Return id
+    End Function
+
     ''' <summary>
     ''' frmFloorReservation (bookings over the floor plan) and frmAddReservation: table 12 at 7 pm in
     ''' two days; frmSearchReservation, frmUpdateReservation and frmChangeDateReservation move it a
@@ -166,24 +186,11 @@ Public Class FloorTests
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
-                        Dim name = Db.Unique("Loyal")
-                        customers.addCustomer(New JALRATIX.DTO.Customer.customerDTO With {.t_nameProperty = name, .t_surnameProperty = "", .t_companyProperty = "", .t_salutProperty = "",
-                            .t_phoneProperty = "", .t_mobileProperty = "0422333444", .t_emailProperty = "", .t_add1_1Property = "", .t_add2_1Property = "", .t_add3_1Property = "",
-                            .t_city_1Property = "", .t_postcode_1Property = "", .t_region_1Property = "", .t_country_1Property = "", .t_showProperty = 1, .t_dayProperty = 1, .t_monthProperty = 1, .t_yearProperty = 1980}, "")
-                        Dim id = customers.getCustomer(name, "Name / Phone Number", 0, 0).Single().t_customerIDProperty
-
-                        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id, "t_customerIDProperty"))
-                        Screens.Menu(back.ModifyToolStripMenuItem1)
-                        Dim c = Screens.Forms.frmMaintainCustomers
-                        Screens.Answer("frmRechargeLoyalty", Sub(f)
-                                                                 Dim r = CType(f, JALRATIX.frmRechargeLoyalty)
-                                                                 Screens.Press(r.btn_2)
-                                                                 Screens.Press(r.btn_0)
-                                                                 Screens.Press(r.btnCash)
-                                                                 Screens.Press(r.btnOK)
-                                                             End Sub)
-                        Screens.Follow(c.lnkRecharge)
-                        c.Close()
+                        Dim id = rechargeNewCustomer(back, Db.Unique("Loyal"), "0422333444", Sub(r)
+                                                                                                Screens.Press(r.btn_2)
+                                                                                                Screens.Press(r.btn_0)
+                                                                                                Screens.Press(r.btnCash)
+                                                                                            End Sub)
                         Assert.Equal(20.0, customers.getTotalCreditRemaining(id), 2)
 
                         Dim product = Db.Unique("Loyal Wrap")

@@ -68,30 +68,18 @@ Public Class TyroAndVoucherTests
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
-                        Dim name = Db.Unique("Tyro Loyal")
-                        customers.addCustomer(New JALRATIX.DTO.Customer.customerDTO With {.t_nameProperty = name, .t_surnameProperty = "", .t_companyProperty = "", .t_salutProperty = "",
-                            .t_phoneProperty = "", .t_mobileProperty = "0422555666", .t_emailProperty = "", .t_add1_1Property = "", .t_add2_1Property = "", .t_add3_1Property = "",
-                            .t_city_1Property = "", .t_postcode_1Property = "", .t_region_1Property = "", .t_country_1Property = "", .t_showProperty = 1, .t_dayProperty = 1, .t_monthProperty = 1, .t_yearProperty = 1980}, "")
-                        Dim id = customers.getCustomer(name, "Name / Phone Number", 0, 0).Single().t_customerIDProperty
                         Dim before = logged(45)
-
-                        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id, "t_customerIDProperty"))
-                        Screens.Menu(back.ModifyToolStripMenuItem1)
-                        Dim c = Screens.Forms.frmMaintainCustomers
-                        Screens.Answer("frmRechargeLoyalty", Sub(f)
-                                                                 Dim r = CType(f, JALRATIX.frmRechargeLoyalty)
-                                                                 Screens.Press(r.btn_4)
-                                                                 Screens.Press(r.btn_5)
-                                                                 Screens.Press(r.btnEftpos)
-                                                                 Screens.Press(r.btnOK)
-                                                             End Sub)
+                        Dim id As Integer
                         JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 1
                         Try
-                            Screens.Follow(c.lnkRecharge)
+                            id = FloorTests.rechargeNewCustomer(back, Db.Unique("Tyro Loyal"), "0422555666", Sub(r)
+                                                                                                             Screens.Press(r.btn_4)
+                                                                                                             Screens.Press(r.btn_5)
+                                                                                                             Screens.Press(r.btnEftpos)
+                                                                                                         End Sub)
                         Finally
                             JALRATIX.Common.Constants.optionsDTO.isTyroProperty = 0
                         End Try
-                        c.Close()
                         Assert.Equal(45.0, customers.getTotalCreditRemaining(id), 2)
                         Assert.Equal(before + 1, logged(45))
                     End Sub)
