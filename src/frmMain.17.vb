@@ -542,6 +542,16 @@ Partial Public Class frmMain
         doLoadOnlineOrdering()
     End Sub
 
+    ''' <summary>
+    ''' The four page buttons take their page names from otherSettings, as the floor buttons take their areas.
+    ''' </summary>
+    Public Sub showPageNames()
+        btn_left_cat_1.Text = otherSettings.t_page_1Property
+        btn_left_cat_2.Text = otherSettings.t_page_2Property
+        btn_left_cat_3.Text = otherSettings.t_page_3Property
+        btn_left_cat_4.Text = otherSettings.t_page_4Property
+    End Sub
+
     Public Sub showFloorMap()
         btn1.Text = otherSettings.t_insideProperty
         btn2.Text = otherSettings.t_outsideProperty

@@ -120,6 +120,10 @@ Partial Public Class frmMain
         ' Options, invoice details, other settings and printer names, all into Common.Constants.
         Dim scDAO As New DAO.simplyTouchForTakeaway.simplyTouchDAOImpl
         scDAO.setAllSettings()
+        ' The happy hours (a row a day), the scale setting and the page buttons' names, as Settings saves them.
+        Constants.happyHour = scDAO.getHappyHour(0)
+        Constants.isScaleEnabled = scDAO.getScaleSettings().Select(Function(s) s.isActiveProperty).FirstOrDefault()
+        showPageNames()
         checkAllOK()
 
         Constants.screenSize = Screen.PrimaryScreen.Bounds.Width

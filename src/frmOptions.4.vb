@@ -225,9 +225,11 @@ Partial Public Class frmOptions
         printerNames.Add(t_printer7.Text)
         printerNames.Add(t_printer8.Text)
         optionDAO.updatePrinterLabelNames(printerNames)
-        ' The settings in memory are read again as the program loads them at start, so the label
-        ' names this screen shows next are the ones stored.
+        ' The settings in memory (and the happy hours) are read again as the program loads them at
+        ' start, so the label names this screen shows next and the till's page names are the ones stored.
         optionDAO.setAllSettings()
+        Common.Constants.happyHour = optionDAO.getHappyHour(0)
+        frmMain.showPageNames()
         Common.Constants.optionsDTO = Nothing
         ' The edited instance becomes the shared options object only after every save above has
         ' run. It includes the Tyro value as changed by the terminal conflict check.

@@ -41,7 +41,43 @@ Public Class OptionsAndDashboardTests
                     End Sub)
     End Sub
 
-    ''' <summary>Settings: a page name with an apostrophe is stored and shown as typed.</summary>
+    ''' <summary>A start reads the happy hours and the scale as Settings stored them: the seven days are loaded and a weighed product asks for its weight.</summary>
+    <Fact>
+    Public Sub StartLoadsHappyHoursAndScale()
+        Dim st As New simplyTouchDAOImpl
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim name = Db.Unique("Scale Prawns")
+                     Dim prawns = TillData.NewProduct(name, "Scale Test", 30)
+                     Db.Query("update products set t_scale = 1 where t_productID = " & prawns)
+                     ' Menu 1, category 5 is homepage column 5.
+                     TillData.PutOnButton(prawns, name, 5, 1)
+                     Till.ReloadCache()
+                     Dim scale = st.getScaleSettings()(0)
+                     Db.Query("update scale set isActive = 1")
+                     Try
+                         ' What a new process holds before its start.
+                         JALRATIX.Common.Constants.happyHour.Clear()
+                         JALRATIX.Common.Constants.isScaleEnabled = 0
+                         m.checkIfTrial()
+                         Till.Click(m.btnOkayGotIt)
+                         Till.Login()
+                         Assert.Equal(7, JALRATIX.Common.Constants.happyHour.Count)
+
+                         Till.Click(m.btnGetTakeaway)
+                         Till.Click(m.btn_left_cat_1)
+                         Till.Click(m.btn_cat_5)
+                         Till.ClearDialogs()
+                         Till.Tap(m.btn_pro_1)
+                         Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmGetWeight"))
+                     Finally
+                         st.updateScaleSettings(scale)
+                         JALRATIX.Common.Constants.isScaleEnabled = 0
+                     End Try
+                 End Sub)
+    End Sub
+
+    ''' <summary>Settings: a page name with an apostrophe is stored and shown as typed, in Settings and on the till's page button.</summary>
     <Fact>
     Public Sub PageNameKeepsItsApostrophe()
         Dim st As New simplyTouchDAOImpl
@@ -54,6 +90,7 @@ Public Class OptionsAndDashboardTests
                             f.t_page_1.Text = "Chef's Specials"
                             Screens.Press(f.btnOK)
                             Assert.Equal("Chef's Specials", st.getOtherSettings().t_page_1Property)
+                            Assert.Equal("Chef's Specials", Till.Main.btn_left_cat_1.Text)
 
                             Screens.Menu(back.POSOptionsToolStripMenuItem)
                             f = Screens.Forms.frmOptions
