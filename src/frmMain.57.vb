@@ -226,6 +226,7 @@ Partial Public Class frmMain
             t_qty_CustomPizza = theLine.t_qtyProperty
             t_sellingPrice_CustomPizza = theLine.t_sellingPriceProperty
             picture_CustomPizza = theLine.t_pictureProperty
+            t_product_CustomPizza.Text = theLine.t_productProperty
             If sender Is dgCart Then
                 comingFromMain_CustomPizza = 0
                 btnDelete_CustomPizza.Visible = True

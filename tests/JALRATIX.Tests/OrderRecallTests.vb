@@ -115,6 +115,26 @@ Public Class OrderRecallTests
                  End Sub)
     End Sub
 
+    ''' <summary>Issue 21: View Order shows each order's staff under "Staff" and its table under "Table # / Takeaway #".</summary>
+    <Fact>
+    Public Sub ViewOrderShowsStaffAndTableUnderTheirHeadings()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim name = Db.Unique("Listed Linguine")
+                     Dim table = "TABLE: " & Db.Unique("L")
+                     Dim id = OrderTests.NewOrder(table, Db.AddProduct(name, "Mains", 19), name, 19, 1, 19)
+                     Till.Login()
+
+                     Till.Click(m.btnViewOrder_Main)
+                     Assert.Equal("Staff", m.lbl2_customer_Search.Text)
+                     Assert.Equal("Table # / Takeaway #", m.lbl3_customer_Search.Text)
+                     pickRow(m, id)
+                     Dim shown = m.dg_Search.CurrentRow.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Select(Function(c) CStr(c.Value))
+                     Assert.Equal({CStr(id), "Admin", table}, shown.Take(3).ToArray())
+                     Till.Click(m.btnCloseSearch)
+                 End Sub)
+    End Sub
+
     ''' <summary>Job 90: Send Mains Away from a table's options logs it and prints the notice on the kitchen printer.</summary>
     <Fact>
     Public Sub MainsAwayPrintsOnTheKitchenPrinter()

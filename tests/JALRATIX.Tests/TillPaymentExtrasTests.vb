@@ -163,6 +163,7 @@ Public Class TillPaymentExtrasTests
                          Till.Click(m.btn_cat_3)
                          Till.Tap(m.btn_pro_7)
                          Assert.True(m.xPanel_Pizza.Location.X < 1000, Till.State())
+                         Assert.Equal(name, m.t_product_CustomPizza.Text)
                          Assert.Equal("Large ($5.00).", m.rd2_CustomPizza.Text)
                          Assert.Equal("Half/Half ($3.00).", m.rd5_CustomPizza.Text)
                          touch(m.rd2_CustomPizza)

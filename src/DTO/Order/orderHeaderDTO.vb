@@ -1,7 +1,7 @@
 Namespace DTO.Order
 ''' <summary>
 ''' One order header as saved by createOrder and read back by the order searches. The first five
-''' properties are the columns the search grids show (order, customer, staff, date, total).
+''' properties are the columns the search grids show (order, staff, customer, date, total).
 ''' </summary>
 Public Class orderDTO
 
@@ -15,16 +15,6 @@ Public Class orderDTO
         End Set
     End Property
 
-    Private t_customer As String
-    Public Property t_customerProperty() As String
-        Get
-            Return t_customer
-        End Get
-        Set(ByVal Value As String)
-            t_customer = Value
-        End Set
-    End Property
-
     Private t_staffString As String
     Public Property t_staffStringProperty() As String
         Get
@@ -32,6 +22,16 @@ Public Class orderDTO
         End Get
         Set(ByVal Value As String)
             t_staffString = Value
+        End Set
+    End Property
+
+    Private t_customer As String
+    Public Property t_customerProperty() As String
+        Get
+            Return t_customer
+        End Get
+        Set(ByVal Value As String)
+            t_customer = Value
         End Set
     End Property
 
