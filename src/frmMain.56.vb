@@ -499,6 +499,8 @@ Partial Public Class frmMain
         Else
             doLoadOnlineOrdering()
             xPanel_OnlineLogs.BringToFront()
+            xPanel_PayiTakeOut.BringToFront()
+            xPanel_Change.BringToFront()
         End If
     End Sub
 

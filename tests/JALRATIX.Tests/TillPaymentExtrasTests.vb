@@ -22,6 +22,12 @@ Public Class TillPaymentExtrasTests
         Till.Click(c)
     End Sub
 
+    ''' <summary>The visible panels of the form that lie over the control where they overlap it ("" when it shows on top).</summary>
+    Private Shared Function over(ByVal c As Control) As String
+        Dim all = c.Parent.Controls
+        Return String.Join(", ", all.Cast(Of Control).Where(Function(o) o.Visible AndAlso o.Bounds.IntersectsWith(c.Bounds) AndAlso all.GetChildIndex(o) < all.GetChildIndex(c)).Select(Function(o) o.Name))
+    End Function
+
     ''' <summary>Job 45: the wine of a table's bill is paid on its own (split screen, partial cash); the table stays open with the steak owing, which then pays it off.</summary>
     <Fact>
     Public Sub PartOfATableIsPaidAndTheRestStaysOwing()
@@ -131,6 +137,41 @@ Public Class TillPaymentExtrasTests
         Assert.Contains(("2x " & item).ToUpper(), text.ToUpper())
         Assert.Contains("$23.50", text)
         Assert.Contains("TOTAL (inc GST): $23.50", text)
+    End Sub
+
+    ''' <summary>Issue 21 (6): an online order opened from the login keypad's ORDER ONLINE is paid; the pay panel and then the change panel show over the orders and the keypad.</summary>
+    <Fact>
+    Public Sub OnlineOrderOpenedFromTheKeypadIsPaid()
+        Dim store As Integer = StandIns.NewStore()
+        Dim orderID As Integer = 8800000 + store
+        StandIns.WithSetting("iTakeOut", CStr(store), Sub() Till.Run(Sub()
+                                                                           Dim m = Till.Main
+                                                                           Db.Query("insert into onlineOrders (onlineOrderID, customerID, t_localCustomerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_mobile, t_email, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute) values (" &
+                                                                                    orderID & ", 0, 0, getdate(), getdate(), 1, 1, 0, 'Pickup at 7:00 PM', 'Kai', 'Ito', '0400 444 555', '', '', '', '', '', '', 'Cash', 23.5, 0, 23.5, 0, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", 19, 0)")
+                                                                           Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
+                                                                                    orderID & ", 2, '" & Db.Unique("Online Soba") & "', '', 11.75, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                                           Till.Click(m.btnLogoutFromFloor)
+                                                                           Assert.True(m.btnOrderOnline_Login_New.Visible)
+                                                                           Till.Click(m.btnOrderOnline_Login_New)
+                                                                           Till.Click(m.btnRefresh_OnlineLogs)
+                                                                           Dim boxes = {m.lbl_inv_1_OnlineLogs, m.lbl_inv_2_OnlineLogs, m.lbl_inv_3_OnlineLogs, m.lbl_inv_4_OnlineLogs}
+                                                                           Dim pay = {m.btnPrintOrder_1_OnlineLogs, m.btnPrintOrder_2_OnlineLogs, m.btnPrintOrder_3_OnlineLogs, m.btnPrintOrder_4_OnlineLogs}
+                                                                           Dim box = Array.FindIndex(boxes, Function(l) l.Text = "Online ID #:" & orderID)
+                                                                           Assert.True(box >= 0, "the order is not in the log: " & String.Join(", ", boxes.Select(Function(l) l.Text)))
+                                                                           Assert.Equal("", over(m.xPanel_OnlineLogs))
+
+                                                                           Till.Click(pay(box))
+                                                                           Assert.Equal(147, m.xPanel_PayiTakeOut.Location.X)
+                                                                           Assert.Equal("", over(m.xPanel_PayiTakeOut))
+                                                                           Till.Click(m.btn50Dollars_i)
+                                                                           Assert.Equal(147, m.xPanel_Change.Location.X)
+                                                                           Assert.Equal("", over(m.xPanel_Change))
+                                                                           Assert.Equal("$26.50", m.lblChange.Text)
+                                                                           Till.Click(m.btnOK)
+                                                                           Assert.Equal(5000, m.xPanel_Change.Location.X)
+                                                                           Assert.Equal(147, m.xPanel_OnlineLogs.Location.X)
+                                                                           Till.Click(m.btnCloseiTakeOut)
+                                                                       End Sub))
     End Sub
 
     ''' <summary>Job 13: a pizza tapped at the till opens the pizza panel; large, thin, no olives, extra bacon, half/half: the line and its price land in the cart.</summary>
