@@ -55,7 +55,8 @@ Partial Public Class frmMain
 
         If theCurrentDG.Count > 0 Then
             LoadWithInfo = 1
-            dgSplitSmall.DataSource = theCurrentDG
+            ' A copy is bound, as for the main bill (populateTableDGForSplit).
+            dgSplitSmall.DataSource = theCurrentDG.ToList()
         End If
 
         If theCurrentDG.Count > 4 Then
@@ -127,7 +128,12 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Moves the clicked main-order item into the selected part.
     ''' </summary>
-    Private Sub dgSplitMain_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgSplitMain.CellMouseClick
+    Private Sub dgSplitMain_Clicked(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgSplitMain.CellMouseClick
+        ' Mono's grid reads the clicked cell after CellMouseClick, so the move runs once the click is handled.
+        BeginInvoke(New DataGridViewCellMouseEventHandler(AddressOf dgSplitMain_CellMouseClick), sender, e)
+    End Sub
+
+    Private Sub dgSplitMain_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
         If barcodeFlag = 1 Then
             enterKeyPressed()
             Exit Sub
@@ -249,7 +255,12 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Moves the clicked item from the selected part back to the main order.
     ''' </summary>
-    Private Sub dgSplitSmall_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgSplitSmall.CellMouseClick
+    Private Sub dgSplitSmall_Clicked(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgSplitSmall.CellMouseClick
+        ' Mono's grid reads the clicked cell after CellMouseClick, so the move runs once the click is handled.
+        BeginInvoke(New DataGridViewCellMouseEventHandler(AddressOf dgSplitSmall_CellMouseClick), sender, e)
+    End Sub
+
+    Private Sub dgSplitSmall_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
         If barcodeFlag = 1 Then
             enterKeyPressed()
             Exit Sub

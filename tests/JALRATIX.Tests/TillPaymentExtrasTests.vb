@@ -7,12 +7,13 @@ Imports JALRATIX
 ''' </summary>
 Public Class TillPaymentExtrasTests
 
-    ''' <summary>A touch on the grid's row: it becomes the current row and the grid's CellMouseClick runs.</summary>
+    ''' <summary>A mouse click on the grid's row, as the grid gets it: down, up and click at the row's cell.</summary>
     Private Shared Sub touchRow(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        grid.Rows(row).Selected = True
-        Dim args As New DataGridViewCellMouseEventArgs(1, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {args})
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(1, row, True)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {args})
+        Next
         Till.Pump()
     End Sub
 
@@ -79,6 +80,47 @@ Public Class TillPaymentExtrasTests
                      Assert.Contains(Till.Dialogs, Function(d) d.Contains("Change Due: $20.00"))
                      Assert.Equal(42.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
                      Assert.True(Till.WaitFor(Function() m.tbl17.BackColor = TableTests.free), Till.State())
+                 End Sub)
+    End Sub
+
+    ''' <summary>Issue 21.4: a table's bill split by mouse clicks, each on the bottom row (the tea to bill 1, the pie there and back, pie and soup to bill 2); the split's Cash button pays each bill and the table.</summary>
+    <Fact>
+    Public Sub SplitBillByMouseIsPaidInCash()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim items = {TillData.NewProduct(Db.Unique("Split Soup"), "Split Test", 10), TillData.NewProduct(Db.Unique("Split Pie"), "Split Test", 6), TillData.NewProduct(Db.Unique("Split Tea"), "Split Test", 4)}
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btn1)
+                     Assert.True(Till.WaitFor(Function() m.tbl19.BackColor = TableTests.free), Till.State() & "; tbl19 " & m.tbl19.BackColor.ToString())
+                     Till.Tap(m.tbl19)
+                     Till.Click(m.btn_2_covers)
+                     For Each id As Integer In items
+                         m.updateCart(id, "", 0)
+                     Next
+                     Till.Click(m.btnAccount_2)
+                     Dim orderID As Integer = CInt(Till.Scalar("select max(t_orderID) from orderItems where t_productID = @p0", items(0)))
+                     Assert.True(Till.WaitFor(Function() m.tbl19.BackColor = TableTests.taken), Till.State())
+                     Till.Tap(m.tbl19)
+                     Till.Click(m.btnPayTableOrder)
+                     Till.Click(m.btnSplit)
+
+                     touchRow(m.dgSplitMain, 2)
+                     touchRow(m.dgSplitMain, 1)
+                     touchRow(m.dgSplitSmall, 1)
+                     Assert.Equal(2, m.dgSplitMain.RowCount)
+                     Till.Click(m.btnBill_2)
+                     touchRow(m.dgSplitMain, 1)
+                     touchRow(m.dgSplitMain, 0)
+                     Assert.Equal(0, m.dgSplitMain.RowCount)
+                     Assert.Equal(2, m.dgSplitSmall.RowCount)
+                     Assert.Equal(16.0, CDbl(m.lblSplitSelectedBill.Text))
+                     Assert.True(Till.Click(m.btnCASH_Split))
+                     Till.Click(m.btnBill_1)
+                     Assert.Equal(4.0, CDbl(m.lblSplitSelectedBill.Text))
+                     Till.Click(m.btnCASH_Split)
+                     Assert.Equal(20.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Cash'", orderID)))
+                     Assert.True(Till.WaitFor(Function() m.tbl19.BackColor = TableTests.free), Till.State())
                  End Sub)
     End Sub
 
