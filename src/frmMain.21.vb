@@ -526,9 +526,8 @@ Partial Public Class frmMain
         lblLocked.Visible = True
         Dim lstCartIDS As List(Of Integer)
         lstCartIDS = New List(Of Integer)
-        Dim paidLSO As Double
-        ' Items with a partial-pay record are moved into bill 1 and their amounts summed; when no
-        ' table items were loaded this loop does nothing.
+        ' Items with a partial-pay record are moved into bill 1 (YYdoClear has counted them paid);
+        ' when no table items were loaded this loop does nothing.
         For i = 0 To anOrder.Count - 1 Step 1
             Dim q = oDAO.isPartialPayIDExist(anOrder(i).P1_Property)
             If q > 0 Then
@@ -540,7 +539,6 @@ Partial Public Class frmMain
                 a.t_productProperty = anOrder(i).t_dscaProperty.Trim
                 a.t_qanaProperty = anOrder(i).t_qanaProperty
                 a.t_orderItemIDProperty = anOrder(i).P1_Property
-                paidLSO = paidLSO + anOrder(i).t_amtaIncGst_Property
                 theMainDG1.Add(a)
 
                 ' Renumbers bill 1 after each add so its indexes stay consecutive from 0.
@@ -551,14 +549,6 @@ Partial Public Class frmMain
         Next
 
         If lstCartIDS.Count > 0 Then
-            If paidLSO > 0 Then
-                Dim spd As New DTO.Order.splitPayDTO
-                spd.t_amountProperty = paidLSO
-                ' All partly paid amounts go into one split payment recorded as Cash, e.g. items
-                ' of 12.50 and 4.00 give a single 16.50 entry.
-                spd.t_paidByProperty = "Cash"
-                splitPay.Add(spd)
-            End If
             For i = 0 To lstCartIDS.Count - 1 Step 1
                 For c = 0 To theMainDG.Count - 1 Step 1
                     If theMainDG(c).t_orderItemIDProperty = lstCartIDS(i) Then

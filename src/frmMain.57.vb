@@ -542,7 +542,9 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Drops the amount entered and every payment taken so far; the table owes its full total again.
+    ''' Drops the amount entered and every payment taken on this screen. The partial payments stored
+    ''' for the table's items stay paid: they are entered again, each by the tender it was paid by,
+    ''' and once only, as nothing is left in partialPaidSoFarDTO for showPayTableOrder to enter.
     ''' </summary>
     Public Sub YYdoClear()
         YYtheLabel = ""
@@ -555,6 +557,16 @@ Partial Public Class frmMain
         YYremainingTotal = XXlblTotal
         lblAlreadyPaid_2.Text = ""
         txtTotal_2.Text = String.Format("{0:C}", XXlblTotal)
+
+        partialPaidSoFarDTO = New List(Of DTO.Order.splitPayDTO)
+        Dim orderDAO As New DAO.Order.orderDAOImpl
+        Dim tableItems As List(Of DTO.Order.orderItemsDTO) = orderDAO.getOrderItemsByTable(getTableName(TableTakeawaySelected))
+        For i As Integer = 0 To tableItems.Count - 1
+            If orderDAO.isPartialPayIDExist(tableItems(i).P1_Property) > 0 Then
+                YYAmountEntered = tableItems(i).t_amtaIncGst_Property
+                YYpopulatePayment(returnPaidType(orderDAO.getPartialPaymentType(tableItems(i).P1_Property)))
+            End If
+        Next
     End Sub
 
     Public Sub printTyroSignature(ByVal theText As List(Of productDTO))

@@ -82,6 +82,100 @@ Public Class TillPaymentExtrasTests
                  End Sub)
     End Sub
 
+    ''' <summary>A table of Burger 12.50, Coke 3.50 and Chips 5.00 (21.00) sent to the kitchen; returns its order ID and the items' names.</summary>
+    Private Shared Function orderBurgerCokeChips(ByVal table As Button) As Tuple(Of Integer, String, String, String)
+        Dim m = Till.Main
+        Dim burger = Db.Unique("Part Burger")
+        Dim coke = Db.Unique("Part Coke")
+        Dim chips = Db.Unique("Part Chips")
+        Dim ids = {TillData.NewProduct(burger, "Partial Test", 12.5), TillData.NewProduct(coke, "Partial Test", 3.5), TillData.NewProduct(chips, "Partial Test", 5)}
+        Till.ReloadCache()
+        Till.Login()
+        Till.Click(m.btn1)
+        Assert.True(Till.WaitFor(Function() table.BackColor = TableTests.free), Till.State())
+        Till.Tap(table)
+        Till.Click(m.btn_2_covers)
+        For Each id In ids
+            m.updateCart(id, "", 0)
+        Next
+        Till.Click(m.btnAccount_2)
+        Assert.True(Till.WaitFor(Function() table.BackColor = TableTests.taken), Till.State())
+        Return Tuple.Create(CInt(Till.Scalar("select max(t_orderID) from orderItems where t_productID = @p0", ids(1))), burger, coke, chips)
+    End Function
+
+    ''' <summary>On the split screen, the named item goes to the selected bill.</summary>
+    Private Shared Sub toBill(ByVal name As String)
+        Dim m = Till.Main
+        touchRow(m.dgSplitMain, m.dgSplitMain.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value).Contains(name)).Index)
+    End Sub
+
+    ''' <summary>Issue 21 item 5a: the Coke is paid on its own in cash; 50 typed for Eftpos is refused, and the table still owes 17.50 with the cash counted, which Eftpos then pays.</summary>
+    <Fact>
+    Public Sub PartPaidStaysPaidWhenTooMuchIsTyped()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim order = orderBurgerCokeChips(m.tbl31)
+                     Till.Tap(m.tbl31)
+                     Till.Click(m.btnPayTableOrder)
+                     Till.Click(m.btnSplit)
+                     toBill(order.Item3)
+                     Till.Click(m.btnPartialPay)
+                     Assert.Equal(17.5, CDbl(m.txtTotal_2.Text))
+
+                     Till.Click(m.btn_5_2)
+                     Till.Click(m.btn_0_2)
+                     Till.ClearDialogs()
+                     Till.Click(m.btnEftpos_2_2)
+                     Assert.Contains(Till.Dialogs, Function(d) d.Contains("less than the remaining"))
+                     Assert.Equal(17.5, CDbl(m.txtTotal_2.Text))
+                     Assert.Equal("Cash: $3.50", m.lblAlreadyPaid_2.Text)
+
+                     Till.Click(m.btnEftpos_2_2)
+                     Assert.True(Till.WaitFor(Function() m.tbl31.BackColor = TableTests.free), Till.State())
+                     Assert.Equal({"Account:21", "Cash:3.5", "Eftpos:17.5"}, New DAO.Order.orderDAOImpl().getPayments(order.Item1).Select(Function(x) x.t_paymentMethodProperty & ":" & x.paidProperty).OrderBy(Function(x) x).ToArray())
+                     Assert.Equal(0.0, CDbl(Till.Scalar("select t_change from orders where t_orderID = @p0", order.Item1)))
+                 End Sub)
+    End Sub
+
+    ''' <summary>Issue 21 item 5b: the Coke is paid by Eftpos on its own; the table, opened again, is split and the Burger and the Chips are paid in cash: the Eftpos counts once and no change is due.</summary>
+    <Fact>
+    Public Sub StoredPartPaymentCountsOnceInASplit()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim order = orderBurgerCokeChips(m.tbl32)
+                     Till.Tap(m.tbl32)
+                     Till.Click(m.btnPayTableOrder)
+                     Till.Click(m.btnSplit)
+                     toBill(order.Item3)
+                     Till.Click(m.btnPartialPayEftpos)
+                     Till.Click(m.btnCancelTablePay)
+                     Till.Click(m.btnShowFloor)
+                     Assert.True(Till.WaitFor(Function() m.tbl32.BackColor = TableTests.taken), Till.State())
+                     Till.Tap(m.tbl32)
+                     Till.Click(m.btnPayTableOrder)
+                     Assert.Equal(17.5, CDbl(m.txtTotal_2.Text))
+                     Assert.Equal("Eftpos: $3.50", m.lblAlreadyPaid_2.Text)
+
+                     ' Bill 1 holds the Coke, paid; the Burger goes to bill 2 and the Chips to bill 3, each paid in cash.
+                     Till.Click(m.btnSplit)
+                     Assert.Equal("PAID", m.btnBill_1.Text)
+                     Till.Click(m.btnBill_2)
+                     toBill(order.Item2)
+                     Till.Click(m.btnBill_3)
+                     toBill(order.Item4)
+                     Till.ClearDialogs()
+                     Till.Click(m.btnBill_2)
+                     Till.Click(m.btnCASH_Split)
+                     Till.Click(m.btnBill_3)
+                     Till.Click(m.btnCASH_Split)
+                     Assert.True(Till.WaitFor(Function() m.tbl32.BackColor = TableTests.free), Till.State())
+                     Assert.DoesNotContain(Till.Dialogs, Function(d) d.Contains("Change Due"))
+                     Assert.Equal({"Account:21", "Cash:12.5", "Cash:5", "Eftpos:3.5"}, New DAO.Order.orderDAOImpl().getPayments(order.Item1).Select(Function(x) x.t_paymentMethodProperty & ":" & x.paidProperty).OrderBy(Function(x) x).ToArray())
+                     Assert.Equal(0.0, CDbl(Till.Scalar("select t_change from orders where t_orderID = @p0", order.Item1)))
+                     Assert.Equal(21.0, CDbl(Till.Scalar("select t_given from orders where t_orderID = @p0", order.Item1)))
+                 End Sub)
+    End Sub
+
     ''' <summary>Job 88: an online order opened from the online-orders log is printed for the customer and paid in notes and coins; the change is shown.</summary>
     <Fact>
     Public Sub OnlineOrderIsPrintedAndPaidAtTheTill()
