@@ -49,7 +49,7 @@ Public Class OptionsAndDashboardTests
                      Dim m = Till.Main
                      Dim name = Db.Unique("Scale Prawns")
                      Dim prawns = TillData.NewProduct(name, "Scale Test", 30)
-                     Db.Query("update products set t_scale = 1 where t_productID = " & prawns)
+                     Till.Scalar("update products set t_scale = 1 where t_productID = @p0", prawns)
                      ' Menu 1, category 5 is homepage column 5.
                      TillData.PutOnButton(prawns, name, 5, 1)
                      Till.ReloadCache()

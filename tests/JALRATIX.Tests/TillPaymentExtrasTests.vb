@@ -224,6 +224,14 @@ Public Class TillPaymentExtrasTests
                  End Sub)
     End Sub
 
+    ''' <summary>An online order as downloadNewOrders stores it (already sent to the kitchen): two of the item at $11 with an extra egg at 75c, $23.50 in all.</summary>
+    Private Shared Sub storeOnlineOrder(ByVal orderID As Integer, ByVal item As String)
+        Till.Scalar("insert into onlineOrders (onlineOrderID, customerID, t_localCustomerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_mobile, t_email, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute) values (" &
+                    "@p0, 0, 0, getdate(), getdate(), 1, 1, 0, 'Pickup at 6:30 PM', 'Uma', 'Ueda', '0400 222 333', '', '', '', '', '', '', 'Cash', 23.5, 0, 23.5, 0, @p1, @p2, @p3, 18, 30)", orderID, Now.Year, Now.Month, Now.Day)
+        Till.Scalar("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
+                    "@p0, 2, @p1, 'Extra egg', 11, 0.75, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)", orderID, item)
+    End Sub
+
     ''' <summary>Job 88: an online order opened from the online-orders log is printed for the customer and paid in notes and coins; the change is shown.</summary>
     <Fact>
     Public Sub OnlineOrderIsPrintedAndPaidAtTheTill()
@@ -233,11 +241,7 @@ Public Class TillPaymentExtrasTests
         Dim before = Printouts.Mark()
         Till.Run(Sub() StandIns.AsStore(StandIns.NewStore(), Sub()
                                                                Dim m = Till.Main
-                                                               ' As downloadNewOrders stores it (already sent to the kitchen): the order and its item.
-                                                               Db.Query("insert into onlineOrders (onlineOrderID, customerID, t_localCustomerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_mobile, t_email, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute) values (" &
-                                                                        orderID & ", 0, 0, getdate(), getdate(), 1, 1, 0, 'Pickup at 6:30 PM', 'Uma', 'Ueda', '0400 222 333', '', '', '', '', '', '', 'Cash', 23.5, 0, 23.5, 0, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", 18, 30)")
-                                                               Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
-                                                                        orderID & ", 2, '" & item & "', 'Extra egg', 11, 0.75, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                               storeOnlineOrder(orderID, item)
                                                                Till.Login()
                                                                Till.Click(m.btnGetTakeaway)
                                                                Till.Click(m.btnOnlineOrdering)
@@ -282,10 +286,7 @@ Public Class TillPaymentExtrasTests
         Dim orderID As Integer = 8800000 + store
         StandIns.WithSetting("iTakeOut", CStr(store), Sub() Till.Run(Sub()
                                                                            Dim m = Till.Main
-                                                                           Db.Query("insert into onlineOrders (onlineOrderID, customerID, t_localCustomerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_mobile, t_email, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute) values (" &
-                                                                                    orderID & ", 0, 0, getdate(), getdate(), 1, 1, 0, 'Pickup at 7:00 PM', 'Kai', 'Ito', '0400 444 555', '', '', '', '', '', '', 'Cash', 23.5, 0, 23.5, 0, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", 19, 0)")
-                                                                           Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
-                                                                                    orderID & ", 2, '" & Db.Unique("Online Soba") & "', '', 11.75, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                                           storeOnlineOrder(orderID, Db.Unique("Online Soba"))
                                                                            Till.Click(m.btnLogoutFromFloor)
                                                                            Assert.True(m.btnOrderOnline_Login_New.Visible)
                                                                            Till.Click(m.btnOrderOnline_Login_New)
