@@ -189,24 +189,9 @@ Partial Public Class frmMain
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            YYdoClear()
-
-            ' Clear-last rebuilds the payments by replaying every partial payment in
-            ' partialPaidSoFarDTO through the normal entry path. A stored amount of 0 would record
+            ' YYdoClear enters the stored partial payments again. A stored amount of 0 would record
             ' the whole remaining balance, because YYpopulatePayment treats 0 as "pay all".
-            If partialPaidSoFarDTO.Count > 0 Then
-                For i As Integer = 0 To partialPaidSoFarDTO.Count - 1
-
-                    YYtheLabel = partialPaidSoFarDTO(i).t_amountProperty
-                    YYAmountEntered = CDbl(YYtheLabel)
-
-                    YYmakeDouble()
-                    YYpopulatePayment(returnPaidType(partialPaidSoFarDTO(i).t_paidByProperty))
-
-                    YYremainingTotal -= YYAmountEntered
-                    txtTotal_2.Text = String.Format("{0:C}", YYremainingTotal)
-                Next
-            End If
+            YYdoClear()
         End If
     End Sub
 

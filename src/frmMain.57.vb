@@ -560,13 +560,9 @@ Partial Public Class frmMain
         txtTotal_2.Text = String.Format("{0:C}", XXlblTotal)
 
         partialPaidSoFarDTO = New List(Of DTO.Order.splitPayDTO)
-        Dim orderDAO As New DAO.Order.orderDAOImpl
-        Dim tableItems As List(Of DTO.Order.orderItemsDTO) = orderDAO.getOrderItemsByTable(getTableName(TableTakeawaySelected))
-        For i As Integer = 0 To tableItems.Count - 1
-            If orderDAO.isPartialPayIDExist(tableItems(i).P1_Property) > 0 Then
-                YYAmountEntered = tableItems(i).t_amtaIncGst_Property
-                YYpopulatePayment(returnPaidType(orderDAO.getPartialPaymentType(tableItems(i).P1_Property)))
-            End If
+        For Each paidItem As DTO.Order.splitPayDTO In getStoredPartialPayments()
+            YYAmountEntered = paidItem.t_amountProperty
+            YYpopulatePayment(returnPaidType(paidItem.t_paidByProperty))
         Next
     End Sub
 
@@ -587,20 +583,29 @@ Partial Public Class frmMain
         XXchangeFromSplit = 0
 
         'items already paid by a partial payment are entered again by showPayTableOrder
-        partialPaidSoFarDTO = New List(Of DTO.Order.splitPayDTO)
+        partialPaidSoFarDTO = getStoredPartialPayments()
+
+        setTableOrderLabels()
+        showPayTableOrder()
+    End Sub
+
+    ''' <summary>
+    ''' The partial payments stored for the selected table's items: each item's amount and the tender it was paid by.
+    ''' </summary>
+    Private Function getStoredPartialPayments() As List(Of DTO.Order.splitPayDTO)
+        Dim orderDAO As New DAO.Order.orderDAOImpl
+        Dim paid As New List(Of DTO.Order.splitPayDTO)
         Dim tableItems As List(Of DTO.Order.orderItemsDTO) = orderDAO.getOrderItemsByTable(getTableName(TableTakeawaySelected))
         For i As Integer = 0 To tableItems.Count - 1
             If orderDAO.isPartialPayIDExist(tableItems(i).P1_Property) > 0 Then
                 Dim paidItem As New DTO.Order.splitPayDTO
                 paidItem.t_amountProperty = tableItems(i).t_amtaIncGst_Property
                 paidItem.t_paidByProperty = orderDAO.getPartialPaymentType(tableItems(i).P1_Property)
-                partialPaidSoFarDTO.Add(paidItem)
+                paid.Add(paidItem)
             End If
         Next
-
-        setTableOrderLabels()
-        showPayTableOrder()
-    End Sub
+        Return paid
+    End Function
 
     ''' <summary>
     ''' Settles the table once the payments cover it: they are spread over the table's orders, the
