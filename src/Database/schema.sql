@@ -145,8 +145,9 @@ CREATE TABLE [happyHour] (
     [t_19] int NULL,
     [t_day] int NULL
 );
--- The happy-hour grid's seven days, which Settings only updates (by t_day).
-INSERT INTO [happyHour] ([t_day]) VALUES (1), (2), (3), (4), (5), (6), (7);
+-- The happy-hour grid's seven days, which Settings only updates (by t_day: 1 Monday .. 7 Sunday); the till
+-- reads them by ID in DayOfWeek order, so Sunday's row comes first.
+INSERT INTO [happyHour] ([t_day]) VALUES (7), (1), (2), (3), (4), (5), (6);
 
 CREATE TABLE [keys] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,

@@ -12,7 +12,7 @@ Public Class OptionsAndDashboardTests
         Dim st As New simplyTouchDAOImpl
         Screens.Run(Sub()
                         Dim back = BackOfficeTests.Enter()
-                        Dim hours = st.getHappyHour(0)
+                        Dim hours = st.getHappyHour(0).OrderBy(Function(h) h.t_dayProperty).ToList()
                         Dim scale = st.getScaleSettings()
                         Try
                             Screens.Menu(back.POSOptionsToolStripMenuItem)
@@ -75,6 +75,39 @@ Public Class OptionsAndDashboardTests
                          JALRATIX.Common.Constants.isScaleEnabled = 0
                      End Try
                  End Sub)
+    End Sub
+
+    ''' <summary>A start reads each day's happy hours (Constants.happyHour by DayOfWeek) from the row Settings shows for that day: Mon (row 1) .. Sun (row 7).</summary>
+    <Fact>
+    Public Sub StartReadsEachDaysHappyHoursFromItsSettingsRow()
+        Dim st As New simplyTouchDAOImpl
+        Dim hours = st.getHappyHour(0).OrderBy(Function(h) h.t_dayProperty).ToList()
+        Try
+            Screens.Run(Sub()
+                            Dim back = BackOfficeTests.Enter()
+                            Screens.Menu(back.POSOptionsToolStripMenuItem)
+                            Dim f = Screens.Forms.frmOptions
+                            ' Row r has its r-th box ticked.
+                            For Each box In {f.chk_1_1, f.chk_2_2, f.chk_3_3, f.chk_4_4, f.chk_5_5, f.chk_6_6, f.chk_7_7}
+                                box.Checked = True
+                            Next
+                            Screens.Press(f.btnOK)
+                        End Sub)
+            Till.Run(Sub()
+                         JALRATIX.Common.Constants.happyHour.Clear()
+                         Till.Main.checkIfTrial()
+                         Till.Click(Till.Main.btnOkayGotIt)
+                         Till.Login()
+                         ' DayOfWeek: Sunday 0 (row 7), Monday 1 (row 1) .. Saturday 6 (row 6).
+                         For d = 0 To 6
+                             Dim h = JALRATIX.Common.Constants.happyHour(d)
+                             Dim slots = {h.t_12Property, h.t_12_halfProperty, h.t_13Property, h.t_13_halfProperty, h.t_14Property, h.t_14_halfProperty, h.t_15Property}
+                             Assert.Equal(If(d = 0, 7, d), Array.IndexOf(slots, 1) + 1)
+                         Next
+                     End Sub)
+        Finally
+            st.updateHappyHour(hours)
+        End Try
     End Sub
 
     ''' <summary>Settings: a page name with an apostrophe is stored and shown as typed, in Settings and on the till's page button.</summary>
