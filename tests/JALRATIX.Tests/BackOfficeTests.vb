@@ -351,4 +351,28 @@ Public Class BackOfficeTests
                         f.Close()
                     End Sub)
     End Sub
+
+    ''' <summary>frmSearch (Order > View), option "Customer Name": the customer's order is listed, another customer's is not.</summary>
+    <Fact>
+    Public Sub OrderIsFoundByCustomerName()
+        Screens.Run(Sub()
+                        Dim back = Enter()
+                        Dim surname = Db.Unique("Turner")
+                        Dim product = Db.AddProduct(Db.Unique("Search Soup"), "Entree", 9)
+                        Dim mine = OrderTests.NewOrder("TAKEAWAY: 100", product, "Soup", 9, 1, 9, customer:="Sophie " & surname)
+                        Dim other = OrderTests.NewOrder("TAKEAWAY: 100", product, "Soup", 9, 1, 9, customer:="Liam Walker")
+                        Dim ids As New List(Of Integer)
+                        Screens.Answer("frmSearch", Sub(s)
+                                                        Dim f = CType(s, JALRATIX.frmSearch)
+                                                        f.cboSearchOption_customer.SelectedItem = "Customer Name"
+                                                        f.t_search_customer.Text = surname
+                                                        Screens.Press(f.btnSearch_customer)
+                                                        Assert.True(f.dg_Search.Visible, f.lblPleaseSearch_customer.Text)
+                                                        ids.AddRange(f.dg_Search.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
+                                                    End Sub)
+                        Screens.Menu(back.ViewOrderToolStripMenuItem)
+                        Assert.Contains(mine, ids)
+                        Assert.DoesNotContain(other, ids)
+                    End Sub)
+    End Sub
 End Class

@@ -3,9 +3,9 @@ Imports JALRATIX.DTO.Order
 
 Public Class OrderTests
     ''' <summary>An order as frmMain.processOrder writes it: header, lines, payment.</summary>
-    Friend Shared Function NewOrder(notes As String, productID As Integer, name As String, price As Double, qty As Integer, paid As Double, Optional customerID As Integer = 1000) As Integer
+    Friend Shared Function NewOrder(notes As String, productID As Integer, name As String, price As Double, qty As Integer, paid As Double, Optional customerID As Integer = 1000, Optional customer As String = "Cash Sale") As Integer
         Dim dao As New orderDAOImpl
-        Dim o As New orderDTO With {.t_customerProperty = "Cash Sale", .t_customerIDProperty = customerID, .t_staffProperty = 1, .t_staffStringProperty = "Admin",
+        Dim o As New orderDTO With {.t_customerProperty = customer, .t_customerIDProperty = customerID, .t_staffProperty = 1, .t_staffStringProperty = "Admin",
             .t_soldTo1Property = "Cash Sale", .t_soldTo2Property = "", .t_soldTo3Property = "", .t_deliveredTo1Property = "", .t_deliveredTo2Property = "",
             .t_deliveredTo3Property = "", .t_orderNotesProperty = notes, .t_gstProperty = Math.Round(price * qty / 11, 2), .t_discountProperty = 0,
             .t_orderTotalProperty = price * qty, .t_givenProperty = paid, .t_changeProperty = 0, .NumberOfPeopleProperty = 2, .t_showProperty = 1}
