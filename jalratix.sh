@@ -9,6 +9,8 @@ OUT=$ROOT/build
 export MONO_IOMAP=all
 # The program parses amounts in the culture it formats them in (Common.Constants.defaultCulture, en-AU).
 export LANG=en_AU.UTF-8
+# The forms scale to their font: fonts.conf gives their Windows fonts Liberation Sans, which measures as they do.
+export FONTCONFIG_FILE=$ROOT/fonts.conf
 
 build() {
   dotnet build stubs/SqlServer/SqlServerStandIn.vbproj -c Release -o "$OUT/stubs/SqlServer" -v:q -nologo || return 1

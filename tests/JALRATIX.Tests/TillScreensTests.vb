@@ -47,4 +47,20 @@ Public Class TillScreensTests
                      Till.Click(m.btnClose_PrinterLogs)
                  End Sub)
     End Sub
+
+    ''' <summary>On the 1366-wide screen the start opens, a table's send buttons lie inside the screen (issue 24).</summary>
+    <Fact>
+    Public Sub TableSendButtonsLieInsideTheScreen()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Assert.True(Till.WaitFor(Function() m.tbl27.Visible AndAlso m.tbl27.BackColor = TableTests.free), Till.State())
+                     Till.Tap(m.tbl27)
+                     Till.Click(m.btn_2_covers)
+                     Assert.Equal("TABLE: 27", m.btnSelectTable.Text)
+                     For Each b As Control In {m.btnAccount_2, m.btn_print_half_way, m.btnSendThenPay}
+                         Dim r = b.Parent.RectangleToScreen(b.Bounds)
+                         Assert.True(Screen.PrimaryScreen.Bounds.Contains(r), b.Name & " at " & r.ToString())
+                     Next
+                 End Sub)
+    End Sub
 End Class
