@@ -244,4 +244,17 @@ Public Class FloorTests
                         Assert.Equal(12.0, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0", orderID)), 2)
                     End Sub)
     End Sub
+
+    ''' <summary>Issue 24: after the start, every table shown on the floor's first level is the control under its centre (none lies under the floor's header).</summary>
+    <Fact>
+    Public Sub EachTableOnTheFloorIsTheControlUnderItsCentre()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Till.Click(m.btn1)
+                     Dim tables = Enumerable.Range(1, 50).Select(Function(n) Screens.Member(Of Button)(m, "tbl" & n)).Where(Function(t) t.Visible).ToList()
+                     Assert.Equal(50, tables.Count)
+                     Dim covered = tables.Where(Function(t) m.xPanel_Floor.GetChildAtPoint(t.Location + New Size(t.Width \ 2, t.Height \ 2), GetChildAtPointSkip.Invisible) IsNot t)
+                     Assert.Equal("", String.Join(" ", covered.Select(Function(t) t.Text)))
+                 End Sub)
+    End Sub
 End Class

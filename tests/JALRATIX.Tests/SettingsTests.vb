@@ -27,7 +27,7 @@ Public Class SimplyTouchTests
         Dim dao As New simplyTouchDAOImpl
         Dim map = dao.getFloorMap()
         Assert.Equal(50, map.Count)
-        Assert.Equal(1, dao.updateFloorMap(7, 333, 222))
+        Assert.Equal(1, dao.updateFloorMap(7, 333, 422))
         map = dao.getFloorMap()
         Assert.Equal(333, map(6).theXProperty)
         Assert.Equal(1, map(6).t_levelProperty)
@@ -44,7 +44,7 @@ Public Class SimplyTouchTests
         Assert.Contains(nick, dao.getAllMaps())
         Dim saved = dao.getFloorMapByNickname(nick)
         Assert.Equal(50, saved.Count)
-        Assert.Equal(222, saved(6).theYProperty)
+        Assert.Equal(422, saved(6).theYProperty)
         Assert.Equal(1, dao.doesFloorNameExit(nick))
     End Sub
 
