@@ -366,6 +366,7 @@ Partial Public Class frmMain
             Dim tempEmptycartDTO As New List(Of cartDTO)
             dgCart.DataSource = tempEmptycartDTO
         End If
+        setCartColumns()
 
         'Make the column smaller when there are too many items and a scrollbar exists
         If cartHeight = 80 Then

@@ -314,6 +314,7 @@ Partial Public Class frmMain
         Dim clartDTO As List(Of cartDTO) = New List(Of cartDTO)
         'clear the grid
         dgCart.DataSource = clartDTO
+        setCartColumns()
         ' The width is set after binding because binding rebuilds the columns.
         dgCart.Columns(6).Width = "70"
         btn_cat_1.Select()

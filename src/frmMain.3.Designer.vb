@@ -820,7 +820,7 @@ Partial Class frmMain
         Me.btn_20_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_20_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_20_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_20_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_20_covers.Location = New System.Drawing.Point(130, 466)
         Me.btn_20_covers.Name = "btn_20_covers"
         Me.btn_20_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_20_covers.TabIndex = 776
@@ -835,7 +835,7 @@ Partial Class frmMain
         Me.btn_19_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_19_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_19_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_19_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_19_covers.Location = New System.Drawing.Point(27, 466)
         Me.btn_19_covers.Name = "btn_19_covers"
         Me.btn_19_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_19_covers.TabIndex = 775
@@ -850,7 +850,7 @@ Partial Class frmMain
         Me.btn_18_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_18_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_18_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_18_covers.Location = New System.Drawing.Point(233, 40)
+        Me.btn_18_covers.Location = New System.Drawing.Point(233, 395)
         Me.btn_18_covers.Name = "btn_18_covers"
         Me.btn_18_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_18_covers.TabIndex = 774
@@ -865,7 +865,7 @@ Partial Class frmMain
         Me.btn_17_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_17_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_17_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_17_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_17_covers.Location = New System.Drawing.Point(130, 395)
         Me.btn_17_covers.Name = "btn_17_covers"
         Me.btn_17_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_17_covers.TabIndex = 773
@@ -880,7 +880,7 @@ Partial Class frmMain
         Me.btn_16_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_16_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_16_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_16_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_16_covers.Location = New System.Drawing.Point(27, 395)
         Me.btn_16_covers.Name = "btn_16_covers"
         Me.btn_16_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_16_covers.TabIndex = 772
@@ -895,7 +895,7 @@ Partial Class frmMain
         Me.btn_15_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_15_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_15_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_15_covers.Location = New System.Drawing.Point(233, 40)
+        Me.btn_15_covers.Location = New System.Drawing.Point(233, 324)
         Me.btn_15_covers.Name = "btn_15_covers"
         Me.btn_15_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_15_covers.TabIndex = 771

@@ -11,7 +11,7 @@ Partial Class frmMain
         'btn_7_covers
         '
         Me.btn_7_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_7_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_7_covers.Location = New System.Drawing.Point(27, 182)
         Me.btn_7_covers.Name = "btn_7_covers"
         Me.btn_7_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_7_covers.TabIndex = 754
@@ -41,7 +41,7 @@ Partial Class frmMain
         Me.btn_14_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_14_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_14_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_14_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_14_covers.Location = New System.Drawing.Point(130, 324)
         Me.btn_14_covers.Name = "btn_14_covers"
         Me.btn_14_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_14_covers.TabIndex = 767
@@ -71,7 +71,7 @@ Partial Class frmMain
         Me.btn_8_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_8_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_8_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_8_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_8_covers.Location = New System.Drawing.Point(130, 182)
         Me.btn_8_covers.Name = "btn_8_covers"
         Me.btn_8_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_8_covers.TabIndex = 755
@@ -86,7 +86,7 @@ Partial Class frmMain
         Me.btn_6_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_6_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_6_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_6_covers.Location = New System.Drawing.Point(233, 40)
+        Me.btn_6_covers.Location = New System.Drawing.Point(233, 111)
         Me.btn_6_covers.Name = "btn_6_covers"
         Me.btn_6_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_6_covers.TabIndex = 759
@@ -101,7 +101,7 @@ Partial Class frmMain
         Me.btn_13_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_13_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_13_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_13_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_13_covers.Location = New System.Drawing.Point(27, 324)
         Me.btn_13_covers.Name = "btn_13_covers"
         Me.btn_13_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_13_covers.TabIndex = 766
@@ -116,7 +116,7 @@ Partial Class frmMain
         Me.btn_10_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_10_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_10_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_10_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_10_covers.Location = New System.Drawing.Point(27, 253)
         Me.btn_10_covers.Name = "btn_10_covers"
         Me.btn_10_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_10_covers.TabIndex = 763
@@ -131,7 +131,7 @@ Partial Class frmMain
         Me.btn_9_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_9_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_9_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_9_covers.Location = New System.Drawing.Point(233, 40)
+        Me.btn_9_covers.Location = New System.Drawing.Point(233, 182)
         Me.btn_9_covers.Name = "btn_9_covers"
         Me.btn_9_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_9_covers.TabIndex = 756
@@ -146,7 +146,7 @@ Partial Class frmMain
         Me.btn_5_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_5_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_5_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_5_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_5_covers.Location = New System.Drawing.Point(130, 111)
         Me.btn_5_covers.Name = "btn_5_covers"
         Me.btn_5_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_5_covers.TabIndex = 758
@@ -161,7 +161,7 @@ Partial Class frmMain
         Me.btn_12_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_12_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_12_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_12_covers.Location = New System.Drawing.Point(233, 40)
+        Me.btn_12_covers.Location = New System.Drawing.Point(233, 253)
         Me.btn_12_covers.Name = "btn_12_covers"
         Me.btn_12_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_12_covers.TabIndex = 765
@@ -176,7 +176,7 @@ Partial Class frmMain
         Me.btn_11_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_11_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_11_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_11_covers.Location = New System.Drawing.Point(130, 40)
+        Me.btn_11_covers.Location = New System.Drawing.Point(130, 253)
         Me.btn_11_covers.Name = "btn_11_covers"
         Me.btn_11_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_11_covers.TabIndex = 764
@@ -191,7 +191,7 @@ Partial Class frmMain
         Me.btn_4_covers.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_4_covers.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_4_covers.ForeColor = System.Drawing.Color.White
-        Me.btn_4_covers.Location = New System.Drawing.Point(27, 40)
+        Me.btn_4_covers.Location = New System.Drawing.Point(27, 111)
         Me.btn_4_covers.Name = "btn_4_covers"
         Me.btn_4_covers.Size = New System.Drawing.Size(102, 70)
         Me.btn_4_covers.TabIndex = 757

@@ -84,52 +84,7 @@ Partial Public Class frmMain
         dgTableCart.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
 
-        ' dgCart must already have at least 42 columns here, or these index calls throw.
-        dgCart.Columns(1).DefaultCellStyle.WrapMode = DataGridViewTriState.True
-        dgCart.Columns(1).Width = "179"
-        dgCart.Columns(5).Width = "29"
-
-        ' Only columns 1, 5 and 6 stay visible. Columns 1 and 5 get fixed widths, and column 1
-        ' wraps its text.
-        dgCart.Columns(2).Visible = False
-        dgCart.Columns(3).Visible = False
-        dgCart.Columns(4).Visible = False
-        dgCart.Columns(0).Visible = False
-        dgCart.Columns(7).Visible = False
-        dgCart.Columns(8).Visible = False
-        dgCart.Columns(9).Visible = False
-        dgCart.Columns(10).Visible = False
-        dgCart.Columns(11).Visible = False
-        dgCart.Columns(12).Visible = False
-        dgCart.Columns(13).Visible = False
-        dgCart.Columns(14).Visible = False
-        dgCart.Columns(15).Visible = False
-        dgCart.Columns(16).Visible = False
-        dgCart.Columns(17).Visible = False
-        dgCart.Columns(18).Visible = False
-        dgCart.Columns(19).Visible = False
-        dgCart.Columns(20).Visible = False
-        dgCart.Columns(21).Visible = False
-        dgCart.Columns(22).Visible = False
-        dgCart.Columns(23).Visible = False
-        dgCart.Columns(24).Visible = False
-        dgCart.Columns(25).Visible = False
-        dgCart.Columns(26).Visible = False
-        dgCart.Columns(27).Visible = False
-        dgCart.Columns(28).Visible = False
-        dgCart.Columns(29).Visible = False
-        dgCart.Columns(30).Visible = False
-        dgCart.Columns(31).Visible = False
-        dgCart.Columns(32).Visible = False
-        dgCart.Columns(33).Visible = False
-        dgCart.Columns(34).Visible = False
-        dgCart.Columns(35).Visible = False
-        dgCart.Columns(36).Visible = False
-        dgCart.Columns(37).Visible = False
-        dgCart.Columns(38).Visible = False
-        dgCart.Columns(39).Visible = False
-        dgCart.Columns(40).Visible = False
-        dgCart.Columns(41).Visible = False
+        setCartColumns()
 
         ' These lines style the grids on the frmSearch and frmSearchReservation instances, not on
         ' this form.
@@ -194,6 +149,56 @@ Partial Public Class frmMain
 
         ' The floor map is placed after all styling and always starts on level 1.
         drawFloorMapOnlyOnce()
+    End Sub
+
+    ' Binding a new list to dgCart rebuilds its columns, so each binding sets them again.
+    Public Sub setCartColumns()
+        ' dgCart must already have at least 42 columns here, or these index calls throw.
+        dgCart.Columns(1).DefaultCellStyle.WrapMode = DataGridViewTriState.True
+        dgCart.Columns(1).Width = "179"
+        dgCart.Columns(5).Width = "29"
+
+        ' Only columns 1, 5 and 6 stay visible. Columns 1 and 5 get fixed widths, and column 1
+        ' wraps its text.
+        dgCart.Columns(2).Visible = False
+        dgCart.Columns(3).Visible = False
+        dgCart.Columns(4).Visible = False
+        dgCart.Columns(0).Visible = False
+        dgCart.Columns(7).Visible = False
+        dgCart.Columns(8).Visible = False
+        dgCart.Columns(9).Visible = False
+        dgCart.Columns(10).Visible = False
+        dgCart.Columns(11).Visible = False
+        dgCart.Columns(12).Visible = False
+        dgCart.Columns(13).Visible = False
+        dgCart.Columns(14).Visible = False
+        dgCart.Columns(15).Visible = False
+        dgCart.Columns(16).Visible = False
+        dgCart.Columns(17).Visible = False
+        dgCart.Columns(18).Visible = False
+        dgCart.Columns(19).Visible = False
+        dgCart.Columns(20).Visible = False
+        dgCart.Columns(21).Visible = False
+        dgCart.Columns(22).Visible = False
+        dgCart.Columns(23).Visible = False
+        dgCart.Columns(24).Visible = False
+        dgCart.Columns(25).Visible = False
+        dgCart.Columns(26).Visible = False
+        dgCart.Columns(27).Visible = False
+        dgCart.Columns(28).Visible = False
+        dgCart.Columns(29).Visible = False
+        dgCart.Columns(30).Visible = False
+        dgCart.Columns(31).Visible = False
+        dgCart.Columns(32).Visible = False
+        dgCart.Columns(33).Visible = False
+        dgCart.Columns(34).Visible = False
+        dgCart.Columns(35).Visible = False
+        dgCart.Columns(36).Visible = False
+        dgCart.Columns(37).Visible = False
+        dgCart.Columns(38).Visible = False
+        dgCart.Columns(39).Visible = False
+        dgCart.Columns(40).Visible = False
+        dgCart.Columns(41).Visible = False
     End Sub
 
     Public Sub drawFloorMapOnlyOnce()

@@ -63,4 +63,35 @@ Public Class TillScreensTests
                      Next
                  End Sub)
     End Sub
+
+    ''' <summary>With two products added, the cart shows only the product, quantity and price columns (issue 27).</summary>
+    <Fact>
+    Public Sub CartKeepsItsColumnsAfterEachProduct()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim ale = TillData.NewProduct(Db.Unique("Cart Ale"), "Cart Test", 9)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     m.updateCart(ale, "", 0)
+                     m.updateCart(ale, "", 0)
+                     Dim shown = m.dgCart.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.Index)
+                     Assert.Equal({1, 5, 6}, shown)
+                     Assert.Equal(179, m.dgCart.Columns(1).Width)
+                 End Sub)
+    End Sub
+
+    ''' <summary>A free table's covers panel shows each of covers 1 to 20 and Other uncovered (issue 27).</summary>
+    <Fact>
+    Public Sub EachCoversButtonIsTheControlUnderItsCentre()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Assert.True(Till.WaitFor(Function() m.tbl5.Visible AndAlso m.tbl5.BackColor = TableTests.free), Till.State())
+                     Till.Tap(m.tbl5)
+                     Dim buttons = Enumerable.Range(1, 20).Select(Function(n) Screens.Member(Of Button)(m, "btn_" & n & "_covers")).Concat({m.btn_Other_covers})
+                     Dim covered = buttons.Where(Function(b) m.xPanel_covers.GetChildAtPoint(b.Location + New Size(b.Width \ 2, b.Height \ 2)) IsNot b)
+                     Assert.Equal("", String.Join(" ", covered.Select(Function(b) b.Name)))
+                     Till.Click(m.btnCancel_covers)
+                 End Sub)
+    End Sub
 End Class
