@@ -226,7 +226,7 @@ Partial Public Class mainFunctions
                                     theLinePrice = theLinePrice & "\r\n"
                                     theWord = Trim(shortText)
                                     theLine = theLine & "\r\n  " & Trim(theWord).Substring(0, 31)
-                                    shortText = shortText.Substring(31, shortText.Length - 31)
+                                    shortText = theWord.Substring(31, theWord.Length - 31)
                                 End If
                             End If
                         End While
