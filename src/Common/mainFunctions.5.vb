@@ -408,7 +408,7 @@ Partial Public Class mainFunctions
 
                 ' The ALL TILLS block appears only when this till's total and the all-tills sum
                 ' differ. Both are Doubles compared exactly.
-                If totalActual <> totalFullReportTrue Then
+                If totalActual - totalTips <> totalFullReportTrue Then
 
                     paymentReportLabels = paymentReportLabels & "\r\n                          ==================\r\n"
 
