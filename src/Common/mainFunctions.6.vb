@@ -52,9 +52,9 @@ Partial Public Class mainFunctions
             prices = prices + String.Format("{0:C}", thisReportViewList.Item(d).ExpectedProperty) + "\r\n"
         Next
         ordertypes = ordertypes + "\r\n\r\n============="
-        ' The grand total comes from the first row only, so the list must hold at least one row.
-        ' An empty result throws ArgumentOutOfRangeException here.
-        ordertypes = ordertypes + "\r\nTOTAL: " + String.Format("{0:C}", thisReportViewList.Item(0).t_totalProperty) 'grand total
+        ' The grand total comes from the first row only.
+        ' An empty result shows a zero total.
+        ordertypes = ordertypes + "\r\nTOTAL: " + String.Format("{0:C}", If(thisReportViewList.Count > 0, thisReportViewList.Item(0).t_totalProperty, 0)) 'grand total
         ordertypes = ordertypes + "\r\n============="
 
         ' prices is added before ordertypes, each as a single list entry.
@@ -338,8 +338,8 @@ Partial Public Class mainFunctions
 
             ' days and hours are Strings that hold numbers and are used in arithmetic through
             ' implicit conversion, which needs Option Strict Off. The whole part is the text of
-            ' calc before the decimal point. When there is no point, the division was exact.
-            Dim calc As Double = theMinutes / 1440
+            ' calc before the decimal point. calc is rounded down, so it holds no point.
+            Dim calc As Double = Math.Floor(theMinutes / 1440)
             If calc > 0 Then
                 If calc.ToString.IndexOf(".") = -1 Then
                     days = calc
@@ -348,7 +348,7 @@ Partial Public Class mainFunctions
                 End If
                 theMinutes = theMinutes - ((days) * 1440)
             End If
-            calc = theMinutes / 60
+            calc = Math.Floor(theMinutes / 60)
             If calc > 0 Then
                 If calc.ToString.IndexOf(".") = -1 Then
                     hours = calc
