@@ -40,6 +40,7 @@ Partial Public Class mainFunctions
                          Or orinigalCart(i).t_productProperty = "******* MAIN *******" Or orinigalCart(i).t_productProperty = "****** DESSERTS ******" Or orinigalCart(i).t_productProperty = "********* SHARE ********" _
                          Or orinigalCart(i).t_productProperty = "********* TA ********" Or orinigalCart(i).t_productProperty = "******* CONTINUE ******" _
                          Or orinigalCart(i).t_productProperty = "******* SIDES *******" Or orinigalCart(i).t_productProperty = "******* MTF *******" _
+                         Or orinigalCart(i).t_productProperty = "******* LUNCH *******" _
                          Or orinigalCart(i).t_productProperty = "******* HOLD *******" Or orinigalCart(i).t_productProperty = "******* TBC *******" _
                          Or orinigalCart(i).t_productProperty = "**** TBC Coffees ***" Or orinigalCart(i).t_productProperty = "**** No Entrees ****" _
                          Or orinigalCart(i).t_productProperty = "****** Hold Kitchen ******" Or orinigalCart(i).t_productProperty = "**** Ignore Kitchen ****" _
@@ -61,8 +62,7 @@ Partial Public Class mainFunctions
                     ' line cannot be expanded again.
                     For i = 0 To orinigalCart.Count - 1
                         ' Expansion needs an exact match on the upper-cased name. The removal pass
-                        ' further down matches by substring, so a name that only contains a
-                        ' banquet name is removed without being expanded.
+                        ' further down uses the same exact names, so only expanded lines are removed.
                         Select Case orinigalCart(i).t_productProperty.ToUpper()
 
                             ' Worked example: "Downtown Banquet (Fatoush)" with qty 2 appends an
@@ -76,7 +76,7 @@ Partial Public Class mainFunctions
                                     ' VB has no escape sequences, so the "\r\n" text here is
                                     ' printed as literal characters; the actual line breaks come
                                     ' from vbCrLf. The heading is "DOWNTOWN-BANQUET" with a
-                                    ' hyphen, so the Contains("DOWNTOWN BANQUET") removal below
+                                    ' hyphen, so the removal below
                                     ' does not delete this new line.
                                     newLineItem.t_productProperty = "DOWNTOWN-BANQUET\r\n" & vbCrLf & vbCrLf & "Entree Cold:" & vbCrLf & "HUMMUS" & vbCrLf & "BABA GHANOUSH" & vbCrLf & "LABNE" & vbCrLf & "SHANGLISH" & vbCrLf & "MIXED PICKLES" & vbCrLf & "VINE LEAVES" & vbCrLf & "KIBBI NEYEH" & vbCrLf & "TABOULI" & vbCrLf & "FATOUSH" & vbCrLf & "TABOULI" & "\r\n" & vbCrLf & "ENTRÉE HOT:" & vbCrLf & "KABKOUB" & vbCrLf & "SAMBUSEK" & vbCrLf & "LEBANESE SAUSAGE" & vbCrLf & "CORRIANDER POTATOES"
                                 ElseIf orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN BANQUET (FATOUSH)" Then
@@ -239,22 +239,22 @@ Partial Public Class mainFunctions
                     ' new end.
                     For i = 0 To orinigalCart.Count - 1
                         If i > orinigalCart.Count - 1 Then Exit For
-                        If orinigalCart(i).t_productProperty.ToUpper().Contains("DOWNTOWN BANQUET") Then
+                        If orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN BANQUET" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN BANQUET (TABOULI)" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN BANQUET (FATOUSH)" Then
                             orinigalCart.RemoveAt(i)
                             ' Stepping back one re-checks this index, which now holds the line
                             ' that followed the removed one. Without it, a banquet directly after
                             ' another banquet would be skipped.
                             i = i - 1
-                        ElseIf orinigalCart(i).t_productProperty.ToUpper().Contains("DOWNTOWN SEAFOOD BANQUET") Then
+                        ElseIf orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN SEAFOOD BANQUET" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN SEAFOOD BANQUET (TABOULI)" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN SEAFOOD BANQUET (FATOUSH)" Then
                             orinigalCart.RemoveAt(i)
                             i = i - 1
-                        ElseIf orinigalCart(i).t_productProperty.ToUpper().Contains("DOWNTOWN MIXED GRILL BANQUET") Then
+                        ElseIf orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN MIXED GRILL BANQUET" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN MIXED GRILL BANQUET (TABOULI)" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN MIXED GRILL BANQUET (FATOUSH)" Then
                             orinigalCart.RemoveAt(i)
                             i = i - 1
-                        ElseIf orinigalCart(i).t_productProperty.ToUpper().Contains("DOWNTOWN STANDARD BANQUET") Then
+                        ElseIf orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN STANDARD BANQUET" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN STANDARD BANQUET (TABOULI)" Or orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN STANDARD BANQUET (FATOUSH)" Then
                             orinigalCart.RemoveAt(i)
                             i = i - 1
-                        ElseIf orinigalCart(i).t_productProperty.ToUpper().Contains("DOWNTOWN MEZZA BANQUET") Then
+                        ElseIf orinigalCart(i).t_productProperty.ToUpper() = "DOWNTOWN MEZZA BANQUET" Then
                             orinigalCart.RemoveAt(i)
                             i = i - 1
 
