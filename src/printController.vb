@@ -44,11 +44,12 @@ Public Class printController
                 Receipt.SetDataSource(receiptToPrint)
                 CrystalReportViewer1.ReportSource = Receipt
                 Dim mmm As TextObject = Receipt.ReportDefinition.ReportObjects("txt7")
-                ' This builds a Crystal string literal: it wraps the text in single quotes and
-                ' doubles any embedded quote. Example: Joe's becomes 'Joe''s'. VB strings have no
+                ' This builds a Crystal string literal: it wraps the text in single quotes. The
+                ' item lines come with their quotes already doubled (printSmallReceipt), as
+                ' doPrint.superFastReceiptPrint takes them. VB strings have no
                 ' escapes, so "\r\n" matches the four literal characters, which are replaced by a
                 ' chr(10) join.
-                Receipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrint.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
+                Receipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrint.Item(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") + "'"
 
 
                 Dim mq As TextObject = Receipt.ReportDefinition.ReportObjects("txt15")

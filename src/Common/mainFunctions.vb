@@ -533,7 +533,7 @@ Partial Public Class mainFunctions
                                     productCost += "\r\n"
                                     lastLine = Trim(itemWorking)
                                     productName += "\r\n  " & Trim(lastLine).Substring(0, 31)
-                                    itemWorking = itemWorking.Substring(31, itemWorking.Length - 31)
+                                    itemWorking = lastLine.Substring(31, lastLine.Length - 31)
                                 End If
                             End If
                         End While
