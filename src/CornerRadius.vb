@@ -47,6 +47,7 @@ Public Class CornerRadius
             Return _bottomLeft
         End Get
         Set(ByVal value As Int32)
+            _all = _all AndAlso (value = _bottomLeft)
             _bottomLeft = value
         End Set
     End Property
@@ -56,6 +57,7 @@ Public Class CornerRadius
             Return _bottomRight
         End Get
         Set(ByVal value As Int32)
+            _all = _all AndAlso (value = _bottomRight)
             _bottomRight = value
         End Set
     End Property
@@ -65,6 +67,7 @@ Public Class CornerRadius
             Return _topLeft
         End Get
         Set(ByVal value As Int32)
+            _all = _all AndAlso (value = _topLeft)
             _topLeft = value
         End Set
     End Property
@@ -74,6 +77,7 @@ Public Class CornerRadius
             Return _topRight
         End Get
         Set(ByVal value As Int32)
+            _all = _all AndAlso (value = _topRight)
             _topRight = value
         End Set
     End Property
