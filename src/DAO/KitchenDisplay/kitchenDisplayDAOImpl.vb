@@ -81,7 +81,7 @@ Namespace DAO.KitchenDisplay
             selectCommand.Parameters.AddWithValue("@tableName", tableName)
             getKitchenDisplay = New List(Of kitchenDisplayGetDTO)
 
-            ' dateNow and orderID are not wrapped in isnull. Any error is swallowed, and the rows
+            ' dateNow and orderID are not wrapped in isnull. Any error is logged, and the rows
             ' read so far are returned.
             Try
                 selectCommand.Connection.Open()
@@ -102,6 +102,7 @@ Namespace DAO.KitchenDisplay
                     getKitchenDisplay.Add(kitchenItem)
                 End While
             Catch ex As Exception
+                errorDAO.insertError("KitchenDisplay Get: " & ex.Message)
             Finally
                 selectCommand.Connection.Close()
             End Try
@@ -117,11 +118,11 @@ Namespace DAO.KitchenDisplay
         Public Function updateKitchenDisplay(orderID As Integer, newText As String) As Integer Implements kitchenDisplayDAO.updateKitchenDisplay
 
             Dim theSqlCommand As New SqlCommand
-            ' Appends to every row with this orderID. Existing items are cast to varchar(250)
-            ' first, so only their first 250 characters survive. A null newText appends nothing.
+            ' Appends to every row with this orderID. Existing items are cast to nvarchar(max)
+            ' first, so they are kept whole. A null newText appends nothing.
             theSqlCommand.CommandText = "update kitchenDisplay " & _
-                "set orderItems = CAST(orderItems as varchar(250)) + @newText where orderID = " & orderID
-            theSqlCommand.Parameters.Add("@newText", SqlDbType.VarChar).Value = If(newText, "")
+                "set orderItems = CAST(orderItems as nvarchar(max)) + @newText where orderID = " & orderID
+            theSqlCommand.Parameters.Add("@newText", SqlDbType.NVarChar).Value = If(newText, "")
 
             theSqlCommand.Connection = DBConnection
 
