@@ -167,7 +167,9 @@ Namespace DAO.OnlineOrdering
 
 
                         Catch ex As Exception
-                            'Continue...
+                            ' A failed read drops everything read so far, so no partial order is stored.
+                            onlineOrderDTOList.Clear()
+                            onlineOrderItemsList.Clear()
                         Finally
                             cmd.Connection.Close()
                         End Try
@@ -199,6 +201,8 @@ Namespace DAO.OnlineOrdering
                                 'Check to see if the order has already been added to powerDB
                                 If (checkIfOrderIDinDatabase(onlineOrderDTOList.Item(t).onlineOrderIDProperty) > 0) Then
                                     orderIDinDatabase = 1
+                                    ' Stored locally but still unflagged online, so flag it now.
+                                    updateOnline(New List(Of Integer) From {onlineOrderDTOList.Item(t).onlineOrderIDProperty})
                                 End If
                             Next
 
@@ -396,14 +400,17 @@ Namespace DAO.OnlineOrdering
         ''' <summary>
         ''' Runs a prepared command, with text and parameters already set, on the local database.
         ''' Returns the total rows affected across a multi-statement batch, or 0 after a
-        ''' SqlException.
+        ''' SqlException. The batch runs in one transaction, so it is stored whole or not at all.
         ''' </summary>
         Private Function processCommand(ByVal cmd As SqlCommand) As Integer
             Dim output As Integer
             cmd.Connection = DBConnection
             Try
                 DBConnection.Open()
-                output = cmd.ExecuteNonQuery()
+                cmd.Transaction = DBConnection.BeginTransaction()
+                Dim affected As Integer = cmd.ExecuteNonQuery()
+                cmd.Transaction.Commit()
+                output = affected
             Catch ex As SqlException
                 'Continue, no error needed
             Finally
@@ -852,6 +859,7 @@ Namespace DAO.OnlineOrdering
                                 'End: ZEBRA
                             Catch ex As Exception
                             End Try
+                            OnlineOrderDAOImpl1.setOrderAsPrinted(TheonlineOrderID)
                         Else
                             doPrint.printReceipt_DTO = onlinePrintOrder
                             doPrint.printReceipt_Kitchen(kitchenNum)
@@ -1334,7 +1342,7 @@ Namespace DAO.OnlineOrdering
 
         ''' <summary>
         ''' One entry per item. The text is the product name, a CRLF, then the extras with each
-        ''' "&lt;br&gt;" as a new line, and single quotes are doubled.
+        ''' "&lt;br&gt;" as a new line.
         ''' </summary>
         Public Function getOrderItems(ByVal onlineOrderID As Integer) As List(Of orderItemsDTO)
             Dim getSQL As String = "Select t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice from onlineOrderItems where onlineOrderID = " & onlineOrderID
@@ -1354,7 +1362,7 @@ Namespace DAO.OnlineOrdering
                 While reader.Read()
                     Dim tmpOrderItem As New orderItemsDTO
 
-                    tmpOrderItem.t_dscaProperty = reader("t_product") & vbCrLf & reader("t_productExtras").ToString().Replace("<br>", vbCrLf).Replace("'", "''")
+                    tmpOrderItem.t_dscaProperty = reader("t_product") & vbCrLf & reader("t_productExtras").ToString().Replace("<br>", vbCrLf)
                     tmpOrderItem.t_amtaProperty = reader("t_productPrice") + reader("t_productExtrasPrice")
                     tmpOrderItem.t_qanaProperty = reader("t_qty")
 
