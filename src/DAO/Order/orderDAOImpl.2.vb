@@ -228,10 +228,10 @@ Partial Public Class orderDAOImpl
                                     objorderDTO.t_orderNotesProperty = "TAKEAWAY: " & tn
                                 End If
                             Else
-                                ' Puts back a leading zero and appends the name when one applies.
+                                ' Pads the number to two digits and appends the name when one applies.
                                 ' For example, tn = 7 with customer ID 1500 gives "TAKEAWAY: 07"
                                 ' followed by a space and the name.
-                                objorderDTO.t_orderNotesProperty = "TAKEAWAY: " & "0" & tn & customerName
+                                objorderDTO.t_orderNotesProperty = "TAKEAWAY: " & tn.ToString("00") & customerName
                             End If
 
                         ElseIf objorderDTO.t_orderNotesProperty.Trim = "TAKEAWAY: 100" Then
