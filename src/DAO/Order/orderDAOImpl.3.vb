@@ -331,7 +331,7 @@ Partial Public Class orderDAOImpl
         SELECTsql = "Select A.*, isnull(B.isPrinted, '') as isPrinted from ("
         ' The day filters use the client clock (Now), but DATEDIFF uses the server clock ({fn
         ' NOW()}). If the two clocks drift apart, the minute count shifts by the same amount.
-        SELECTsql += vbCrLf & "Select XX.t_date, DATEDIFF(minute, XX.t_date ,{fn NOW()}) as timeDifference, YY.tableName from"
+        SELECTsql += vbCrLf & "Select XX.t_date, XX.t_orderID, DATEDIFF(minute, XX.t_date ,{fn NOW()}) as timeDifference, YY.tableName from"
         SELECTsql += vbCrLf & "(select t_date, t_orderID from orders where t_show = 1) XX,"
         ' The CAST to varchar(250) gives the notes a value that can be grouped and compared. Each
         ' table name keeps only its lowest order ID from today or yesterday, so the waiting time
@@ -356,7 +356,7 @@ Partial Public Class orderDAOImpl
                 Dim theDTO As JALRATIX.DTO.Order.openOrders = New JALRATIX.DTO.Order.openOrders
                 theDTO.TableNameProperty = theSQLDataReader("tableName")
                 theDTO.MinuteDifferenceProperty = theSQLDataReader("timeDifference")
-                theDTO.OrderIDProperty = CInt(theSQLDataReader("timeDifference"))
+                theDTO.OrderIDProperty = CInt(theSQLDataReader("t_orderID"))
                 ' An empty isPrinted means the left join found no later bill print for this table.
                 If theSQLDataReader("isPrinted") = "" Then
                     theDTO.isPrintedProperty = 0
