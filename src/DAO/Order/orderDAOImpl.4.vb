@@ -289,7 +289,7 @@ Partial Public Class orderDAOImpl
                     x.t_amtaProperty = CDbl(reader("t_amta"))
 
                 Catch ex As Exception
-                    x.t_amtaProperty = CDbl(reader("t_amta"))
+                    x.t_amtaProperty = 0
                 End Try
 
                 x.t_dscaProperty = reader("t_dsca")
@@ -368,9 +368,9 @@ Partial Public Class orderDAOImpl
         Dim command As New SqlCommand()
 
         ' Both statements run as one batch, so the returned count covers both. The same amount
-        ' comes off the order total, t_given and each payment row of the order.
+        ' comes off the order total, t_given and one payment row of the order.
         command.CommandText = "update orders set [t_gst] = [t_gst] - " & t_tax & ", [t_orderTotal] = [t_orderTotal] - " & t_amtaIncGst & ", [t_given] = [t_given] - " & t_amtaIncGst & " where [t_orderID] = " & orderID & ""
-        command.CommandText += vbCrLf & "update payments set [t_paid] = [t_paid] - " & t_amtaIncGst & " where [t_orderID] = " & orderID & ""
+        command.CommandText += vbCrLf & "update top (1) payments set [t_paid] = [t_paid] - " & t_amtaIncGst & " where [t_orderID] = " & orderID & ""
         command.Connection = DBConnection
 
         Try
