@@ -134,7 +134,7 @@ Partial Public Class orderDAOImpl
         ' throws to the caller unlogged.
         Cmd.Parameters.AddWithValue("@tableName", If(frmMain.getTableName(CInt(tableName)), ""))
         Dim myReader As SqlDataReader
-        Dim returnValue As String = ""
+        Dim returnValue As Date = Nothing
         Try
             Cmd.Connection.Open()
             myReader = Cmd.ExecuteReader()
