@@ -50,8 +50,8 @@ Partial Public Class orderDAOImpl
 
     Public Function updateOrderPayment(ByVal orderID As Integer, ByVal paid As Double) As Integer Implements orderDAO.updateOrderPayment
         Dim addItemDisplayError As New SqlCommand
-        ' The payment is added to t_paid on every payments row of the order.
-        addItemDisplayError.CommandText = "update [payments] set [t_paid] = t_paid + " & paid & " where t_orderID = " & orderID & ""
+        ' The payment is added to t_paid on one payments row of the order.
+        addItemDisplayError.CommandText = "update top (1) [payments] set [t_paid] = t_paid + " & paid & " where t_orderID = " & orderID & ""
         addItemDisplayError.Connection = DBConnection
         Try
             DBConnection.Open()
@@ -151,12 +151,13 @@ Partial Public Class orderDAOImpl
 
     Public Function updateCoversByTable(ByVal tableName As String, ByVal newCovers As Integer) As Integer Implements orderDAO.updateCoversByTable
         Dim updateCover As New SqlCommand
-        ' This uses the same open-order rule as getCoversByTable but without the today filter. It
-        ' can therefore update an older open order for the table than the one getCoversByTable
-        ' reads. It returns 1 if a row changed and 0 if no open order matched.
+        ' This uses the same open-order rule and today filter as getCoversByTable, so it updates
+        ' the order that getCoversByTable reads. It returns 1 if a row changed and 0 if no open
+        ' order matched.
         updateCover.CommandText = "update orders set numberOfPeople = " & newCovers & " where t_orderID = " & _
                                    "(Select top 1 A.t_orderID from " & _
-                               "(SELECT * FROM orders where t_show = 1 and CAST(t_orderNotes as varchar(250)) = @tableName) A, " & _
+                               "(SELECT * FROM orders where t_show = 1 and CAST(t_orderNotes as varchar(250)) = @tableName " & _
+                               "and year(t_date) = " & Now.Year & " and month(t_date) = " & Now.Month & " and day(t_date) = " & Now.Day & ") A, " & _
                                "(Select t_orderID, (t_orderTotal-t_discount) as t_orderTotal from orders) C where A.t_orderID = C.t_orderID and (C.t_orderTotal - (Select isnull(sum(t_paid), 0) as totalPaid from payments where t_paymentMethod <> 'Account' and t_orderID = A.t_orderID)) > 0.5 order by A.t_orderID asc)"
         updateCover.Parameters.AddWithValue("@tableName", If(tableName, ""))
         updateCover.Connection = DBConnection
