@@ -164,7 +164,7 @@ Partial Public Class orderDAOImpl
             cmd.Connection.Close()
         End Try
         Try
-            If theDiscountNote.Trim <> "" Then
+            If theDiscountNote.Trim <> "" AndAlso theDiscountNote.IndexOf(":: ") >= 0 Then
                 ' Keeps only the text after the first ":: ". For example, "10% off :: Birthday"
                 ' becomes "Birthday".
                 theDiscountNote = theDiscountNote.Substring(theDiscountNote.ToString.IndexOf(":: ") + 3, theDiscountNote.Length - (theDiscountNote.ToString.IndexOf(":: ") + 3))
