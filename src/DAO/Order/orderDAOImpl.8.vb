@@ -104,7 +104,7 @@ Partial Public Class orderDAOImpl
         Return generated_Id
     End Function
     Function checkIfOrderTAorDelivery(ByVal orderID As Integer) As Integer Implements orderDAO.checkIfOrderTAorDelivery
-        Dim sql As String = "Select top 1 isnull(t_driver,0) as t_driver from orders where t_orderID like '%" & orderID & "' order by t_orderID desc"
+        Dim sql As String = "Select top 1 isnull(t_driver,0) as t_driver from orders where t_orderID = " & orderID & " order by t_orderID desc"
         Dim Command As New SqlCommand(sql, DBConnection)
         ' This stays 0 when no order row is found, and a null t_driver also reads as 0.
         Dim generated_Id As Integer
