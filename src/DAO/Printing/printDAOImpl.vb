@@ -170,7 +170,7 @@ Public Class printDAOImpl
 
             theTotal = 0
             For index As Integer = 0 To returnList.Count - 1 Step 1
-                If returnList.Item(index).PaymentTypeProperty <> "Tips (included)" And returnList.Item(index).PaymentTypeProperty <> "Voucher" Then
+                If returnList.Item(index).PaymentTypeProperty <> "Tips (included)" And returnList.Item(index).PaymentTypeProperty <> "VOUCHERS REDEEMED" Then
                     ' Expected holds currency text, such as "$12.50". CDbl reads it back as 12.5
                     ' under the current culture, so the total only comes out right when formatting
                     ' and parsing use the same culture.
