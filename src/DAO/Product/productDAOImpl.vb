@@ -1321,7 +1321,7 @@ Public Class ProductDAOImpl
     Public Function swapHomepage(ByVal oneDTO As DTO.Product.quickProductsDTO, ByVal ID As Integer, ByVal category As Integer) As Integer Implements DAO.Product.productDAO.swapHomepage
         ' Overwrites all five columns of one slot with oneDTO. To exchange two slots, both must be
         ' read before either is written.
-        Dim sqlQuery As String = "update quickProducts set productID_" & category & " = " & oneDTO.productIDProperty & ", description_" & category & " = '" & oneDTO.descriptionProperty.Replace("'", "''") & "', picture_" & category & " = '" & Replace(oneDTO.pictureProperty, "'", "''") & "', color_" & category & " = '" & Replace(oneDTO.colorProperty, "'", "''") & "', t_show_" & category & " = " & oneDTO.t_showProperty & " where ID = " & ID
+        Dim sqlQuery As String = "update quickProducts set productID_" & category & " = " & oneDTO.productIDProperty & ", description_" & category & " = N'" & oneDTO.descriptionProperty.Replace("'", "''") & "', picture_" & category & " = '" & Replace(oneDTO.pictureProperty, "'", "''") & "', color_" & category & " = '" & Replace(oneDTO.colorProperty, "'", "''") & "', t_show_" & category & " = " & oneDTO.t_showProperty & " where ID = " & ID
         Dim updateCommand As New SqlCommand
         updateCommand.CommandText = sqlQuery
         updateCommand.Connection = DBConnection
@@ -1466,9 +1466,11 @@ Public Class ProductDAOImpl
             DBConnection.Open()
             nstock = updateCommand.ExecuteNonQuery()
         Catch ex As SqlException
+            errorDAO.insertError("C60 " & ex.Message)
         Finally
             updateCommand.Connection.Close()
         End Try
+        Return nstock
     End Function
 
     Public Function getWaiterPOSPopup(ByVal productID As Integer) As System.Collections.Generic.List(Of DTO.WaiterPOS.waiterPOSPopupDTO) Implements DAO.Product.productDAO.getWaiterPOSPopup
@@ -1556,6 +1558,7 @@ Public Class ProductDAOImpl
                 theExtra = objDataReader("t_IncTax_s")
             End While
         Catch ex As Exception
+            errorDAO.insertError("C62 " & ex.Message)
         Finally
             objCommand.Connection.Close()
         End Try
