@@ -99,6 +99,8 @@ Partial Public Class reservationDAOImpl
 
             End While
         Catch ex As Exception
+            errorDAO.insertError("returnedBlockedSessionsForDay " & ex.Message)
+            Return "IMPORTANT!! " & vbCrLf & vbCrLf & "Blocked sessions for this day (" & t_day & "-" & t_month & "-" & t_year & ") could not be checked."
         Finally
             command.Connection.Close()
         End Try
