@@ -162,10 +162,10 @@ Namespace DAO.Reservations
                     returnValue.Add(reportDto)
                 Loop
             Catch ex As Exception
-                ' Failures are logged with the "I10" prefix and are not rethrown. Rows read before
-                ' the failure are still sorted, formatted and returned, so an error can yield a
-                ' partial or empty list.
+                ' Failures are logged with the "I10" prefix and then rethrown, so the caller never
+                ' receives a partial or empty list as if it were complete.
                 errorDAO.insertError("I10 " & ex.Message)
+                Throw
             Finally
                 DBCommand.Connection.Close()
             End Try
