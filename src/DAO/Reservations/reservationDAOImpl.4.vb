@@ -40,10 +40,11 @@ Partial Public Class reservationDAOImpl : Implements reservationDAO
             ' 1.67 = 50.1, the string "1850.1", stored as 1850. At 18:05 it gives 8.35, and the
             ' padding "0" makes the string "1808.35", stored as 1808. Without the "0", the minutes
             ' would land in the wrong digit.
-            If (Now.Minute * 1.67) < 10 Then
-                currentTime = Now.Hour & "0" & Now.Minute * 1.67
+            Dim nowTime As DateTime = Now
+            If (nowTime.Minute * 1.67) < 10 Then
+                currentTime = nowTime.Hour & "0" & nowTime.Minute * 1.67
             Else
-                currentTime = (Now.Hour & Now.Minute * 1.67)
+                currentTime = (nowTime.Hour & nowTime.Minute * 1.67)
             End If
             While dr.Read
                 Dim res As New reservationPanelDTO
