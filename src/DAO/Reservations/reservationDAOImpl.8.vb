@@ -20,10 +20,10 @@ Namespace DAO.Reservations
             For counter = 0 To sampleText.Length - 1
                 If sampleText.Substring(counter, 1) = Chr(10) Then
                     If tmpVal2 <> "" Then
-                        ' The character just before the line feed is dropped, which for CRLF text
-                        ' is the carriage return. Blank lines are skipped because tmpVal2 is still
+                        ' A carriage return just before the line feed is dropped, as in CRLF
+                        ' text. Blank lines are skipped because tmpVal2 is still
                         ' empty when their line feed is read.
-                        lstAllLine.Add(tmpVal2.Substring(0, tmpVal2.Count - 1))
+                        lstAllLine.Add(If(tmpVal2.EndsWith(vbCr), tmpVal2.Substring(0, tmpVal2.Length - 1), tmpVal2))
                     End If
                     tmpVal2 = ""
                 Else
