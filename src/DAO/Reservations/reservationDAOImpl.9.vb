@@ -135,7 +135,7 @@ Partial Public Class reservationDAOImpl
 
                 ' Arrival overrides the due flag, so 2 means arrived, 1 means due, and 0 means
                 ' neither.
-                If datareader("t_isArrived") = 1 Then
+                If Not IsDBNull(datareader("t_isArrived")) AndAlso datareader("t_isArrived") = 1 Then
                     theReservation.t_isdueProperty = 2
                 End If
 
