@@ -24,7 +24,7 @@ Public Class simplyTouchDAOImpl
                 theTill.t_paymentIDProperty = reader("t_paymentID")
             End While
         Catch ex As Exception
-
+            Throw
         Finally
             command.Connection.Close()
         End Try
@@ -385,9 +385,11 @@ Public Class simplyTouchDAOImpl
 
         Dim theList As New List(Of String)
 
-        If Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", True).GetValue("printer1") Is Nothing Then
-            t_canPrint = "NO"
-        End If
+        Using checkKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", False)
+            If checkKey.GetValue("printer1") Is Nothing Then
+                t_canPrint = "NO"
+            End If
+        End Using
 
         If t_canPrint = "" Then
             Try
@@ -428,9 +430,11 @@ Public Class simplyTouchDAOImpl
 
         t_canPrint = ""
 
-        If Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", True).GetValue("printerA") Is Nothing Then
-            t_canPrint = "NO"
-        End If
+        Using checkKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", False)
+            If checkKey.GetValue("printerA") Is Nothing Then
+                t_canPrint = "NO"
+            End If
+        End Using
 
         If t_canPrint = "" Then
             Try
@@ -986,10 +990,8 @@ Public Class simplyTouchDAOImpl
         resetTables = 0
         Try
             command.Connection.Open()
-            reader = command.ExecuteReader()
-            While reader.Read()
-                resetTables = 1
-            End While
+            command.ExecuteNonQuery()
+            resetTables = 1
         Catch ex As Exception
         Finally
             command.Connection.Close()
