@@ -49,7 +49,11 @@ Public Class docketOffersDTO
             Return t_expiry
         End Get
         Set(value As String)
-            t_expiry = value
+            If IsNumeric(value) Then
+                t_expiry = value
+            Else
+                t_expiry = 0
+            End If
         End Set
     End Property
 
