@@ -58,12 +58,12 @@ Partial Public Class floorPlanTables
         btn4.Text = otherSettings.t_downstairsProperty
 
         ' The level tab click runs before populateTables. An exception from either call ends the
-        ' load quietly and the form still opens.
+        ' load with a message and the form still opens.
         Try
             btn1_Click_1(sender, e)
             populateTables()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -252,8 +252,9 @@ Partial Public Class floorPlanTables
                         theBtn.Location = New Size(5000, 5000)
                     End If
                 Next
+                ellipse.Dispose()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
 
         End If
