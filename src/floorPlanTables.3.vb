@@ -427,7 +427,7 @@ Partial Public Class floorPlanTables
     End Sub
 
     Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click
-
+        levelSelected = 5
         ' This uses the same five-way highlight reset as btn1 to btn4, with btn5 as the selected
         ' button.
         btn5.BackColor = Color.FromArgb(243, 73, 74)
