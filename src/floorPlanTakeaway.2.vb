@@ -44,7 +44,7 @@ Partial Public Class floorPlanTakeaway
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         ' Runs after the start and end checks above. The "~" that starts a scan is not stored, and
@@ -353,6 +353,10 @@ Partial Public Class floorPlanTakeaway
     ''' openOrderDTO.
     ''' </summary>
     Private Sub WorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message)
+            Return
+        End If
         populateTables()
     End Sub
 
