@@ -1,6 +1,8 @@
 Partial Public Class floorPlanTakeaway
     Inherits System.Windows.Forms.Form
 
+    Private slotColours As New Dictionary(Of Button, Color)
+
     ''' <summary>
     ''' Redraws takeaway slots 51 to 100 from openOrderDTO.
     ''' </summary>
@@ -245,6 +247,7 @@ Partial Public Class floorPlanTakeaway
         If orderDao.checkIfOrderTAorDelivery(orderID) > 0 Then
             theBtn.BackColor = Color.FromArgb(132, 196, 71)
         End If
+        slotColours(theBtn) = theBtn.BackColor
         If theOrderNote = "" Then
             ' Name and Text both carry " Min." and "TAKEAWAY" because openOrders and doPay test
             ' the Name for these substrings. They use them to decide whether the slot has an order
@@ -269,11 +272,15 @@ Partial Public Class floorPlanTakeaway
     End Sub
 
     Public Sub openOrders(ByVal theBtn As Button, ByVal tableNo As Integer)
-        ' Buttons whose Name contains "Table" keep their colour. Others go back to blue if their
-        ' Name shows an order, and otherwise to grey.
+        ' Buttons whose Name contains "Table" keep their colour. Others go back to their order
+        ' colour if their Name shows an order, and otherwise to grey.
         If lastClickedBtn.Name.Contains("Table") = False Then
             If lastClickedBtn.Name.Contains("Min.") = True Then
-                lastClickedBtn.BackColor = Color.FromArgb(0, 173, 238)
+                If slotColours.ContainsKey(lastClickedBtn) Then
+                    lastClickedBtn.BackColor = slotColours(lastClickedBtn)
+                Else
+                    lastClickedBtn.BackColor = Color.FromArgb(0, 173, 238)
+                End If
             Else
                 lastClickedBtn.BackColor = Color.FromArgb(64, 64, 64)
             End If
@@ -312,6 +319,7 @@ Partial Public Class floorPlanTakeaway
                     btnPay.Text = "Pay: " & String.Format("{0:C}", resPay(0).OrderRemainingProperty)
                     btnPay.Visible = True
                 Catch ex As Exception
+                    btnPay.Visible = False
                 End Try
             End If
         Else
