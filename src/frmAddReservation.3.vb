@@ -316,16 +316,28 @@ Partial Public Class frmAddReservation
                         Dim cl As New renvelixWS.JALRATIX_WSSoapClient
                         ' TimeSpan(5, 0, 0) is five hours. The call is synchronous, so the form
                         ' waits until it returns or times out.
-                        cl.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                        cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25052, "Sam Taylor")
+                        Try
+                            cl.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                            cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25052, "Sam Taylor")
+                            cl.Close()
+                        Catch
+                            cl.Abort()
+                            Throw
+                        End Try
                     End If
                 ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("SPICE OF LIFE") Then
                     If t_contact.Text.Trim.Length = 10 Then
                         Dim msg As String = ("Thank you for making a reservation at Corner Kitchen for the " & t_day & " " & MonthName(t_month, True) & " " & t_year & " at " & lblStarting.Text & " for " & t_covers.Text _
                                             & " people. For any changes please contact the restaurant on 02 5550 1002. This is an automated message.")
                         Dim cl As New renvelixWS.JALRATIX_WSSoapClient
-                        cl.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                        cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25052, "Sam Taylor")
+                        Try
+                            cl.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                            cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25052, "Sam Taylor")
+                            cl.Close()
+                        Catch
+                            cl.Abort()
+                            Throw
+                        End Try
                     End If
 
                 ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALLAVIA") Then
@@ -335,7 +347,13 @@ Partial Public Class frmAddReservation
                                             & " people. Booking duration is 1.5 hours for breakfast, 2 hours for lunch & dinner. To alter your booking please call us on 5550 1003. SMS replies are not monitored.")
                         Dim cl As New renvelixWS.JALRATIX_WSSoapClient
                         cl.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                        cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25062, "Seabreeze")
+                        Try
+                            cl.sendNotification(56685, msg, t_contact.Text.Trim.Substring(1, 9), 25062, "Seabreeze")
+                            cl.Close()
+                        Catch
+                            cl.Abort()
+                            Throw
+                        End Try
                     End If
 
                 End If
