@@ -88,7 +88,7 @@ Partial Public Class frmAddReservation
     ''' application, so a value left here carries over to later openings of the form.
     ''' </summary>
     Public Shared t_customer_search As Integer
-    Dim txt As TextBox = t_name
+    Dim txt As TextBox
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is read. Until it runs, every control
@@ -96,6 +96,7 @@ Partial Public Class frmAddReservation
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        txt = t_name
     End Sub
 
 End Class
