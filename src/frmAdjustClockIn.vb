@@ -102,10 +102,10 @@ Public Class frmAdjustClockIn
         Dim mins As Integer
         Try
             ' The implicit string-to-Integer conversion throws on empty or non-numeric text, and
-            ' the form then closes without saving.
+            ' the user is then asked to enter the minutes.
             mins = t_minutes.Text
         Catch ex As Exception
-            Me.Close()
+            MsgBox("Please enter the number of minutes")
             Return
         End Try
 
@@ -138,7 +138,7 @@ Public Class frmAdjustClockIn
         Try
             mins = t_minutes2.Text
         Catch ex As Exception
-            Me.Close()
+            MsgBox("Please enter the number of minutes")
             Return
         End Try
 
