@@ -132,11 +132,11 @@ Public Class frmAdvancesWages
         Dim list As New List(Of Double)
 
         ' Always five values, level 1 first, matching the order the load loop reads them back.
-        list.Add(t_level1.Text)
-        list.Add(t_level2.Text)
-        list.Add(t_level3.Text)
-        list.Add(t_level4.Text)
-        list.Add(t_level5.Text)
+        list.Add(If(t_level1.Text.Trim() = "", 0.0, CDbl(t_level1.Text)))
+        list.Add(If(t_level2.Text.Trim() = "", 0.0, CDbl(t_level2.Text)))
+        list.Add(If(t_level3.Text.Trim() = "", 0.0, CDbl(t_level3.Text)))
+        list.Add(If(t_level4.Text.Trim() = "", 0.0, CDbl(t_level4.Text)))
+        list.Add(If(t_level5.Text.Trim() = "", 0.0, CDbl(t_level5.Text)))
 
 
         staffDAOImpl.saveStaffAdvancedWages(staffID, list)
