@@ -17,6 +17,7 @@ Public Class frmAppBookings
         client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
         Dim bookings As New iTakeOutWS.ArrayOfBookings
         bookings = client.getBookings("YOUR_SHOP_ID", Common.Constants.iTakeOut)
+        client.Close()
         For count = 0 To bookings.Count - 1
             ' Status 0 is pending. The buttons send 1 to accept and 2 to decline.
             If bookings(count).t_statusProperty = 0 Then
@@ -45,6 +46,7 @@ Public Class frmAppBookings
         client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
         Dim bookings As New iTakeOutWS.ArrayOfBookings
         bookings = client.getBookings("YOUR_SHOP_ID", Common.Constants.iTakeOut)
+        client.Close()
         Dim count As Integer
         For count = 0 To bookings.Count - 1
             If bookings(count).t_statusProperty = 0 Then
@@ -69,7 +71,7 @@ Public Class frmAppBookings
                 dgReservations.AllowUserToOrderColumns = True
                 dgReservations.AllowUserToResizeColumns = False
                 dgReservations.AllowUserToResizeRows = False
-                dgReservations.ColumnHeadersHeightSizeMode = AutoSize
+                dgReservations.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
                 dgReservations.ReadOnly = True
                 dgReservations.SelectionMode = DataGridViewSelectionMode.FullRowSelect
                 dgReservations.Visible = True
@@ -119,12 +121,15 @@ Public Class frmAppBookings
                     main += 0.5
                 End If
             Else
-                ' AM hours get no 12-hour adjustment, so "12:30 AM" gives 12.5.
+                ' AM hours get no 12-hour adjustment, except 12 AM, which becomes 0, so "12:30 AM" gives 0.5.
                 strTime = str.Substring(str.IndexOf(", ") + 2, str.IndexOf(" AM") - str.IndexOf(", ") - 2)
                 If strTime.Length = 4 Then
                     main = strTime.Substring(0, 1)
                 Else
                     main = strTime.Substring(0, 2)
+                End If
+                If main = 12 Then
+                    main = 0
                 End If
                 If strTime.Contains(":30") Or strTime.Contains(":45") Then
                     main += 0.5
@@ -227,16 +232,14 @@ Public Class frmAppBookings
         Dim client As New iTakeOutWS.iTakeOutSoapClient
         client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
         client.updateBooking("YOUR_SHOP_ID", Common.Constants.iTakeOut, bookingID, 2)
+        client.Close()
         doRefreshBeforeClosing()
         Me.Close()
     End Sub
 
     Private Sub btnYES_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYES.Click
-        Dim client As New iTakeOutWS.iTakeOutSoapClient()
-        client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-        ' The booking is marked accepted online before the local reservation is written. If
-        ' addReservation returns 0 or less, the online status stays accepted.
-        client.updateBooking("YOUR_SHOP_ID", Common.Constants.iTakeOut, bookingID, 1)
+        ' The booking is marked accepted online inside doAddBooking, only once the local
+        ' reservation has been written.
         doAddBooking()
         doRefreshBeforeClosing()
         Me.Close()
@@ -275,6 +278,10 @@ Public Class frmAppBookings
             reserDAO.addReservationContact(contactDTO)
             Dim SQL As String = "insert into reservationTime (reservationID," & returnInsertSQL(newID)
             reserDAO.addReservationTime(SQL)
+            Dim client As New iTakeOutWS.iTakeOutSoapClient()
+            client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+            client.updateBooking("YOUR_SHOP_ID", Common.Constants.iTakeOut, bookingID, 1)
+            client.Close()
         Else
             frmError.lblError.Text = "ERROR. We can't add your booking at this time!"
             frmError.ShowDialog()
