@@ -22,7 +22,7 @@ Public Class frmAwayLogs
             If Now.Hour > 12 Then
                 lblTime.Text = "Time now: " & Now.Hour - 12 & ":" & Now.ToString("mm tt")
             Else
-                lblTime.Text = "Time now: " & Now.Hour & ":" & Now.ToString("mm tt")
+                lblTime.Text = "Time now: " & If(Now.Hour = 0, 12, Now.Hour) & ":" & Now.ToString("mm tt")
             End If
 
             Dim _orderDAO As New orderDAOImpl
@@ -44,6 +44,7 @@ Public Class frmAwayLogs
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Could not load away logs: " & ex.Message)
         End Try
      End Sub
 
