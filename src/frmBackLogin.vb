@@ -91,73 +91,82 @@ Public Class frmBackLogin
     Private Sub btn_0_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_0_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "0"
-        ' Leading zeros are lost, so "007" gives 7. More than ten digits, or a ten-digit value
-        ' above 2147483647, makes CInt throw an OverflowException.
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        ' Leading zeros are lost, so "007" gives 7. A digit that would take the value above
+        ' 2147483647 is dropped.
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_1_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_1_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "1"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_2_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_2_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "2"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_3_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_3_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "3"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_4_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_4_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "4"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_5_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_5_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "5"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_6_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_6_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "6"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_7_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_7_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "7"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_8_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_8_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "8"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
     End Sub
 
     Private Sub btn_9_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btn_9_Login_New.Click
         lblWrongPass_Login_New.Visible = False
         theLabel_Login_New += "9"
-        AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+        SetAmount_Login_New()
         PopulateLabel_Login_New()
+    End Sub
+
+    Private Sub SetAmount_Login_New()
+        Dim theValue As Integer
+        If Integer.TryParse(theLabel_Login_New, theValue) Then
+            AmountEntered_Login_New = theValue
+        Else
+            theLabel_Login_New = theLabel_Login_New.Substring(0, theLabel_Login_New.Length - 1)
+        End If
     End Sub
 
     Private Sub btnClear_Login_New_Click(sender As System.Object, e As System.EventArgs) Handles btnClear_Login_New.Click
@@ -212,8 +221,8 @@ Public Class frmBackLogin
 
                 'login only for admin
                 If theDTO.t_adminProperty = 1 Then
-                    ' Reached only for admin records. A valid non-admin PIN gets no message, and
-                    ' the entry is still reset below.
+                    ' Reached only for admin records. A valid non-admin PIN shows the wrong-password
+                    ' label, and the entry is still reset below.
                     frmMain.theStaffName = theDTO.t_nameProperty
                     frmMain.theStaffID = theDTO.t_staffIDProperty
                     frmBack.MenuStrip1.Visible = True
@@ -222,6 +231,8 @@ Public Class frmBackLogin
                     ' Hide rather than Close, because Close would raise FormClosing and End the
                     ' application.
                     Me.Hide()
+                Else
+                    lblWrongPass_Login_New.Visible = True
                 End If
 
 
