@@ -609,7 +609,7 @@ Public Class frmChangeDateReservation
             ElseIf t_hour = 21.0 Then
                 SQL_NewTime = "t_21, t_21_half, t_22, t_22_half, t_23) values (" + CStr(newID) + ", 1,1,1,1,1)"
             ElseIf t_hour = 21.5 Then
-                SQL_NewTime = "t_21_half, t_22, t_22_half, t_23) values (" + CStr(newID) + ", 1,1,1,1)"
+                SQL_NewTime = "t_21_half, t_22, t_22_half, t_23, t_23_half) values (" + CStr(newID) + ", 1,1,1,1,1)"
                 ' 10 PM
             ElseIf t_hour = 22.0 Then
                 SQL_NewTime = "t_22, t_22_half, t_23, t_23_half) values (" + CStr(newID) + ", 1,1,1,1)"
