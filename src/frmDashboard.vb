@@ -32,6 +32,7 @@ Public Class frmDashboard
                 ' A missing key makes OpenSubKey return Nothing, and the exception is swallowed.
                 ' isHead then stays 0, so the activation prompt is shown.
                 isHead = theKey.GetValue("isHead")
+                theKey.Close()
             Catch ex As Exception
 
             End Try
@@ -45,7 +46,7 @@ Public Class frmDashboard
                     ' convert leaves integerID at 0, which headOfficeKey rejects.
                     integerID = id
                 Catch ex As Exception
-                    MsgBox("Only numbers are allowed.")
+                    If id <> "" Then MsgBox("Only numbers are allowed.")
                 End Try
 
                 ' Cancel or a blank entry returns an empty string, so nothing is written.
@@ -151,7 +152,7 @@ Public Class frmDashboard
         dg_Product.AllowUserToOrderColumns = True
         dg_Product.AllowUserToResizeColumns = False
         dg_Product.AllowUserToResizeRows = False
-        dg_Product.ColumnHeadersHeightSizeMode = AutoSize
+        dg_Product.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dg_Product.ReadOnly = True
         dg_Product.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -168,7 +169,7 @@ Public Class frmDashboard
         dg_Category.AllowUserToOrderColumns = True
         dg_Category.AllowUserToResizeColumns = False
         dg_Category.AllowUserToResizeRows = False
-        dg_Category.ColumnHeadersHeightSizeMode = AutoSize
+        dg_Category.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dg_Category.ReadOnly = True
         dg_Category.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -253,11 +254,12 @@ Public Class frmDashboard
     ''' </summary>
     Public Sub WorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Dim page1Dao As New dashboardDAOImpl()
-        todaySales = page1Dao.getPage1SalesTop("", DateAndTime.Now.Day, DateAndTime.Now.Month, DateAndTime.Now.Year)
-        allPaymentTypes = page1Dao.getPage1TypeSalesByType("", DateAndTime.Now.Day, DateAndTime.Now.Month, DateAndTime.Now.Year)
-        allRecords = page1Dao.getPage1TypeSalesByProduct("", DateAndTime.Now.Day, DateAndTime.Now.Month, DateAndTime.Now.Year)
-        allRecordsCategory = page1Dao.getPage1TypeSalesByCategory("", DateAndTime.Now.Day, DateAndTime.Now.Month, DateAndTime.Now.Year)
-        totalDiscount = page1Dao.getTotalDiscount("", DateAndTime.Now.Day, DateAndTime.Now.Month, DateAndTime.Now.Year)
+        Dim today As Date = DateAndTime.Now
+        todaySales = page1Dao.getPage1SalesTop("", today.Day, today.Month, today.Year)
+        allPaymentTypes = page1Dao.getPage1TypeSalesByType("", today.Day, today.Month, today.Year)
+        allRecords = page1Dao.getPage1TypeSalesByProduct("", today.Day, today.Month, today.Year)
+        allRecordsCategory = page1Dao.getPage1TypeSalesByCategory("", today.Day, today.Month, today.Year)
+        totalDiscount = page1Dao.getTotalDiscount("", today.Day, today.Month, today.Year)
     End Sub
 
     ''' <summary>
@@ -268,6 +270,10 @@ Public Class frmDashboard
             isAlreadyDone = 1
             doReset()
         End If
+        If e.Error IsNot Nothing Then
+            Me.Text = "Dashboard | " & e.Error.Message
+            Return
+        End If
         doPopulateDashboard()
     End Sub
 
@@ -277,9 +283,24 @@ Public Class frmDashboard
             Dim theKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", False)
             ' A missing key leaves headOfficeID at its previous value, which starts at 0.
             headOfficeID = theKey.GetValue("isHead")
+            theKey.Close()
         Catch ex As Exception
 
         End Try
+
+        ' A store menu built before a head office ID was stored is replaced by the head office menu.
+        If headOfficeID > 0 AndAlso Common.Constants.isHeadOfficeMenuCreated = 1 AndAlso doReturnHeadOffice(headOfficeID, 1, "").Count > 0 Then
+            Dim otherStores As ToolStripItem = Nothing
+            For Each item As ToolStripItem In frmBack.MenuStrip1.Items
+                If item.Text = "Other Stores" Then otherStores = item
+            Next
+            If otherStores IsNot Nothing Then
+                Dim at As Integer = frmBack.MenuStrip1.Items.IndexOf(otherStores)
+                frmBack.MenuStrip1.Items.Remove(otherStores)
+                If at > 0 AndAlso frmBack.MenuStrip1.Items(at - 1).Text = "|" Then frmBack.MenuStrip1.Items.RemoveAt(at - 1)
+                JALRATIX.Common.Constants.isHeadOfficeMenuCreated = 0
+            End If
+        End If
 
         ' The shared flag keeps the menu from being added again when the dashboard is reopened.
         If Common.Constants.isHeadOfficeMenuCreated = 0 Then
