@@ -151,6 +151,7 @@ Public Class frmDiscountTable
         ' Clearing the keypad entry first means a later digit starts a new number; theAmount is 0
         ' here, so makeDouble keeps btnDiscount.
         theLabel = "0"
+        DotEntered = 0
         theAmount = theLabel
 
         makeDouble()
