@@ -92,8 +92,12 @@ Public Class frmDocketOffers
 
         docket.t_messageProperty = t_message.Text
         ' Relies on t_value holding a number; CDbl raises an exception on text it cannot convert,
-        ' and then nothing is saved.
-        docket.t_valueProperty = CDbl(t_value.Text)
+        ' and then nothing is saved. An empty field is saved as 0.
+        If t_value.Text.Trim() = "" Then
+            docket.t_valueProperty = 0
+        Else
+            docket.t_valueProperty = CDbl(t_value.Text)
+        End If
 
 
         ' The codes 0 to 9 follow the order of the cboExpires items, because loading puts the
