@@ -386,6 +386,7 @@ Partial Public Class frmFloorMap
             End If
 
         Next
+        tables2.Dispose()
     End Sub
 
     Private Sub tbl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbl1.Click
