@@ -580,9 +580,11 @@ Partial Public Class frmFloorMap
         If theButton.Location.Y > 452 Then
             theButton.Location = New Point(theButton.Location.X, 452)
         End If
+        ' A drop in the bottom-right corner parks the table at 612,452, the spot that
+        ' getInvisibleTables and frmAddReservation read as an unallocated table.
         If theButton.Location.X = 551 And theButton.Location.Y = 452 Then
             theButton.Location = New Size(612, 452)
-            optionDAO.updateFloorMap(buttonSelected, theButton.Location.X, theButton.Location.Y)
+            optionDAO.updateFloorMap(CInt(theButton.Name.Trim()), theButton.Location.X, theButton.Location.Y)
         End If
         ' The table id is read from the button's Name, which must hold only a number, with
         ' optional surrounding whitespace; CInt throws InvalidCastException for anything else.
