@@ -356,6 +356,7 @@ Partial Public Class frmFloorMap
                     End If
 
                 Next
+                thePath.Dispose()
                 ' The update runs only after every button has been placed, so the screen and the
                 ' stored layout match once it completes.
                 floorDAO.updateFloorMap(sql_query)
