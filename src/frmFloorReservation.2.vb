@@ -331,10 +331,9 @@ Partial Public Class frmFloorReservation
                 End If
 
 
-                ' Matching trims both sides. Once a time is appended, the text no longer equals
-                ' the bare name, so in this pass only the first reservation for a table adds its
-                ' time.
-                If (table.Text.Trim = dtos(q).t_tableProperty.Trim) Then
+                ' Matching trims both sides and compares against the bare table name, so every
+                ' reservation for a table adds its time, even after an earlier time was appended.
+                If (getTableName(i).Trim = dtos(q).t_tableProperty.Trim) Then
                     ' Keeps the first five characters, so a time text of "19:30:00" shows as
                     ' "19:30". A time text shorter than five characters makes Substring throw.
                     table.Text = table.Text + vbNewLine + dtos(q).t_timeProperty.ToString.Substring(0, 5)
