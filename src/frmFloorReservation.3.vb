@@ -17,7 +17,7 @@ Partial Public Class frmFloorReservation
             Dim theButton As New Button
 
             ' An empty list skips the loop and leaves every button as it was. Any exception is
-            ' swallowed by the Catch below, so a failure partway through leaves earlier buttons
+            ' reported by the Catch below, so a failure partway through leaves earlier buttons
             ' laid out and later ones unchanged.
             For counter = 1 To theFloorMap.Count
 
@@ -128,6 +128,7 @@ Partial Public Class frmFloorReservation
                 ' designer position, size and visibility.
                 theButton.Location = New Size(theFloorMap(counter - 1).theXProperty, theFloorMap(counter - 1).theYProperty)
 
+                Dim oldRegion As System.Drawing.Region = theButton.Region
                 ' Style values outside 0 to 4 leave the button's size and region as they were
                 ' before this pass.
                 If theFloorMap(counter - 1).t_styleProperty = 0 Then
@@ -158,6 +159,7 @@ Partial Public Class frmFloorReservation
                     theButton.Size = New Point(120, 98)
                     theButton.Region = Nothing
                 End If
+                If oldRegion IsNot Nothing AndAlso oldRegion IsNot theButton.Region Then oldRegion.Dispose()
 
 
                 ' A levelSelected outside 1 to 4 changes no visibility, so each button keeps
@@ -205,9 +207,13 @@ Partial Public Class frmFloorReservation
                 End If
 
             Next counter
+            circlePath.Dispose()
 
         Catch ex As Exception
-
+            frmError.lblError.Text = "The floor map could not be loaded." + Chr(13) + Chr(10) + ex.Message
+            Me.Enabled = False
+            frmError.ShowDialog()
+            Me.Enabled = True
         End Try
     End Sub
 
