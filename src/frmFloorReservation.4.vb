@@ -10,20 +10,20 @@ Partial Public Class frmFloorReservation
 #Region "CLICK EVENTS"
     Private Sub dgReservations_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgReservations.CellMouseClick
 
-        ' IndexOf returns -1 when CurrentRow is Nothing, so no edit form opens unless a row is
-        ' current.
-        If dgReservations.Rows.IndexOf(dgReservations.CurrentRow) > -1 Then
+        ' RowIndex is -1 for a header click, so no edit form opens unless a data row is
+        ' clicked.
+        If e.RowIndex > -1 Then
             ' Fixed column positions are used here. Column 8 holds the booking ID, column 0 the
             ' table name, and column 1 the time range. Reordering the grid columns changes what is
             ' passed.
-            frmUpdateReservation.bookingID = dgReservations.SelectedRows(0).Cells(8).Value
-            frmUpdateReservation.tableName = dgReservations.SelectedRows(0).Cells(0).Value
+            frmUpdateReservation.bookingID = dgReservations.Rows(e.RowIndex).Cells(8).Value
+            frmUpdateReservation.tableName = dgReservations.Rows(e.RowIndex).Cells(0).Value
             Try
                 ' The cell holds a range such as "7:30 PM - 9:30 PM", and the text before " - "
                 ' gives "7:30 PM". If " - " is missing, IndexOf returns -1 and Substring(0, -1)
                 ' throws. The Catch then passes an empty start time. An empty cell also throws and
                 ' ends up in the same Catch.
-                frmUpdateReservation.startingTime = ((dgReservations.SelectedRows(0).Cells(1).Value).Substring(0, dgReservations.SelectedRows(0).Cells(1).Value.IndexOf(" - ")))
+                frmUpdateReservation.startingTime = ((dgReservations.Rows(e.RowIndex).Cells(1).Value).Substring(0, dgReservations.Rows(e.RowIndex).Cells(1).Value.IndexOf(" - ")))
             Catch e1 As Exception
                 frmUpdateReservation.startingTime = ""
             End Try
@@ -360,9 +360,6 @@ Partial Public Class frmFloorReservation
         ' With several rows, a slot is disabled if any row flags it. With an empty list, every
         ' slot stays enabled and timeSelected keeps its value.
         For a As Integer = 0 To listBlocked.Count - 1
-            ' The chosen time is cleared whenever at least one row comes back, even if that row
-            ' blocks nothing. The DimGray highlight set on a button is not reset here.
-            timeSelected = ""
             ' Each flag maps to one slot button. t_N is hour N on a 24-hour clock, and the _half
             ' flag adds thirty minutes. For example, t_13_halfProperty disables Button23, which is
             ' the 1:30 PM slot. A slot is disabled only when its flag is exactly 1; any other
@@ -496,6 +493,15 @@ Partial Public Class frmFloorReservation
             End If
 
 
+        Next
+
+        ' The chosen time and its highlight are cleared only when the highlighted slot is now
+        ' disabled.
+        For Each btn As System.Windows.Forms.Button In New System.Windows.Forms.Button() {Button1, Button2, Button4, Button3, Button8, Button7, Button6, Button5, Button12, Button11, Button10, Button9, Button24, Button23, Button22, Button21, Button20, Button19, Button18, Button17, Button16, Button15, Button14, Button13, Button36, Button35, Button34, Button33, Button32, Button31, Button30, Button29}
+            If Not btn.Enabled AndAlso btn.BackColor = Color.DimGray Then
+                untickAll()
+                timeSelected = ""
+            End If
         Next
     End Sub
 #End Region
