@@ -47,9 +47,8 @@ Public Class frmGiftVouchers
 
 
         If e.KeyChar = ChrW(13) Then
-            ' Focus moves the focus to t_search and returns whether it succeeded, so any Enter
-            ' reaching this line runs a search.
-            If t_search.Focus Then
+            ' Only an Enter pressed while t_search already has the focus runs a search.
+            If t_search.Focused Then
                 Me.btnSearch_Click(sender, e)
             End If
         End If
