@@ -87,7 +87,9 @@ Public Class frmInstall
             ' Any exception, such as a missing key or no write access, counts as not created. A
             ' present key without installationStep returns Nothing without throwing, so no
             ' defaults are written then.
-            Dim regVal = Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("installationStep")
+            Dim regKeyRead = Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True)
+            Dim regVal = regKeyRead.GetValue("installationStep")
+            regKeyRead.Close()
             errorRegKeyExists = 0
         Catch ex As Exception
             errorRegKeyExists = 1
@@ -96,7 +98,8 @@ Public Class frmInstall
         If errorRegKeyExists = 1 Then
             Dim regv As RegistryKey
             regv = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-            regv.CreateSubKey("POS Inc.")
+            regv.CreateSubKey("POS Inc.").Close()
+            regv.Close()
 
             regv = Registry.LocalMachine.OpenSubKey("Software\POS Inc.", True)
 
