@@ -197,6 +197,7 @@ Partial Public Class frmMain
             ' An unknown ID adds nothing and does not redraw the cart.
             frmError.lblError.Text = "The Product ID you have entered (" & productID & ")" & vbCrLf & " doesn't exist in the database!"
             frmError.btnCancel.Visible = False
+            frmError.ShowDialog()
         End If
         'looks for a promotion
 
@@ -285,6 +286,7 @@ Partial Public Class frmMain
                 tempcartDTO_single.t_indexProperty = a + 1
                 tempcartDTO_single.t_barcodeProperty = cartDTO(a).t_barcodeProperty
                 tempcartDTO_single.t_line1Property = cartDTO(a).t_line1Property
+                tempcartDTO_single.t_categoryProperty = cartDTO(a).t_categoryProperty
                 tempcartDTO_single.t_line2Property = cartDTO(a).t_line2Property
                 tempcartDTO_single.t_productIDProperty = cartDTO(a).t_productIDProperty
                 tempcartDTO_single.t_productProperty = cartDTO(a).t_productProperty
@@ -353,6 +355,7 @@ Partial Public Class frmMain
         ' beforeCreatingOrderCheckDiscount reads this text to decide whether a discount exists.
         txtDiscount.Text = (orderDiscountExtra).ToString("c", New CultureInfo(defaultCulture, False))
 
+        txtTotal.Text = orderTotal.ToString("c", New CultureInfo(defaultCulture, False))
         lblTotal.Text = txtTotal.Text
         lblTotal_2.Text = lblTotal.Text
         makeDouble()
