@@ -15,7 +15,8 @@ Partial Public Class frmMain
     ''' Runs after a payment. It prints the receipt and opens the drawer, sends the order to up to
     ''' eight kitchen destinations and the kitchen display, and offers the customer's usuals. It
     ''' then shows the change and either starts a new order, closes the form, or reopens the table
-    ''' for payment. All exceptions are swallowed, so a failure silently skips every step after it.
+    ''' for payment. A failure skips every step after it; errors in the kitchen lists, the kitchen
+    ''' printing and the remaining steps are shown in a message, and the others are swallowed.
     ''' </summary>
     Public Sub openMeLogin()
         Try
@@ -162,6 +163,7 @@ Partial Public Class frmMain
                         End If
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
                 ' The counter starts at 1 and only moves on when a paper ticket is printed. It
@@ -441,6 +443,7 @@ Partial Public Class frmMain
 
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
 
@@ -653,6 +656,7 @@ Partial Public Class frmMain
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
