@@ -56,7 +56,7 @@ Partial Public Class frmMain
     Public Sub showNumpad()
         startNewOrder()
         theStaffID = 0
-        theStaffName = 0
+        theStaffName = ""
         ' Panels are hidden by moving them far off screen rather than by clearing Visible.
         xPanel_popup.Location = New System.Drawing.Point(5000, 5000)
         xPanel_covers.Location = New System.Drawing.Point(5000, 5000)
@@ -93,7 +93,9 @@ Partial Public Class frmMain
             Dim restTypeInt As Integer = 0
             ' If the key is missing, OpenSubKey returns Nothing and GetValue throws. The outer
             ' Catch then falls back to type 0.
-            restTypeDB = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("isMobile")
+            Using readKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", False)
+                restTypeDB = readKey.GetValue("isMobile")
+            End Using
             If restTypeDB Is Nothing Then
                 restTypeInt = 0
                 Try
@@ -173,15 +175,16 @@ Partial Public Class frmMain
         Dim actualDigit As Integer
         Dim actualNumberString As String = ""
         ' Negative amounts may be formatted in parentheses, as in "($12.43)". Stripping them
-        ' leaves a digit at the end. When no change applies, the text is returned without the
-        ' parentheses.
+        ' leaves a digit at the end. When no change applies, the text is returned as it was
+        ' passed in.
+        Dim originalNumberString As String = theNumberString
         theNumberString = theNumberString.Replace("(", "").Replace(")", "")
 
         ' The string must end in a digit. The last character is converted to an Integer
         ' implicitly, so any other character throws.
         actualDigit = theNumberString.Substring(theNumberString.Length - 1)
         Dim newNumber As Double
-        actualNumberString = theNumberString
+        actualNumberString = originalNumberString
         ' Zero takes neither branch and returns the text unchanged.
         If theNumber > 0 Then
             If actualDigit = 0 Then
