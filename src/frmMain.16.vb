@@ -22,31 +22,35 @@ Partial Public Class frmMain
         Dim objFile As New System.IO.FileStream(strFilePath, IO.FileMode.Create)
 
         Dim objFtpDataStream, ftpStreamCommand As System.Net.Sockets.NetworkStream
-        ftpStreamCommand = ftpClient.ResponseStream
-        Dim strResponse As String = ""
-        FTPCommands(ftpStreamCommand, "PASV", strResponse)
+        Try
+            ftpStreamCommand = ftpClient.ResponseStream
+            Dim strResponse As String = ""
+            FTPCommands(ftpStreamCommand, "TYPE I", strResponse)
 
-        Dim intbytesReadCount As Long
-        FTPCommands(ftpStreamCommand, "TYPE I", strResponse)
+            Dim intbytesReadCount As Long
+            FTPCommands(ftpStreamCommand, "PASV", strResponse)
 
-        ' Parses the host and port from the "(...)" part of strResponse and opens the data
-        ' connection to it.
-        objFtpDataStream = GetConnectTcpClient(strResponse)
+            ' Parses the host and port from the "(...)" part of strResponse and opens the data
+            ' connection to it.
+            objFtpDataStream = GetConnectTcpClient(strResponse)
 
-        FTPCommands(ftpStreamCommand, "RETR " & strFtpPath, strResponse)
+            FTPCommands(ftpStreamCommand, "RETR " & strFtpPath, strResponse)
 
-        ' Appends the RETR reply to whatever the caller already put in pstrReturnMessage.
-        pstrReturnMessage = pstrReturnMessage & strResponse
+            ' Appends the RETR reply to whatever the caller already put in pstrReturnMessage.
+            pstrReturnMessage = pstrReturnMessage & strResponse
 
-        Dim objBytes(1024) As Byte
-        Do
-            ' Read returns 0 once the server closes the data connection, which ends the loop. The
-            ' last Write then writes 0 bytes.
-            intbytesReadCount = objFtpDataStream.Read(objBytes, 0, 1024)
-            objFile.Write(objBytes, 0, CInt(intbytesReadCount))
-        Loop While intbytesReadCount > 0
-        objFile.Close()
-        objFtpDataStream.Close()
+            Dim objBytes(1024) As Byte
+            Do
+                ' Read returns 0 once the server closes the data connection, which ends the loop. The
+                ' last Write then writes 0 bytes.
+                intbytesReadCount = objFtpDataStream.Read(objBytes, 0, 1024)
+                objFile.Write(objBytes, 0, CInt(intbytesReadCount))
+            Loop While intbytesReadCount > 0
+            objFtpDataStream.Close()
+        Finally
+            objFile.Close()
+            If ftpStreamCommand IsNot Nothing Then ftpStreamCommand.Close()
+        End Try
     End Sub
 
 
@@ -71,7 +75,7 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' Any exception is swallowed, and strMessage then keeps the value it had. The return value is
+    ''' Any exception is passed on to the caller, and strMessage then keeps the value it had. The return value is
     ''' never set, so it is always 0.
     ''' </summary>
     Private Function FTPCommands(ByVal ftpStream As System.Net.Sockets.NetworkStream, ByVal strCommand As String, ByRef strMessage As String) As Integer
@@ -81,13 +85,12 @@ Partial Public Class frmMain
             Dim rpbytes(1000 * 360) As Byte
             ' A single Read takes whatever bytes have arrived so far. A reply sent in several
             ' pieces is only partly captured.
-            ftpStream.Read(rpbytes, 0, 1000 * 360)
+            Dim intReadCount As Integer = ftpStream.Read(rpbytes, 0, 1000 * 360)
 
-            ' This decodes the whole 360001-byte buffer, so unused bytes come through as trailing
-            ' null characters.
-            strMessage = System.Text.Encoding.ASCII.GetString(rpbytes)
+            ' Only the bytes actually read are decoded.
+            strMessage = System.Text.Encoding.ASCII.GetString(rpbytes, 0, intReadCount)
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 
@@ -100,6 +103,7 @@ Partial Public Class frmMain
             btn_left_cat_1.BackColor = Color.DimGray
             btn_left_cat_2.BackColor = Color.FromArgb(64, 64, 64)
             btn_left_cat_3.BackColor = Color.FromArgb(64, 64, 64)
+            btn_left_cat_4.BackColor = Color.FromArgb(64, 64, 64)
             ' Brown marks the takeout page as unselected. DimGray marks it as selected, and that
             ' is what switches on takeout prices.
             If otherSettings.t_page_4Property.ToUpper = "TAKEOUT" Then
