@@ -381,8 +381,8 @@ Partial Public Class frmMain
 
                 Else
                     'e.g. 11.34pm
-                    nextTimeColumnHr = "t_" & (Hour(Now()) + 1)
-                    Dim myHour As Integer = Hour(Now()) + 1
+                    nextTimeColumnHr = "t_" & ((Hour(Now()) + 1) Mod 24)
+                    Dim myHour As Integer = (Hour(Now()) + 1) Mod 24
                     Dim myFormat As String = "am"
 
                     If (myHour > 12) Then
@@ -390,6 +390,8 @@ Partial Public Class frmMain
                         myFormat = "pm"
                     ElseIf (myHour = 12) Then
                         myFormat = "pm"
+                    ElseIf (myHour = 0) Then
+                        myHour = 12
                     End If
 
                     nextTimeFormat = myHour & myFormat
