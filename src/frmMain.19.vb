@@ -267,6 +267,7 @@ Partial Public Class frmMain
         ' amtDue comes from the displayed total. YYpopulatePayment only refreshes that display
         ' when an amount was typed. An index outside 0 to 3 records no payment but still runs this
         ' check.
+        txtTotal_2.Text = String.Format("{0:C}", YYremainingTotal)
         Dim amtDue As Double = txtTotal_2.Text
         If amtDue > 0 Then
             YYdoNotExit = 1
