@@ -109,7 +109,7 @@ Partial Public Class frmMain
             End If
         Else
             If Common.Constants.isAdmin <> 1 Then
-                'check if admin already entered password in this instance
+                '54321 is the report password the install sets (frmInstall); while it is kept no password is asked, as in frmReports and frmSearch
                 Try
                     If Common.Constants.reportPassword = "54321" Then
                     Else
@@ -280,7 +280,7 @@ Partial Public Class frmMain
 
                                 End If
                             Catch ex As Exception
-
+                                Throw
                             End Try
                         End If
                     Catch ex As Exception
@@ -304,7 +304,9 @@ Partial Public Class frmMain
 
             End If
         Catch ex As Exception
-
+            frmError.lblError.Text = "An error occurred while modifying the line quantity."
+            hideThenShow(0)
+            populateTableOptions()
         End Try
 
 
