@@ -335,11 +335,11 @@ Partial Public Class frmMain
 
                 If nameOrNumberSelected = 1 Then
                     ' This keeps Length - 1 from reaching -1 on empty text.
-                    If Not t_name.Text.Trim = "" Then
+                    If Not t_name.Text = "" Then
                         t_name.Text = t_name.Text.Substring(0, t_name.Text.Length - 1)
                     End If
                 Else
-                    If Not t_number.Text.Trim = "" Then
+                    If Not t_number.Text = "" Then
                         t_number.Text = t_number.Text.Substring(0, t_number.Text.Length - 1)
                     End If
                 End If
