@@ -146,6 +146,11 @@ Partial Public Class frmMain
         Try
             customize_saveButtonClicked = 1
 
+            ' If CDbl fails on the price or the quantity, the user is told and doHideCustomize is
+            ' skipped, so the panel stays open. The description has not been extended yet.
+            customize_sellingPrice = CDbl(customize_t_sellingPrice.Text)
+            customize_qty = CDbl(t_qty.Text)
+
             ' A blank or whitespace-only note leaves the description untouched. Otherwise the
             ' cleaned note goes on a new line after " •• ", for example "Burger" plus "no onion"
             ' gives "Burger" CRLF " •• no onion".
@@ -156,16 +161,11 @@ Partial Public Class frmMain
                 t_old_description.Text = t_old_description.Text
             End If
 
-            ' If CDbl fails on the price or the quantity, the empty Catch swallows it and
-            ' doHideCustomize is skipped, so the panel stays open. By then the description has
-            ' already been extended.
-            customize_sellingPrice = CDbl(customize_t_sellingPrice.Text)
-            customize_qty = CDbl(t_qty.Text)
-
-
             doHideCustomize()
 
 
+        Catch ex As InvalidCastException
+            System.Windows.Forms.MessageBox.Show("Please enter a valid price and quantity.")
         Catch ex As Exception
 
         End Try
@@ -300,7 +300,12 @@ Partial Public Class frmMain
     ''' </summary>
     Sub numberButtonSelected(ByVal qtys As Integer)
         customize_saveButtonClicked = 1
-        customize_sellingPrice = CDbl(customize_t_sellingPrice.Text)
+        Try
+            customize_sellingPrice = CDbl(customize_t_sellingPrice.Text)
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show("Please enter a valid price.")
+            Exit Sub
+        End Try
         t_qty.Text = qtys
         customize_qty = qtys
         doHideCustomize()
