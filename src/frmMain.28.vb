@@ -397,12 +397,9 @@ Partial Public Class frmMain
         cboStaff_delivery.Items.Add(theStaffName)
 
         Try
-            ' Selects the current staff member only when that name occurs once in the staff cache.
-            ' Four cached names including the current one give three others plus the appended
-            ' name, four items in all, and index 3 is that name. If the name is not cached, five
-            ' items result and index 3 is the fourth other name. An empty cache gives -1, which
-            ' clears the selection. An index past the end throws and falls back to 0.
-            cboStaff_delivery.SelectedIndex = listStaff.Count - 1
+            ' Selects the current staff member, which is always the last item whether that name
+            ' occurs in the staff cache once, more than once or not at all.
+            cboStaff_delivery.SelectedIndex = cboStaff_delivery.Items.Count - 1
         Catch ex As Exception
             cboStaff_delivery.SelectedIndex = 0
         End Try
