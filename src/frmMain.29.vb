@@ -352,7 +352,7 @@ Partial Public Class frmMain
         myCustomers = cacheDAO.getCustomerCache
 
 
-        ' With an empty cache, the grid's data source is not replaced and the save button stays
+        ' With an empty cache, an empty customerDTO list is bound and the save button stays
         ' hidden.
         If myCustomers.Count > 0 Then
             btnSave_customer.Visible = True
@@ -362,6 +362,8 @@ Partial Public Class frmMain
             If myCustomers.Count > 10 Then
                 anyRecords = 1
             End If
+        Else
+            dgSearchResults.DataSource = New List(Of DTO.Customer.customerDTO)
         End If
 
         clearSearchDG(anyRecords)
