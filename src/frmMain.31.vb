@@ -34,23 +34,37 @@ Partial Public Class frmMain
 
     Sub doHideAppend()
         If appendItem.Trim <> "" Then
-            ' Any exception in these steps is caught and ignored. The panel below still re-enables
-            ' the main panel and hides itself either way.
+            Dim savedProduct As Object = Nothing
+            Dim savedPrice As Object = Nothing
+            Dim restoreLast As Boolean = False
+            ' Any exception in these steps is caught and shown to the user, and the last item's
+            ' name and price are put back if its cart line was not rebuilt. The panel below still
+            ' re-enables the main panel and hides itself either way.
             Try
                 ' The pending modifiers are added to the last cart item. Text goes on a new line
                 ' under the product name, and the cost is added to the selling price. For example,
                 ' a price of 5.00 with appendCost 1.50 becomes 6.50.
+                savedProduct = cartDTO(cartDTO.Count - 1).t_productProperty
+                savedPrice = cartDTO(cartDTO.Count - 1).t_sellingPriceProperty
+                restoreLast = True
                 cartDTO(cartDTO.Count - 1).t_productProperty &= vbNewLine & appendItem
                 cartDTO(cartDTO.Count - 1).t_sellingPriceProperty += appendCost
                 ' The cart line is rebuilt from the updated name and price. The price is passed as
                 ' text.
                 addFromUpdateCart(cartDTO(cartDTO.Count - 1).t_productProperty, CInt(cartDTO(cartDTO.Count - 1).t_qtyProperty), CStr(cartDTO(cartDTO.Count - 1).t_sellingPriceProperty), cartDTO(cartDTO.Count - 1).t_itemCategoryProperty)
+                restoreLast = False
                 ' The promotion only runs for customerID above 1001 when the last item's quantity
                 ' is above 1.
                 If cartDTO.Count > 0 And customerID > 1001 And CInt(cartDTO(cartDTO.Count - 1).t_qtyProperty) > 1 Then
                     doPromotion()
                 End If
             Catch ex As Exception
+                If restoreLast Then
+                    cartDTO(cartDTO.Count - 1).t_productProperty = savedProduct
+                    cartDTO(cartDTO.Count - 1).t_sellingPriceProperty = savedPrice
+                End If
+                lblInformation.Text = "The append items could not be added to the last item." & vbNewLine & ex.Message
+                doLoadInformation()
 
             End Try
         End If
@@ -60,6 +74,9 @@ Partial Public Class frmMain
     Sub doRefreshAppend()
         btnExtraAppend.FlatAppearance.BorderSize = 0
         btnTakeOutAppend.FlatAppearance.BorderSize = 0
+        btnAllergyAppend.FlatAppearance.BorderSize = 0
+        btnOnlyAppend.FlatAppearance.BorderSize = 0
+        btnSideAppend.FlatAppearance.BorderSize = 0
         ' Every refresh, including a page switch, sets the mode back to 0. Mode 0 adds the button
         ' text with its price and no prefix.
         isSelectedAppend = 0
@@ -234,8 +251,13 @@ Partial Public Class frmMain
                 btn.Visible = False
             End If
         Next
-        ' ctr stays 0 when no entry was shown. The user is told how to add appends, and the panel
-        ' closes. doHideAppend also applies any pending appendItem.
+        For i As Integer = 0 To Math.Min(121, q.Count - 1)
+            If q(i).t_showProperty = 1 Then
+                ctr = 1
+            End If
+        Next
+        ' ctr stays 0 when no entry on either page is shown. The user is told how to add appends,
+        ' and the panel closes. doHideAppend also applies any pending appendItem.
         If ctr = 0 Then
             lblInformation.Text = "You do not have any Append Items yet." & vbNewLine & "To add one, Select 'Manage Appends' from the Menu tab."
             doLoadInformation()
