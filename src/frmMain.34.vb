@@ -239,6 +239,7 @@ Partial Public Class frmMain
                             ' order.
                             If Not theOrderCollection(0).t_notesProperty = "" Then
                                 Me.note1 = "Notes: " + theOrderCollection(0).t_notesProperty
+                                notes = Me.note1 + vbNewLine
                             End If
                         End If
 
@@ -285,6 +286,7 @@ Partial Public Class frmMain
                             Me.idForBox2 = theOrderCollection(0).onlineOrderIDProperty
                             If Not theOrderCollection(0).t_notesProperty = "" Then
                                 Me.note2 = "Notes: " + theOrderCollection(0).t_notesProperty
+                                notes = Me.note2 + vbNewLine
                             End If
                         End If
 
@@ -323,6 +325,7 @@ Partial Public Class frmMain
                             Me.idForBox3 = theOrderCollection(0).onlineOrderIDProperty
                             If Not theOrderCollection(0).t_notesProperty = "" Then
                                 Me.note3 = "Notes: " + theOrderCollection(0).t_notesProperty
+                                notes = Me.note3 + vbNewLine
                             End If
                         End If
 
@@ -361,6 +364,7 @@ Partial Public Class frmMain
                             Me.idForBox4 = theOrderCollection(0).onlineOrderIDProperty
                             If Not theOrderCollection(0).t_notesProperty = "" Then
                                 Me.note4 = "Notes: " + theOrderCollection(0).t_notesProperty
+                                notes = Me.note4 + vbNewLine
                             End If
                         End If
 
