@@ -309,10 +309,18 @@ Partial Public Class frmMain
             If tempDTO.Count = 2 Then
 
                 Dim client As New renvelixWS.JALRATIX_WSSoapClient
-                ' New TimeSpan(5, 0, 0) is five hours, so this call can block the UI thread for
-                ' that long.
-                client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                client.iTakeOutUpdateV1(124123, tempDTO(0), tempDTO(1), orderID, Common.Constants.iTakeOut)
+                Try
+                    ' New TimeSpan(5, 0, 0) is five hours, so this call can block the UI thread for
+                    ' that long.
+                    client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                    client.iTakeOutUpdateV1(124123, tempDTO(0), tempDTO(1), orderID, Common.Constants.iTakeOut)
+                Finally
+                    If client.State = System.ServiceModel.CommunicationState.Faulted Then
+                        client.Abort()
+                    Else
+                        client.Close()
+                    End If
+                End Try
 
                 ' The order is marked as sent only after the web call returns without throwing.
                 onlineDAO.setOrderAsSMSSent(orderID)
@@ -320,7 +328,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            MsgBox("The SMS could not be sent: " & ex.Message)
         End Try
     End Sub
 
