@@ -212,11 +212,11 @@ Partial Public Class frmMain
             If Not (theLabel_Discount = ".") Then
                 Try
                     theAmount_Discount = theLabel_Discount
+                    makeDouble_Discount()
                 Catch ex As Exception
                 End Try
             End If
         End If
-        makeDouble_Discount()
     End Sub
 
     Private Sub btn1_Discount_Click(sender As System.Object, e As System.EventArgs) Handles btn1_Discount.Click
@@ -478,12 +478,26 @@ Partial Public Class frmMain
                 Dim n As String = "Staff: " & theStaffName & " has just opened the till using No Sale option."
                 Dim wsSas As New renvelixWS.JALRATIX_WSSoapClient
                 wsSas.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                wsSas.sendNotification(56685, n, "491570156", 25052, "Alex Morgan")
+                Threading.ThreadPool.QueueUserWorkItem(Sub(state)
+                                                           Try
+                                                               wsSas.sendNotification(56685, n, "491570156", 25052, "Alex Morgan")
+                                                               wsSas.Close()
+                                                           Catch ex As Exception
+                                                               wsSas.Abort()
+                                                           End Try
+                                                       End Sub)
             ElseIf (invoiceDTO.t_businessNameProperty.ToUpper.Contains("SPICE OF LIFE")) Then
                 Dim n As String = "Staff: " & theStaffName & " has just opened the till using No Sale option AT SPICE OF LIFE."
                 Dim wsSas As New renvelixWS.JALRATIX_WSSoapClient
                 wsSas.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                wsSas.sendNotification(56685, n, "491570156", 25052, "Alex Morgan")
+                Threading.ThreadPool.QueueUserWorkItem(Sub(state)
+                                                           Try
+                                                               wsSas.sendNotification(56685, n, "491570156", 25052, "Alex Morgan")
+                                                               wsSas.Close()
+                                                           Catch ex As Exception
+                                                               wsSas.Abort()
+                                                           End Try
+                                                       End Sub)
             End If
         Catch ex As Exception
         End Try
