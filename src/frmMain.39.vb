@@ -454,6 +454,8 @@ Partial Public Class frmMain
                         ' The source is stretched by that pixel and the overflow is clipped at the
                         ' bitmap's edge.
                         objScreen.DrawImage(objBitmap1, 0, 0, objBitmap.Width + 1, objBitmap.Height + 1)
+                        objScreen.Dispose()
+                        objBitmap1.Dispose()
                         t_picture_CustomPizza.Image = objBitmap
                     End If
                 End If
