@@ -28,10 +28,10 @@ Partial Public Class frmMain
             ' Only captions with a price between "($" and ")." affect the total. Other captions
             ' skip straight to the reformat below.
             If rd1_CustomPizza.Text.Contains("($") And rd1_CustomPizza.Text.Contains(").") Then
-                ' Takes the text after "($" and stops one character short of ")."; "Olives
-                ' ($1.50)." yields "1.5". The implicit conversion to Double throws here if that
+                ' Takes the text between "($" and ")."; "Olives
+                ' ($1.50)." yields "1.50". The implicit conversion to Double throws here if that
                 ' text is not numeric, and this line sits outside the Try below.
-                number = rd1_CustomPizza.Text.Substring(rd1_CustomPizza.Text.IndexOf("($") + 2, rd1_CustomPizza.Text.IndexOf(").") - 1 - (rd1_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd1_CustomPizza.Text.Substring(rd1_CustomPizza.Text.IndexOf("($") + 2, rd1_CustomPizza.Text.IndexOf(").") - (rd1_CustomPizza.Text.IndexOf("($") + 2))
                 If rd1_CustomPizza.Checked = True Then
                     ' Choosing one of rd1 to rd4 resets the half charge to zero in currency
                     ' format. Clearing it leaves the half charge as it is.
@@ -66,7 +66,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd2_CustomPizza.Text.Contains("($") And rd2_CustomPizza.Text.Contains(").") Then
-                number = rd2_CustomPizza.Text.Substring(rd2_CustomPizza.Text.IndexOf("($") + 2, rd2_CustomPizza.Text.IndexOf(").") - 1 - (rd2_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd2_CustomPizza.Text.Substring(rd2_CustomPizza.Text.IndexOf("($") + 2, rd2_CustomPizza.Text.IndexOf(").") - (rd2_CustomPizza.Text.IndexOf("($") + 2))
                 If rd2_CustomPizza.Checked = True Then
                     lblHalf_CustomPizza.Text = String.Format("{0:C}", 0)
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
@@ -93,7 +93,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd3_CustomPizza.Text.Contains("($") And rd3_CustomPizza.Text.Contains(").") Then
-                number = rd3_CustomPizza.Text.Substring(rd3_CustomPizza.Text.IndexOf("($") + 2, rd3_CustomPizza.Text.IndexOf(").") - 1 - (rd3_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd3_CustomPizza.Text.Substring(rd3_CustomPizza.Text.IndexOf("($") + 2, rd3_CustomPizza.Text.IndexOf(").") - (rd3_CustomPizza.Text.IndexOf("($") + 2))
                 If rd3_CustomPizza.Checked = True Then
                     lblHalf_CustomPizza.Text = String.Format("{0:C}", 0)
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
@@ -120,7 +120,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd4_CustomPizza.Text.Contains("($") And rd4_CustomPizza.Text.Contains(").") Then
-                number = rd4_CustomPizza.Text.Substring(rd4_CustomPizza.Text.IndexOf("($") + 2, rd4_CustomPizza.Text.IndexOf(").") - 1 - (rd4_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd4_CustomPizza.Text.Substring(rd4_CustomPizza.Text.IndexOf("($") + 2, rd4_CustomPizza.Text.IndexOf(").") - (rd4_CustomPizza.Text.IndexOf("($") + 2))
                 If rd4_CustomPizza.Checked = True Then
                     lblHalf_CustomPizza.Text = String.Format("{0:C}", 0)
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
@@ -147,7 +147,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd6_CustomPizza.Text.Contains("($") And rd6_CustomPizza.Text.Contains(").") Then
-                number = rd6_CustomPizza.Text.Substring(rd6_CustomPizza.Text.IndexOf("($") + 2, rd6_CustomPizza.Text.IndexOf(").") - 1 - (rd6_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd6_CustomPizza.Text.Substring(rd6_CustomPizza.Text.IndexOf("($") + 2, rd6_CustomPizza.Text.IndexOf(").") - (rd6_CustomPizza.Text.IndexOf("($") + 2))
                 If rd6_CustomPizza.Checked = True Then
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
                 Else
@@ -173,7 +173,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd7_CustomPizza.Text.Contains("($") And rd7_CustomPizza.Text.Contains(").") Then
-                number = rd7_CustomPizza.Text.Substring(rd7_CustomPizza.Text.IndexOf("($") + 2, rd7_CustomPizza.Text.IndexOf(").") - 1 - (rd7_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd7_CustomPizza.Text.Substring(rd7_CustomPizza.Text.IndexOf("($") + 2, rd7_CustomPizza.Text.IndexOf(").") - (rd7_CustomPizza.Text.IndexOf("($") + 2))
                 If rd7_CustomPizza.Checked = True Then
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
                 Else
@@ -199,7 +199,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd8_CustomPizza.Text.Contains("($") And rd8_CustomPizza.Text.Contains(").") Then
-                number = rd8_CustomPizza.Text.Substring(rd8_CustomPizza.Text.IndexOf("($") + 2, rd8_CustomPizza.Text.IndexOf(").") - 1 - (rd8_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd8_CustomPizza.Text.Substring(rd8_CustomPizza.Text.IndexOf("($") + 2, rd8_CustomPizza.Text.IndexOf(").") - (rd8_CustomPizza.Text.IndexOf("($") + 2))
                 If rd8_CustomPizza.Checked = True Then
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
                 Else
@@ -225,7 +225,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd9_CustomPizza.Text.Contains("($") And rd9_CustomPizza.Text.Contains(").") Then
-                number = rd9_CustomPizza.Text.Substring(rd9_CustomPizza.Text.IndexOf("($") + 2, rd9_CustomPizza.Text.IndexOf(").") - 1 - (rd9_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd9_CustomPizza.Text.Substring(rd9_CustomPizza.Text.IndexOf("($") + 2, rd9_CustomPizza.Text.IndexOf(").") - (rd9_CustomPizza.Text.IndexOf("($") + 2))
                 If rd9_CustomPizza.Checked = True Then
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
                 Else
@@ -251,7 +251,7 @@ Partial Public Class frmMain
 
             Dim number As Double
             If rd10_CustomPizza.Text.Contains("($") And rd10_CustomPizza.Text.Contains(").") Then
-                number = rd10_CustomPizza.Text.Substring(rd10_CustomPizza.Text.IndexOf("($") + 2, rd10_CustomPizza.Text.IndexOf(").") - 1 - (rd10_CustomPizza.Text.IndexOf("($") + 2))
+                number = rd10_CustomPizza.Text.Substring(rd10_CustomPizza.Text.IndexOf("($") + 2, rd10_CustomPizza.Text.IndexOf(").") - (rd10_CustomPizza.Text.IndexOf("($") + 2))
                 If rd10_CustomPizza.Checked = True Then
                     lblExtraCharges_CustomPizza.Text = lblExtraCharges_CustomPizza.Text + number
                 Else
