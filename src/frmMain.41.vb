@@ -32,11 +32,11 @@ Partial Public Class frmMain
         ' And, not AndAlso, so both Contains calls always run. Both markers must be present, but
         ' their order is not checked here.
         If chk_additional_CustomPizza_1.Text.Contains("($") And chk_additional_CustomPizza_1.Text.Contains(").") Then
-          ' The amount starts two characters after "($", just past the dollar sign. It ends one
-          ' character before the ")." marker, because the length subtracts 1 from the marker's
+          ' The amount starts two characters after "($", just past the dollar sign. It ends just
+          ' before the ")." marker, because the length runs up to the marker's
           ' position. CDbl uses the current culture and throws if the extracted text is not a
           ' number, and that exception leaves this handler.
-          LocChange = CDbl(chk_additional_CustomPizza_1.Text.Substring(chk_additional_CustomPizza_1.Text.IndexOf("($") + 2, chk_additional_CustomPizza_1.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_1.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_1.Text.Substring(chk_additional_CustomPizza_1.Text.IndexOf("($") + 2, chk_additional_CustomPizza_1.Text.IndexOf(").") - (chk_additional_CustomPizza_1.Text.IndexOf("($") + 2)))
           ' Checked is the state after the change. True means the extra was just added, so its
           ' price is added.
           If chk_additional_CustomPizza_1.Checked Then
@@ -57,7 +57,7 @@ Partial Public Class frmMain
       ' any change to parsing or sign must be made in all 25.
       If chk_additional_CustomPizza_2.Focused Then
         If chk_additional_CustomPizza_2.Text.Contains("($") And chk_additional_CustomPizza_2.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_2.Text.Substring(chk_additional_CustomPizza_2.Text.IndexOf("($") + 2, chk_additional_CustomPizza_2.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_2.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_2.Text.Substring(chk_additional_CustomPizza_2.Text.IndexOf("($") + 2, chk_additional_CustomPizza_2.Text.IndexOf(").") - (chk_additional_CustomPizza_2.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_2.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -68,7 +68,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_3.Focused Then
         If chk_additional_CustomPizza_3.Text.Contains("($") And chk_additional_CustomPizza_3.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_3.Text.Substring(chk_additional_CustomPizza_3.Text.IndexOf("($") + 2, chk_additional_CustomPizza_3.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_3.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_3.Text.Substring(chk_additional_CustomPizza_3.Text.IndexOf("($") + 2, chk_additional_CustomPizza_3.Text.IndexOf(").") - (chk_additional_CustomPizza_3.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_3.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -79,7 +79,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_4.Focused Then
         If chk_additional_CustomPizza_4.Text.Contains("($") And chk_additional_CustomPizza_4.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_4.Text.Substring(chk_additional_CustomPizza_4.Text.IndexOf("($") + 2, chk_additional_CustomPizza_4.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_4.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_4.Text.Substring(chk_additional_CustomPizza_4.Text.IndexOf("($") + 2, chk_additional_CustomPizza_4.Text.IndexOf(").") - (chk_additional_CustomPizza_4.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_4.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -90,7 +90,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_5.Focused Then
         If chk_additional_CustomPizza_5.Text.Contains("($") And chk_additional_CustomPizza_5.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_5.Text.Substring(chk_additional_CustomPizza_5.Text.IndexOf("($") + 2, chk_additional_CustomPizza_5.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_5.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_5.Text.Substring(chk_additional_CustomPizza_5.Text.IndexOf("($") + 2, chk_additional_CustomPizza_5.Text.IndexOf(").") - (chk_additional_CustomPizza_5.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_5.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -101,7 +101,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_6.Focused Then
         If chk_additional_CustomPizza_6.Text.Contains("($") And chk_additional_CustomPizza_6.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_6.Text.Substring(chk_additional_CustomPizza_6.Text.IndexOf("($") + 2, chk_additional_CustomPizza_6.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_6.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_6.Text.Substring(chk_additional_CustomPizza_6.Text.IndexOf("($") + 2, chk_additional_CustomPizza_6.Text.IndexOf(").") - (chk_additional_CustomPizza_6.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_6.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -112,7 +112,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_7.Focused Then
         If chk_additional_CustomPizza_7.Text.Contains("($") And chk_additional_CustomPizza_7.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_7.Text.Substring(chk_additional_CustomPizza_7.Text.IndexOf("($") + 2, chk_additional_CustomPizza_7.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_7.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_7.Text.Substring(chk_additional_CustomPizza_7.Text.IndexOf("($") + 2, chk_additional_CustomPizza_7.Text.IndexOf(").") - (chk_additional_CustomPizza_7.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_7.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -123,7 +123,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_8.Focused Then
         If chk_additional_CustomPizza_8.Text.Contains("($") And chk_additional_CustomPizza_8.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_8.Text.Substring(chk_additional_CustomPizza_8.Text.IndexOf("($") + 2, chk_additional_CustomPizza_8.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_8.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_8.Text.Substring(chk_additional_CustomPizza_8.Text.IndexOf("($") + 2, chk_additional_CustomPizza_8.Text.IndexOf(").") - (chk_additional_CustomPizza_8.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_8.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -134,7 +134,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_9.Focused Then
         If chk_additional_CustomPizza_9.Text.Contains("($") And chk_additional_CustomPizza_9.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_9.Text.Substring(chk_additional_CustomPizza_9.Text.IndexOf("($") + 2, chk_additional_CustomPizza_9.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_9.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_9.Text.Substring(chk_additional_CustomPizza_9.Text.IndexOf("($") + 2, chk_additional_CustomPizza_9.Text.IndexOf(").") - (chk_additional_CustomPizza_9.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_9.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -145,7 +145,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_10.Focused Then
         If chk_additional_CustomPizza_10.Text.Contains("($") And chk_additional_CustomPizza_10.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_10.Text.Substring(chk_additional_CustomPizza_10.Text.IndexOf("($") + 2, chk_additional_CustomPizza_10.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_10.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_10.Text.Substring(chk_additional_CustomPizza_10.Text.IndexOf("($") + 2, chk_additional_CustomPizza_10.Text.IndexOf(").") - (chk_additional_CustomPizza_10.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_10.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -156,7 +156,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_11.Focused Then
         If chk_additional_CustomPizza_11.Text.Contains("($") And chk_additional_CustomPizza_11.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_11.Text.Substring(chk_additional_CustomPizza_11.Text.IndexOf("($") + 2, chk_additional_CustomPizza_11.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_11.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_11.Text.Substring(chk_additional_CustomPizza_11.Text.IndexOf("($") + 2, chk_additional_CustomPizza_11.Text.IndexOf(").") - (chk_additional_CustomPizza_11.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_11.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -167,7 +167,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_12.Focused Then
         If chk_additional_CustomPizza_12.Text.Contains("($") And chk_additional_CustomPizza_12.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_12.Text.Substring(chk_additional_CustomPizza_12.Text.IndexOf("($") + 2, chk_additional_CustomPizza_12.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_12.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_12.Text.Substring(chk_additional_CustomPizza_12.Text.IndexOf("($") + 2, chk_additional_CustomPizza_12.Text.IndexOf(").") - (chk_additional_CustomPizza_12.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_12.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -178,7 +178,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_13.Focused Then
         If chk_additional_CustomPizza_13.Text.Contains("($") And chk_additional_CustomPizza_13.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_13.Text.Substring(chk_additional_CustomPizza_13.Text.IndexOf("($") + 2, chk_additional_CustomPizza_13.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_13.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_13.Text.Substring(chk_additional_CustomPizza_13.Text.IndexOf("($") + 2, chk_additional_CustomPizza_13.Text.IndexOf(").") - (chk_additional_CustomPizza_13.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_13.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -189,7 +189,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_14.Focused Then
         If chk_additional_CustomPizza_14.Text.Contains("($") And chk_additional_CustomPizza_14.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_14.Text.Substring(chk_additional_CustomPizza_14.Text.IndexOf("($") + 2, chk_additional_CustomPizza_14.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_14.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_14.Text.Substring(chk_additional_CustomPizza_14.Text.IndexOf("($") + 2, chk_additional_CustomPizza_14.Text.IndexOf(").") - (chk_additional_CustomPizza_14.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_14.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -200,7 +200,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_15.Focused Then
         If chk_additional_CustomPizza_15.Text.Contains("($") And chk_additional_CustomPizza_15.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_15.Text.Substring(chk_additional_CustomPizza_15.Text.IndexOf("($") + 2, chk_additional_CustomPizza_15.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_15.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_15.Text.Substring(chk_additional_CustomPizza_15.Text.IndexOf("($") + 2, chk_additional_CustomPizza_15.Text.IndexOf(").") - (chk_additional_CustomPizza_15.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_15.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -211,7 +211,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_16.Focused Then
         If chk_additional_CustomPizza_16.Text.Contains("($") And chk_additional_CustomPizza_16.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_16.Text.Substring(chk_additional_CustomPizza_16.Text.IndexOf("($") + 2, chk_additional_CustomPizza_16.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_16.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_16.Text.Substring(chk_additional_CustomPizza_16.Text.IndexOf("($") + 2, chk_additional_CustomPizza_16.Text.IndexOf(").") - (chk_additional_CustomPizza_16.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_16.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -222,7 +222,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_17.Focused Then
         If chk_additional_CustomPizza_17.Text.Contains("($") And chk_additional_CustomPizza_17.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_17.Text.Substring(chk_additional_CustomPizza_17.Text.IndexOf("($") + 2, chk_additional_CustomPizza_17.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_17.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_17.Text.Substring(chk_additional_CustomPizza_17.Text.IndexOf("($") + 2, chk_additional_CustomPizza_17.Text.IndexOf(").") - (chk_additional_CustomPizza_17.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_17.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -233,7 +233,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_18.Focused Then
         If chk_additional_CustomPizza_18.Text.Contains("($") And chk_additional_CustomPizza_18.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_18.Text.Substring(chk_additional_CustomPizza_18.Text.IndexOf("($") + 2, chk_additional_CustomPizza_18.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_18.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_18.Text.Substring(chk_additional_CustomPizza_18.Text.IndexOf("($") + 2, chk_additional_CustomPizza_18.Text.IndexOf(").") - (chk_additional_CustomPizza_18.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_18.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -244,7 +244,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_19.Focused Then
         If chk_additional_CustomPizza_19.Text.Contains("($") And chk_additional_CustomPizza_19.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_19.Text.Substring(chk_additional_CustomPizza_19.Text.IndexOf("($") + 2, chk_additional_CustomPizza_19.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_19.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_19.Text.Substring(chk_additional_CustomPizza_19.Text.IndexOf("($") + 2, chk_additional_CustomPizza_19.Text.IndexOf(").") - (chk_additional_CustomPizza_19.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_19.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -255,7 +255,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_20.Focused Then
         If chk_additional_CustomPizza_20.Text.Contains("($") And chk_additional_CustomPizza_20.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_20.Text.Substring(chk_additional_CustomPizza_20.Text.IndexOf("($") + 2, chk_additional_CustomPizza_20.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_20.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_20.Text.Substring(chk_additional_CustomPizza_20.Text.IndexOf("($") + 2, chk_additional_CustomPizza_20.Text.IndexOf(").") - (chk_additional_CustomPizza_20.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_20.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -266,7 +266,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_21.Focused Then
         If chk_additional_CustomPizza_21.Text.Contains("($") And chk_additional_CustomPizza_21.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_21.Text.Substring(chk_additional_CustomPizza_21.Text.IndexOf("($") + 2, chk_additional_CustomPizza_21.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_21.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_21.Text.Substring(chk_additional_CustomPizza_21.Text.IndexOf("($") + 2, chk_additional_CustomPizza_21.Text.IndexOf(").") - (chk_additional_CustomPizza_21.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_21.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -277,7 +277,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_22.Focused Then
         If chk_additional_CustomPizza_22.Text.Contains("($") And chk_additional_CustomPizza_22.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_22.Text.Substring(chk_additional_CustomPizza_22.Text.IndexOf("($") + 2, chk_additional_CustomPizza_22.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_22.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_22.Text.Substring(chk_additional_CustomPizza_22.Text.IndexOf("($") + 2, chk_additional_CustomPizza_22.Text.IndexOf(").") - (chk_additional_CustomPizza_22.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_22.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -288,7 +288,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_23.Focused Then
         If chk_additional_CustomPizza_23.Text.Contains("($") And chk_additional_CustomPizza_23.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_23.Text.Substring(chk_additional_CustomPizza_23.Text.IndexOf("($") + 2, chk_additional_CustomPizza_23.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_23.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_23.Text.Substring(chk_additional_CustomPizza_23.Text.IndexOf("($") + 2, chk_additional_CustomPizza_23.Text.IndexOf(").") - (chk_additional_CustomPizza_23.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_23.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -299,7 +299,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_24.Focused Then
         If chk_additional_CustomPizza_24.Text.Contains("($") And chk_additional_CustomPizza_24.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_24.Text.Substring(chk_additional_CustomPizza_24.Text.IndexOf("($") + 2, chk_additional_CustomPizza_24.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_24.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_24.Text.Substring(chk_additional_CustomPizza_24.Text.IndexOf("($") + 2, chk_additional_CustomPizza_24.Text.IndexOf(").") - (chk_additional_CustomPizza_24.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_24.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
@@ -310,7 +310,7 @@ Partial Public Class frmMain
 
       If chk_additional_CustomPizza_25.Focused Then
         If chk_additional_CustomPizza_25.Text.Contains("($") And chk_additional_CustomPizza_25.Text.Contains(").") Then
-          LocChange = CDbl(chk_additional_CustomPizza_25.Text.Substring(chk_additional_CustomPizza_25.Text.IndexOf("($") + 2, chk_additional_CustomPizza_25.Text.IndexOf(").") - 1 - (chk_additional_CustomPizza_25.Text.IndexOf("($") + 2)))
+          LocChange = CDbl(chk_additional_CustomPizza_25.Text.Substring(chk_additional_CustomPizza_25.Text.IndexOf("($") + 2, chk_additional_CustomPizza_25.Text.IndexOf(").") - (chk_additional_CustomPizza_25.Text.IndexOf("($") + 2)))
           If chk_additional_CustomPizza_25.Checked Then
             lblExtraCharges_CustomPizza.Text += LocChange
           Else
