@@ -423,12 +423,13 @@ Partial Public Class frmMain
                 ' The unit price is the shown total divided by the quantity. For example, a total
                 ' of 31.00 with quantity 2 gives 15.50. Floating-point division by a quantity of 0
                 ' gives Infinity rather than throwing. Non-numeric text throws, and the Catch
-                ' below absorbs it.
+                ' below tells the user and leaves product ID 0, so nothing is added.
                 Me.x_returnedCartDTO.t_sellingPriceProperty = CDbl(lblTotal_CustomPizza.Text) / CDbl(cboQty_CustomPizza.Text)
 
 
             Catch ex As Exception
-
+                Me.x_returnedCartDTO.t_productIDProperty = 0
+                System.Windows.Forms.MessageBox.Show("The pizza could not be added: " & ex.Message)
             End Try
 
             ' This sits outside the Try so that the screen closes whether or not the capture
