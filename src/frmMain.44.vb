@@ -38,7 +38,7 @@ Partial Public Class frmMain
                 ' The surcharge is read from the checkbox caption, so the caption must keep "($"
                 ' before the amount and ")." after it. Unlike the CheckedChanged handler, nothing
                 ' checks for the markers here, so a caption without them throws and the Catch
-                ' leaves the old total showing.
+                ' clears the total.
                 Dim halfAmount As Double = rd5_CustomPizza.Text.Substring(rd5_CustomPizza.Text.IndexOf("($") + 2, rd5_CustomPizza.Text.IndexOf(").") - 1 - (rd5_CustomPizza.Text.IndexOf("($") + 2))
                 ' The half credit is minus half the base price plus half of the extras without the
                 ' surcharge. For example, base 20, extras 6 including a 2 surcharge gives -(10 +
@@ -52,7 +52,7 @@ Partial Public Class frmMain
             lblTotal_CustomPizza.Text = CDbl(lblOriginal_CustomPizza.Text) + CDbl(lblExtraCharges_CustomPizza.Text) + CDbl(lblHalf_CustomPizza.Text)
             lblTotal_CustomPizza.Text = String.Format("{0:C}", CDbl(CDbl(lblTotal_CustomPizza.Text) * theQty))
         Catch ex As Exception
-
+            lblTotal_CustomPizza.Text = ""
         End Try
 
     End Sub
