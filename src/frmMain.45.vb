@@ -255,7 +255,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("The recall list could not be loaded." & vbCrLf & vbCrLf & ex.Message)
         End Try
     End Sub
 
