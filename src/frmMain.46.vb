@@ -541,10 +541,9 @@ Partial Public Class frmMain
         Me.t_notes_TillExpenses.Select()
     End Sub
     Public Sub doHideTillExpenses()
-        ' The panel is hidden only when comingFromTillExpenses is nonzero. When it is 0, this
-        ' returns straight away, the panel stays where doLoadTillExpenses put it, and nothing here
-        ' re-enables xPanel_Main.
-        If comingFromTillExpenses = 0 Then Exit Sub
+        ' When comingFromTillExpenses is 0, xPanel_Main is re-enabled, undoing what
+        ' doLoadTillExpenses did. The panel is hidden in either case.
+        If comingFromTillExpenses = 0 Then Me.xPanel_Main.Enabled = True
         ' Hiding moves the panel far off screen rather than clearing Visible, so its Visible and
         ' Enabled settings stay as they were.
         Me.xPanel_TillExpenses.Location = New Point(5000, 5000)
