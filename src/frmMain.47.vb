@@ -555,12 +555,13 @@ Partial Public Class frmMain
             Dim myClsExcelReport As New clsExcelReport
             Try
                 ' The grid is bound only to serve as the source for the spreadsheet export. Export
-                ' errors are swallowed, but printAllTransactions runs outside the Try and is not
-                ' covered.
+                ' errors are shown to the user, but printAllTransactions runs outside the Try and is
+                ' not covered.
                 dgSales_TillReport.DataSource = theList
                 myClsExcelReport.openExcelReport(dgSales_TillReport, False, True)
             Catch ex As Exception
-
+                lblInformation.Text = "The spreadsheet export could not be completed!"
+                doLoadInformation()
             End Try
         End If
     End Sub
