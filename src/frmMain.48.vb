@@ -444,7 +444,13 @@ Partial Public Class frmMain
                 pWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
 
                 ' The leading 0 is dropped, so "0491570156" is sent as "491570156".
-                result = pWS.iTakeOutInvite(0, Constants.iTakeOut, lblInviteNumber.Text.Substring(1, 9))
+                Try
+                    result = pWS.iTakeOutInvite(0, Constants.iTakeOut, lblInviteNumber.Text.Substring(1, 9))
+                    pWS.Close()
+                Catch
+                    pWS.Abort()
+                    Throw
+                End Try
 
                 ' 0 closes the panel. 1 tells the user SMS is not enabled and closes it. 2 keeps
                 ' the panel open so another number can be tried. Any other value leaves the panel
