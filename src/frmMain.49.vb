@@ -350,6 +350,9 @@ Partial Public Class frmMain
 
                 Dim sendBuffer As Byte()
                 Dim Data As Byte()
+                ' Read the server greeting that arrives on connect, before any command is sent
+                Data = New [Byte](ftpTcpClient.ReceiveBufferSize) {}
+                ResponseStream.Read(Data, 0, ftpTcpClient.ReceiveBufferSize)
                 ' Form a format string
                 Dim strSend As String = "USER " & strName & vbCrLf
 
@@ -365,11 +368,11 @@ Partial Public Class frmMain
                 ' VB array bounds give the upper index, so this buffer is BufferSize + 1 bytes,
                 ' and Read fills at most BufferSize of them.
                 Data = New [Byte](BufferSize) {} ' -  Get the FTP Response
-                ' A single Read returns only what has arrived so far. GetString then decodes the
-                ' whole array, so unfilled bytes appear as NUL characters in the text.
-                ResponseStream.Read(Data, 0, BufferSize)
+                ' A single Read returns only what has arrived so far. GetString then decodes
+                ' only the bytes that were read.
+                Dim BytesRead As Integer = ResponseStream.Read(Data, 0, BufferSize)
 
-                Dim strGet As String = System.Text.Encoding.ASCII.GetString(Data)
+                Dim strGet As String = System.Text.Encoding.ASCII.GetString(Data, 0, BytesRead)
                 strGet += "/ "
 
                 ' ReturnNameMessage holds the command with its CRLF, then the reply, then "/ ".
@@ -389,9 +392,9 @@ Partial Public Class frmMain
                 BufferSize = ftpTcpClient.ReceiveBufferSize
 
                 Data = New [Byte](BufferSize) {} ' -  Get the FTP Response
-                ResponseStream.Read(Data, 0, BufferSize)
+                BytesRead = ResponseStream.Read(Data, 0, BufferSize)
 
-                strGet = System.Text.Encoding.ASCII.GetString(Data)
+                strGet = System.Text.Encoding.ASCII.GetString(Data, 0, BytesRead)
                 strGet += "/ "
 
                 ' ReturnPwdMessage uses the same layout with a trailing CRLF, and it includes the
