@@ -443,9 +443,9 @@ Partial Public Class frmMain
     Public Function checkIfiTakeOutEnabled() As Integer
         Dim mainFunctions As New mainFunctions
         Try
-            Dim regKey As Microsoft.Win32.RegistryKey
-            regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", False)
-            Constants.iTakeOut = regKey.GetValue("iTakeOut")
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\POS Inc.", False)
+                Constants.iTakeOut = regKey.GetValue("iTakeOut")
+            End Using
         Catch ex As Exception
             Constants.iTakeOut = 0
             Exit Try
@@ -482,11 +482,13 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub WorkerDoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs)
 
-        ' This runs on the worker thread, yet it reads panel positions and visibility. Data is
+        ' This runs on the worker thread, so panel positions and visibility are read by Timer2_Tick
+        ' on the UI thread and passed in. Data is
         ' fetched only while the login panel sits at the stored loginFirstX/loginFirstY point, or
         ' while the floor panel is visible at (15, 20). Otherwise none of the three lists change
         ' on this pass.
-        If (xPanel_LoginFirst.Location = New Point(loginFirstX, loginFirstY) Or (xPanel_Floor.Location = New Point(15, 20) And xPanel_Floor.Visible)) Then
+        Dim uiState As Boolean() = CType(e.Argument, Boolean())
+        If uiState(0) Then
 
             Dim orderDAOImpl As New DAO.Order.orderDAOImpl
             veryHeavyOpenOrderDTO = orderDAOImpl.getOpenRestaurantOrders()
@@ -517,7 +519,7 @@ Partial Public Class frmMain
 
             ' The reservations list is refreshed only while the grid is shown. Otherwise
             ' veryHeavyAllReservations keeps its last value, which may still be Nothing.
-            If dgReservations.Visible Then
+            If uiState(1) Then
                 veryHeavyAllReservations = reservationDAOImpl.getReservationsHomepage(Now.Year, Now.Month, Now.Day)
             End If
         End If
@@ -526,7 +528,12 @@ Partial Public Class frmMain
 
     Private Sub WorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
 
-        ' This runs on the UI thread and repeats the position test from WorkerDoWork. If the
+        If e.Error IsNot Nothing Then
+            System.Diagnostics.Trace.WriteLine(e.Error.ToString())
+            Exit Sub
+        End If
+
+        ' This runs on the UI thread and repeats the position test made when the run started. If the
         ' screen changed while the fetch ran, the fetched lists are kept but not applied.
         If xPanel_LoginFirst.Location = New Point(loginFirstX, loginFirstY) Or (xPanel_Floor.Location = New Point(15, 20) And xPanel_Floor.Visible) Then
 
@@ -542,7 +549,8 @@ Partial Public Class frmMain
         ' The IsBusy check is needed because RunWorkerAsync throws InvalidOperationException while
         ' a run is still in progress. Runs start only once theStaffID is above zero.
         If Not _worker.IsBusy AndAlso (theStaffID > 0) Then
-            _worker.RunWorkerAsync()
+            Dim shouldFetch As Boolean = (xPanel_LoginFirst.Location = New Point(loginFirstX, loginFirstY) Or (xPanel_Floor.Location = New Point(15, 20) And xPanel_Floor.Visible))
+            _worker.RunWorkerAsync(New Boolean() {shouldFetch, dgReservations.Visible})
         End If
 
     End Sub
