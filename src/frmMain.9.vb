@@ -126,7 +126,7 @@ Partial Public Class frmMain
             If txtChange.Text = "" Then
                 txtChange.Text = "0"
             End If
-            newEftposDTO.paymentTotalProperty = orderTotal
+            newEftposDTO.paymentTotalProperty = orderTotal - eftposDTO.Sum(Function(p) p.paymentTotalProperty) 'remaining amount, not the full order total
         Else
             newEftposDTO.paymentTotalProperty = AmountEntered
         End If
