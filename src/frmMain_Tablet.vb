@@ -210,7 +210,7 @@ Partial Public Class frmMain
             inner_DiscoutNote.Location = New Point(45, 0)
 
             xPanel_SelectUsual.Width = 920
-            inner_DiscoutNote.Location = New Point(45, 0)
+            inner_SelectUsual.Location = New Point(45, 0)
 
             xPanel_OnlineLogs.Width = 920
             inner_OnlineLogs.Location = New Point(45, 0)
@@ -437,7 +437,7 @@ Partial Public Class frmMain
             inner_DiscoutNote.Location = New Point(2, 0)
 
             xPanel_SelectUsual.Width = 835
-            inner_DiscoutNote.Location = New Point(2, 0)
+            inner_SelectUsual.Location = New Point(2, 0)
 
             xPanel_OnlineLogs.Width = 835
             inner_OnlineLogs.Location = New Point(2, 0)
