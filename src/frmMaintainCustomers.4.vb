@@ -75,7 +75,7 @@ Partial Public Class frmMaintainCustomers
             dgSales.DataSource = myReport
             excelObj.openExcelReport(dgSales, False, True)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Export", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
