@@ -81,7 +81,7 @@ Public Class frmMaintainGiftVouchers
         ' F1 matches the label on the search button.
         If e.KeyCode = Keys.F5 Then
             e.Handled = True
-            Call Me.saveVoucher()
+            Call Me.btnSave_Click(sender, e)
         ElseIf e.KeyCode = Keys.F1 Then
             Call Me.btnSearch_Click(sender, e)
         End If
@@ -634,10 +634,11 @@ Public Class frmMaintainGiftVouchers
             printController.receiptToPrintTill = notes
             printController.formNumber = 8
 
-            ' Any exception here ends printing without a message. The voucher row has already been
+            ' Any exception here ends printing with a message. The voucher row has already been
             ' added by this point.
             printController.ShowDialog()
         Catch ex As Exception
+            MsgBox("An error has occurred while trying to print your gift voucher: " & ex.Message)
         End Try
     End Sub
 
@@ -834,7 +835,7 @@ Public Class frmMaintainGiftVouchers
     Private Sub btn5Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5Dollars_2.Click
         ' theLabel is a String, so the sum is stored back as text. For example, "12.5" plus 5
         ' becomes "17.5", and a following "3" key makes it "17.53".
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 5
         Else
             theLabel = CDbl(theLabel) + 5
@@ -843,7 +844,7 @@ Public Class frmMaintainGiftVouchers
         Call makeDouble()
     End Sub
     Private Sub btn10Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn10Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 10
         Else
             theLabel = CDbl(theLabel) + 10
@@ -852,7 +853,7 @@ Public Class frmMaintainGiftVouchers
         Call makeDouble()
     End Sub
     Private Sub btn20Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn20Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 20
         Else
             theLabel = CDbl(theLabel) + 20
@@ -861,7 +862,7 @@ Public Class frmMaintainGiftVouchers
         Call makeDouble()
     End Sub
     Private Sub btn50Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn50Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 50
         Else
             theLabel = CDbl(theLabel) + 50
