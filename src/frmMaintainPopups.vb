@@ -229,7 +229,7 @@ Public Class frmMaintainPopups
     End Sub
 
     Private Sub lstCategory_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstCategory.DoubleClick
-        If lstCategory.SelectedIndex <> -1 Then
+        If lstCategory.SelectedIndex <> -1 AndAlso lstCategory.SelectedItem.ToString <> "--" Then
             ' Category items carry an ID and a name split by "; ", and the ID starts after the
             ' first four characters. For "abc 12; Milk", IndexOf("; ") is 6, so the ID is
             ' Substring(4, 6 - 4) = "12". Every category item must contain "; ".
@@ -463,6 +463,7 @@ Public Class frmMaintainPopups
                 For i As Integer = 0 To secondPopupList.Count - 1
                     Dim secondCategory As String = secondPopupList(i).ToString.Substring(secondPopupList(i).ToString.IndexOf("; ") + 2, secondPopupList(i).ToString.Length - (secondPopupList(i).ToString.IndexOf("; ") + 2))
                     popupDAO.insetIntopopup(1, duplicateDAOID, secondCategory, 0, 0)
+                    popupDAO.updatePopupLoop(duplicateDAOID, secondCategory, popupDAO.getPopupLoop(originalPopupID, secondCategory))
                     categoryID = secondPopupList(i).ToString.Substring(4, secondPopupList(i).ToString.IndexOf("; ") - 4)
 
                     'get the sub-categories here
