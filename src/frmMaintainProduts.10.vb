@@ -281,6 +281,7 @@ Partial Public Class frmMaintainProduts
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show("Import failed: " & ex.Message)
         End Try
     End Sub
 End Class
