@@ -30,6 +30,7 @@ Partial Public Class frmMaintainProduts
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
         ' This runs after the start and end checks. The start character has already set the flag,
