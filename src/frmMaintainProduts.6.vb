@@ -284,7 +284,7 @@ Partial Public Class frmMaintainProduts
                 t_IncTax_c.Text = Format(t_ExTax_c.Text, "0.00")
             End If
             ' With no exclusive price entered, a rate change leaves the inclusive box untouched.
-            If t_ExTax_c.Text <> "" And t_Tax_c.Text <> "" Then
+            If t_ExTax_c.Text <> "" And t_Tax_c.Text <> "" And IsNumeric(t_Tax_c.Text) Then
                 Dim tax_c As Double = 1 + (CDbl(t_Tax_c.Text) / 100)
                 t_IncTax_c.Text = Format(CDbl(t_ExTax_c.Text) * tax_c, "0.00")
             End If
@@ -301,7 +301,7 @@ Partial Public Class frmMaintainProduts
             t_IncTax_c.Text = ""
         ElseIf t_Tax_c.Text = "" Then
             t_IncTax_c.Text = Format(t_ExTax_c.Text, "0.00")
-        ElseIf t_Tax_c.Text <> "" Then
+        ElseIf t_Tax_c.Text <> "" And IsNumeric(t_ExTax_c.Text) Then
             ' Always reached with a non-blank rate, because the previous branch caught the blank
             ' one.
             Dim tax_c As Double = 1 + (CDbl(t_Tax_c.Text) / 100)
@@ -333,7 +333,7 @@ Partial Public Class frmMaintainProduts
             t_ExTax_c.Text = Format(t_IncTax_c.Text, "0.00")
         ElseIf t_Tax_c.Text <> "" Then
             Dim tax_c As Double = 1 + (CDbl(t_Tax_c.Text) / 100)
-            t_ExTax_c.Text = Format(CDbl(t_IncTax_c.Text) / tax_c, "0.00")
+            t_ExTax_c.Text = Format(intIncTax_c / tax_c, "0.00")
         End If
 
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class frmMaintainProduts
             If t_ExTax_s.Text <> "" And t_Tax_s.Text = "" Then
                 t_IncTax_s.Text = Format(t_ExTax_s.Text, "0.00")
             End If
-            If t_ExTax_s.Text <> "" And t_Tax_s.Text <> "" Then
+            If t_ExTax_s.Text <> "" And t_Tax_s.Text <> "" And IsNumeric(t_Tax_s.Text) Then
                 Dim tax_s As Double = 1 + (CDbl(t_Tax_s.Text) / 100)
                 t_IncTax_s.Text = Format(CDbl(t_ExTax_s.Text) * tax_s, "0.00")
             End If
@@ -363,7 +363,7 @@ Partial Public Class frmMaintainProduts
             t_IncTax_s.Text = ""
         ElseIf t_Tax_s.Text = "" Then
             t_IncTax_s.Text = Format(t_ExTax_s.Text, "0.00")
-        ElseIf t_Tax_s.Text <> "" Then
+        ElseIf t_Tax_s.Text <> "" And IsNumeric(t_ExTax_s.Text) Then
             Dim tax_s As Double = 1 + (CDbl(t_Tax_s.Text) / 100)
             t_IncTax_s.Text = Format(CDbl(t_ExTax_s.Text) * tax_s, "0.00")
         End If
@@ -379,7 +379,7 @@ Partial Public Class frmMaintainProduts
             t_ExTax_s.Text = ""
         ElseIf t_Tax_s.Text = "" Then
             t_ExTax_s.Text = Format(t_IncTax_s.Text, "0.00")
-        ElseIf t_Tax_s.Text <> "" Then
+        ElseIf t_Tax_s.Text <> "" And IsNumeric(t_IncTax_s.Text) Then
             Dim tax_s As Double = 1 + (CDbl(t_Tax_s.Text) / 100)
             t_ExTax_s.Text = Format(CDbl(t_IncTax_s.Text) / tax_s, "0.00")
         End If
@@ -393,7 +393,7 @@ Partial Public Class frmMaintainProduts
             If t_ExTax_takeouts.Text <> "" And t_Tax_takeouts.Text = "" Then
                 t_IncTax_takeouts.Text = Format(t_ExTax_takeouts.Text, "0.00")
             End If
-            If t_ExTax_takeouts.Text <> "" And t_Tax_takeouts.Text <> "" Then
+            If t_ExTax_takeouts.Text <> "" And t_Tax_takeouts.Text <> "" And IsNumeric(t_Tax_takeouts.Text) Then
                 Dim tax_takeouts As Double = 1 + (CDbl(t_Tax_takeouts.Text) / 100)
                 t_IncTax_takeouts.Text = Format(CDbl(t_ExTax_takeouts.Text) * tax_takeouts, "0.00")
             End If
@@ -408,7 +408,7 @@ Partial Public Class frmMaintainProduts
             t_IncTax_takeouts.Text = ""
         ElseIf t_Tax_takeouts.Text = "" Then
             t_IncTax_takeouts.Text = Format(t_ExTax_takeouts.Text, "0.00")
-        ElseIf t_Tax_takeouts.Text <> "" Then
+        ElseIf t_Tax_takeouts.Text <> "" And IsNumeric(t_ExTax_takeouts.Text) Then
             Dim tax_takeouts As Double = (1 + (CDbl(t_Tax_takeouts.Text) / 100))
             t_IncTax_takeouts.Text = Format(CDbl(t_ExTax_takeouts.Text) * tax_takeouts, "0.00")
         End If
@@ -423,7 +423,7 @@ Partial Public Class frmMaintainProduts
             t_ExTax_takeouts.Text = ""
         ElseIf t_Tax_takeouts.Text = "" Then
             t_ExTax_takeouts.Text = Format(t_IncTax_takeouts.Text, "0.00")
-        ElseIf t_Tax_takeouts.Text <> "" Then
+        ElseIf t_Tax_takeouts.Text <> "" And IsNumeric(t_IncTax_takeouts.Text) Then
             Dim tax_takeouts As Double = 1 + (CDbl(t_Tax_takeouts.Text) / 100)
             t_ExTax_takeouts.Text = Format(CDbl(t_IncTax_takeouts.Text) / tax_takeouts, "0.00")
         End If
@@ -438,7 +438,7 @@ Partial Public Class frmMaintainProduts
             If t_ExTax_h.Text <> "" And t_Tax_h.Text = "" Then
                 t_IncTax_h.Text = Format(t_ExTax_h.Text, "0.00")
             End If
-            If t_ExTax_h.Text <> "" And t_Tax_h.Text <> "" Then
+            If t_ExTax_h.Text <> "" And t_Tax_h.Text <> "" And IsNumeric(t_Tax_h.Text) Then
                 Dim tax_h As Double = 1 + (CDbl(t_Tax_h.Text) / 100)
                 t_IncTax_h.Text = Format(CDbl(t_ExTax_h.Text) * tax_h, "0.00")
             End If
@@ -454,7 +454,7 @@ Partial Public Class frmMaintainProduts
             t_IncTax_h.Text = ""
         ElseIf t_Tax_h.Text = "" Then
             t_IncTax_h.Text = Format(t_ExTax_h.Text, "0.00")
-        ElseIf t_Tax_h.Text <> "" Then
+        ElseIf t_Tax_h.Text <> "" And IsNumeric(t_ExTax_h.Text) Then
             Dim tax_h As Double = 1 + (CDbl(t_Tax_h.Text) / 100)
             t_IncTax_h.Text = Format(CDbl(t_ExTax_h.Text) * tax_h, "0.00")
         End If
@@ -469,7 +469,7 @@ Partial Public Class frmMaintainProduts
             t_ExTax_h.Text = ""
         ElseIf t_Tax_h.Text = "" Then
             t_ExTax_h.Text = Format(t_IncTax_h.Text, "0.00")
-        ElseIf t_Tax_h.Text <> "" Then
+        ElseIf t_Tax_h.Text <> "" And IsNumeric(t_IncTax_h.Text) Then
             Dim tax_h As Double = 1 + (CDbl(t_Tax_h.Text) / 100)
             t_ExTax_h.Text = Format(CDbl(t_IncTax_h.Text) / tax_h, "0.00")
         End If
