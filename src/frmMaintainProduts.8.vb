@@ -488,6 +488,9 @@ Partial Public Class frmMaintainProduts
                 ' With text on the left, + adds numerically rather than joining strings. For
                 ' example, stock "12" with an entry of "-3" gives "9". Non-numeric entries leave
                 ' amount at 0, so the stock stays the same.
+                If t_stock.Text.Trim = "" Then
+                    t_stock.Text = "0"
+                End If
                 t_stock.Text += amount
             End If
         End If
@@ -693,7 +696,7 @@ Partial Public Class frmMaintainProduts
                 ' unchanged.
                 increaseBy = 0
                 frmIncreasePrices.ShowDialog()
-                If increaseBy > 0 Then
+                If increaseBy > 0 And t_IncTax_s.Text.Trim <> "" Then
                     ' Only the h price is changed, computed from the s price. For example, s = 10
                     ' with increaseBy = 1.1 gives h = 11.
                     t_IncTax_h.Text = CDbl(t_IncTax_s.Text) * increaseBy
