@@ -53,10 +53,16 @@ Partial Public Class frmMaintainProduts
             Exit Sub
         End Try
         If (Not weight = "") Then
+            Dim id As Integer
+            Try
+                id = CInt(t_productID.Text)
+            Catch ex As Exception
+                Exit Sub
+            End Try
             ' The field shows the parsed number rather than the typed text, so an entry such as
             ' "1.50" is displayed as 1.5.
             t_weight.Text = CStr(weightNo)
-            productDAO.updateWeight(CInt(t_productID.Text), weightNo)
+            productDAO.updateWeight(id, weightNo)
         End If
     End Sub
 
@@ -145,6 +151,8 @@ Partial Public Class frmMaintainProduts
             ' The source is drawn one pixel wider and taller than the target bitmap, and the
             ' bitmap clips the extra edge.
             G.DrawImage(b1, 0, 0, b2.Width + 1, b2.Height + 1)
+            G.Dispose()
+            b1.Dispose()
             t_picture.Image = b2
         Catch ex As Exception
             ' Any failure, such as a missing file or an unreadable image, shows the no-picture
