@@ -311,16 +311,17 @@ Partial Public Class frmOptions
             ' An empty string means the startup entry was found, and "NO" means it was not.
             Dim _isStart As String = ""
 
-            ' This opens HKLM for writing, which needs rights the process may lack. If the key
+            ' This opens HKLM for reading only. If the key
             ' cannot be opened, or a later call fails, the catch leaves chk10_1 unchanged.
-            Dim runkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
-            Dim v As Object
-            v = runkey.GetValue("Simply POS")
-            ' Only the presence of the value is tested. Whatever path it holds is not compared
-            ' with this executable.
-            If v Is Nothing Then
-                _isStart = "NO"
-            End If
+            Using runkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", False)
+                Dim v As Object
+                v = runkey.GetValue("Simply POS")
+                ' Only the presence of the value is tested. Whatever path it holds is not compared
+                ' with this executable.
+                If v Is Nothing Then
+                    _isStart = "NO"
+                End If
+            End Using
 
             If _isStart = "" Then
                 ' Setting Checked here raises CheckedChanged but not Click, so loading never
@@ -764,17 +765,38 @@ Partial Public Class frmOptions
     End Sub
 
     ''' <summary>
-    ''' Each click on chk10_1 writes the current executable path under the "Simply POS" Run value.
+    ''' A click that ticks chk10_1 writes the current executable path under the "Simply POS" Run
+    ''' value, and a click that unticks it removes that value.
     ''' This requires write access to HKLM.
     ''' </summary>
     Private Sub chk10_1Click(sender As Object, e As EventArgs) Handles chk10_1.Click
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue("Simply POS", Application.ExecutablePath)
+        Try
+            Using runkey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                If chk10_1.Checked Then
+                    runkey.SetValue("Simply POS", Application.ExecutablePath)
+                Else
+                    runkey.DeleteValue("Simply POS", False)
+                End If
+            End Using
+        Catch ex As Exception
+            chk10_1.Checked = Not chk10_1.Checked
+        End Try
     End Sub
 
     Private Sub chk10_2Click(sender As Object, e As EventArgs) Handles chk10_2.Click
-        ' A click on chk10_2 removes the Run value. The startup entry is removed only by this
-        ' click, not by unticking chk10_1.
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("Simply POS")
+        ' A click that ticks chk10_2 removes the Run value, and a click that unticks it (which
+        ' ticks chk10_1) writes it, as a click on chk10_1 does.
+        Try
+            Using runkey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                If chk10_2.Checked Then
+                    runkey.DeleteValue("Simply POS", False)
+                Else
+                    runkey.SetValue("Simply POS", Application.ExecutablePath)
+                End If
+            End Using
+        Catch ex As Exception
+            chk10_2.Checked = Not chk10_2.Checked
+        End Try
     End Sub
 
     ''' <summary>
