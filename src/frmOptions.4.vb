@@ -170,21 +170,18 @@ Partial Public Class frmOptions
         Common.Constants.isPrinterDisplay = isPrinterDisplay
         optionDAO.updateIsPrinterDisplay(isPrinterDisplay)
 
-        ' Any exception in this block is ignored. In that case the scale settings are not stored,
-        ' but the printer label names below are still saved and the form still closes.
+        ' If this block throws, the error is shown and the form stays open. In that case the scale
+        ' settings are not stored and the printer label names below are not saved.
         Try
             'update scale configuration
             Dim scaleDTO As New DTO.SimplyTouchForTakeaway.scaleSettingsDTO
 
-            ' Common.Constants.isScaleEnabled is changed before updateScaleSettings runs. A
-            ' failure in the save leaves the running session using the new value even though
-            ' storage holds the old one.
+            ' Common.Constants.isScaleEnabled is changed only after updateScaleSettings succeeds,
+            ' so a failure in the save leaves the running session on the stored value.
             If cboScale.SelectedItem = "Yes" Then
                 scaleDTO.isActiveProperty = 1
-                Common.Constants.isScaleEnabled = 1
             Else
                 scaleDTO.isActiveProperty = 0
-                Common.Constants.isScaleEnabled = 0
             End If
 
             ' These numbers follow System.IO.Ports.Parity, where None = 0, Odd = 1 and Even = 2.
@@ -209,8 +206,11 @@ Partial Public Class frmOptions
             scaleDTO.t_writeTimeoutProperty = t_writeTimeout.Text
 
             optionDAO.updateScaleSettings(scaleDTO)
+            Common.Constants.isScaleEnabled = scaleDTO.isActiveProperty
         Catch ex As Exception
-
+            frmInformation.lblInformation.Text = "Scale settings could not be saved." & vbNewLine & ex.Message
+            frmInformation.ShowDialog()
+            Exit Sub
         End Try
 
         ' Label names are stored in order 1 to 8, so each list position matches one printer slot.
