@@ -139,7 +139,7 @@ Partial Public Class frmOptions
             Dim restType As Integer = 0
             ' OpenSubKey returns Nothing when the key is absent, so GetValue then throws and the
             ' outer Catch selects index 1, the same as a stored "0".
-            Dim value As Object = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("isMobile")
+            Dim value As Object = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.").GetValue("isMobile")
             If value Is Nothing Then
                 restType = 0
                 Try
@@ -181,7 +181,7 @@ Partial Public Class frmOptions
     Public Sub getHolidayOption()
         Try
             Dim isHoliday As Integer = 0
-            Dim value As Object = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("isHoliday")
+            Dim value As Object = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.").GetValue("isHoliday")
             If value Is Nothing Then
                 isHoliday = 0
             Else
@@ -229,6 +229,7 @@ Partial Public Class frmOptions
             registry.SetValue("isMobile", value)
             registry.Close()
         Catch ex As Exception
+            MessageBox.Show("The POS type could not be saved: " & ex.Message)
         End Try
     End Sub
 
@@ -245,17 +246,19 @@ Partial Public Class frmOptions
         ' Requires getHolidayOption to have run first; otherwise the comparison is against
         ' whatever beforeHoliday already held.
         If beforeHoliday <> Common.Constants.isHoliday Then
-            ' The business name match ignores case, and invoiceDTO must already be loaded. This
-            ' registry write is outside a Try, so an exception here stops before isHoliday is
-            ' written, although Constants.isHoliday has already changed.
+            ' The business name match ignores case, and invoiceDTO must already be loaded. A
+            ' failed registry write here is ignored and isHoliday is still written below.
             If Common.Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("HARBOURLIGHT") Then
-                Dim registry = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True)
-                If Common.Constants.isHoliday = 1 Then
-                    registry.SetValue("isHolidayBy", "1")
-                Else
-                    registry.SetValue("isHolidayBy", "0")
-                End If
-                registry.Close()
+                Try
+                    Dim registry = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True)
+                    If Common.Constants.isHoliday = 1 Then
+                        registry.SetValue("isHolidayBy", "1")
+                    Else
+                        registry.SetValue("isHolidayBy", "0")
+                    End If
+                    registry.Close()
+                Catch ex As Exception
+                End Try
             End If
             Try
                 Dim registry = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True)
