@@ -196,7 +196,7 @@ Partial Public Class frmPayOrder
             txtTotal.Text = ((orderRemaining + (CDbl(lblTipsTotal.Text))).ToString("c", New Globalization.CultureInfo(Common.Constants.defaultCulture, False)))
         Else
             lblChange.Text = ((orderRemaining * -1).ToString("c", New Globalization.CultureInfo(Common.Constants.defaultCulture, False)))
-            txtTotal.Text = (orderTotal.ToString("c", New Globalization.CultureInfo(Common.Constants.defaultCulture, False)))
+            txtTotal.Text = (orderRemaining.ToString("c", New Globalization.CultureInfo(Common.Constants.defaultCulture, False)))
         End If
         lblOrderTotal.Text = txtTotal.Text
         lblRemaining.Text = txtTotal.Text
@@ -605,7 +605,6 @@ Partial Public Class frmPayOrder
 
             End Try
 
-            frmError.ShowDialog()
             Me.Enabled = True
         End If
 
@@ -650,12 +649,12 @@ Partial Public Class frmPayOrder
                             Common.mainFunctions.opendrawer()
                         End If
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 End If
             Catch ex As Exception
-
+                Throw
             End Try
 
         Catch ex As Exception
@@ -721,6 +720,7 @@ Partial Public Class frmPayOrder
             frmError.ShowDialog()
             Me.Enabled = True
             Me.Close()
+            Exit Sub
         End If
 
         If paymentMethod = "Eftpos" Then
@@ -818,6 +818,7 @@ Partial Public Class frmPayOrder
             Me.Enabled = True
 
             Me.Close()
+            Exit Sub
         End If
 
         If paymentMethod = "Eftpos" Then
@@ -1173,13 +1174,15 @@ Partial Public Class frmPayOrder
 
     End Sub
 
+    Private Shared ReadOnly randomGenerator As New System.Random()
+
     ''' <summary>
     ''' MinNumber and MaxNumber are swapped when given the wrong way round. The result is at least
     ''' MinNumber and less than MaxNumber.
     ''' </summary>
     Public Function RandomNumber(ByVal MaxNumber As Integer, Optional ByVal MinNumber As Integer = 0) As Integer
-        ' Initialize the random-number generator.
-        Dim generator As New System.Random(DateTime.Now.Millisecond)
+        ' Use the shared random-number generator.
+        Dim generator As System.Random = randomGenerator
         Dim swapValue As Integer
 
         If MinNumber > MaxNumber Then
