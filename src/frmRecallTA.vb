@@ -60,7 +60,7 @@ Public Class frmRecallTA
     ''' and after every press of More.
     ''' </summary>
     Public Sub doRefresh_Recall()
-        ' Any exception from the query or the fill is swallowed with no message. The buttons stay
+        ' Any exception from the query or the fill is reported in a message box. The buttons stay
         ' in whatever state they had reached, which can be all hidden with the form still open.
         Try
 
@@ -302,7 +302,7 @@ Public Class frmRecallTA
 
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
