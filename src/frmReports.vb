@@ -94,6 +94,7 @@ Public Class frmReports
     End Sub
 
     Private Sub btn_report_category_r_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_report_category_r.Click
+        Me.doResert()
         Me.reportSelected = 6
         Me.doShowButtons()
     End Sub
@@ -300,11 +301,11 @@ Public Class frmReports
         End If
 
         Try
-            ' Only month and day are compared with the current date, so the same calendar day in
-            ' any year counts as today and skips the password. Any other from date needs the admin
+            ' Only a from date equal to the current date counts as today and skips the password.
+            ' Any other from date needs the admin
             ' password, unless the configured report password equals the literal below. A from
             ' date that CDate cannot parse lands in the Catch and ends the click silently.
-            If Not (CDate(Me.dateFrom.Text).Month = Month(Now) And CDate(Me.dateFrom.Text).Day = Now.Day) Then
+            If Not (CDate(Me.dateFrom.Text).Date = Now.Date) Then
                 'if password dosent cahnged 
                 If Not Common.Constants.reportPassword = "54321" Then
                     Dim passEntered As String = ""
@@ -409,7 +410,7 @@ Public Class frmReports
     Private Sub bt_export_excel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_export_excel.Click
         Dim passEntered As String = ""
         Try
-            If Not (CDate(Me.dateFrom.Text).Month = Month(Now) And CDate(Me.dateFrom.Text).Day = Now.Day) Then
+            If Not (CDate(Me.dateFrom.Text).Date = Now.Date) Then
                 'if password doesnt cahnged 
                 If Not Common.Constants.reportPassword = "54321" Then
                     passEntered = ""
@@ -773,7 +774,7 @@ Public Class frmReports
         End If
 
         Try
-            If Not (CDate(Me.dateFrom.Text).Month = Month(Now) And CDate(Me.dateFrom.Text).Day = Now.Day) Then
+            If Not (CDate(Me.dateFrom.Text).Date = Now.Date) Then
                 'if password dosent cahnged 
                 If Not Common.Constants.reportPassword = "54321" Then
                     Dim passEntered As String = ""
