@@ -84,23 +84,34 @@ Public Class frmReservationReports
         Dim month As Integer = Microsoft.VisualBasic.Month(dateFromQ)
         Dim day As Integer = dateFromQ.Day
 
+        Dim printed As Boolean = False
         Try
             ' A range within one calendar day goes to the one-day query; any other range goes to
             ' the range query.
             If Microsoft.VisualBasic.Year(dateFromW) = Microsoft.VisualBasic.Year(dateToW) And Microsoft.VisualBasic.Month(dateFromW) = Microsoft.VisualBasic.Month(dateToW) And CDate(dateFromW).Day = CDate(dateToW).Day Then
                 theDTO_Reservations = reservationDAO.getReservationReportForOneDay(dateFromW, dateToW)
+                printed = True
                 printOnReceipt_Reservations(theDTO_Reservations)
             Else
                 theDTO_Reservations = reservationDAO.getReservationReport(dateFromW, dateToW)
 
+                printed = True
                 printOnReceipt_Reservations(theDTO_Reservations)
             End If
         Catch ex As Exception
-            ' Any failure above, including during printing, reruns the range query and prints
-            ' again. An error here is not caught.
-            theDTO_Reservations = reservationDAO.getReservationReport(dateFromW, dateToW)
+            ' A failure before printing reruns the range query and prints; a failure once printing
+            ' has started is reported instead.
+            If printed Then
+                MessageBox.Show(ex.Message)
+            Else
+                Try
+                    theDTO_Reservations = reservationDAO.getReservationReport(dateFromW, dateToW)
 
-            printOnReceipt_Reservations(theDTO_Reservations)
+                    printOnReceipt_Reservations(theDTO_Reservations)
+                Catch ex2 As Exception
+                    MessageBox.Show(ex2.Message)
+                End Try
+            End If
         End Try
     End Sub
     Public Sub printOnReceipt_Reservations(ByVal theDTO As List(Of reservationReportDTO))
@@ -179,11 +190,12 @@ Public Class frmReservationReports
 
         Dim excre As New clsExcelReport
         Try
-            ' The hidden grid is only a carrier for the Excel export. Errors are swallowed, so a
-            ' failed export shows nothing.
+            ' The hidden grid is only a carrier for the Excel export. A failed export shows its
+            ' error message.
             Me.dgSales.DataSource = theDTO_reservations
             excre.openExcelReport(Me.dgSales, False, True)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -200,6 +212,7 @@ Public Class frmReservationReports
             Me.dgSales.DataSource = RESERVATIONS_EXPORTED
             excre.openExcelReport(Me.dgSales, False, True)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
