@@ -67,9 +67,9 @@ Partial Public Class frmRoster
         Dim dTime = Date.Today.AddDays(startDate)
 
         ' DayOfWeek counts Sunday as 0 and Monday as 1, so startDay is the number of days back to
-        ' Monday. A Wednesday gives 3 - 1 = 2, and adjustedDate is the Monday two days earlier. A
-        ' Sunday gives -1, so adjustedDate becomes the following day, which is also a Monday.
-        startDay = dTime.DayOfWeek - 1
+        ' Monday. A Wednesday gives (3 + 6) Mod 7 = 2, and adjustedDate is the Monday two days earlier. A
+        ' Sunday gives 6, so adjustedDate becomes the Monday six days earlier.
+        startDay = (dTime.DayOfWeek + 6) Mod 7
         ' Date.Today has no time of day, so adjustedDate is midnight of the week's first day.
         adjustedDate = dTime.AddDays(-startDay)
 
