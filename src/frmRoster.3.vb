@@ -217,10 +217,9 @@ Partial Public Class frmRoster
     ''' </summary>
     Public Function returnTimeDifference(ByVal theDifference As Integer) As String
 
-        ' The / operator divides as floating point and the result is rounded into an Integer,
-        ' halves to even. For remainders up to 49 this is the whole-hour part: 830 gives 8.3, so
-        ' hours is 8.
-        Dim hours As Integer = theDifference / 100
+        ' The \ operator divides as integers and drops the remainder, so this is the whole-hour
+        ' part: 830 gives 8.
+        Dim hours As Integer = theDifference \ 100
         ' The last two digits are the minutes. Only 0, 15, 30 and 45 get a fractional label.
         Dim minutes As Integer = theDifference Mod 100
 
