@@ -59,9 +59,9 @@ Partial Public Class frmRoster
     Dim today As DateTime = DateTime.Today.AddDays(startDate)
     ''' <summary>
     ''' DayOfWeek counts Sunday as 0 and Monday as 1, so this is today's distance back to Monday.
-    ''' For a Wednesday, 3 - 1 = 2.
+    ''' For a Wednesday, (3 + 6) Mod 7 = 2, and for a Sunday it is 6.
     ''' </summary>
-    Dim dayDiff As Integer = today.DayOfWeek - 1
+    Dim dayDiff As Integer = (today.DayOfWeek + 6) Mod 7
     ''' <summary>
     ''' This depends on today and dayDiff being declared above it, because initializers run in
     ''' textual order. With Wednesday's dayDiff of 2, monday is today minus 2 days.
