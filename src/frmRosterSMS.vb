@@ -54,9 +54,10 @@ Public Class frmRosterSMS
         If theList.Count = 0 Then
             frmInformation.lblInformation.Text = "There are no hours within time frame!"
             frmInformation.ShowDialog()
-            ' Close does not leave Load, so the credit check below still runs after the
+            ' Close does not leave Load by itself, so Load is left here after the
             ' empty-roster message.
             Me.Close()
+            Exit Sub
         End If
 
         'Check how many credits in 
@@ -67,9 +68,10 @@ Public Class frmRosterSMS
             Dim regKey As Microsoft.Win32.RegistryKey
             Dim passwordCheck As Object
             ' If the registry key is missing, OpenSubKey returns Nothing and GetValue throws. The
-            ' outer Catch then leaves the store at 0. Opening the key for writing can also throw
-            ' when access is denied.
-            passwordCheck = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("storeID")
+            ' outer Catch then leaves the store at 0. The key is opened read-only for this read.
+            regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.")
+            passwordCheck = regKey.GetValue("storeID")
+            regKey.Close()
 
 
             If passwordCheck Is Nothing Then
@@ -115,6 +117,7 @@ Public Class frmRosterSMS
             ' Each person in the list needs one credit, so the credit is compared with the list
             ' count.
             creditLeft = ws1.SMSremainingCredit(432798, storeIDNumber)
+            ws1.Close()
             'Check that SMS credit has enough credit
             If creditLeft < CInt(lblSMSCount.Text) Then
                 frmError.lblError.Text = "You do not have enough SMS credits for this." & vbNewLine & "Please contact ELRODEX POS to update your account."
@@ -143,6 +146,7 @@ Public Class frmRosterSMS
         ' The roster is read again here, so its count can differ from the one checked against
         ' credit when the form loaded.
         theList = theDAO.getRosterForWeek(theDate)
+        Dim sentCount As Integer = 0
 
         For i As Integer = 0 To theList.Count - 1
             Dim contentOfSMS As String = "Dear " & theList(i).t_nameProperty & ", your Roster for week starting: " & lblDate.Text & ". "
@@ -181,10 +185,13 @@ Public Class frmRosterSMS
                     ' a returned 1, which is reported below as a failed send.
                     val = 1
                 End Try
+                If ws.State = CommunicationState.Faulted Then ws.Abort() Else ws.Close()
 
                 If val = 1 Then
                     frmError.lblError.Text = "SMS to: " & theList(i).t_nameProperty & " could not be sent :("
                     frmError.ShowDialog()
+                Else
+                    sentCount += 1
                 End If
             End If
 
@@ -193,9 +200,8 @@ Public Class frmRosterSMS
         frmInformation.lblInformation.Text = "All SMSs have been sent out!"
         frmInformation.ShowDialog()
 
-        ' One credit is subtracted for every person in the list, whether their message was sent,
-        ' skipped or failed.
-        Me.creditLeft -= theList.Count
+        ' One credit is subtracted for every message that was sent.
+        Me.creditLeft -= sentCount
         lblRemaining.Text = creditLeft
 
         Me.Close()
