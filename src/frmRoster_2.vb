@@ -107,9 +107,9 @@ Partial Public Class frmRoster
         ' move it by 7 at a time.
         Dim theDateSelected As Date = Date.Today.AddDays(startDate)
 
-        ' DayOfWeek numbers Sunday as 0, so subtracting 1 counts days since Monday. For a
-        ' Wednesday, dow1 is 2 and the week starts two days earlier.
-        dow1 = theDateSelected.DayOfWeek - 1
+        ' DayOfWeek numbers Sunday as 0, so adding 6 and taking the remainder by 7 counts days
+        ' since Monday. For a Wednesday, dow1 is 2 and the week starts two days earlier.
+        dow1 = (theDateSelected.DayOfWeek + 6) Mod 7
 
         startDay = theDateSelected.AddDays(-dow1)
 
