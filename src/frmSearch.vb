@@ -1012,7 +1012,7 @@ Public Class frmSearch
                             printController.ShowDialog()
                         End If
                     Catch ex As Exception
-
+                        MsgBox("An error occurred while trying to print the receipt")
                     End Try
                 ElseIf isCustomer > 0 Then
 
@@ -1134,7 +1134,7 @@ Public Class frmSearch
                                                     Common.doPrint.printReceipt_Kitchen(2)
                                                 End If
                                             Catch ex As Exception
-
+                                                MsgBox("An error occurred while trying to print to Kitchen/Bar printer(s)")
                                             End Try
                                         End If
                                     Next
@@ -1154,12 +1154,28 @@ Public Class frmSearch
                                 Dim passMessage As String = "Staff: " & frmMain.theStaffName & " at Lotus Garden has just deleted Order ID: " & dg_Search.SelectedRows(0).Cells(0).Value & "."
                                 Dim passService As New renvelixWS.JALRATIX_WSSoapClient()
                                 passService.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                                passService.sendNotification(0, passMessage, "400000000", 0, "Alex Morgan")
+                                Dim notifyThread As New Thread(Sub()
+                                                                   Try
+                                                                       passService.sendNotification(0, passMessage, "400000000", 0, "Alex Morgan")
+                                                                   Catch exNotify As Exception
+
+                                                                   End Try
+                                                               End Sub)
+                                notifyThread.IsBackground = True
+                                notifyThread.Start()
                             ElseIf Common.Constants.invoiceDTO.t_businessNameProperty.ToUpper().Contains("HARBOUR KITCHEN") Then
                                 Dim passMessage As String = "Staff: " & frmMain.theStaffName & " at HARBOUR KITCHEN has just deleted Order ID: " & dg_Search.SelectedRows(0).Cells(0).Value & "."
                                 Dim passService As New renvelixWS.JALRATIX_WSSoapClient()
                                 passService.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                                passService.sendNotification(0, passMessage, "400000000", 0, "Alex Morgan")
+                                Dim notifyThread As New Thread(Sub()
+                                                                   Try
+                                                                       passService.sendNotification(0, passMessage, "400000000", 0, "Alex Morgan")
+                                                                   Catch exNotify As Exception
+
+                                                                   End Try
+                                                               End Sub)
+                                notifyThread.IsBackground = True
+                                notifyThread.Start()
                             End If
                         Catch ex As Exception
 
@@ -1197,7 +1213,7 @@ Public Class frmSearch
                     dgSales.DataSource = exportSTAFFList
                     excel.openExcelReport(dgSales, False, True)
                 Catch ex As Exception
-
+                    MsgBox("An error occurred while exporting to Excel")
                 End Try
             Else
                 frmInformation.lblInformation.Text = "This option is only available to Administrators!"
@@ -1216,7 +1232,7 @@ Public Class frmSearch
                 dgSales.DataSource = exportVOUCHERList
                 excel.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MsgBox("An error occurred while exporting to Excel")
             End Try
         End If
     End Sub
