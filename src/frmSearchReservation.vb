@@ -227,6 +227,15 @@ Public Class frmSearchReservation
 
         Catch ex As Exception
 
+            lblPleaseSearch_customer.Visible = True
+            dg_Search.Visible = False
+            btnSelect_Search.Visible = False
+
+            frmError.btnCancel.Visible = False
+            frmError.lblError.Text = "The search could not be loaded: " & ex.Message
+            frmError.ShowDialog()
+
+            t_search_customer.Select()
 
         End Try
 
@@ -527,7 +536,7 @@ Public Class frmSearchReservation
             t_search_customer.Select()
 
             ' A scan that matches exactly one row opens it directly.
-            If Me.dg_Search.RowCount = 1 Then
+            If Me.dg_Search.Visible AndAlso Me.dg_Search.RowCount = 1 Then
 
                 Me.doSelect_Search()
             End If
@@ -668,6 +677,10 @@ Public Class frmSearchReservation
                 Me.doSearch_Search()
             End If
         Catch ex As Exception
+            lblPleaseSearch_customer.Text = "Your search could not be completed, please try again."
+            lblPleaseSearch_customer.Visible = True
+            dg_Search.Visible = False
+            btnSelect_Search.Visible = False
         End Try
     End Sub
 
