@@ -77,9 +77,10 @@ Public Class frmSimplePopup
             'do nothing
 
         Else
-            If Trim(t_itemCost.Text) = "" Then
-                ' A blank cost becomes 0 so the String-to-Double conversion below has a number to
-                ' parse.
+            Dim parsedCost As Double
+            If Not Double.TryParse(Trim(t_itemCost.Text), parsedCost) Then
+                ' A blank or non-numeric cost becomes 0 so the String-to-Double conversion below has
+                ' a number to parse.
                 t_itemCost.Text = 0
             End If
 
@@ -88,7 +89,7 @@ Public Class frmSimplePopup
             For count As Integer = 0 To allDTO.Count - 1
                 ' The match ignores case and surrounding spaces, so " cheese" repeats "Cheese". A
                 ' repeat is dropped silently, but the inputs are still cleared.
-                If allDTO.Item(count).t_nameProperty.Trim.ToUpper = t_item.Text.Trim.ToUpper Then
+                If allDTO.Item(count).t_nameProperty.Trim.ToUpper = t_item.Text.Replace("'", "''").Trim.ToUpper Then
                     boolItemExists = 1
                     Exit For
                 End If
