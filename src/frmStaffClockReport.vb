@@ -63,7 +63,7 @@ Public Class frmStaffClockReport
             Me.dgSales.DataSource = Me.beforeExport
             excelHelper.openExcelReport(Me.dgSales, False, True)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Export to Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub bt_export_pdf_Click(sender As Object, e As EventArgs) Handles bt_export_pdf.Click
