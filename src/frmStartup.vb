@@ -87,6 +87,7 @@ Public Class frmStartup
 
 
         If found = 0 Then
+            Me.Invoke(Sub()
             frmInformation.lblInformation.Text = "To better experience our amazing software, please set your " + vbCrLf +
                                               "screen resolution to one of the following ""preferable"" resolutions:" + vbCrLf +
                                               "     - 1366*768" + vbCrLf +
@@ -95,6 +96,7 @@ Public Class frmStartup
                                               "     - 1080*720" + vbCrLf +
                                               "     - 1024*768"
             frmInformation.ShowDialog()
+                      End Sub)
         End If
 
 
