@@ -218,7 +218,7 @@ Public Class frmStockReport
                 Me.dgSales.DataSource = objStock
                 objExcel.openExcelReport(Me.dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
             Dim objstdsAll As New List(Of JALRATIX.DTO.Printing.printStockAllReportDTO)
@@ -244,7 +244,7 @@ Public Class frmStockReport
                 Me.dgSales.DataSource = objStockAll
                 objExcel.openExcelReport(Me.dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
