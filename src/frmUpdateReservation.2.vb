@@ -82,10 +82,11 @@ Partial Public Class frmUpdateReservation
 
     Private Sub frmTableLevel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = New Point(15, 20)
-        ' Close does not leave this handler, so the statements below still run with bookingID
-        ' zero.
+        ' Close does not leave this handler, so it returns straight after closing when bookingID
+        ' is zero.
         If bookingID = 0 Then
             Me.Close()
+            Exit Sub
         End If
         Dim theReservationDAOImpl As reservationDAOImpl = New reservationDAOImpl
         Dim theBooking As reservationViewDTO = New reservationViewDTO
@@ -280,7 +281,7 @@ Partial Public Class frmUpdateReservation
                 ' Matching is by button text, which doLoad has just set from getTableName. A
                 ' reservation's table value must therefore equal the table's display name, not its
                 ' number. All 50 buttons are checked, including hidden ones on other levels.
-                If tbl.Text.Trim = theReservations(x).t_tableProperty.Trim Then
+                If tbl.Text.Split(vbNewLine.ToCharArray())(0).Trim = theReservations(x).t_tableProperty.Trim Then
                     If tableName.Trim = tbl.Text.Trim Then
                         ' timeSelected is taken from the reservation on the booking's own table.
                         ' The first eight characters of "19:30:00" keep "19:30:00", and Substring
@@ -424,6 +425,7 @@ Partial Public Class frmUpdateReservation
                 ' width, 3 for double height and 4 for both. Region is cleared for the rectangular
                 ' styles because a reused button may still carry the circle from an earlier
                 ' layout. Any other style keeps the previous size and shape.
+                Dim oldRegion As Region = tbl.Region
                 If floorMapList(x - 1).t_styleProperty = 0 Then
                     tbl.Size = New Point(60, 49)
                     tbl.Region = Nothing
@@ -439,6 +441,9 @@ Partial Public Class frmUpdateReservation
                 ElseIf floorMapList(x - 1).t_styleProperty = 4 Then
                     tbl.Size = New Point(120, 98)
                     tbl.Region = Nothing
+                End If
+                If oldRegion IsNot Nothing AndAlso tbl.Region IsNot oldRegion Then
+                    oldRegion.Dispose()
                 End If
 
                 ' Only tables on the selected level stay visible. A levelSelected outside 1 to 4
@@ -474,6 +479,7 @@ Partial Public Class frmUpdateReservation
                     tbl.Location = New Size(5000, 5000)
                 End If
             Next
+            path.Dispose()
 
         Catch ex As Exception
 
