@@ -253,6 +253,7 @@ Partial Public Class frmUpdateReservation
                 ' Substring(1, 9) drops the first character of the 10-character contact and sends
                 ' the other nine, for example "0412345678" becomes "412345678".
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("ZALRATO") Then
             If Me.t_contact.Text.Trim.Length = 10 Then
@@ -260,6 +261,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALLAVIA") Then
             If Me.t_contact.Text.Trim.Length = 10 Then
@@ -269,6 +271,7 @@ Partial Public Class frmUpdateReservation
                 ' The last two arguments for this business differ from those of the other two
                 ' branches; keep each pair with its own branch when adding a restaurant.
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25062, "Callavia")
+                elrodexWS.Close()
             End If
         Else
             frmError.lblError.Text = "Option not available to your restaurant." & vbNewLine & "Please contact ELRODEX to activate it."
@@ -295,6 +298,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("ZALRATO") Then
             If Me.t_contact.Text.Trim.Length = 10 Then
@@ -302,6 +306,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALLAVIA") Then
             If Me.t_contact.Text.Trim.Length = 10 Then
@@ -309,6 +314,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25062, "Callavia")
+                elrodexWS.Close()
             End If
         Else
             frmError.lblError.Text = "Option not available to your restaurant." & vbNewLine & "Please contact ELRODEX to activate it."
@@ -346,6 +352,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
 
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("ZALRATO") Then
@@ -356,6 +363,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25052, "Alex Morgan")
+                elrodexWS.Close()
 
             End If
         ElseIf Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALLAVIA") Then
@@ -366,6 +374,7 @@ Partial Public Class frmUpdateReservation
                 Dim elrodexWS As New renvelixWS.JALRATIX_WSSoapClient
                 elrodexWS.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 elrodexWS.sendNotification(56685, message, Me.t_contact.Text.Trim.Substring(1, 9), 25062, "Callavia")
+                elrodexWS.Close()
 
             End If
         Else
