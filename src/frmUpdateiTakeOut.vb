@@ -89,6 +89,7 @@ Public Class frmUpdateiTakeOut
                     If itakeoutCount = 0 Then
                         itakeout = line
                         Constants.iTakeOut = line
+                        itakeoutCount += 1
                     End If
                 Next
             Catch ex As Exception
@@ -97,7 +98,7 @@ Public Class frmUpdateiTakeOut
         End If
 
         If t_customerID.Text <> "" Then
-            If t_customerID.Text > 0 Then
+            If Val(t_customerID.Text) > 0 Then
                 If itakeout > 0 Then
                     ' A link is added only when this check returns above zero; otherwise the
                     ' message is shown and the form still closes.
