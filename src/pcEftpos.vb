@@ -14,7 +14,7 @@ Public Class pcEftpos
     Public Shared receiptLog As String
 
     Private Sub axCsdEft_TransactionEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxCsdEft1.TransactionEvent
-        ' On failure the form only hides and receiptLog is left as it is.
+        ' On failure receiptLog is cleared and the form hides.
         If AxCsdEft1.Success Then
             If whereFrom = 3 Then
                 'split bill - whereFrom = 3
@@ -50,6 +50,7 @@ Public Class pcEftpos
             End If
             Me.Hide()
         Else
+            receiptLog = ""
             Me.Hide()
         End If
     End Sub
