@@ -36,6 +36,12 @@ Public Class printController
         ' Only the till balance branch (formNumber 8) uses this document; it loads an external
         ' .rpt file instead of a compiled report class.
         Dim crReportDocument As ReportDocument = New ReportDocument
+        AddHandler Me.FormClosed, Sub(s As Object, a As System.Windows.Forms.FormClosedEventArgs)
+                                      Dim shown As IDisposable = TryCast(CrystalReportViewer1.ReportSource, IDisposable)
+                                      CrystalReportViewer1.ReportSource = Nothing
+                                      If shown IsNot Nothing Then shown.Dispose()
+                                      crReportDocument.Dispose()
+                                  End Sub
         If formNumber = 1 Then
             ' An empty receiptToPrint makes Item(0) throw. The error is swallowed here, and the
             ' viewer keeps the receipt already assigned, with its formulas left as designed.
@@ -115,7 +121,7 @@ Public Class printController
                     ' A relative path is resolved against the process's current directory.
                     srcFileName = ".rpt/printTillBalance_Receipt.rpt"
                     If Not System.IO.File.Exists(srcFileName) Then
-                        ' This exception is caught below without a message, so a missing file
+                        ' This exception is caught below and its message shown; a missing file
                         ' leaves the window open and empty.
                         Throw New Exception("Unable to locate report file:" & Chr(13) & Chr(10) & srcFileName)
                     End If
@@ -158,7 +164,7 @@ Public Class printController
                     ' this line.
                     Me.Close()
                 Catch ex As Exception
-
+                    MessageBox.Show("Error while trying to print the till balance: " + ex.Message)
                 End Try
             ElseIf formNumber = 9 Then 'print breakfast order for kitchen / bar
                 Try
