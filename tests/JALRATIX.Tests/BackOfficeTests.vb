@@ -116,7 +116,7 @@ Public Class BackOfficeTests
                                                             Screens.Press(Screens.Member(Of Button)(r, "btn_" & page))
                                                             For row = 1 To 10
                                                                 If Screens.Member(Of Button)(r, "btnTable_" & row).Name = CStr(id) Then
-                                                                    Dim cell = Screens.Member(Of Button)(r, "btn_day_3_" & row)
+                                                                    Dim cell = Screens.Member(Of Button)(r, "btn_day_" & ((Date.Today.DayOfWeek + 6) Mod 7 + 1) & "_" & row)
                                                                     Screens.Press(cell)
                                                                     Assert.Contains("~", cell.Text)
                                                                     Return
