@@ -51,7 +51,7 @@ Partial Public Class frmMain
         dgReservations.AllowUserToOrderColumns = True
         dgReservations.AllowUserToResizeColumns = False
         dgReservations.AllowUserToResizeRows = False
-        dgReservations.ColumnHeadersHeightSizeMode = AutoSize
+        dgReservations.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dgReservations.ReadOnly = True
         dgReservations.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -65,7 +65,7 @@ Partial Public Class frmMain
         dgCart.AllowUserToOrderColumns = True
         dgCart.AllowUserToResizeColumns = False
         dgCart.AllowUserToResizeRows = False
-        dgCart.ColumnHeadersHeightSizeMode = AutoSize
+        dgCart.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dgCart.ReadOnly = True
         dgCart.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -79,7 +79,7 @@ Partial Public Class frmMain
         dgTableCart.AllowUserToOrderColumns = True
         dgTableCart.AllowUserToResizeColumns = False
         dgTableCart.AllowUserToResizeRows = False
-        dgTableCart.ColumnHeadersHeightSizeMode = AutoSize
+        dgTableCart.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dgTableCart.ReadOnly = True
         dgTableCart.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -100,7 +100,7 @@ Partial Public Class frmMain
         frmSearch.dg_Search.AllowUserToOrderColumns = True
         frmSearch.dg_Search.AllowUserToResizeColumns = False
         frmSearch.dg_Search.AllowUserToResizeRows = False
-        frmSearch.dg_Search.ColumnHeadersHeightSizeMode = AutoSize
+        frmSearch.dg_Search.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         frmSearch.dg_Search.ReadOnly = True
         frmSearch.dg_Search.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -116,7 +116,7 @@ Partial Public Class frmMain
         frmSearchReservation.dg_Search.AllowUserToOrderColumns = True
         frmSearchReservation.dg_Search.AllowUserToResizeColumns = False
         frmSearchReservation.dg_Search.AllowUserToResizeRows = False
-        frmSearchReservation.dg_Search.ColumnHeadersHeightSizeMode = AutoSize
+        frmSearchReservation.dg_Search.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         frmSearchReservation.dg_Search.ReadOnly = True
         frmSearchReservation.dg_Search.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
@@ -132,7 +132,7 @@ Partial Public Class frmMain
         dg_Search.AllowUserToOrderColumns = True
         dg_Search.AllowUserToResizeColumns = False
         dg_Search.AllowUserToResizeRows = False
-        dg_Search.ColumnHeadersHeightSizeMode = AutoSize
+        dg_Search.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         dg_Search.ReadOnly = True
         dg_Search.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
