@@ -760,6 +760,7 @@ Partial Public Class frmMain
         Try
             Dim client As New iTakeOutWS.iTakeOutSoapClient()
             Dim bookings As iTakeOutWS.ArrayOfBookings = client.getBookings("YOUR_SHOP_ID", Common.Constants.iTakeOut)
+            client.Close()
             Dim isWaiting As Integer = 0
             For count As Integer = 0 To bookings.Count - 1
                 ' Status 0 is pending.

@@ -130,6 +130,7 @@ Public Class frmSMSPro
                 ' TimeSpan(5, 0, 0) is five hours, not five seconds.
                 client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                 remainingCredit = client.getUserCredit(56685, smsProID)
+                client.Close()
             Catch ex As Exception
 
             End Try
@@ -185,6 +186,7 @@ Public Class frmSMSPro
                     Dim client As New renvelixWS.JALRATIX_WSSoapClient()
                     client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
                     client.doProcessLoyalty(56685, listOfCustomers, smsProID, t_sms.Text)
+                    client.Close()
                 Catch ex As Exception
                     errorOnServer = 1
                 End Try
