@@ -375,6 +375,8 @@ Partial Public Class frmMain
                         myFormat = "pm"
                     ElseIf (Hour(Now()) = 12) Then
                         myFormat = "pm"
+                    ElseIf (Hour(Now()) = 0) Then
+                        myHour = 12
                     End If
 
                     nextTimeFormat = myHour & ".30 " & myFormat
