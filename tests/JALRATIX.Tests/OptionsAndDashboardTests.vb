@@ -154,4 +154,26 @@ Public Class OptionsAndDashboardTests
                         Next
                     End Sub)
     End Sub
+
+    ''' <summary>Settings' start-up boxes: unticking "OFF" (no entry yet) registers the program to run at start-up, unticking "ON" removes the entry.</summary>
+    <Fact>
+    Public Sub StartUpBoxesWriteAndRemoveTheRunEntry()
+        Const runKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+        ' Windows always has the Run key; the entry is not there yet.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(runKey).DeleteValue("Simply POS", False)
+        Dim entry = Function() Microsoft.Win32.Registry.LocalMachine.OpenSubKey(runKey).GetValue("Simply POS")
+        Screens.Run(Sub()
+                        Dim back = BackOfficeTests.Enter()
+                        Screens.Menu(back.POSOptionsToolStripMenuItem)
+                        Dim f = Screens.Forms.frmOptions
+                        Assert.True(f.chk10_2.Checked)
+                        Screens.Press(f.chk10_2)
+                        Assert.True(f.chk10_1.Checked)
+                        Assert.NotNull(entry())
+                        Screens.Press(f.chk10_1)
+                        Assert.True(f.chk10_2.Checked)
+                        Assert.Null(entry())
+                        f.Close()
+                    End Sub)
+    End Sub
 End Class

@@ -72,4 +72,28 @@ Public Class StaffAdminTests
                         Assert.Equal(name & " (Adjusted by " & admin & ")", CStr(adjusted(1)))
                     End Sub)
     End Sub
+
+    ''' <summary>frmAdvancesWages btnSave with a level left empty: the advances are stored, the empty level as 0.</summary>
+    <Fact>
+    Public Sub WageAdvanceLeftEmptyIsSavedAsNought()
+        Screens.Run(Sub()
+                        Dim back = BackOfficeTests.Enter()
+                        Dim dao As New staffDAOImpl
+                        Dim name = Db.Unique("Runner")
+                        dao.addStaff(New staffDTO With {.t_nameProperty = name, .t_positionProperty = "Floor"})
+                        Dim id = dao.getStaffID(name)
+                        Screens.Answer("frmSearch", Sub(s) FormJobTests.Pick(s, name, id))
+                        Screens.Menu(back.ModifyToolStripMenuItem)
+                        Dim f = Screens.Forms.frmMaintainStaff
+                        Screens.Answer("frmAdvancesWages", Sub(a)
+                                                               Dim w = CType(a, JALRATIX.frmAdvancesWages)
+                                                               w.t_level1.Text = "120"
+                                                               w.t_level2.Text = ""
+                                                               Screens.Press(w.btnSave)
+                                                           End Sub)
+                        Screens.Follow(f.lnkAdvancedWages)
+                        f.Close()
+                        Assert.Equal({120.0, 0.0, 0.0, 0.0, 0.0}, dao.getStaffAdvancedWages(id).ToArray())
+                    End Sub)
+    End Sub
 End Class
