@@ -296,14 +296,14 @@ Partial Public Class frmMain
                 'do nothing, exit!
             Else
                 Dim newPayment As New eftposDTO
-                ' An AmountEntered of 0 means the full orderTotal is paid. A blank change box is
+                ' An AmountEntered of 0 means what remains of orderTotal is paid. A blank change box is
                 ' set to 0 first.
                 If AmountEntered = 0 Then
                     ' Change
                     If txtChange.Text = "" Then
                         txtChange.Text = 0
                     End If
-                    newPayment.paymentTotalProperty = orderTotal
+                    newPayment.paymentTotalProperty = orderTotal - eftposDTO.Sum(Function(p) p.paymentTotalProperty)
                 Else
                     newPayment.paymentTotalProperty = AmountEntered
                 End If
@@ -342,7 +342,7 @@ Partial Public Class frmMain
                     If txtChange.Text = "" Then
                         txtChange.Text = 0
                     End If
-                    newPayment.paymentTotalProperty = orderTotal
+                    newPayment.paymentTotalProperty = orderTotal - eftposDTO.Sum(Function(p) p.paymentTotalProperty)
                 Else
                     newPayment.paymentTotalProperty = AmountEntered
                 End If
