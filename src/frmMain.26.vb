@@ -424,7 +424,7 @@ Partial Public Class frmMain
                     ElseIf btnSender2.Text = "-" Then
                         customize_t_product.Text += "-"
                     ElseIf btnSender2.Text = "&Backspace" Then
-                        If customize_t_product.Text.Trim <> "" Then
+                        If customize_t_product.Text <> "" Then
                             customize_t_product.Text = customize_t_product.Text.Substring(0, customize_t_product.Text.Length - 1)
                         End If
                     End If
