@@ -237,7 +237,7 @@ Partial Public Class frmMain
                             Dim isHolidayBy As Integer = 0
                             ' If the key is missing this throws, and the outer Catch ends the
                             ' check silently.
-                            Dim tempValue = Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", True).GetValue("isHolidayBy")
+                            Dim tempValue = Registry.LocalMachine.OpenSubKey("SOFTWARE\POS Inc.", False).GetValue("isHolidayBy")
                             If tempValue Is Nothing Then
                                 isHolidayBy = 1
                             ElseIf tempValue = "0" Then
