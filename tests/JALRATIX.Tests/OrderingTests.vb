@@ -133,6 +133,30 @@ Public Class OrderingTests
                  End Sub)
     End Sub
 
+    ''' <summary>Part paid in cash, the rest online with no amount typed: the online payment is what remains, so there is no change.</summary>
+    <Fact>
+    Public Sub RestPaidOnlineAfterPartCashIsWhatRemains()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim wrap = TillData.NewProduct("Online Rest Wrap", "Online Rest Test", 12.5)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     m.updateCart(wrap, "", 0)
+
+                     Till.Click(m.btnPayTake)
+                     Till.Click(m.btn10Dollars)
+                     Till.Click(m.btnCash)
+                     Assert.Equal("Cash: $10.00", m.lblAlreadyPaid.Text)
+                     Till.ClearDialogs()
+                     Till.Click(m.btnOnlinePayment)
+                     Dim orderID = lastOrder()
+                     Assert.Equal(2.5, CDbl(Till.Scalar("select sum(t_paid) from payments where t_orderID = @p0 and t_paymentMethod = 'Online'", orderID)))
+                     Assert.Equal(12.5, CDbl(Till.Scalar("select t_given from orders where t_orderID = @p0", orderID)))
+                     Assert.DoesNotContain(Till.Dialogs, Function(d) d.Contains("$10.00"))
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub CartLineIsEditedInTheLineEditor()
         Till.Run(Sub()
