@@ -387,7 +387,13 @@ Partial Public Class frmMain
             lblClock_Login_New.Text = ""
             ' The key's caption is the digit. Leading zeros are lost in the value, so "007" is 7.
             theLabel_Login_New += CType(sender, Button).Text
-            AmountEntered_Login_New = CInt(CDbl(theLabel_Login_New))
+            ' A digit that would take the value above 2147483647 is dropped.
+            Dim theValue As Integer
+            If Integer.TryParse(theLabel_Login_New, theValue) Then
+                AmountEntered_Login_New = theValue
+            Else
+                theLabel_Login_New = theLabel_Login_New.Substring(0, theLabel_Login_New.Length - 1)
+            End If
             PopulateLabel_Login_New()
         End If
     End Sub
@@ -520,7 +526,13 @@ Partial Public Class frmMain
             If lblNumberEntered.Text = "" Then theLabel_login = ""
             lblWrongPass.Visible = False
             theLabel_login += CType(sender, Button).Text
-            AmountEntered_login = CInt(CDbl(theLabel_login))
+            ' A digit that would take the value above 2147483647 is dropped.
+            Dim theValue As Integer
+            If Integer.TryParse(theLabel_login, theValue) Then
+                AmountEntered_login = theValue
+            Else
+                theLabel_login = theLabel_login.Substring(0, theLabel_login.Length - 1)
+            End If
             PopulateLabel_login()
         End If
     End Sub
