@@ -490,12 +490,11 @@ Public Class frmReports
             Dim theExcelReportY As New clsExcelReport
             Try
                 ' dgSales is a hidden 24x22 grid. It exists only to hold the DataSource that
-                ' openExcelReport reads. Any failure while exporting is swallowed and nothing is
-                ' shown to the user.
+                ' openExcelReport reads. A failure while exporting is shown to the user.
                 Me.dgSales.DataSource = theExportToListY
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
 
@@ -521,7 +520,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theExportToListY
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Exit Sub
         End If
@@ -588,7 +587,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theExportToListY
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -618,7 +617,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theCustomersList
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -644,7 +643,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theExportToListY
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -703,6 +702,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = excelReportListing
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -744,7 +744,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theConsolidate
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -758,7 +758,7 @@ Public Class frmReports
                 Me.dgSales.DataSource = theTransactionsListPoints
                 theExcelReportY.openExcelReport(dgSales, False, True)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -1415,7 +1415,7 @@ Public Class frmReports
 
     ''' <summary>
     ''' Exports all customers' owings to Excel through the hidden grid, ignoring the selected date
-    ''' range. Export failures are swallowed.
+    ''' range. Export failures are shown to the user.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Export all customers owings.
@@ -1428,7 +1428,7 @@ Public Class frmReports
             Me.dgSales.DataSource = theCustomerList
             theExcelReport.openExcelReport(dgSales, False, True)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
