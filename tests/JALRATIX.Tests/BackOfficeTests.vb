@@ -375,4 +375,15 @@ Public Class BackOfficeTests
                         Assert.DoesNotContain(other, ids)
                     End Sub)
     End Sub
+
+    ''' <summary>frmBackLogin: eleven digits (more than a PIN can hold) are refused, the keypad stays.</summary>
+    <Fact>
+    Public Sub BackLoginRefusesAnOverlongPin()
+        Screens.Run(Sub()
+                        Dim login = loginScreen()
+                        typePin(login, "12345678901")
+                        Assert.True(login.Visible)
+                        Assert.False(Screens.Forms.frmBack.MenuStrip1.Visible)
+                    End Sub)
+    End Sub
 End Class

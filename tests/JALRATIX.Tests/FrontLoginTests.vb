@@ -247,4 +247,21 @@ Public Class FrontLoginTests
                      Assert.Contains(Till.Dialogs, Function(d) d.StartsWith("frmOptions"))
                  End Sub)
     End Sub
+
+    ''' <summary>The start keypad: eleven digits (more than a PIN can hold) are refused like a wrong PIN.</summary>
+    <Fact>
+    Public Sub OverlongPinIsRefused()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Try
+                         typePin("12345678901")
+                         Till.Click(m.btnLogin_Login_New)
+                         Assert.True(m.lblWrongPass_Login_New.Visible)
+                         Assert.Equal(0, frmMain.theStaffID)
+                         Assert.False(m.xPanel_Floor.Visible)
+                     Finally
+                         adminBack()
+                     End Try
+                 End Sub)
+    End Sub
 End Class

@@ -287,4 +287,16 @@ Public Class PrintingTests
         Assert.StartsWith("Sales Report", shown(0))
         Assert.StartsWith("Payment Type Report", shown(1))
     End Sub
+
+    ''' <summary>The kitchen ticket's courses (mainFunctions.formatKitchenPrinter): a dish whose name only holds a banquet's name stays on the ticket.</summary>
+    <Fact>
+    Public Sub KitchenTicketKeepsADishNamedAfterABanquet()
+        Dim lines As List(Of DTO.Product.cartDTO) = Nothing
+        Till.Run(Sub()
+                     Dim cart As New List(Of DTO.Product.cartDTO) From {
+                         New DTO.Product.cartDTO With {.t_productProperty = "Downtown Banquet Dips", .t_qtyProperty = 2, .t_itemCategoryProperty = 1}}
+                     lines = mainFunctions.formatKitchenPrinter(cart)
+                 End Sub)
+        Assert.Contains(lines, Function(l) l.t_productProperty = "Downtown Banquet Dips" AndAlso l.t_qtyProperty = 2)
+    End Sub
 End Class
