@@ -15,14 +15,14 @@ Public Class BookingAdminTests
         End SyncLock
     End Function
 
-    ''' <summary>frmMain's Add Reservation: the table at 7 pm of the day, one hour, as the user books it; returns the booking's ID.</summary>
-    Private Shared Function book(ByVal name As String, ByVal contact As String, ByVal day As Date, ByVal table As Func(Of JALRATIX.frmFloorReservation, Button)) As Integer
+    ''' <summary>frmMain's Add Reservation: the table at 7 pm of the day, one hour (or the duration given), as the user books it; returns the booking's ID.</summary>
+    Private Shared Function book(ByVal name As String, ByVal contact As String, ByVal day As Date, ByVal table As Func(Of JALRATIX.frmFloorReservation, Button), Optional ByVal duration As String = "1 Hour") As Integer
         Screens.Answer("frmAddReservation", Sub(f)
                                                 Dim a = CType(f, JALRATIX.frmAddReservation)
                                                 a.t_name.Text = name
                                                 a.t_contact.Text = contact
                                                 a.t_covers.Text = "2"
-                                                a.t_duration.SelectedItem = "1 Hour"
+                                                a.t_duration.SelectedItem = duration
                                                 Screens.Press(a.btnSave)
                                             End Sub)
         Screens.Answer("frmFloorReservation", Sub(f)
@@ -87,6 +87,27 @@ Public Class BookingAdminTests
                         Assert.Contains(dao.getReservations(day.Year, day.Month, day.Day), Function(r) r.t_nameProperty = name)
                         update(name, id, Sub(u) Screens.Press(u.btnDelete))
                         Assert.DoesNotContain(dao.getReservations(day.Year, day.Month, day.Day), Function(r) r.t_nameProperty = name)
+                    End Sub)
+    End Sub
+
+    ''' <summary>frmChangeDateReservation (frmUpdateReservation's change-date link): a 2.5-hour booking moved to 9:30 PM holds all five half hours, to 11:30 PM.</summary>
+    <Fact>
+    Public Sub BookingMovedToHalfPastNineKeepsItsLength()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim name = Db.Unique("Late")
+                        Dim day = aheadDay()
+                        Dim id = book(name, "0400777999", day, Function(r) r.tbl19, "2.5 Hours")
+                        update(name, id, Sub(u)
+                                             Screens.Answer("frmChangeDateReservation", Sub(f)
+                                                                                            Dim c = CType(f, JALRATIX.frmChangeDateReservation)
+                                                                                            c.t_time.SelectedItem = "9:30 PM"
+                                                                                            Screens.Press(c.btnSave)
+                                                                                        End Sub)
+                                             Screens.Follow(u.LinkLabel1)
+                                         End Sub)
+                        Dim slots = Db.Query("select t_21_half, t_22, t_22_half, t_23, t_23_half from reservationTime where reservationID = " & id)
+                        Assert.Equal(New Integer() {1, 1, 1, 1, 1}, Assert.Single(slots).Select(Function(v) If(IsDBNull(v), 0, CInt(v))).ToArray())
                     End Sub)
     End Sub
 
