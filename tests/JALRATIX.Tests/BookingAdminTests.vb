@@ -15,8 +15,8 @@ Public Class BookingAdminTests
         End SyncLock
     End Function
 
-    ''' <summary>frmMain's Add Reservation: the table at 7 pm of the day, one hour (or the duration given), as the user books it; returns the booking's ID.</summary>
-    Private Shared Function book(ByVal name As String, ByVal contact As String, ByVal day As Date, ByVal table As Func(Of JALRATIX.frmFloorReservation, Button), Optional ByVal duration As String = "1 Hour") As Integer
+    ''' <summary>frmMain's Add Reservation: the table at 7 pm of the day (or the slot given), one hour (or the duration given), as the user books it; returns the booking's ID.</summary>
+    Private Shared Function book(ByVal name As String, ByVal contact As String, ByVal day As Date, ByVal table As Func(Of JALRATIX.frmFloorReservation, Button), Optional ByVal duration As String = "1 Hour", Optional ByVal slot As Func(Of JALRATIX.frmFloorReservation, Button) = Nothing) As Integer
         Screens.Answer("frmAddReservation", Sub(f)
                                                 Dim a = CType(f, JALRATIX.frmAddReservation)
                                                 a.t_name.Text = name
@@ -28,7 +28,7 @@ Public Class BookingAdminTests
         Screens.Answer("frmFloorReservation", Sub(f)
                                                   Dim r = CType(f, JALRATIX.frmFloorReservation)
                                                   r.cboDate.Value = day
-                                                  Screens.Press(r.Button36)
+                                                  Screens.Press(If(slot Is Nothing, r.Button36, slot(r)))
                                                   Screens.Press(table(r))
                                               End Sub)
         Screens.Press(Till.Main.lnkAddReservation)
@@ -108,6 +108,26 @@ Public Class BookingAdminTests
                                          End Sub)
                         Dim slots = Db.Query("select t_21_half, t_22, t_22_half, t_23, t_23_half from reservationTime where reservationID = " & id)
                         Assert.Equal(New Integer() {1, 1, 1, 1, 1}, Assert.Single(slots).Select(Function(v) If(IsDBNull(v), 0, CInt(v))).ToArray())
+                    End Sub)
+    End Sub
+
+    ''' <summary>frmFloorReservation: a table booked at 7 pm and at 9 pm shows both times on its button.</summary>
+    <Fact>
+    Public Sub TableBookedTwiceShowsBothTimes()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim day = aheadDay()
+                        book(Db.Unique("Early"), "0400222333", day, Function(r) r.tbl20)
+                        book(Db.Unique("Later"), "0400222444", day, Function(r) r.tbl20, "1 Hour", Function(r) r.Button32)
+                        Dim shown As String = Nothing
+                        Screens.Answer("frmFloorReservation", Sub(f)
+                                                                  Dim r = CType(f, JALRATIX.frmFloorReservation)
+                                                                  r.cboDate.Value = day
+                                                                  shown = r.tbl20.Text
+                                                              End Sub)
+                        Screens.Press(Till.Main.lnkAddReservation)
+                        Assert.Contains(vbNewLine & "7.00", shown)
+                        Assert.Contains(vbNewLine & "9.00", shown)
                     End Sub)
     End Sub
 
