@@ -39,12 +39,11 @@ Partial Public Class frmMain
                 ' Captions without both markers count as free toppings and leave the total alone.
                 ' Only the first "($" and the first ")." in the caption are used.
                 If chk_condiments_CustomPizza_1.Text.Contains("($") And chk_condiments_CustomPizza_1.Text.Contains(").") Then
-                    ' The start is just past "($". The length stops one character short of ")." so
-                    ' the character right before ")" is dropped. With "Olives ($1.50 )." the start
-                    ' is 9 and ")." is at 14, so the length is 14 - 1 - 9 = 4 and amount is 1.50.
-                    ' If ")." comes less than two characters after "($" ends, the length goes
-                    ' negative and Substring throws.
-                    amount = chk_condiments_CustomPizza_1.Text.Substring(chk_condiments_CustomPizza_1.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_1.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_1.Text.IndexOf("($") + 2))
+                    ' The start is just past "($" and the length runs up to ")." so the whole
+                    ' price is read. With "Olives ($1.50)." the start is 9 and ")." is at 13, so
+                    ' the length is 13 - 9 = 4 and amount is 1.50. If ")." comes before "($"
+                    ' ends, the length goes negative and Substring throws.
+                    amount = chk_condiments_CustomPizza_1.Text.Substring(chk_condiments_CustomPizza_1.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_1.Text.IndexOf(").") - (chk_condiments_CustomPizza_1.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_1.Checked = True Then
                         ' Because one operand is a String, + and - here convert the label text to
                         ' Double, do the arithmetic, and store the result back as text. The label
@@ -62,7 +61,7 @@ Partial Public Class frmMain
             ' same when changing the parsing or the arithmetic.
             If chk_condiments_CustomPizza_2.Focused Then
                 If chk_condiments_CustomPizza_2.Text.Contains("($") And chk_condiments_CustomPizza_2.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_2.Text.Substring(chk_condiments_CustomPizza_2.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_2.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_2.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_2.Text.Substring(chk_condiments_CustomPizza_2.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_2.Text.IndexOf(").") - (chk_condiments_CustomPizza_2.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_2.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -72,7 +71,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_3.Focused Then
                 If chk_condiments_CustomPizza_3.Text.Contains("($") And chk_condiments_CustomPizza_3.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_3.Text.Substring(chk_condiments_CustomPizza_3.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_3.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_3.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_3.Text.Substring(chk_condiments_CustomPizza_3.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_3.Text.IndexOf(").") - (chk_condiments_CustomPizza_3.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_3.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -82,7 +81,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_4.Focused Then
                 If chk_condiments_CustomPizza_4.Text.Contains("($") And chk_condiments_CustomPizza_4.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_4.Text.Substring(chk_condiments_CustomPizza_4.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_4.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_4.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_4.Text.Substring(chk_condiments_CustomPizza_4.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_4.Text.IndexOf(").") - (chk_condiments_CustomPizza_4.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_4.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -92,7 +91,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_5.Focused Then
                 If chk_condiments_CustomPizza_5.Text.Contains("($") And chk_condiments_CustomPizza_5.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_5.Text.Substring(chk_condiments_CustomPizza_5.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_5.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_5.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_5.Text.Substring(chk_condiments_CustomPizza_5.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_5.Text.IndexOf(").") - (chk_condiments_CustomPizza_5.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_5.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -102,7 +101,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_6.Focused Then
                 If chk_condiments_CustomPizza_6.Text.Contains("($") And chk_condiments_CustomPizza_6.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_6.Text.Substring(chk_condiments_CustomPizza_6.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_6.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_6.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_6.Text.Substring(chk_condiments_CustomPizza_6.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_6.Text.IndexOf(").") - (chk_condiments_CustomPizza_6.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_6.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -112,7 +111,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_7.Focused Then
                 If chk_condiments_CustomPizza_7.Text.Contains("($") And chk_condiments_CustomPizza_7.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_7.Text.Substring(chk_condiments_CustomPizza_7.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_7.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_7.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_7.Text.Substring(chk_condiments_CustomPizza_7.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_7.Text.IndexOf(").") - (chk_condiments_CustomPizza_7.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_7.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -122,7 +121,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_8.Focused Then
                 If chk_condiments_CustomPizza_8.Text.Contains("($") And chk_condiments_CustomPizza_8.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_8.Text.Substring(chk_condiments_CustomPizza_8.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_8.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_8.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_8.Text.Substring(chk_condiments_CustomPizza_8.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_8.Text.IndexOf(").") - (chk_condiments_CustomPizza_8.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_8.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -132,7 +131,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_9.Focused Then
                 If chk_condiments_CustomPizza_9.Text.Contains("($") And chk_condiments_CustomPizza_9.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_9.Text.Substring(chk_condiments_CustomPizza_9.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_9.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_9.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_9.Text.Substring(chk_condiments_CustomPizza_9.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_9.Text.IndexOf(").") - (chk_condiments_CustomPizza_9.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_9.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -142,7 +141,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_10.Focused Then
                 If chk_condiments_CustomPizza_10.Text.Contains("($") And chk_condiments_CustomPizza_10.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_10.Text.Substring(chk_condiments_CustomPizza_10.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_10.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_10.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_10.Text.Substring(chk_condiments_CustomPizza_10.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_10.Text.IndexOf(").") - (chk_condiments_CustomPizza_10.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_10.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -152,7 +151,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_11.Focused Then
                 If chk_condiments_CustomPizza_11.Text.Contains("($") And chk_condiments_CustomPizza_11.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_11.Text.Substring(chk_condiments_CustomPizza_11.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_11.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_11.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_11.Text.Substring(chk_condiments_CustomPizza_11.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_11.Text.IndexOf(").") - (chk_condiments_CustomPizza_11.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_11.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -162,7 +161,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_12.Focused Then
                 If chk_condiments_CustomPizza_12.Text.Contains("($") And chk_condiments_CustomPizza_12.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_12.Text.Substring(chk_condiments_CustomPizza_12.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_12.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_12.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_12.Text.Substring(chk_condiments_CustomPizza_12.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_12.Text.IndexOf(").") - (chk_condiments_CustomPizza_12.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_12.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -172,7 +171,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_13.Focused Then
                 If chk_condiments_CustomPizza_13.Text.Contains("($") And chk_condiments_CustomPizza_13.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_13.Text.Substring(chk_condiments_CustomPizza_13.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_13.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_13.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_13.Text.Substring(chk_condiments_CustomPizza_13.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_13.Text.IndexOf(").") - (chk_condiments_CustomPizza_13.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_13.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -182,7 +181,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_14.Focused Then
                 If chk_condiments_CustomPizza_14.Text.Contains("($") And chk_condiments_CustomPizza_14.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_14.Text.Substring(chk_condiments_CustomPizza_14.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_14.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_14.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_14.Text.Substring(chk_condiments_CustomPizza_14.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_14.Text.IndexOf(").") - (chk_condiments_CustomPizza_14.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_14.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -192,7 +191,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_15.Focused Then
                 If chk_condiments_CustomPizza_15.Text.Contains("($") And chk_condiments_CustomPizza_15.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_15.Text.Substring(chk_condiments_CustomPizza_15.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_15.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_15.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_15.Text.Substring(chk_condiments_CustomPizza_15.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_15.Text.IndexOf(").") - (chk_condiments_CustomPizza_15.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_15.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
                     Else
@@ -202,7 +201,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_16.Focused Then
                 If chk_condiments_CustomPizza_16.Text.Contains("($") And chk_condiments_CustomPizza_16.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_16.Text.Substring(chk_condiments_CustomPizza_16.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_16.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_16.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_16.Text.Substring(chk_condiments_CustomPizza_16.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_16.Text.IndexOf(").") - (chk_condiments_CustomPizza_16.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_16.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -213,7 +212,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_17.Focused Then
                 If chk_condiments_CustomPizza_17.Text.Contains("($") And chk_condiments_CustomPizza_17.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_17.Text.Substring(chk_condiments_CustomPizza_17.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_17.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_17.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_17.Text.Substring(chk_condiments_CustomPizza_17.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_17.Text.IndexOf(").") - (chk_condiments_CustomPizza_17.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_17.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -224,7 +223,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_18.Focused Then
                 If chk_condiments_CustomPizza_18.Text.Contains("($") And chk_condiments_CustomPizza_18.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_18.Text.Substring(chk_condiments_CustomPizza_18.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_18.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_18.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_18.Text.Substring(chk_condiments_CustomPizza_18.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_18.Text.IndexOf(").") - (chk_condiments_CustomPizza_18.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_18.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -235,7 +234,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_19.Focused Then
                 If chk_condiments_CustomPizza_19.Text.Contains("($") And chk_condiments_CustomPizza_19.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_19.Text.Substring(chk_condiments_CustomPizza_19.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_19.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_19.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_19.Text.Substring(chk_condiments_CustomPizza_19.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_19.Text.IndexOf(").") - (chk_condiments_CustomPizza_19.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_19.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -246,7 +245,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_20.Focused Then
                 If chk_condiments_CustomPizza_20.Text.Contains("($") And chk_condiments_CustomPizza_20.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_20.Text.Substring(chk_condiments_CustomPizza_20.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_20.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_20.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_20.Text.Substring(chk_condiments_CustomPizza_20.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_20.Text.IndexOf(").") - (chk_condiments_CustomPizza_20.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_20.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -257,7 +256,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_21.Focused Then
                 If chk_condiments_CustomPizza_21.Text.Contains("($") And chk_condiments_CustomPizza_21.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_21.Text.Substring(chk_condiments_CustomPizza_21.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_21.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_21.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_21.Text.Substring(chk_condiments_CustomPizza_21.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_21.Text.IndexOf(").") - (chk_condiments_CustomPizza_21.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_21.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -268,7 +267,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_22.Focused Then
                 If chk_condiments_CustomPizza_22.Text.Contains("($") And chk_condiments_CustomPizza_22.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_22.Text.Substring(chk_condiments_CustomPizza_22.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_22.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_22.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_22.Text.Substring(chk_condiments_CustomPizza_22.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_22.Text.IndexOf(").") - (chk_condiments_CustomPizza_22.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_22.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -279,7 +278,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_23.Focused Then
                 If chk_condiments_CustomPizza_23.Text.Contains("($") And chk_condiments_CustomPizza_23.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_23.Text.Substring(chk_condiments_CustomPizza_23.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_23.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_23.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_23.Text.Substring(chk_condiments_CustomPizza_23.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_23.Text.IndexOf(").") - (chk_condiments_CustomPizza_23.Text.IndexOf("($") + 2))
                     If chk_condiments_CustomPizza_23.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
 
@@ -290,7 +289,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_24.Focused Then
                 If chk_condiments_CustomPizza_24.Text.Contains("($") And chk_condiments_CustomPizza_24.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_24.Text.Substring(chk_condiments_CustomPizza_24.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_24.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_24.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_24.Text.Substring(chk_condiments_CustomPizza_24.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_24.Text.IndexOf(").") - (chk_condiments_CustomPizza_24.Text.IndexOf("($") + 2))
 
                     If chk_condiments_CustomPizza_24.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
@@ -303,7 +302,7 @@ Partial Public Class frmMain
             End If
             If chk_condiments_CustomPizza_25.Focused Then
                 If chk_condiments_CustomPizza_25.Text.Contains("($") And chk_condiments_CustomPizza_25.Text.Contains(").") Then
-                    amount = chk_condiments_CustomPizza_25.Text.Substring(chk_condiments_CustomPizza_25.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_25.Text.IndexOf(").") - 1 - (chk_condiments_CustomPizza_25.Text.IndexOf("($") + 2))
+                    amount = chk_condiments_CustomPizza_25.Text.Substring(chk_condiments_CustomPizza_25.Text.IndexOf("($") + 2, chk_condiments_CustomPizza_25.Text.IndexOf(").") - (chk_condiments_CustomPizza_25.Text.IndexOf("($") + 2))
 
                     If chk_condiments_CustomPizza_25.Checked = True Then
                         lblExtraCharges_CustomPizza.Text += amount
