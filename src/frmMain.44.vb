@@ -39,7 +39,7 @@ Partial Public Class frmMain
                 ' before the amount and ")." after it. Unlike the CheckedChanged handler, nothing
                 ' checks for the markers here, so a caption without them throws and the Catch
                 ' clears the total.
-                Dim halfAmount As Double = rd5_CustomPizza.Text.Substring(rd5_CustomPizza.Text.IndexOf("($") + 2, rd5_CustomPizza.Text.IndexOf(").") - 1 - (rd5_CustomPizza.Text.IndexOf("($") + 2))
+                Dim halfAmount As Double = rd5_CustomPizza.Text.Substring(rd5_CustomPizza.Text.IndexOf("($") + 2, rd5_CustomPizza.Text.IndexOf(").") - (rd5_CustomPizza.Text.IndexOf("($") + 2))
                 ' The half credit is minus half the base price plus half of the extras without the
                 ' surcharge. For example, base 20, extras 6 including a 2 surcharge gives -(10 +
                 ' 2) = -12, so the total is 20 + 6 - 12 = 14.
@@ -79,7 +79,7 @@ Partial Public Class frmMain
             cboQty_CustomPizza.SelectedIndex = 0
         End If
         If rd5_CustomPizza.Text.Contains("($") And rd5_CustomPizza.Text.Contains(").") Then
-            Dim halfAmount As Double = rd5_CustomPizza.Text.Substring(rd5_CustomPizza.Text.IndexOf("($") + 2, rd5_CustomPizza.Text.IndexOf(").") - 1 - (rd5_CustomPizza.Text.IndexOf("($") + 2))
+            Dim halfAmount As Double = rd5_CustomPizza.Text.Substring(rd5_CustomPizza.Text.IndexOf("($") + 2, rd5_CustomPizza.Text.IndexOf(").") - (rd5_CustomPizza.Text.IndexOf("($") + 2))
 
             If rd5_CustomPizza.Checked Then
                 ' VB's + and - on this String turn the text into a Double. Each write raises
