@@ -266,6 +266,8 @@ Partial Public Class frmMain
             Dim objBitmap As New Bitmap(Math.Max(1, CInt(objBitmap1.Width * val)), Math.Max(1, CInt(objBitmap1.Height * val)))
             Dim objScreen As Graphics = Graphics.FromImage(objBitmap)
             objScreen.DrawImage(objBitmap1, 0, 0, objBitmap.Width + 1, objBitmap.Height + 1)
+            objScreen.Dispose()
+            objBitmap1.Dispose()
             btnPro.Image = objBitmap
         Catch ex As Exception
             ' A missing or unreadable file shows the no-picture image.
