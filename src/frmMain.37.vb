@@ -329,25 +329,27 @@ Partial Public Class frmMain
                             Dim ws As New renvelixWS.JALRATIX_WSSoapClient()
                             ' TimeSpan(5, 0, 0) is five hours, the time limit set for each call on
                             ' this client.
-                            Try
-                                ws.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                                ws.sendNotification(56685, theMessage, "400000000", 25052, "Alex Morgan")
-                                ws.Close()
-                            Catch
-                                ws.Abort()
-                                Throw
-                            End Try
+                            ws.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                            Threading.ThreadPool.QueueUserWorkItem(Sub(state)
+                                                                       Try
+                                                                           ws.sendNotification(56685, theMessage, "400000000", 25052, "Alex Morgan")
+                                                                           ws.Close()
+                                                                       Catch ex As Exception
+                                                                           ws.Abort()
+                                                                       End Try
+                                                                   End Sub)
                         ElseIf JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty.ToUpper().Contains("SPICE OF LIFE") Then
                             Dim theMessage2 As String = "Staff: " & theStaffName & " at Eastside Grill has just deleted Order ID: " & dg_Search.SelectedRows(0).Cells(0).Value & ". Order total was: " & String.Format("{0:C}", CDbl(dg_Search.SelectedRows(0).Cells(4).Value))
                             Dim ws2 As New renvelixWS.JALRATIX_WSSoapClient()
-                            Try
-                                ws2.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
-                                ws2.sendNotification(56685, theMessage2, "400000000", 25052, "Alex Morgan")
-                                ws2.Close()
-                            Catch
-                                ws2.Abort()
-                                Throw
-                            End Try
+                            ws2.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                            Threading.ThreadPool.QueueUserWorkItem(Sub(state)
+                                                                       Try
+                                                                           ws2.sendNotification(56685, theMessage2, "400000000", 25052, "Alex Morgan")
+                                                                           ws2.Close()
+                                                                       Catch ex As Exception
+                                                                           ws2.Abort()
+                                                                       End Try
+                                                                   End Sub)
                         End If
                     Catch ex As Exception
                     End Try
