@@ -86,6 +86,27 @@ Public Class TillExtrasTests
                  End Sub)
     End Sub
 
+    ''' <summary>Job 18: a surcharge keyed on the discount pad stays a surcharge when the dot is pressed twice.</summary>
+    <Fact>
+    Public Sub SurchargeKeyedWithTwoDotsStaysASurcharge()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim platter = TillData.NewProduct(Db.Unique("Surcharge Platter"), "Discount Test", 20)
+                     Till.ReloadCache()
+                     Till.Login()
+                     Till.Click(m.btnGetTakeaway)
+                     m.updateCart(platter, "", 0)
+                     Till.Click(m.btnAddDiscount)
+                     Till.Click(m.btnPlus_Discount)
+                     Till.Click(m.btn_5_Discount)
+                     Till.Click(m.btn_Dot_Discount)
+                     Till.Click(m.btn_Dot_Discount)
+                     Assert.Equal("-$5.00", m.lblAmount_Discount.Text)
+                     Till.Click(m.btnOK_Discount)
+                     Assert.Equal(25.0, frmMain.orderTotal)
+                 End Sub)
+    End Sub
+
     ''' <summary>Job 17: a scan ("~", the code, Enter) reaches frmMain's keys and puts the product with that barcode in the cart.</summary>
     <Fact>
     Public Sub ScannedBarcodePutsItsProductInTheCart()

@@ -373,5 +373,50 @@ Public Class TillPaymentExtrasTests
                      End Try
                  End Sub)
     End Sub
+
+    ''' <summary>Job 13: pizza options priced in odd cents (size, extra, condiment, half/half) are charged in full, not one digit short.</summary>
+    <Fact>
+    Public Sub PizzaOptionsInOddCentsAreChargedInFull()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim name = Db.Unique("Cents Pizza")
+                     Dim id = TillData.NewProduct(name, "Pizza Test", 20)
+                     Dim products As New DAO.Product.ProductDAOImpl
+                     Dim p = products.getProduct(CStr(id), "Product ID", 0, 0).Single()
+                     p.isPizzaProperty = 1
+                     p.t_halfProperty = 2.25
+                     products.updateProduct(p, "")
+                     Dim pizza As New DAO.Pizza.pizzaDAOImpl
+                     Dim opt = Function(n As String, c As Double) New DTO.Product.customProducts With {.productIDProperty = id, .t_itemProperty = n, .t_itemCostProperty = c}
+                     pizza.addPizzaSize(opt("Regular", 0))
+                     pizza.addPizzaSize(opt("Large", 4.25))
+                     pizza.addPizzaAdditional(opt("Bacon", 1.75))
+                     pizza.addPizzaCondiments(opt("Aioli", 0.45))
+                     TillData.PutOnButton(id, name, 3, 8)
+                     Till.ReloadCache()
+                     Till.Login()
+
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         Till.Click(m.btn_cat_3)
+                         Till.Tap(m.btn_pro_8)
+                         Assert.True(m.xPanel_Pizza.Location.X < 1000, Till.State())
+                         touch(m.rd2_CustomPizza)
+                         m.TabControl1_CustomPizza.SelectedTab = m.TabPage2
+                         touch(m.chk_additional_CustomPizza_1)
+                         m.TabControl1_CustomPizza.SelectedTab = m.TabPage3
+                         touch(m.chk_condiments_CustomPizza_1)
+                         Assert.Equal(26.45, CDbl(m.lblTotal_CustomPizza.Text))
+                         touch(m.chk_condiments_CustomPizza_1)
+                         ' Half of 20 and of the 6.00 extras, plus the 2.25 half/half charge.
+                         touch(m.rd5_CustomPizza)
+                         Assert.Equal(15.25, CDbl(m.lblTotal_CustomPizza.Text))
+                         Till.Click(m.btnOK_CustomPizza)
+                         Assert.Equal(15.25, frmMain.cartDTO.Single().t_sellingPriceProperty)
+                     Finally
+                         If m.xPanel_Pizza.Location.X < 1000 Then Till.Click(m.btnCancel_CustomPizza)
+                     End Try
+                 End Sub)
+    End Sub
 End Class
 

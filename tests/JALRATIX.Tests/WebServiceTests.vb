@@ -338,6 +338,38 @@ Public Class WebServiceTests
         Assert.Equal(named, Printouts.QueueOf(Printouts.LastFile))
     End Sub
 
+    ''' <summary>frmMain's online-orders log: the customer's notes on a downloaded order show in its box and print on its kitchen ticket.</summary>
+    <Fact>
+    Public Sub DownloadedOnlineOrderTicketCarriesItsNotes()
+        Dim item As String = Db.Unique("Online Laksa")
+        Dim orderID As Integer
+        Dim before = Printouts.Mark()
+        Dim box As String = Nothing
+        Try
+            Till.Run(Sub() AsStore(NewStore(), Sub()
+                                                    Db.Ready()
+                                                    ' The newest order, so that it fills the first box.
+                                                    orderID = Math.Max(9000000, CInt(Till.Scalar("select isnull(max(onlineOrderID), 0) from onlineOrders"))) + 1
+                                                    Db.Query("insert into onlineOrders (onlineOrderID, customerID, onlineDate, localDate, t_isProcessed, t_isProcessedInStore, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_notes, t_delivery_year, t_delivery_month, t_delivery_day) values (" &
+                                                             orderID & ", 0, getdate(), getdate(), 0, 0, 0, 'Pickup at 6:30 PM', 'Kim', 'Lee', 'No peanuts', " & Now.Year & ", " & Now.Month & ", " & Now.Day & ")")
+                                                    Db.Query("insert into onlineOrderItems (onlineOrderID, t_qty, t_product, t_productExtras, t_productPrice, t_productExtrasPrice, t_productID, t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (" &
+                                                             orderID & ", 1, '" & item & "', '', 14, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)")
+                                                    Till.Login()
+                                                    Till.Click(Till.Main.btnRefresh_OnlineLogs)
+                                                    Assert.Equal("Online ID #:" & orderID, Till.Main.lbl_inv_1_OnlineLogs.Text)
+                                                    box = Till.Main.lbl_1_OnlineLogs.Text
+                                                End Sub))
+        Finally
+            ' Removed again, so that the other tests' orders stay the newest.
+            Db.Query("delete from onlineOrderItems where onlineOrderID = " & orderID)
+            Db.Query("delete from onlineOrders where onlineOrderID = " & orderID)
+        End Try
+        Assert.Contains("Notes: No peanuts", box)
+        Dim text As String = Printouts.WaitFor(before, item)
+        Assert.True(text IsNot Nothing, "no kitchen ticket printed")
+        Assert.Contains("Notes: No peanuts", text)
+    End Sub
+
     ''' <summary>frmMain.checkNewerFile (F12 / the update screen): a newer version on the update server is found.</summary>
     <Fact>
     Public Sub UpdateCheckFindsANewerVersion()
