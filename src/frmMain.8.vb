@@ -495,10 +495,11 @@ Partial Public Class frmMain
         End If
     End Sub
 
+    Private Shared ReadOnly randomGenerator As New Random()
+
     Function RandomNumber(MaxNumber As Integer, Optional MinNumber As Integer = 0) As Integer
-        ' The seed is the current millisecond (0–999), so calls within the same millisecond return
-        ' the same number.
-        Dim Rnd As Random = New Random(System.DateTime.Now.Millisecond)
+        ' One shared generator, so the references do not repeat with the millisecond.
+        Dim Rnd As Random = randomGenerator
 
         'By default the MinNumber is 0
         'If MinNumber is higher than MaxNumber, swap them

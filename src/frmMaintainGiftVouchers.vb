@@ -459,11 +459,12 @@ Public Class frmMaintainGiftVouchers
         End If
     End Sub
 
+    Private Shared ReadOnly randomGenerator As New Random()
+
     Function RandomNumber(ByVal MaxNumber As Integer, Optional ByVal MinNumber As Integer = 0) As Integer
 
-        ' The seed is the current millisecond (0 to 999), so at most 1000 distinct sequences
-        ' exist. Two calls in the same millisecond return the same number.
-        Dim r As New Random(CInt(DateTime.Now.Millisecond))
+        ' One shared generator, so the references do not repeat with the millisecond.
+        Dim r As Random = randomGenerator
         If MinNumber > MaxNumber Then
             Dim t As Integer = MinNumber
             MinNumber = MaxNumber

@@ -13,6 +13,7 @@ Public Class frmSplitBill
     Dim mainFunctions As New JALRATIX.Common.mainFunctions
     Dim payments As New List(Of DTO.Order.paymentDTO)
     Dim isFinished As Integer = 0
+    Private Shared ReadOnly randomGenerator As New System.Random()
     ''' <summary>
     ''' The amount sent to the terminal, booked as Eftpos once the terminal approves it.
     ''' </summary>
@@ -186,7 +187,7 @@ Public Class frmSplitBill
                 pcEftpos.whereFrom = 3
                 pcEftpos.AxCsdEft1.CutReceipt = False
                 pcEftpos.AxCsdEft1.ReceiptAutoPrint = False
-                pcEftpos.AxCsdEft1.TxnRef = CStr(New System.Random(DateTime.Now.Millisecond).Next(1000, 100000000))
+                pcEftpos.AxCsdEft1.TxnRef = CStr(randomGenerator.Next(1000, 100000000))
                 pcEftpos.AxCsdEft1.TxnType = "P"
                 pcEftpos.AxCsdEft1.AmtPurchase = System.Decimal.Parse(CStr(theAmount))
                 pcEftpos.AxCsdEft1.AmtCash = System.Decimal.Parse(CStr(0))
