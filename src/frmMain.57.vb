@@ -473,7 +473,7 @@ Partial Public Class frmMain
             theValue = If(isAED, 0.01, 0.05)
         End If
 
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = theValue
         Else
             theLabel = CDbl(theLabel) + theValue

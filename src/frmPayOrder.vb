@@ -1026,7 +1026,7 @@ Partial Public Class frmPayOrder
     ''' two 20 presses give 20.00 and then 40.00, which pays with 8.00 change.
     ''' </summary>
     Private Sub btn5Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 5
         Else
             theLabel = CDbl(theLabel) + 5
@@ -1040,7 +1040,7 @@ Partial Public Class frmPayOrder
     End Sub
 
     Private Sub btn10Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn10Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 10
         Else
             theLabel = CDbl(theLabel) + 10
@@ -1054,7 +1054,7 @@ Partial Public Class frmPayOrder
     End Sub
 
     Private Sub btn20Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn20Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 20
         Else
             theLabel = CDbl(theLabel) + 20
@@ -1068,7 +1068,7 @@ Partial Public Class frmPayOrder
     End Sub
 
     Private Sub btn50Dollars_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn50Dollars_2.Click
-        If theLabel = "" Then
+        If theLabel = "" Or theLabel = "." Then
             theLabel = 50
         Else
             theLabel = CDbl(theLabel) + 50
