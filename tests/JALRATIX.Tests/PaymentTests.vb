@@ -74,4 +74,43 @@ Public Class PaymentTests
                         Assert.Equal({"Cash:10", "Visa:20"}, payments.Select(Function(x) x.t_paymentMethodProperty & ":" & x.paidProperty).OrderBy(Function(x) x).ToArray())
                     End Sub)
     End Sub
+
+    ''' <summary>frmDiscountTable: 1.5 typed, then 10%, then 2.5 typed on the keypad gives a 2.50 discount.</summary>
+    <Fact>
+    Public Sub DiscountTypedAfterAPercentageKeepsItsDecimalPoint()
+        Screens.Run(Sub()
+                        Dim id = openOrder(93)
+                        Screens.Answer("frmDiscountTable", Sub(f)
+                                                               Dim d = CType(f, JALRATIX.frmDiscountTable)
+                                                               For Each key In {d.btn_1, d.btn_Dot, d.btn_5, d.btn_10, d.btn_2, d.btn_Dot, d.btn_5}
+                                                                   Screens.Press(key)
+                                                               Next
+                                                               Assert.Equal(2.5, d.theAmount, 2)
+                                                               Screens.Press(d.btnApply)
+                                                           End Sub)
+                        PayFromBoard(Function(b) b.tbl93, Sub(p) Screens.Press(p.btnDiscount),
+                                         Sub(p) Screens.Press(p.btnCash))
+                        Dim dao As New orderDAOImpl
+                        Assert.Equal(2.5, dao.getOrders(id).t_discountProperty, 2)
+                        Assert.Equal(27.5, dao.getPayments(id).Single().paidProperty, 2)
+                    End Sub)
+    End Sub
+
+    ''' <summary>A takeaway with 10.00 of its 30.00 already paid shows 20.00 remaining; 20.00 typed and Cash pay it off.</summary>
+    <Fact>
+    Public Sub PartPaidTakeawayIsPaidForWhatRemains()
+        Screens.Run(Sub()
+                        Dim id = openOrder(94)
+                        Dim dao As New orderDAOImpl
+                        dao.addPayment(New JALRATIX.DTO.Order.paymentDTO With {.t_orderIDProperty = id, .t_paymentMethodProperty = "Cash", .paidProperty = 10, .t_datePaidProperty = Now}, "")
+                        PayFromBoard(Function(b) b.tbl94, Sub(p)
+                                                              Assert.Equal(20.0, CDbl(p.lblRemaining.Text), 2)
+                                                              Screens.Press(p.btn_2)
+                                                              Screens.Press(p.btn_0)
+                                                              Screens.Press(p.btnCash)
+                                                          End Sub)
+                        Assert.Equal(30.0, dao.getPayments(id).Sum(Function(x) x.paidProperty), 2)
+                        Assert.Empty(dao.getRestaurantTotalOrderAnyDay("TAKEAWAY: 94", 0))
+                    End Sub)
+    End Sub
 End Class
