@@ -190,6 +190,27 @@ Public Class BackOfficeTests
                     End Sub)
     End Sub
 
+    ''' <summary>frmMaintainPopups (Product > Popups), Duplicate: the copy's category keeps its keep-open setting.</summary>
+    <Fact>
+    Public Sub DuplicatedPopupKeepsItsKeepOpenCategory()
+        Screens.Run(Sub()
+                        Dim back = Enter()
+                        Dim popups As New JALRATIX.DAO.Popups.popupDAOImpl
+                        Dim popup = Db.Unique("Tea Popup")
+                        Dim copy = Db.Unique("Tea Popup Copy")
+                        popups.createpopup(popup)
+                        popups.insetIntopopup(1, popups.getpopupID(0, 0, popup), "Sugar", 0, 0)
+                        popups.updatePopupLoop(popups.getpopupID(0, 0, popup), "Sugar", 1)
+                        Screens.Menu(back.PopupsToolStripMenuItem)
+                        Dim p = Screens.Forms.frmMaintainPopups
+                        p.lstMain.SelectedItem = popup
+                        Screens.Reply(copy)
+                        Screens.Follow(p.lnkDuplicate)
+                        Screens.WaitFor(Function() Screens.SaidAny("Your popup has been duplicated"))
+                        Assert.Equal(1, popups.getPopupLoop(popups.getpopupID(0, 0, copy), "Sugar"))
+                    End Sub)
+    End Sub
+
     ''' <summary>frmQuickSetup (Product > Setup Homepage) and frmUpdateCategory: a homepage category is renamed.</summary>
     <Fact>
     Public Sub HomepageCategoryIsRenamed()
