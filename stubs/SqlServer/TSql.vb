@@ -277,6 +277,9 @@ Public Module TSql
                     If asAt > 0 AndAlso type.Contains("DATE") Then
                         toks(i) = "tsql_date"
                         For k As Integer = asAt To close - 1 : toks(k) = "" : Next
+                    ElseIf asAt > 0 AndAlso Is_(toks, NextTok(toks, NextTok(toks, NextTok(toks, asAt))), "MAX") Then
+                        ' nvarchar(max) / varchar(max): SQLite takes only numbers there
+                        For k As Integer = NextTok(toks, NextTok(toks, asAt)) To close - 1 : toks(k) = "" : Next
                     End If
             End Select
         Next
