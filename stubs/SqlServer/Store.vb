@@ -103,6 +103,20 @@ Public Class SqlStore
         Next
     End Sub
 
+    ''' <summary>A client's transaction (SqlConnection.BeginTransaction): it holds this database's lock from begin to commit or rollback.</summary>
+    Dim Held As SqliteTransaction
+
+    Public Sub BeginHeld()
+        Threading.Monitor.Enter(Me)
+        Held = Conn.BeginTransaction()
+    End Sub
+
+    Public Sub EndHeld(commit As Boolean)
+        If commit Then Held.Commit() Else Held.Rollback()
+        Held = Nothing
+        Threading.Monitor.Exit(Me)
+    End Sub
+
     ''' <summary>Runs a T-SQL batch; parameters are keyed by their @name. Stops at the first error.</summary>
     Public Function Execute(sql As String, parameters As IDictionary(Of String, Object)) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
@@ -112,13 +126,14 @@ Public Class SqlStore
         End If
         SyncLock Me
             ' one SQLite transaction per batch, committed whatever happens: each statement still counts on its own
-            Dim batch = Conn.BeginTransaction()
+            ' (inside a client's transaction, which holds this lock, the batch is part of that one)
+            Dim batch = If(Held Is Nothing, Conn.BeginTransaction(), Nothing)
             Try
                 RunBatch(sql, vars, New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase), results)
             Catch ex As Exception
                 results.Add(New StatementResult With {.ErrorText = ex.Message.Replace("SQLite error", "").Trim()})
             Finally
-                batch.Commit()
+                If batch IsNot Nothing Then batch.Commit()
             End Try
         End SyncLock
         Return results

@@ -1,5 +1,5 @@
 ' Part of the SQL Server stand-in: one client connection speaking TDS 7.4 (prelogin without
-' encryption, login7, SQL batches, RPC sp_executesql; results as COLMETADATA/ROW/DONE tokens,
+' encryption, login7, SQL batches, RPC sp_executesql, transaction begin/commit/rollback; results as COLMETADATA/ROW/DONE tokens,
 ' errors as ERROR tokens).
 Imports System.Collections.Generic
 Imports System.IO
@@ -12,6 +12,7 @@ Public Class TdsSession
     Dim PacketSize As Integer = 4096
     Dim PacketId As Byte
     Dim Database As String = "master"
+    Dim HeldStore As SqlStore
     Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Shared ReadOnly Epoch As New DateTime(1900, 1, 1)
 
@@ -40,6 +41,7 @@ Public Class TdsSession
                             reply = Failure(ex.Message, 0)
                         End Try
                         Send(reply)
+                    Case &HE : Send(Transaction(message))
                     Case &H6
                         Dim w As New Writer
                         w.Done(&HFD, &H20, 0, 0)
@@ -53,6 +55,7 @@ Public Class TdsSession
         Catch ex As Exception
             Console.Error.WriteLine(ex.ToString())
         Finally
+            If HeldStore IsNot Nothing Then HeldStore.EndHeld(False)
             Client.Close()
         End Try
     End Sub
@@ -65,6 +68,8 @@ Public Class TdsSession
             Dim header = ReadExactly(8)
             If header Is Nothing Then Return Nothing
             type = header(0)
+            ' a pooled connection's reset (SqlConnection.Close) ends its open transaction
+            If (header(1) And 8) = 8 AndAlso HeldStore IsNot Nothing Then HeldStore.EndHeld(False) : HeldStore = Nothing
             Dim length = header(2) * 256 + header(3)
             Dim data = ReadExactly(length - 8)
             If data Is Nothing Then Return Nothing
@@ -172,6 +177,25 @@ Public Class TdsSession
             Return Failure("Could not find stored procedure '" & procName & "'.", 2812)
         End If
         Return Batch(Convert.ToString(values(0)), parameters, True)
+    End Function
+
+    ''' <summary>Transaction manager request: begin (5), commit (7) or rollback (8) of one local transaction.</summary>
+    Private Function Transaction(message As Byte()) As Byte()
+        Dim kind = BitConverter.ToUInt16(message, CInt(BitConverter.ToUInt32(message, 0)))
+        Dim id = BitConverter.GetBytes(1L)
+        Dim w As New Writer
+        Select Case kind
+            Case 5
+                If HeldStore Is Nothing Then HeldStore = SqlStore.Open(Database) : HeldStore.BeginHeld()
+                w.Byte(&HE3) : w.U16(11) : w.Byte(8) : w.Byte(8) : w.Bytes(id) : w.Byte(0)
+            Case 7, 8
+                If HeldStore IsNot Nothing Then HeldStore.EndHeld(kind = 7) : HeldStore = Nothing
+                w.Byte(&HE3) : w.U16(11) : w.Byte(If(kind = 7, 9, 10)) : w.Byte(0) : w.Byte(8) : w.Bytes(id)
+            Case Else
+                Return Failure("Unsupported transaction request " & kind & ".", 0)
+        End Select
+        w.Done(&HFD, 0, 0, 0)
+        Return w.ToArray()
     End Function
 
     Private Function Batch(sql As String, parameters As Dictionary(Of String, Object), isRpc As Boolean) As Byte()
