@@ -7,8 +7,7 @@ Namespace DAO.Reservations
 
         ''' <summary>
         ''' Returns one row per booking shown between the two dates, with every field already turned
-        ''' into display text. If the query fails, the error is logged and the rows read so far are
-        ''' still sorted and returned.
+        ''' into display text. If the query fails, the error is logged and rethrown.
         ''' </summary>
         Public Function getReservationReport(dateFrom As String, dateTo As String) As System.Collections.Generic.List(Of JALRATIX.DTO.Reservations.reservationReportDTO) Implements reservationDAO.getReservationReport
 
@@ -170,8 +169,10 @@ Namespace DAO.Reservations
                 Loop
             Catch ex As Exception
                 ' The "I10" prefix marks errors logged from the report query. The "I11" prefix in
-                ' getAllReservations marks the panel query.
+                ' getAllReservations marks the panel query. The error is then rethrown, so the
+                ' caller never receives a partial or empty list as if it were complete.
                 errorDAO.insertError("I10 " & ex.Message)
+                Throw
             Finally
                 SQLcmd.Connection.Close()
             End Try
