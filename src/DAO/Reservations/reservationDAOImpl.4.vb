@@ -133,7 +133,7 @@ Partial Public Class reservationDAOImpl : Implements reservationDAO
                     res.t_isdueProperty = 0
                 End If
                 ' Arrival overrides the due flag, so 2 always wins over 0 or 1.
-                If dr.Item("t_isArrived") = 1 Then
+                If Not IsDBNull(dr.Item("t_isArrived")) AndAlso dr.Item("t_isArrived") = 1 Then
                     res.t_isdueProperty = 2
                 End If
 
