@@ -319,9 +319,8 @@ Partial Public Class orderDAOImpl
     End Function
 
     Public Function getOrderNotes(ByVal orderID As Integer) As String Implements orderDAO.getOrderNotes
-        ' LIKE with a leading % matches any ID ending in these digits, so 7 also matches 17 and
-        ' 107. The descending order makes the highest such ID win.
-        Dim Query As String = "Select top 1 isnull(t_deliveredTo1, '') as t_deliveredTo1 from orders where t_orderID like '%" & orderID & "' order by t_orderID desc"
+        ' Only the order with exactly this ID is read.
+        Dim Query As String = "Select top 1 isnull(t_deliveredTo1, '') as t_deliveredTo1 from orders where t_orderID = " & orderID & " order by t_orderID desc"
         Dim Cmd As SqlCommand = New SqlCommand(Query, DBConnection)
         Dim myReader As SqlDataReader
         Dim returnValue As String = ""
