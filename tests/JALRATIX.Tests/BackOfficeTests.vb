@@ -38,6 +38,24 @@ Public Class BackOfficeTests
         Return back
     End Function
 
+    ''' <summary>frmDocketOffers (Docket Offers): the offer switched off, its value left empty, is saved.</summary>
+    <Fact>
+    Public Sub DocketOfferIsSwitchedOffWithItsValueEmpty()
+        Screens.Run(Sub()
+                        Dim back = Enter()
+                        Screens.Menu(back.DocketOffersToolStripMenuItem)
+                        Dim d = Screens.Forms.frmDocketOffers
+                        d.isEnabled.Checked = False
+                        d.t_value.Text = ""
+                        Dim message = Db.Unique("See you soon")
+                        d.t_message.Text = message
+                        Screens.Press(d.btnOK)
+                        Dim saved = New JALRATIX.DAO.simplyTouchForTakeaway.simplyTouchDAOImpl().getDocketInformation()
+                        Assert.Equal(0, saved.isEnabledProperty)
+                        Assert.Equal(message, saved.t_messageProperty)
+                    End Sub)
+    End Sub
+
     ''' <summary>frmBackLogin: a staff PIN without admin rights is refused, the admin's opens the back office.</summary>
     <Fact>
     Public Sub BackLoginRefusesStaffAndAdmitsAdmin()

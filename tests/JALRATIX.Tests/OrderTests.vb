@@ -68,6 +68,21 @@ Public Class OrderTests
         Assert.Single(dao.getRestaurantTotalOrder(table, 0))
         Assert.Equal("", Db.ErrorsSince(since))
     End Sub
+
+    ''' <summary>frmMain's tables items: a line of an order paid in two parts goes from 2 to 1, and the line's amount comes off the paid total once.</summary>
+    <Fact>
+    Public Sub LineCutOnAnOrderPaidInTwoPartsComesOffThePaymentsOnce()
+        Db.Ready()
+        Dim since = Db.LastError()
+        Dim name = Db.Unique("Schnitzel")
+        Dim id = NewOrder("TABLE: " & Db.Unique("S"), Db.AddProduct(name, "Mains", 11), name, 11, 2, 10)
+        Dim dao As New orderDAOImpl
+        Assert.Equal(1, dao.addPayment(New paymentDTO With {.t_orderIDProperty = id, .t_paymentMethodProperty = "EFTPOS", .paidProperty = 12, .t_datePaidProperty = Now}, ""))
+        Assert.Equal(1, dao.updateItemFromOrder(id, name, 10, 1, 11, 1, 20, 10))
+        Assert.Equal(11.0, dao.getOrders(id).t_orderTotalProperty, 2)
+        Assert.Equal(11.0, dao.getPayments(id).Sum(Function(x) x.paidProperty), 2)
+        Assert.Equal("", Db.ErrorsSince(since))
+    End Sub
 End Class
 
 Public Class PrintTests

@@ -147,4 +147,40 @@ Public Class OnlineOrderingTests
         Assert.All(dao.getOnlineOrdersKitchenLogs().Where(Function(l) l(0).onlineOrderIDProperty = onlineID), Sub(l) Assert.Equal(1, l(0).t_isPrintedProperty))
         Assert.Equal("", Db.ErrorsSince(since))
     End Sub
+
+    ''' <summary>An order stored here by an earlier download but left unflagged on the iTakeOut site no longer holds up the orders after it (the pass that finds it says so in a message box).</summary>
+    <Fact>
+    Public Sub OrderStoredButUnflaggedOnlineDoesNotHoldUpNewOrders()
+        Screens.Run(Sub()
+                        Db.Ready()
+                        Dim since = Db.LastError()
+                        Dim site = System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString")
+                        JALRATIX.Common.Constants.iTakeOut = 78
+                        Db.Query("insert into products (t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (1, 0, 0, 0, 0, 0, 0, 0, 0)", site)
+                        Dim productID = CInt(Db.Query("select max(productID) from products", site)(0)(0))
+                        Dim newOrder = Function(product As String) As Integer
+                                           Db.Query("insert into orders (storeID, customerID, t_localCustomerID, t_isProcessedInStore, t_confirmed, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_email, t_mobile, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute, t_order_year, t_order_month, t_order_day, t_order_hour, t_order_minute) " &
+                                                    "values (78, 6, 0, 0, 1, 0, '20 min', 'Tom', 'Ng', 'tom@example.com', '0400111222', '', '', '', '', '', 'Cash', 12, 0, 12, 0, 2030, 1, 2, 18, 30, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", " & Now.Hour & ", " & Now.Minute & ")", site)
+                                           Dim id = CInt(Db.Query("select max(orderID) from orders", site)(0)(0))
+                                           Db.Query("insert into orderItems (orderID, t_productID, t_qty, t_product, t_productPrice, t_productExtras, t_productExtrasPrice) values (" & id & ", " & productID & ", 1, '" & product & "', 12, '', 0)", site)
+                                           Return id
+                                       End Function
+                        Dim flagged = Function(id As Integer) CInt(Db.Query("select t_isProcessedInStore from orders where orderID = " & id, site)(0)(0))
+                        Dim dao As New JALRATIX.DAO.OnlineOrdering.onlineOrderingDAOImpl
+
+                        Dim first = newOrder(Db.Unique("Laksa"))
+                        Assert.Equal(1, dao.downloadNewOrders())
+                        Assert.Equal(1, dao.checkIfOrderIDinDatabase(first))
+                        ' stored here, but the site's flag did not get set
+                        Db.Query("update orders set t_isProcessedInStore = 0 where orderID = " & first, site)
+                        Dim second = newOrder(Db.Unique("Satay"))
+                        dao.downloadNewOrders()
+                        dao.downloadNewOrders()
+                        Assert.Equal(1, flagged(first))
+                        Assert.Equal(1, dao.checkIfOrderIDinDatabase(first))
+                        Assert.Equal(1, flagged(second))
+                        Assert.Equal(1, dao.checkIfOrderIDinDatabase(second))
+                        Assert.Equal("", Db.ErrorsSince(since))
+                    End Sub)
+    End Sub
 End Class
