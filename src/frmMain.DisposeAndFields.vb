@@ -17,7 +17,7 @@ Partial Class frmMain
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ' created in frmMain.2.Designer.vb
+    ' created in frmMain.ControlCreation.Designer.vb
     Friend WithEvents Button29 As System.Windows.Forms.Button
     Friend WithEvents GroupBoxAdvanced As System.Windows.Forms.GroupBox
     Friend WithEvents Label166 As System.Windows.Forms.Label
