@@ -2,7 +2,7 @@ Imports JALRATIX.DAO.Staff
 Imports JALRATIX.DTO.Staff
 
 ''' <summary>
-''' Issue 11: the back office (frmBack and its menu), entered through frmBackLogin, each job done
+''' The back office (frmBack and its menu), entered through frmBackLogin, each job done
 ''' on its screen and read back through the DAO.
 ''' </summary>
 Public Class BackOfficeTests

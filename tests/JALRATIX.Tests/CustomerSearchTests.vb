@@ -1,7 +1,7 @@
 Imports JALRATIX
 
 ''' <summary>
-''' Issue 17: the customer grids and the order search on a till as the program ships it, through
+''' The customer grids and the order search on a till as the program ships it, through
 ''' frmMain's own buttons.
 ''' </summary>
 Public Class CustomerSearchTests
@@ -13,7 +13,7 @@ Public Class CustomerSearchTests
 
     Private Shared ReadOnly customerColumns As String() = {"t_customerIDProperty", "t_companyProperty", "t_customer_nameProperty", "t_emailProperty", "t_mobileProperty"}
 
-    ''' <summary>Item 1: Get Takeaway, then Select Customer lists the shop's walk-in customers 1000 and 1001.</summary>
+    ''' <summary>Get Takeaway, then Select Customer lists the shop's walk-in customers 1000 and 1001.</summary>
     <Fact>
     Public Sub SelectCustomerListsTheWalkInCustomers()
         Till.Run(Sub()
@@ -29,7 +29,7 @@ Public Class CustomerSearchTests
                  End Sub)
     End Sub
 
-    ''' <summary>Item 2: Add Reservation's SELECT CUSTOMER shows the customer's ID, company, name, e-mail and mobile, and fills them in.</summary>
+    ''' <summary>Add Reservation's SELECT CUSTOMER shows the customer's ID, company, name, e-mail and mobile, and fills them in.</summary>
     <Fact>
     Public Sub ReservationTakesTheSelectedCustomer()
         Screens.Run(Sub()
@@ -62,7 +62,7 @@ Public Class CustomerSearchTests
                     End Sub)
     End Sub
 
-    ''' <summary>Item 4: after Reprint Table found no printed bills, View Order shows its orders.</summary>
+    ''' <summary>After Reprint Table found no printed bills, View Order shows its orders.</summary>
     <Fact>
     Public Sub ViewOrderListsOrdersAfterAnEmptyReprintList()
         Till.Run(Sub()

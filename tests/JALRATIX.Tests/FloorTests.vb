@@ -1,7 +1,7 @@
 Imports JALRATIX.DAO.Reservations
 
 ''' <summary>
-''' Issue 12: bookings, the floor, the floor map designer, loyalty credit and gift vouchers, from
+''' Bookings, the floor, the floor map designer, loyalty credit and gift vouchers, from
 ''' the screens the till and the back office open.
 ''' </summary>
 Public Class FloorTests
@@ -245,7 +245,7 @@ Public Class FloorTests
                     End Sub)
     End Sub
 
-    ''' <summary>Issue 24: after the start, every table shown on the floor's first level is the control under its centre (none lies under the floor's header).</summary>
+    ''' <summary>After the start, every table shown on the floor's first level is the control under its centre (none lies under the floor's header).</summary>
     <Fact>
     Public Sub EachTableOnTheFloorIsTheControlUnderItsCentre()
         Till.Run(Sub()

@@ -1,7 +1,7 @@
 Imports JALRATIX.DAO.Product
 
 ''' <summary>
-''' Issue 10: the forms that change data, each worked as a user works it from where the program
+''' The forms that change data, each worked as a user works it from where the program
 ''' opens it, with the result read back through the DAO.
 ''' </summary>
 Public Class FormJobTests

@@ -4,7 +4,7 @@ Imports JALRATIX.DAO.Staff
 Imports JALRATIX.DTO.Staff
 
 ''' <summary>
-''' Issue 7: the till's start, the login keypad and clock-in/clock-out, through frmMain's own
+''' The till's start, the login keypad and clock-in/clock-out, through frmMain's own
 ''' buttons on the till's UI thread (Till.Run). Each test adds its own staff member and PIN, and
 ''' leaves the seeded admin (PIN 1234) logged in on the floor as it found it.
 ''' </summary>

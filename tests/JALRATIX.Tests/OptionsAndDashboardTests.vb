@@ -1,7 +1,7 @@
 Imports JALRATIX.DAO.simplyTouchForTakeaway
 
 ''' <summary>
-''' Issue 18: the POS options (back office, Tools > POS Options) kept as saved, and the dashboard's
+''' The POS options (back office, Tools > POS Options) kept as saved, and the dashboard's
 ''' top products and categories under their headings.
 ''' </summary>
 Public Class OptionsAndDashboardTests

@@ -115,7 +115,7 @@ Public Class OrderRecallTests
                  End Sub)
     End Sub
 
-    ''' <summary>Issue 21: View Order shows each order's staff under "Staff" and its table under "Table # / Takeaway #".</summary>
+    ''' <summary>View Order shows each order's staff under "Staff" and its table under "Table # / Takeaway #".</summary>
     <Fact>
     Public Sub ViewOrderShowsStaffAndTableUnderTheirHeadings()
         Till.Run(Sub()

@@ -1,7 +1,7 @@
 Imports JALRATIX
 
 ''' <summary>
-''' Issue 8: a takeaway order rung up, sent and paid at the till, through frmMain's own buttons.
+''' A takeaway order rung up, sent and paid at the till, through frmMain's own buttons.
 ''' Each test puts its products on its own homepage category column.
 ''' </summary>
 Public Class OrderingTests

@@ -1,7 +1,7 @@
 Imports JALRATIX.DAO.Order
 
 ''' <summary>
-''' Issues 10 and 12: a takeaway order paid from the takeaway board (frmMain's switch button,
+''' A takeaway order paid from the takeaway board (frmMain's switch button,
 ''' floorPlanTakeaway, frmPayOrder), with a discount, tips and a split bill.
 ''' </summary>
 Public Class PaymentTests

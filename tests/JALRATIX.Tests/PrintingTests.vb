@@ -110,7 +110,7 @@ Public Module Printouts
 End Module
 
 ''' <summary>
-''' Issue 6: the jobs that end in a printout or an export - a receipt, a kitchen ticket, a sales
+''' The jobs that end in a printout or an export - a receipt, a kitchen ticket, a sales
 ''' report and an Excel export - each read back from the file produced.
 ''' </summary>
 Public Class PrintingTests

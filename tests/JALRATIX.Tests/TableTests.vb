@@ -1,7 +1,7 @@
 Imports JALRATIX
 
 ''' <summary>
-''' Issue 9: tables on the floor, customers and delivery at the till, the bookings panel, through
+''' Tables on the floor, customers and delivery at the till, the bookings panel, through
 ''' frmMain's own buttons. Each test uses its own tables.
 ''' </summary>
 Public Class TableTests

@@ -89,7 +89,7 @@ Public Class TillPaymentExtrasTests
                  End Sub)
     End Sub
 
-    ''' <summary>Issue 21.4: a table's bill split by mouse clicks, each on the bottom row (the tea to bill 1, the pie there and back, pie and soup to bill 2); the split's Cash button pays each bill and the table.</summary>
+    ''' <summary>A table's bill split by mouse clicks, each on the bottom row (the tea to bill 1, the pie there and back, pie and soup to bill 2); the split's Cash button pays each bill and the table.</summary>
     <Fact>
     Public Sub SplitBillByMouseIsPaidInCash()
         Till.Run(Sub()
@@ -157,7 +157,7 @@ Public Class TillPaymentExtrasTests
         touchRow(m.dgSplitMain, m.dgSplitMain.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value).Contains(name)).Index)
     End Sub
 
-    ''' <summary>Issue 21 item 5a: the Coke is paid on its own in cash; 50 typed for Eftpos is refused, and the table still owes 17.50 with the cash counted, which Eftpos then pays.</summary>
+    ''' <summary>The Coke is paid on its own in cash; 50 typed for Eftpos is refused, and the table still owes 17.50 with the cash counted, which Eftpos then pays.</summary>
     <Fact>
     Public Sub PartPaidStaysPaidWhenTooMuchIsTyped()
         Till.Run(Sub()
@@ -185,7 +185,7 @@ Public Class TillPaymentExtrasTests
                  End Sub)
     End Sub
 
-    ''' <summary>Issue 21 item 5b: the Coke is paid by Eftpos on its own; the table, opened again, is split and the Burger and the Chips are paid in cash: the Eftpos counts once and no change is due.</summary>
+    ''' <summary>The Coke is paid by Eftpos on its own; the table, opened again, is split and the Burger and the Chips are paid in cash: the Eftpos counts once and no change is due.</summary>
     <Fact>
     Public Sub StoredPartPaymentCountsOnceInASplit()
         Till.Run(Sub()
@@ -279,7 +279,7 @@ Public Class TillPaymentExtrasTests
         Assert.Contains("TOTAL (inc GST): $23.50", text)
     End Sub
 
-    ''' <summary>Issue 21 (6): an online order opened from the login keypad's ORDER ONLINE is paid; the pay panel and then the change panel show over the orders and the keypad.</summary>
+    ''' <summary>An online order opened from the login keypad's ORDER ONLINE is paid; the pay panel and then the change panel show over the orders and the keypad.</summary>
     <Fact>
     Public Sub OnlineOrderOpenedFromTheKeypadIsPaid()
         Dim store As Integer = StandIns.NewStore()

@@ -1,7 +1,7 @@
 Imports JALRATIX
 
 ''' <summary>
-''' Issue 17: the order screen's Clear Order and the printer logs' Previous, through frmMain's own
+''' The order screen's Clear Order and the printer logs' Previous, through frmMain's own
 ''' buttons.
 ''' </summary>
 Public Class TillScreensTests
@@ -48,7 +48,7 @@ Public Class TillScreensTests
                  End Sub)
     End Sub
 
-    ''' <summary>On the 1366-wide screen the start opens, a table's send buttons lie inside the screen (issue 24).</summary>
+    ''' <summary>On the 1366-wide screen the start opens, a table's send buttons lie inside the screen.</summary>
     <Fact>
     Public Sub TableSendButtonsLieInsideTheScreen()
         Till.Run(Sub()
@@ -64,7 +64,7 @@ Public Class TillScreensTests
                  End Sub)
     End Sub
 
-    ''' <summary>With two products added, the cart shows only the product, quantity and price columns (issue 27).</summary>
+    ''' <summary>With two products added, the cart shows only the product, quantity and price columns.</summary>
     <Fact>
     Public Sub CartKeepsItsColumnsAfterEachProduct()
         Till.Run(Sub()
@@ -81,7 +81,7 @@ Public Class TillScreensTests
                  End Sub)
     End Sub
 
-    ''' <summary>A free table's covers panel shows each of covers 1 to 20 and Other uncovered (issue 27).</summary>
+    ''' <summary>A free table's covers panel shows each of covers 1 to 20 and Other uncovered.</summary>
     <Fact>
     Public Sub EachCoversButtonIsTheControlUnderItsCentre()
         Till.Run(Sub()

@@ -1,7 +1,7 @@
 Imports JALRATIX
 
 ''' <summary>
-''' Issue 17 items 6 and 7: the Tyro terminal's log keeps the amount each form hands it, and a
+''' The Tyro terminal's log keeps the amount each form hands it, and a
 ''' second gift voucher on one takeaway pays only its own value.
 ''' </summary>
 Public Class TyroAndVoucherTests

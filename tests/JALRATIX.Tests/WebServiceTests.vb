@@ -112,7 +112,7 @@ Public Module Messages
 End Module
 
 ''' <summary>
-''' Issue 14: the jobs that go through the SMS and iTakeOut web services, the iTakeOut database and
+''' The jobs that go through the SMS and iTakeOut web services, the iTakeOut database and
 ''' the update server, each from the till's own screens.
 ''' </summary>
 Public Class WebServiceTests
