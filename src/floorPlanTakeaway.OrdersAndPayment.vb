@@ -354,8 +354,8 @@ Partial Public Class floorPlanTakeaway
     Public Sub doPay()
         Dim orderDao As DAO.Order.orderDAOImpl = New DAO.Order.orderDAOImpl
         '    ''main case - takeaway
-Step5:
-        ' Step5 sits above this test. When frmPayOrder sets comeBackHere to 1, the whole block
+ReopenPayForm:
+        ' ReopenPayForm sits above this test. When frmPayOrder sets comeBackHere to 1, the whole block
         ' runs again, reloading totals and tips from the database and reopening the dialog, so
         ' each pass shows what is left after the last part payment.
         If lastClickedBtn.Name.Contains("TAKEAWAY") Then
@@ -390,7 +390,7 @@ Step5:
             frmPayOrder.Location = New Point(147, 68)
             frmPayOrder.ShowDialog()
             If frmPayOrder.comeBackHere = 1 Then
-                GoTo Step5
+                GoTo ReopenPayForm
             End If
         Else
             Dim totalBill As Double = 0
@@ -417,7 +417,7 @@ Step5:
                 frmPayOrder.Location = New Point(147, 68)
                 frmPayOrder.ShowDialog()
                 If frmPayOrder.comeBackHere = 1 Then
-                    GoTo Step5
+                    GoTo ReopenPayForm
                 End If
             Else
                 ' Several invoices on one table are paid together. Example: totals of 20 and 30,
@@ -465,7 +465,7 @@ Step5:
                 frmPayOrder.ShowDialog()
 
                 If frmPayOrder.comeBackHere = 1 Then
-                    GoTo Step5
+                    GoTo ReopenPayForm
                 End If
             End If
         End If

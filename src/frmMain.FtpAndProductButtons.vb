@@ -80,8 +80,8 @@ Partial Public Class frmMain
     ''' </summary>
     Private Function FTPCommands(ByVal ftpStream As System.Net.Sockets.NetworkStream, ByVal strCommand As String, ByRef strMessage As String) As Integer
         Try
-            Dim smcmd As Byte() = System.Text.Encoding.ASCII.GetBytes(strCommand & vbCr & vbLf)
-            ftpStream.Write(smcmd, 0, smcmd.Length)
+            Dim commandBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(strCommand & vbCr & vbLf)
+            ftpStream.Write(commandBytes, 0, commandBytes.Length)
             Dim rpbytes(1000 * 360) As Byte
             ' A single Read takes whatever bytes have arrived so far. A reply sent in several
             ' pieces is only partly captured.

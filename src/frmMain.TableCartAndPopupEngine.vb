@@ -113,10 +113,10 @@ Partial Public Class frmMain
                 Try
                     If Common.Constants.reportPassword = "54321" Then
                     Else
-                        Dim tstinput As String = ""
+                        Dim enteredPassword As String = ""
                         frmAdminPass.ShowDialog()
-                        tstinput = frmAdminPass.thePass
-                        If tstinput <> Common.Constants.reportPassword Then
+                        enteredPassword = frmAdminPass.thePass
+                        If enteredPassword <> Common.Constants.reportPassword Then
                             Exit Sub
                         End If
                     End If

@@ -263,117 +263,117 @@ Partial Public Class frmMain
         ' Listed-table pass. It runs zero times on an empty list. It relies on the colours set
         ' above, so it has to stay after the open-order pass.
         For f = 1 To veryHeavyAllTables.Count
-            Dim cMe As Button = New Button
+            Dim tableButton As Button = New Button
 
             ' f runs from 1 to Count, so f - 1 is the zero-based index. For example, with Count 3
-            ' the items 0, 1 and 2 are read. A value outside 1 to 50 leaves cMe as the detached
+            ' the items 0, 1 and 2 are read. A value outside 1 to 50 leaves tableButton as the detached
             ' new Button, and the colour change below shows nowhere.
             If veryHeavyAllTables.Item(f - 1) = 1 Then
-                cMe = Me.tbl1
+                tableButton = Me.tbl1
             ElseIf veryHeavyAllTables.Item(f - 1) = 2 Then
-                cMe = Me.tbl2
+                tableButton = Me.tbl2
             ElseIf veryHeavyAllTables.Item(f - 1) = 3 Then
-                cMe = Me.tbl3
+                tableButton = Me.tbl3
             ElseIf veryHeavyAllTables.Item(f - 1) = 4 Then
-                cMe = Me.tbl4
+                tableButton = Me.tbl4
             ElseIf veryHeavyAllTables.Item(f - 1) = 5 Then
-                cMe = Me.tbl5
+                tableButton = Me.tbl5
             ElseIf veryHeavyAllTables.Item(f - 1) = 6 Then
-                cMe = Me.tbl6
+                tableButton = Me.tbl6
             ElseIf veryHeavyAllTables.Item(f - 1) = 7 Then
-                cMe = Me.tbl7
+                tableButton = Me.tbl7
             ElseIf veryHeavyAllTables.Item(f - 1) = 8 Then
-                cMe = Me.tbl8
+                tableButton = Me.tbl8
             ElseIf veryHeavyAllTables.Item(f - 1) = 9 Then
-                cMe = Me.tbl9
+                tableButton = Me.tbl9
             ElseIf veryHeavyAllTables.Item(f - 1) = 10 Then
-                cMe = Me.tbl10
+                tableButton = Me.tbl10
             ElseIf veryHeavyAllTables.Item(f - 1) = 11 Then
-                cMe = Me.tbl11
+                tableButton = Me.tbl11
             ElseIf veryHeavyAllTables.Item(f - 1) = 12 Then
-                cMe = Me.tbl12
+                tableButton = Me.tbl12
             ElseIf veryHeavyAllTables.Item(f - 1) = 13 Then
-                cMe = Me.tbl13
+                tableButton = Me.tbl13
             ElseIf veryHeavyAllTables.Item(f - 1) = 14 Then
-                cMe = Me.tbl14
+                tableButton = Me.tbl14
             ElseIf veryHeavyAllTables.Item(f - 1) = 15 Then
-                cMe = Me.tbl15
+                tableButton = Me.tbl15
             ElseIf veryHeavyAllTables.Item(f - 1) = 16 Then
-                cMe = Me.tbl16
+                tableButton = Me.tbl16
             ElseIf veryHeavyAllTables.Item(f - 1) = 17 Then
-                cMe = Me.tbl17
+                tableButton = Me.tbl17
             ElseIf veryHeavyAllTables.Item(f - 1) = 18 Then
-                cMe = Me.tbl18
+                tableButton = Me.tbl18
             ElseIf veryHeavyAllTables.Item(f - 1) = 19 Then
-                cMe = Me.tbl19
+                tableButton = Me.tbl19
             ElseIf veryHeavyAllTables.Item(f - 1) = 20 Then
-                cMe = Me.tbl20
+                tableButton = Me.tbl20
             ElseIf veryHeavyAllTables.Item(f - 1) = 21 Then
-                cMe = Me.tbl21
+                tableButton = Me.tbl21
             ElseIf veryHeavyAllTables.Item(f - 1) = 22 Then
-                cMe = Me.tbl22
+                tableButton = Me.tbl22
             ElseIf veryHeavyAllTables.Item(f - 1) = 23 Then
-                cMe = Me.tbl23
+                tableButton = Me.tbl23
             ElseIf veryHeavyAllTables.Item(f - 1) = 24 Then
-                cMe = Me.tbl24
+                tableButton = Me.tbl24
             ElseIf veryHeavyAllTables.Item(f - 1) = 25 Then
-                cMe = Me.tbl25
+                tableButton = Me.tbl25
             ElseIf veryHeavyAllTables.Item(f - 1) = 26 Then
-                cMe = Me.tbl26
+                tableButton = Me.tbl26
             ElseIf veryHeavyAllTables.Item(f - 1) = 27 Then
-                cMe = Me.tbl27
+                tableButton = Me.tbl27
             ElseIf veryHeavyAllTables.Item(f - 1) = 28 Then
-                cMe = Me.tbl28
+                tableButton = Me.tbl28
             ElseIf veryHeavyAllTables.Item(f - 1) = 29 Then
-                cMe = Me.tbl29
+                tableButton = Me.tbl29
             ElseIf veryHeavyAllTables.Item(f - 1) = 30 Then
-                cMe = Me.tbl30
+                tableButton = Me.tbl30
             ElseIf veryHeavyAllTables.Item(f - 1) = 31 Then
-                cMe = Me.tbl31
+                tableButton = Me.tbl31
             ElseIf veryHeavyAllTables.Item(f - 1) = 32 Then
-                cMe = Me.tbl32
+                tableButton = Me.tbl32
             ElseIf veryHeavyAllTables.Item(f - 1) = 33 Then
-                cMe = Me.tbl33
+                tableButton = Me.tbl33
             ElseIf veryHeavyAllTables.Item(f - 1) = 34 Then
-                cMe = Me.tbl34
+                tableButton = Me.tbl34
             ElseIf veryHeavyAllTables.Item(f - 1) = 35 Then
-                cMe = Me.tbl35
+                tableButton = Me.tbl35
             ElseIf veryHeavyAllTables.Item(f - 1) = 36 Then
-                cMe = Me.tbl36
+                tableButton = Me.tbl36
             ElseIf veryHeavyAllTables.Item(f - 1) = 37 Then
-                cMe = Me.tbl37
+                tableButton = Me.tbl37
             ElseIf veryHeavyAllTables.Item(f - 1) = 38 Then
-                cMe = Me.tbl38
+                tableButton = Me.tbl38
             ElseIf veryHeavyAllTables.Item(f - 1) = 39 Then
-                cMe = Me.tbl39
+                tableButton = Me.tbl39
             ElseIf veryHeavyAllTables.Item(f - 1) = 40 Then
-                cMe = Me.tbl40
+                tableButton = Me.tbl40
             ElseIf veryHeavyAllTables.Item(f - 1) = 41 Then
-                cMe = Me.tbl41
+                tableButton = Me.tbl41
             ElseIf veryHeavyAllTables.Item(f - 1) = 42 Then
-                cMe = Me.tbl42
+                tableButton = Me.tbl42
             ElseIf veryHeavyAllTables.Item(f - 1) = 43 Then
-                cMe = Me.tbl43
+                tableButton = Me.tbl43
             ElseIf veryHeavyAllTables.Item(f - 1) = 44 Then
-                cMe = Me.tbl44
+                tableButton = Me.tbl44
             ElseIf veryHeavyAllTables.Item(f - 1) = 45 Then
-                cMe = Me.tbl45
+                tableButton = Me.tbl45
             ElseIf veryHeavyAllTables.Item(f - 1) = 46 Then
-                cMe = Me.tbl46
+                tableButton = Me.tbl46
             ElseIf veryHeavyAllTables.Item(f - 1) = 47 Then
-                cMe = Me.tbl47
+                tableButton = Me.tbl47
             ElseIf veryHeavyAllTables.Item(f - 1) = 48 Then
-                cMe = Me.tbl48
+                tableButton = Me.tbl48
             ElseIf veryHeavyAllTables.Item(f - 1) = 49 Then
-                cMe = Me.tbl49
+                tableButton = Me.tbl49
             ElseIf veryHeavyAllTables.Item(f - 1) = 50 Then
-                cMe = Me.tbl50
+                tableButton = Me.tbl50
             End If
             ' Only a back colour exactly equal to the blue above or to (64,64,64) is kept. Every
             ' other colour on a listed table becomes orange. Changing the blue on the occupied
             ' line means changing it here too.
-            If cMe.BackColor <> Color.FromArgb(0, 173, 238) And cMe.BackColor <> Color.FromArgb(64, 64, 64) Then
-                cMe.BackColor = Color.FromArgb(245, 152, 41)
+            If tableButton.BackColor <> Color.FromArgb(0, 173, 238) And tableButton.BackColor <> Color.FromArgb(64, 64, 64) Then
+                tableButton.BackColor = Color.FromArgb(245, 152, 41)
             End If
 
         Next

@@ -103,15 +103,15 @@ Partial Public Class frmMain
             ' selectCustomer is read after hideThenShow(4) returns. It was set to 0 before that
             ' call, so a nonzero value here comes from the search just made.
             If selectCustomer > 0 Then
-                Dim jj As Integer = 0
-                ' jj is 1 only if no customer discount was in force before this customer is
+                Dim noDiscountBefore As Integer = 0
+                ' noDiscountBefore is 1 only if no customer discount was in force before this customer is
                 ' attached. This keeps the discount from being applied a second time.
                 If customerDiscount = 0 Then
-                    jj = 1
+                    noDiscountBefore = 1
                 End If
                 populateCustomer("", selectCustomer)
 
-                If customerDiscount > 0 And jj = 1 Then
+                If customerDiscount > 0 And noDiscountBefore = 1 Then
 
                     Dim discountvalue As Double
                     Dim orderDAO As New DAO.Order.orderDAOImpl

@@ -7,7 +7,7 @@ Partial Public Class frmMaintainProduts
     ''' either to the size and price fields or into one of three extra-option sections. Boxes after
     ''' the last choice keep their old text.
     ''' </summary>
-    Public Sub importStep3()
+    Public Sub importPopupChoices()
 
         Try
             Dim popupDAO_ As New DAO.Popups.popupDAOImpl

@@ -58,7 +58,7 @@ Partial Public Class frmMaintainProduts
         If barcodeFlag = 1 Then
             enterKeyPressed()
         Else
-            importStep3()
+            importPopupChoices()
         End If
     End Sub
 

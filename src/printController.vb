@@ -49,7 +49,7 @@ Public Class printController
                 Dim Receipt As New printOrderSmall
                 Receipt.SetDataSource(receiptToPrint)
                 CrystalReportViewer1.ReportSource = Receipt
-                Dim mmm As TextObject = Receipt.ReportDefinition.ReportObjects("txt7")
+                Dim linesText As TextObject = Receipt.ReportDefinition.ReportObjects("txt7")
                 ' This builds a Crystal string literal: it wraps the text in single quotes. The
                 ' item lines come with their quotes already doubled (printSmallReceipt), as
                 ' doPrint.superFastReceiptPrint takes them. VB strings have no
@@ -176,7 +176,7 @@ Public Class printController
                             Dim KitchenReceipt As New printOrderSmallKitchen
                             KitchenReceipt.SetDataSource(receiptToPrintNetwork)
                             CrystalReportViewer1.ReportSource = KitchenReceipt
-                            Dim mmm As TextObject = KitchenReceipt.ReportDefinition.ReportObjects("txt7")
+                            Dim linesText As TextObject = KitchenReceipt.ReportDefinition.ReportObjects("txt7")
 
                             KitchenReceipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrintNetwork.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
 
@@ -217,7 +217,7 @@ Public Class printController
                             Dim barReceipt As New printOrderSmallKitchen
                             barReceipt.SetDataSource(receiptToPrintNetwork)
                             CrystalReportViewer1.ReportSource = barReceipt
-                            Dim mmm As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
+                            Dim linesText As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
                             barReceipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrintNetwork.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
                             Try
                                 barReceipt.PrintOptions.PrinterName = Common.Constants.optionsDTO.T_sentToPrinterBarProperty
@@ -238,7 +238,7 @@ Public Class printController
                             Dim barReceipt As New printOrderSmallKitchen
                             barReceipt.SetDataSource(receiptToPrintNetwork)
                             CrystalReportViewer1.ReportSource = barReceipt
-                            Dim mmm As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
+                            Dim linesText As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
                             barReceipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrintNetwork.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
                             Try
                                 barReceipt.PrintOptions.PrinterName = Common.Constants.optionsDTO.T_sentToPrinterPizzaProperty
@@ -259,7 +259,7 @@ Public Class printController
                             Dim barReceipt As New printOrderSmallKitchen
                             barReceipt.SetDataSource(receiptToPrintNetwork)
                             CrystalReportViewer1.ReportSource = barReceipt
-                            Dim mmm As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
+                            Dim linesText As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
                             barReceipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrintNetwork.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
                             Try
                                 ' Values 2 to 8 choose a station printer. Any other value,
@@ -306,7 +306,7 @@ Public Class printController
                             Dim barReceipt As New printOrderSmallKitchen
                             barReceipt.SetDataSource(receiptToPrintNetwork)
                             CrystalReportViewer1.ReportSource = barReceipt
-                            Dim mmm As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
+                            Dim linesText As TextObject = barReceipt.ReportDefinition.ReportObjects("txt7")
                             barReceipt.DataDefinition.FormulaFields.Item(1).Text = "'" + receiptToPrintNetwork.Item(0).TheLineProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") + "'"
                             Try
                                 barReceipt.PrintOptions.PrinterName = Common.Constants.optionsDTO.T_sentToPrinterBarProperty

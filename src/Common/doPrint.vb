@@ -79,10 +79,10 @@ Namespace Common
 
                 cr0.SetDataSource(printReceipt_DTO)
 
-                Dim Crd1crt As TextObject
+                Dim linesText As TextObject
                 Dim Crd1prt As TextObject
                 Dim cr0dockerObject As FieldObject
-                Crd1crt = cr0.ReportDefinition.ReportObjects("txt7")
+                linesText = cr0.ReportDefinition.ReportObjects("txt7")
                 ' Formula fields are addressed by position in the template: index 1 takes the item
                 ' lines and index 0 the prices, so reordering the template's formulas swaps them.
                 ' The text becomes a Crystal string literal. VB does not treat \r\n as an escape,
@@ -225,8 +225,8 @@ Namespace Common
 
                         cr0Kitchen.SetDataSource(printKitchenReceiptToBeUsed)
 
-                        Dim Crd1crt As TextObject
-                        Crd1crt = cr0Kitchen.ReportDefinition.ReportObjects("txt7")
+                        Dim linesText As TextObject
+                        linesText = cr0Kitchen.ReportDefinition.ReportObjects("txt7")
                         cr0Kitchen.DataDefinition.FormulaFields(0).Text = "'" & printKitchenReceiptToBeUsed(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") & "'"
 
                         ' restType 3 changes fonts only for the venues named below. Other
@@ -243,7 +243,7 @@ Namespace Common
 
                             ' All four coffee objects take the item text's template size plus 5.5,
                             ' whatever their own sizes are. For example, 10 becomes 15.5.
-                            Dim fontSizeAffected_dian_double As Double = Crd1crt.Font.Size
+                            Dim fontSizeAffected_dian_double As Double = linesText.Font.Size
                             fontSizeAffected_dian_double = fontSizeAffected_dian_double + 5.5
 
                             ' ToUpper makes the venue match case-insensitive against the
@@ -252,35 +252,35 @@ Namespace Common
                                 If printerID = 0 Then 'Coffee
                                     ' Style is forced to Regular under restType 3. The other
                                     ' branches keep the template style.
-                                    Crd1crt.ApplyFont(New Font(Crd1crt.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, Crd1crt.Font.Unit))
+                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, linesText.Font.Unit))
                                     tNotesBKitchenObject.ApplyFont(New Font(tNotesBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tNotesBKitchenObject.Font.Unit))
                                     lineBGapKitchenObject.ApplyFont(New Font(lineBGapKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, lineBGapKitchenObject.Font.Unit))
                                     tDateBKitchenObject.ApplyFont(New Font(tDateBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tDateBKitchenObject.Font.Unit))
                                 Else
-                                    Dim fontSizeAffected_Others As Double = Crd1crt.Font.Size
+                                    Dim fontSizeAffected_Others As Double = linesText.Font.Size
                                     ' The offset is t_fontProperty minus 12 with no lower bound
                                     ' here. A setting of 14 turns a 10-point template into 12, and
                                     ' a setting of 10 turns it into 8.
                                     Dim updateFontBy_Others As Integer = otherSettings.t_fontProperty - 12
                                     fontSizeAffected_Others = fontSizeAffected_Others + updateFontBy_Others + 0
-                                    Crd1crt.ApplyFont(New Font(Crd1crt.Font.Name, fontSizeAffected_Others, FontStyle.Regular, Crd1crt.Font.Unit))
+                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, FontStyle.Regular, linesText.Font.Unit))
                                 End If
                             End If
                         Else
                             If invoiceDTO.t_businessNameProperty.ToUpper.Contains("YOUNG MANDARIN") = True Then
-                                Dim fontSizeAffected_double As Double = Crd1crt.Font.Size
+                                Dim fontSizeAffected_double As Double = linesText.Font.Size
                                 fontSizeAffected_double = fontSizeAffected_double + 6
-                                Crd1crt.ApplyFont(New Font(Crd1crt.Font.Name, fontSizeAffected_double, Crd1crt.Font.Style, Crd1crt.Font.Unit))
+                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
                             ElseIf invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALTEX") = True Then
                                 ' This venue gets a fixed 10 points whatever the template size or
                                 ' font setting.
                                 Dim fontSizeAffected_double As Double = 10
-                                Crd1crt.ApplyFont(New Font(Crd1crt.Font.Name, fontSizeAffected_double, Crd1crt.Font.Style, Crd1crt.Font.Unit))
+                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
                             ElseIf otherSettings.t_fontProperty > 12 Then
-                                Dim fontSizeAffected_Others As Double = Crd1crt.Font.Size
+                                Dim fontSizeAffected_Others As Double = linesText.Font.Size
                                 Dim updateFontBy_Others As Integer = otherSettings.t_fontProperty - 12
                                 fontSizeAffected_Others = fontSizeAffected_Others + updateFontBy_Others + 0
-                                Crd1crt.ApplyFont(New Font(Crd1crt.Font.Name, fontSizeAffected_Others, Crd1crt.Font.Style, Crd1crt.Font.Unit))
+                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, linesText.Font.Style, linesText.Font.Unit))
                             End If
                         End If
 

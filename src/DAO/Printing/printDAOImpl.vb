@@ -338,7 +338,7 @@ Public Class printDAOImpl
 
         Dim returnList As New Generic.List(Of JALRATIX.DTO.Printing.printTillBalanceDTO)
 
-        Dim zzz As Integer = 0
+        Dim previousOrderID As Integer = 0
         Try
             cmd.Connection.Open()
             reader = cmd.ExecuteReader()
@@ -371,7 +371,7 @@ Public Class printDAOImpl
                     dto1.SessionOpenedProperty = startingDate
 
                     If reader("t_discount") > 0 Then
-                        If reader("t_orderID") = zzz Then
+                        If reader("t_orderID") = previousOrderID Then
                             dto1.PaymentTypeProperty = reader("t_orderID") & ": " & reader("t_name") & " (" & reader("t_paymentMethod") & ")"
                         Else
                             ' A header for a discounted order, such as "1052 (Disc: $5.00):
@@ -399,7 +399,7 @@ Public Class printDAOImpl
                         dto1.PaymentTypeProperty = "Tips (included)"
                     End If
                     returnList.Add(dto1)
-                    zzz = reader("t_orderID")
+                    previousOrderID = reader("t_orderID")
 
                     Dim dto As New JALRATIX.DTO.Printing.printTillBalanceDTO
 
@@ -532,7 +532,7 @@ Public Class printDAOImpl
             While reader.Read()
 
                 Dim counter As Integer = 0
-                Dim zzz As Integer = 0
+                Dim previousOrderID As Integer = 0
                 ' Products with t_ignoreStock set are never listed. With showAll = 0, a product is
                 ' listed only when stock is at or below its notify level: stock 3 with notify 5 is
                 ' listed, stock 6 is not. Any other showAll value lists every tracked product.
