@@ -136,8 +136,6 @@ Public Class staffDAOImpl
                 returnStaff.Add(staffRecord)
             End While
         Catch ex As Exception
-            MsgBox("Software cannot connect to Main Server. This is most likely a Network Issue. Please make sure you are connected to the Network.")
-            End
             errorDAO.insertError("E6 " & ex.Message)
         Finally
             objCmd.Connection.Close()
