@@ -698,7 +698,7 @@ Public Class staffDAOImpl
         Else
             theRealDate = myDates.Day & "/" & Month(myDates) & "/" & Year(myDates)
         End If
-        Dim theRealDate808 As String = theRealDate & " 23:59:59.999"
+        Dim theRealDate808 As String = theRealDate & " 23:59:59.997"
 
         Dim numRowsAffected As Integer
         Dim objCmd As New SqlCommand
