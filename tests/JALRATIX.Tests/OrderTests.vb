@@ -83,6 +83,21 @@ Public Class OrderTests
         Assert.Equal(11.0, dao.getPayments(id).Sum(Function(x) x.paidProperty), 2)
         Assert.Equal("", Db.ErrorsSince(since))
     End Sub
+
+    ''' <summary>frmMain's tables items: of two lines with the same name, cutting the 5.00 line changes that line, not the 20.00 one.</summary>
+    <Fact>
+    Public Sub LineCutChangesTheLineWithItsOwnAmount()
+        Db.Ready()
+        Dim name = Db.Unique("Chips")
+        Dim productID = Db.AddProduct(name, "Sides", 11)
+        Dim id = NewOrder("TABLE: " & Db.Unique("C"), productID, name, 11, 2, 0)
+        Dim dao As New orderDAOImpl
+        Dim line As New orderItemsDTO With {.t_orderIDProperty = id, .t_productIDProperty = productID, .t_dscaProperty = name,
+            .t_amtaProperty = 5, .t_coprProperty = 1.5, .t_qanaProperty = 1, .t_taxProperty = 10}
+        dao.createOrderItems(New List(Of orderItemsDTO) From {line}, New List(Of orderItemsDTO) From {line})
+        Assert.Equal(1, dao.updateItemFromOrder(id, name, 5, 0.5, 5.5, 0, 5, 0))
+        Assert.Equal({0.0, 20.0}, dao.getOrderItems(id, 0).Select(Function(x) CDbl(x.t_amtaProperty)).OrderBy(Function(x) x).ToArray())
+    End Sub
 End Class
 
 Public Class PrintTests

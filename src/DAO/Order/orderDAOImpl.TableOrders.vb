@@ -329,16 +329,15 @@ Partial Public Class orderDAOImpl
 
     Function updateItemFromOrder(ByVal orderID As Integer, ByVal t_dsca As String, ByVal t_amta As Double, ByVal t_tax As Double, ByVal t_amtaIncGst As Double, ByVal t_qty As Integer, ByVal t_oldAmount As Double, ByVal t_amtaNEW As Double) As Integer Implements orderDAO.updateItemFromOrder
         Dim rowsAffected As Integer
-        ' This keeps the integer part and the dot, so 12.5 becomes "12.". If the text has no ".",
-        ' IndexOf returns -1, the prefix is empty, and the LIKE below then matches any amount.
-        Dim oldAmount As String = t_oldAmount.ToString.Substring(0, t_oldAmount.ToString.IndexOf(".") + 1)
 
         Dim command As New SqlCommand()
 
-        ' TOP (1) changes at most one of the rows matching order, description and amount text,
-        ' with no ordering to say which one. Quotes in the description are doubled so it stays
-        ' inside the N'' literal.
-        command.CommandText = "update top (1) orderItems set t_qana = " & t_qty & ", t_amta = " & t_amtaNEW & " where t_orderID = " & orderID & " and t_dsca = N'" & t_dsca.Replace("'", "''") & "' and t_amta like '%" & oldAmount & "%'"
+        ' TOP (1) changes at most one of the rows matching order, description and amount, so of
+        ' two equal lines either may change. The old amount is the line's t_amta as read, so it
+        ' is matched exactly. Quotes in the description are doubled so it stays inside the N''
+        ' literal.
+        command.CommandText = "update top (1) orderItems set t_qana = " & t_qty & ", t_amta = " & t_amtaNEW & " where t_orderID = " & orderID & " and t_dsca = N'" & t_dsca.Replace("'", "''") & "' and t_amta = @oldAmount"
+        command.Parameters.AddWithValue("@oldAmount", t_oldAmount)
         command.Connection = DBConnection
 
         Try
