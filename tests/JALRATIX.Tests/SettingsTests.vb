@@ -111,7 +111,7 @@ Public Class DeliveryAddressTests
         Db.Ready()
         Db.Query("insert into deliveryAddress (t_postcode, t_suburb, t_street) values ('0800', 'Darwin City', 'Smith St'), ('0800', 'Darwin City', 'Mitchell St'), ('0800', 'Larrakeyah', 'Packard Pl'), ('0810', 'Casuarina', 'Trower Rd')")
         Dim dao As New JALRATIX.DAO.Order.deliveryAddressDAOImpl
-        Assert.Equal(0, dao.checkIfDeliveryAddressExist())
+        Assert.Equal(1, dao.checkIfDeliveryAddressExist())
         Assert.Equal({"Darwin City", "Larrakeyah"}, dao.getSuburbNames("0800").OrderBy(Function(x) x).ToArray())
         Assert.Equal({"Mitchell St", "Smith St"}, dao.getStreetNames("0800", "Darwin City").OrderBy(Function(x) x).ToArray())
         Assert.Empty(dao.getSuburbNames("800"))

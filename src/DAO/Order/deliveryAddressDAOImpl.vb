@@ -23,14 +23,14 @@ Namespace DAO.Order
         Function checkIfDeliveryAddressExist() As Integer Implements deliveryAddressDAO.checkIfDeliveryAddressExist
             Dim theQuery As String = "SELECT ID FROM deliveryAddress"
             Dim selectCommand As New SqlCommand(theQuery, DBConnection)
-            ' Returns 0 whenever the query runs, whether or not any rows exist. It returns 1 only
+            ' Returns 1 when at least one address is stored and 0 when none is. It also returns 1
             ' if opening or reading throws.
             checkIfDeliveryAddressExist = 0
             Try
                 selectCommand.Connection.Open()
                 Dim reader As SqlDataReader = selectCommand.ExecuteReader()
                 While (reader.Read())
-                    checkIfDeliveryAddressExist = 0
+                    checkIfDeliveryAddressExist = 1
                 End While
             Catch ex As Exception
                 checkIfDeliveryAddressExist = 1
