@@ -421,9 +421,10 @@ ReopenPayForm:
                 End If
             Else
                 ' Several invoices on one table are paid together. Example: totals of 20 and 30,
-                ' with 5 and 30 still owing and tips of 2, give orderTotal 50 and orderRemaining
-                ' 35, with the 2 shown only in the tips label. With no rows the loop does not run,
-                ' and the dialog opens with zero totals and an empty invoice label.
+                ' with 5 and 30 still owing and tips of 2, give orderTotal 52 and orderRemaining
+                ' 35; as for takeaway, frmPayOrder adds the 2 in the tips label to what is left.
+                ' With no rows the loop does not run, and the dialog opens with zero totals and an
+                ' empty invoice label.
                 Dim listtoscreen As New List(Of DTO.Order.paymentRestaurantDTO)
                 Dim totaltips As Double = 0
                 For i As Integer = 0 To resPay.Count - 1
@@ -450,7 +451,7 @@ ReopenPayForm:
                     frmPayOrder.lblTips.Visible = True
                     frmPayOrder.lblTipsTotal.Visible = True
                     frmPayOrder.lblTipsTotal.Text = totaltips.ToString("c", New System.Globalization.CultureInfo(Common.Constants.defaultCulture, False))
-                    frmPayOrder.orderTotal = totalBill
+                    frmPayOrder.orderTotal = totalBill + totaltips
                 Else
                     frmPayOrder.lblTipsTotal.Text = "0"
                     frmPayOrder.lblTips.Visible = False
