@@ -364,8 +364,8 @@ ReopenPayForm:
             frmPayOrder.lblOrderID.Text = resPayTA(0).OrderIDProperty
 
 
-            ' For takeaway, the tips go into orderTotal but not into orderRemaining. The
-            ' single-table branch below adds them to both.
+            ' The tips go into orderTotal but not into orderRemaining, here and in the table
+            ' branches below, because frmPayOrder adds the tips label to what is left.
             frmPayOrder.orderRemaining = resPayTA(0).OrderRemainingProperty
             frmPayOrder.orderID = resPayTA(0).OrderIDProperty
 
@@ -412,7 +412,7 @@ ReopenPayForm:
                     frmPayOrder.orderTotal = resPay(0).orderTotalProperty
                 End If
                 frmPayOrder.lblOrderID.Text = resPay(0).OrderIDProperty
-                frmPayOrder.orderRemaining = resPay(0).OrderRemainingProperty + tipsAmount
+                frmPayOrder.orderRemaining = resPay(0).OrderRemainingProperty
                 frmPayOrder.orderID = resPay(0).OrderIDProperty
                 frmPayOrder.Location = New Point(147, 68)
                 frmPayOrder.ShowDialog()
