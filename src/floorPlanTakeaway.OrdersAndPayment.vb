@@ -364,8 +364,8 @@ ReopenPayForm:
             frmPayOrder.lblOrderID.Text = resPayTA(0).OrderIDProperty
 
 
-            ' For takeaway, the tips go into orderTotal but not into orderRemaining. The
-            ' single-table branch below adds them to both.
+            ' The tips go into orderTotal but not into orderRemaining, here and in the table
+            ' branches below, because frmPayOrder adds the tips label to what is left.
             frmPayOrder.orderRemaining = resPayTA(0).OrderRemainingProperty
             frmPayOrder.orderID = resPayTA(0).OrderIDProperty
 
@@ -412,7 +412,7 @@ ReopenPayForm:
                     frmPayOrder.orderTotal = resPay(0).orderTotalProperty
                 End If
                 frmPayOrder.lblOrderID.Text = resPay(0).OrderIDProperty
-                frmPayOrder.orderRemaining = resPay(0).OrderRemainingProperty + tipsAmount
+                frmPayOrder.orderRemaining = resPay(0).OrderRemainingProperty
                 frmPayOrder.orderID = resPay(0).OrderIDProperty
                 frmPayOrder.Location = New Point(147, 68)
                 frmPayOrder.ShowDialog()
@@ -421,9 +421,10 @@ ReopenPayForm:
                 End If
             Else
                 ' Several invoices on one table are paid together. Example: totals of 20 and 30,
-                ' with 5 and 30 still owing and tips of 2, give orderTotal 50 and orderRemaining
-                ' 35, with the 2 shown only in the tips label. With no rows the loop does not run,
-                ' and the dialog opens with zero totals and an empty invoice label.
+                ' with 5 and 30 still owing and tips of 2, give orderTotal 52 and orderRemaining
+                ' 35; as for takeaway, frmPayOrder adds the 2 in the tips label to what is left.
+                ' With no rows the loop does not run, and the dialog opens with zero totals and an
+                ' empty invoice label.
                 Dim listtoscreen As New List(Of DTO.Order.paymentRestaurantDTO)
                 Dim totaltips As Double = 0
                 For i As Integer = 0 To resPay.Count - 1
@@ -450,7 +451,7 @@ ReopenPayForm:
                     frmPayOrder.lblTips.Visible = True
                     frmPayOrder.lblTipsTotal.Visible = True
                     frmPayOrder.lblTipsTotal.Text = totaltips.ToString("c", New System.Globalization.CultureInfo(Common.Constants.defaultCulture, False))
-                    frmPayOrder.orderTotal = totalBill
+                    frmPayOrder.orderTotal = totalBill + totaltips
                 Else
                     frmPayOrder.lblTipsTotal.Text = "0"
                     frmPayOrder.lblTips.Visible = False

@@ -136,8 +136,6 @@ Public Class staffDAOImpl
                 returnStaff.Add(staffRecord)
             End While
         Catch ex As Exception
-            MsgBox("Software cannot connect to Main Server. This is most likely a Network Issue. Please make sure you are connected to the Network.")
-            End
             errorDAO.insertError("E6 " & ex.Message)
         Finally
             objCmd.Connection.Close()
@@ -700,7 +698,7 @@ Public Class staffDAOImpl
         Else
             theRealDate = myDates.Day & "/" & Month(myDates) & "/" & Year(myDates)
         End If
-        Dim theRealDate808 As String = theRealDate & " 23:59:59.999"
+        Dim theRealDate808 As String = theRealDate & " 23:59:59.997"
 
         Dim numRowsAffected As Integer
         Dim objCmd As New SqlCommand
