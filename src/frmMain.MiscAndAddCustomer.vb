@@ -25,7 +25,7 @@ Partial Public Class frmMain
 
     'miscelaneous
     Public Shared miscPrice As Double
-    Dim theFullAmount As String
+    Dim theFullAmount As String = ""
     Dim theFullAmountToReturn As Double
 
     Private Sub btn_1_Misc_Click(sender As Object, e As EventArgs) Handles btn_1_Misc.Click
