@@ -447,9 +447,8 @@ Partial Public Class frmMain
                 If Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("PELDENOR'S") Then
                     'we need to update loyalty card
                     Dim customerList As New List(Of DTO.Customer.customerDTO)
-                    ' The customer is read using the Shared customerID field, not the record that
-                    ' was just added.
-                    customerList = dao.getCustomer(customerID, "customer ID", 0, 0)
+                    ' The customer read is the most recently stored one, the record just added.
+                    customerList = dao.getCustomer(dao.getLastCustomer().t_customerIDProperty, "customer ID", 0, 0)
                     If customerList.Count > 0 Then
                         'let's update the loyalty information at the online ordering service
                         If Not customerList(0).t_emailProperty.Trim = "" Then

@@ -127,6 +127,31 @@ Public Class TableTests
                  End Sub)
     End Sub
 
+    ''' <summary>At the loyalty branch (Peldenor's) a customer added at the till, not the one chosen before, is sent on to Order Up!.</summary>
+    <Fact>
+    Public Sub CustomerAddedAtTheLoyaltyBranchIsTheOneSentOn()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
+                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         ' The customer chosen first has no email.
+                         m.populateCustomer("", newCustomer("Nora", "Noemail", "0400555666", "3 Bay St", "Coogee"))
+                         Till.Click(m.btnMyCustomer)
+                         Till.Click(m.btnAddNewCustomer)
+                         m.t_nameNewCustomer.Text = "Ella"
+                         m.t_surname.Text = "Emailed"
+                         m.t_email.Text = "ella@example.com"
+                         Till.ClearDialogs()
+                         Till.Click(m.btnDoAddNewCustomer)
+                         Assert.Contains(Till.Dialogs, Function(d) d.Contains("Order Up! has also been updated!"))
+                     Finally
+                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
+                     End Try
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub DeliveryOrderCarriesTheCustomersAddress()
         Till.Run(Sub()
