@@ -289,10 +289,16 @@ Partial Public Class frmMain
                                 theCustomerDetails = customerDAO.getCustomer(customerID, "customer ID", 0, 0)
                                 If theCustomerDetails.Count > 0 Then
                                     If theCustomerDetails(0).t_emailProperty.Trim() <> "" Then
-                                        Dim client As New System.Net.WebClient
-                                        client.DownloadString("http://orderup.example/feed/confirm.php?passp=PASSP_PLACEHOLDER&passi=PASSI_PLACEHOLDER&passz=PASSZ_PLACEHOLDER&email=" & Uri.EscapeDataString(theCustomerDetails(0).t_emailProperty.Trim()) & "&total_remaining=" & customerDAO.getTotalCreditRemaining(customerID))
-                                        frmInformation.lblInformation.Text = "Order Up! has also been updated!"
-                                        hideThenShow(1)
+                                        ' A failed request skips only the notice; the order goes
+                                        ' on to stock, monitors and printing.
+                                        Try
+                                            Dim client As New System.Net.WebClient
+                                            client.DownloadString("http://orderup.example/feed/confirm.php?passp=PASSP_PLACEHOLDER&passi=PASSI_PLACEHOLDER&passz=PASSZ_PLACEHOLDER&email=" & Uri.EscapeDataString(theCustomerDetails(0).t_emailProperty.Trim()) & "&total_remaining=" & customerDAO.getTotalCreditRemaining(customerID))
+                                            frmInformation.lblInformation.Text = "Order Up! has also been updated!"
+                                            hideThenShow(1)
+                                        Catch ex As Exception
+
+                                        End Try
                                     End If
                                 End If
                             End If

@@ -418,5 +418,36 @@ Public Class TillPaymentExtrasTests
                      End Try
                  End Sub)
     End Sub
-End Class
 
+    ''' <summary>At the loyalty branch a sale paid from the customer's account, while Order Up! can't be reached, still takes its stock and ends without the critical error.</summary>
+    <Fact>
+    Public Sub LoyaltyPaidSaleFinishesWhenOrderUpIsDown()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim wrap = TillData.NewProduct(Db.Unique("Account Wrap"), "Account Test", 10)
+                     Till.Scalar("update products set t_ignoreStock = 0 where t_productID = @p0", wrap)
+                     Dim customer = CustomerTests.NewCustomer(Db.Unique("Ada"))
+                     Call New DAO.Customer.CustomerDAOImpl().doRecharge(customer, 50, "Cash")
+                     Till.ReloadCache()
+                     Till.Login()
+                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
+                     Dim proxy = Net.WebRequest.DefaultWebProxy
+                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
+                     ' Nothing listens on port 9: the web is out of reach.
+                     Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         m.updateCart(wrap, "", 0)
+                         m.populateCustomer("", customer)
+                         Till.Click(m.btnPayTake)
+                         Till.ClearDialogs()
+                         Till.Click(m.btnLoyalty)
+                         Assert.Equal(999, Till.Count("select t_stock from products where t_productID = @p0", wrap))
+                         Assert.DoesNotContain(Till.Dialogs, Function(d) d.Contains("critical error"))
+                     Finally
+                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
+                         Net.WebRequest.DefaultWebProxy = proxy
+                     End Try
+                 End Sub)
+    End Sub
+End Class
