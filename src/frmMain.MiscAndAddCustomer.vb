@@ -458,14 +458,17 @@ Partial Public Class frmMain
                             ' sent as 0.
                             Dim theLink As String = "http://loyalty.example/feed/confirm.php?passp=PASSP_PLACEHOLDER&passi=PASSI_PLACEHOLDER&passz=PASSZ_PLACEHOLDER&email=" & Uri.EscapeDataString(customerList(0).t_emailProperty.Trim) & "&total_remaining=" & Uri.EscapeDataString(CStr(totalToRemaining)) & "&fname=" & Uri.EscapeDataString(t_nameNewCustomer.Text) & "&lname=" & Uri.EscapeDataString(t_surname.Text) & "&suite=&building=&level=&street_no=" & Uri.EscapeDataString(t_add1_1.Text) & "&street_nameNewCustomer=&suburb=" & Uri.EscapeDataString(t_city_1.Text) & "&postcode=&state="
                             Dim Client = New WebClient()
-                            ' DownloadString blocks until the request finishes. If it throws, the
-                            ' outer Catch logs the error and the rest of this block is skipped,
-                            ' including doHideAddCustomer.
-                            Client.DownloadString(theLink)
-                            frmInformation.lblInformation.Text = "Order Up! has also been updated!"
-                            Me.Hide()
-                            frmInformation.ShowDialog()
-                            Me.Show()
+                            ' DownloadString blocks until the request finishes. If it throws, only
+                            ' the notice is skipped; the new customer is still selected below.
+                            Try
+                                Client.DownloadString(theLink)
+                                frmInformation.lblInformation.Text = "Order Up! has also been updated!"
+                                Me.Hide()
+                                frmInformation.ShowDialog()
+                                Me.Show()
+                            Catch ex As Exception
+
+                            End Try
                         End If
                     End If
                 End If

@@ -152,6 +152,33 @@ Public Class TableTests
                  End Sub)
     End Sub
 
+    ''' <summary>At the loyalty branch, with Order Up! out of reach, the customer added at the till is still chosen and the panel closes.</summary>
+    <Fact>
+    Public Sub CustomerAddedWhileOrderUpIsDownIsChosen()
+        Till.Run(Sub()
+                     Dim m = Till.Main
+                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
+                     Dim proxy = Net.WebRequest.DefaultWebProxy
+                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
+                     ' Nothing listens on port 9: the web is out of reach.
+                     Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+                     Try
+                         Till.Click(m.btnGetTakeaway)
+                         Till.Click(m.btnMyCustomer)
+                         Till.Click(m.btnAddNewCustomer)
+                         m.t_nameNewCustomer.Text = "Owen"
+                         m.t_surname.Text = "Offline"
+                         m.t_email.Text = "owen@example.com"
+                         Till.Click(m.btnDoAddNewCustomer)
+                         Assert.True(m.xPanel_AddCustomer.Location.X > 1000, Till.State())
+                         Assert.Equal(CInt(Till.Scalar("select max(t_customerID) from customers where t_name = 'Owen'")), frmMain.customerID)
+                     Finally
+                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
+                         Net.WebRequest.DefaultWebProxy = proxy
+                     End Try
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub DeliveryOrderCarriesTheCustomersAddress()
         Till.Run(Sub()
