@@ -310,9 +310,9 @@ Partial Public Class frmMain
 
                 Dim client As New renvelixWS.JALRATIX_WSSoapClient
                 Try
-                    ' New TimeSpan(5, 0, 0) is five hours, so this call can block the UI thread for
-                    ' that long.
-                    client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
+                    ' The call blocks the UI thread for at most the binding's send timeout
+                    ' (App.config; one minute when it sets none).
+                    client.InnerChannel.OperationTimeout = client.Endpoint.Binding.SendTimeout
                     client.iTakeOutUpdateV1(124123, tempDTO(0), tempDTO(1), orderID, Common.Constants.iTakeOut)
                 Finally
                     If client.State = System.ServiceModel.CommunicationState.Faulted Then
