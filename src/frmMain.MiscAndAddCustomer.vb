@@ -25,7 +25,7 @@ Partial Public Class frmMain
 
     'miscelaneous
     Public Shared miscPrice As Double
-    Dim theFullAmount As String
+    Dim theFullAmount As String = ""
     Dim theFullAmountToReturn As Double
 
     Private Sub btn_1_Misc_Click(sender As Object, e As EventArgs) Handles btn_1_Misc.Click
@@ -447,9 +447,8 @@ Partial Public Class frmMain
                 If Constants.invoiceDTO.t_businessNameProperty.ToUpper.Contains("PELDENOR'S") Then
                     'we need to update loyalty card
                     Dim customerList As New List(Of DTO.Customer.customerDTO)
-                    ' The customer is read using the Shared customerID field, not the record that
-                    ' was just added.
-                    customerList = dao.getCustomer(customerID, "customer ID", 0, 0)
+                    ' The customer read is the most recently stored one, the record just added.
+                    customerList = dao.getCustomer(dao.getLastCustomer().t_customerIDProperty, "customer ID", 0, 0)
                     If customerList.Count > 0 Then
                         'let's update the loyalty information at the online ordering service
                         If Not customerList(0).t_emailProperty.Trim = "" Then
@@ -459,14 +458,17 @@ Partial Public Class frmMain
                             ' sent as 0.
                             Dim theLink As String = "http://loyalty.example/feed/confirm.php?passp=PASSP_PLACEHOLDER&passi=PASSI_PLACEHOLDER&passz=PASSZ_PLACEHOLDER&email=" & Uri.EscapeDataString(customerList(0).t_emailProperty.Trim) & "&total_remaining=" & Uri.EscapeDataString(CStr(totalToRemaining)) & "&fname=" & Uri.EscapeDataString(t_nameNewCustomer.Text) & "&lname=" & Uri.EscapeDataString(t_surname.Text) & "&suite=&building=&level=&street_no=" & Uri.EscapeDataString(t_add1_1.Text) & "&street_nameNewCustomer=&suburb=" & Uri.EscapeDataString(t_city_1.Text) & "&postcode=&state="
                             Dim Client = New WebClient()
-                            ' DownloadString blocks until the request finishes. If it throws, the
-                            ' outer Catch logs the error and the rest of this block is skipped,
-                            ' including doHideAddCustomer.
-                            Client.DownloadString(theLink)
-                            frmInformation.lblInformation.Text = "Order Up! has also been updated!"
-                            Me.Hide()
-                            frmInformation.ShowDialog()
-                            Me.Show()
+                            ' DownloadString blocks until the request finishes. If it throws, only
+                            ' the notice is skipped; the new customer is still selected below.
+                            Try
+                                Client.DownloadString(theLink)
+                                frmInformation.lblInformation.Text = "Order Up! has also been updated!"
+                                Me.Hide()
+                                frmInformation.ShowDialog()
+                                Me.Show()
+                            Catch ex As Exception
+
+                            End Try
                         End If
                     End If
                 End If
