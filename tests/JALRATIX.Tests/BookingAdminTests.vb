@@ -131,6 +131,18 @@ Public Class BookingAdminTests
                     End Sub)
     End Sub
 
+    ''' <summary>frmAddReservation: a 30 minute booking at 7:30 pm on a table booked 7 to 8 pm is refused as a clash (book finds no booking of its name).</summary>
+    <Fact>
+    Public Sub HalfHourInsideABookedHourIsRefused()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim day = aheadDay()
+                        book(Db.Unique("Hour"), "0400121212", day, Function(r) r.tbl21)
+                        Assert.Throws(Of InvalidOperationException)(Sub() book(Db.Unique("Half"), "0400121213", day, Function(r) r.tbl21, "30 Minutes", Function(r) r.Button35))
+                        Assert.True(Screens.SaidAny("Selected time conflicts with another reservation"), String.Join(" // ", Screens.Said))
+                    End Sub)
+    End Sub
+
     ''' <summary>frmReservationReports (Report > Reservation): the report of a booking's day holds the booking.</summary>
     <Fact>
     Public Sub ReservationReportOfTheDayHoldsTheBooking()
