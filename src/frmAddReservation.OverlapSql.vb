@@ -15,7 +15,7 @@ Partial Public Class frmAddReservation
     Public Function returnSQL() As String
         Dim strSQL As String
         ' Starting empty is what sends every unhandled case to the fallback at the end: an unknown
-        ' duration label, an unlisted t_hour, or a late start with no columns left to test.
+        ' duration label or an unlisted t_hour.
         strSQL = ""
 
         ' t_duration.Text must equal one of these labels exactly. Any other text, including an
@@ -156,18 +156,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Near the end of the columns the list is cut short, so this start tests fewer
-                ' slots than the duration spans.
-                strSQL = "where (t_21_half = 1)"
+                ' Near the end of the columns the list stops at t_23_half, the last one, so 23.5
+                ' tests that one column only.
+                strSQL = "where (t_21_half = 1 or t_22 = 1)"
             ElseIf t_hour = 22 Then
-                ' From this start to 23.5 no column is tested, and the fallback clause takes over.
-                strSQL = ""
+                strSQL = "where (t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = ""
+                strSQL = "where (t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "1.5 Hours" Then
@@ -232,18 +231,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1)"
             ElseIf t_hour = 21.5 Then
-                ' The list shrinks at the end of the columns: 21.5 tests two slots and 22 only
-                ' one.
-                strSQL = "where (t_21_half = 1 or t_22 = 1)"
+                ' The list stops at t_23_half, the last column: 23 tests two slots and 23.5
+                ' only one.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 22.5 Then
-                ' Starts from 22.5 onward leave the string empty.
-                strSQL = ""
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "2 Hours" Then
@@ -308,18 +306,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Late starts drop the columns past t_22_half, so 21.5 tests three slots, 22 two
-                ' and 22.5 one.
-                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
+                ' Late starts stop at t_23_half, the last column, so 22.5 tests three slots, 23
+                ' two and 23.5 one.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1 or t_22_half = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = "where (t_22_half = 1)"
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                ' Starts at 23 and 23.5 leave the string empty.
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "2.5 Hours" Then
@@ -384,18 +381,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Past 21 the list stops at t_23. The slot count falls by one for each later
-                ' start, down to t_23 alone at 23.
-                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
+                ' Past 21 the list stops at t_23_half, the last column. The slot count falls by
+                ' one for each later start, down to t_23_half alone at 23.5.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = "where (t_22_half = 1 or t_23 = 1)"
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = "where (t_23 = 1)"
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                ' A 23.5 start leaves the string empty.
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "3 Hours" Then

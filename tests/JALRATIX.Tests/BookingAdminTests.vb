@@ -143,6 +143,18 @@ Public Class BookingAdminTests
                     End Sub)
     End Sub
 
+    ''' <summary>frmAddReservation: an hour from 9:30 pm on a table booked from 10 pm is refused as a clash (book finds no booking of its name).</summary>
+    <Fact>
+    Public Sub HourFromHalfPastNineMeetsTheTenOClockBooking()
+        Screens.Run(Sub()
+                        Till.Login()
+                        Dim day = aheadDay()
+                        book(Db.Unique("Ten"), "0400131313", day, Function(r) r.tbl22, "1 Hour", Function(r) r.Button30)
+                        Assert.Throws(Of InvalidOperationException)(Sub() book(Db.Unique("Ninethirty"), "0400131314", day, Function(r) r.tbl22, "1 Hour", Function(r) r.Button31))
+                        Assert.True(Screens.SaidAny("Selected time conflicts with another reservation"), String.Join(" // ", Screens.Said))
+                    End Sub)
+    End Sub
+
     ''' <summary>frmReservationReports (Report > Reservation): the report of a booking's day holds the booking.</summary>
     <Fact>
     Public Sub ReservationReportOfTheDayHoldsTheBooking()
