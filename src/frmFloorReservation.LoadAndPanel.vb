@@ -72,13 +72,15 @@ Partial Public Class frmFloorReservation
         Dim reservationDao As New DAO.Reservations.reservationDAOImpl
         dtos = New List(Of reservationPanelDTO)
 
-        dgReservations.DataSource = Nothing
+        ' Binding the empty list first gives the grid its columns even when the day has no
+        ' reservations, so the column settings below always find them.
+        dgReservations.DataSource = dtos
         ' The picker text is parsed with CDate in the current culture. Text that does not parse as
         ' a date throws before any button is touched.
         dtos = reservationDao.getReservations(CDate(cboDate.Text).Year, CDate(cboDate.Text).Month, CDate(cboDate.Text).Day)
 
-        ' With no reservations the grid stays unbound, and the loops below do nothing, leaving
-        ' every meal total at 0.
+        ' With no reservations the grid keeps the empty list bound above, and the loops below do
+        ' nothing, leaving every meal total at 0.
         If (dtos.Count > 0) Then
             dgReservations.DataSource = dtos
         End If
@@ -520,8 +522,9 @@ Partial Public Class frmFloorReservation
 
         End If
 
-        ' Scrolls to the last reservation so the latest rows are in view.
-        dgReservations.FirstDisplayedScrollingRowIndex = dtos.Count - 1
+        ' Scrolls to the last reservation so the latest rows are in view. An empty day has no row
+        ' to scroll to.
+        If dtos.Count > 0 Then dgReservations.FirstDisplayedScrollingRowIndex = dtos.Count - 1
         ' Leaves no row selected, so the first row is not highlighted as if chosen.
         dgReservations.ClearSelection()
     End Sub
