@@ -22,76 +22,9 @@ Partial Public Class frmAddReservation
         ' empty box, skips every branch and leaves the string empty.
         If t_duration.Text = "30 Minutes" Then
             ' A 30 minute request tests the one column of its start, the same column
-            ' returnInsertSQL marks for it. For example, 19.5 gives t_19_half.
-            If t_hour = 7 Then
-                strSQL = "where (t_7 = 1)"
-            ElseIf t_hour = 7.5 Then
-                strSQL = "where (t_7_half = 1)"
-            ElseIf t_hour = 8 Then
-                strSQL = "where (t_8 = 1)"
-            ElseIf t_hour = 8.5 Then
-                strSQL = "where (t_8_half = 1)"
-            ElseIf t_hour = 9 Then
-                strSQL = "where (t_9 = 1)"
-            ElseIf t_hour = 9.5 Then
-                strSQL = "where (t_9_half = 1)"
-            ElseIf t_hour = 10 Then
-                strSQL = "where (t_10 = 1)"
-            ElseIf t_hour = 10.5 Then
-                strSQL = "where (t_10_half = 1)"
-            ElseIf t_hour = 11 Then
-                strSQL = "where (t_11 = 1)"
-            ElseIf t_hour = 11.5 Then
-                strSQL = "where (t_11_half = 1)"
-            ElseIf t_hour = 12 Then
-                strSQL = "where (t_12 = 1)"
-            ElseIf t_hour = 12.5 Then
-                strSQL = "where (t_12_half = 1)"
-            ElseIf t_hour = 13 Then
-                strSQL = "where (t_13 = 1)"
-            ElseIf t_hour = 13.5 Then
-                strSQL = "where (t_13_half = 1)"
-            ElseIf t_hour = 14 Then
-                strSQL = "where (t_14 = 1)"
-            ElseIf t_hour = 14.5 Then
-                strSQL = "where (t_14_half = 1)"
-            ElseIf t_hour = 15 Then
-                strSQL = "where (t_15 = 1)"
-            ElseIf t_hour = 15.5 Then
-                strSQL = "where (t_15_half = 1)"
-            ElseIf t_hour = 16 Then
-                strSQL = "where (t_16 = 1)"
-            ElseIf t_hour = 16.5 Then
-                strSQL = "where (t_16_half = 1)"
-            ElseIf t_hour = 17 Then
-                strSQL = "where (t_17 = 1)"
-            ElseIf t_hour = 17.5 Then
-                strSQL = "where (t_17_half = 1)"
-            ElseIf t_hour = 18 Then
-                strSQL = "where (t_18 = 1)"
-            ElseIf t_hour = 18.5 Then
-                strSQL = "where (t_18_half = 1)"
-            ElseIf t_hour = 19 Then
-                strSQL = "where (t_19 = 1)"
-            ElseIf t_hour = 19.5 Then
-                strSQL = "where (t_19_half = 1)"
-            ElseIf t_hour = 20 Then
-                strSQL = "where (t_20 = 1)"
-            ElseIf t_hour = 20.5 Then
-                strSQL = "where (t_20_half = 1)"
-            ElseIf t_hour = 21 Then
-                strSQL = "where (t_21 = 1)"
-            ElseIf t_hour = 21.5 Then
-                strSQL = "where (t_21_half = 1)"
-            ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1)"
-            ElseIf t_hour = 22.5 Then
-                strSQL = "where (t_22_half = 1)"
-            ElseIf t_hour = 23 Then
-                strSQL = "where (t_23 = 1)"
-            ElseIf t_hour = 23.5 Then
-                strSQL = "where (t_23_half = 1)"
-            End If
+            ' returnInsertSQL marks for it. For example, 19.5 gives t_19_half; a start before 7 or
+            ' after 23.5 leaves the string empty.
+            If t_hour >= 7 And t_hour <= 23.5 Then strSQL = "where (t_" & Int(t_hour) & If(t_hour > Int(t_hour), "_half", "") & " = 1)"
         ElseIf t_duration.Text = "1 Hour" Then
             ' t_hour is compared for equality against the whole and half hours from 7 to 23.5. A
             ' start before 7, after 23.5 or off the half hour matches no case, and the string
