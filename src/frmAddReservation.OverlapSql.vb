@@ -15,15 +15,16 @@ Partial Public Class frmAddReservation
     Public Function returnSQL() As String
         Dim strSQL As String
         ' Starting empty is what sends every unhandled case to the fallback at the end: an unknown
-        ' duration label, an unlisted t_hour, or a late start with no columns left to test.
+        ' duration label or an unlisted t_hour.
         strSQL = ""
 
         ' t_duration.Text must equal one of these labels exactly. Any other text, including an
         ' empty box, skips every branch and leaves the string empty.
         If t_duration.Text = "30 Minutes" Then
-            ' A 30 minute request leaves the string empty, so it also ends with the match-nothing
-            ' clause.
-            strSQL = ""
+            ' A 30 minute request tests the one column of its start, the same column
+            ' returnInsertSQL marks for it. For example, 19.5 gives t_19_half; a start before 7 or
+            ' after 23.5 leaves the string empty.
+            If t_hour >= 7 And t_hour <= 23.5 Then strSQL = "where (t_" & Int(t_hour) & If(t_hour > Int(t_hour), "_half", "") & " = 1)"
         ElseIf t_duration.Text = "1 Hour" Then
             ' t_hour is compared for equality against the whole and half hours from 7 to 23.5. A
             ' start before 7, after 23.5 or off the half hour matches no case, and the string
@@ -88,18 +89,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Near the end of the columns the list is cut short, so this start tests fewer
-                ' slots than the duration spans.
-                strSQL = "where (t_21_half = 1)"
+                ' Near the end of the columns the list stops at t_23_half, the last one, so 23.5
+                ' tests that one column only.
+                strSQL = "where (t_21_half = 1 or t_22 = 1)"
             ElseIf t_hour = 22 Then
-                ' From this start to 23.5 no column is tested, and the fallback clause takes over.
-                strSQL = ""
+                strSQL = "where (t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = ""
+                strSQL = "where (t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "1.5 Hours" Then
@@ -164,18 +164,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1)"
             ElseIf t_hour = 21.5 Then
-                ' The list shrinks at the end of the columns: 21.5 tests two slots and 22 only
-                ' one.
-                strSQL = "where (t_21_half = 1 or t_22 = 1)"
+                ' The list stops at t_23_half, the last column: 23 tests two slots and 23.5
+                ' only one.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 22.5 Then
-                ' Starts from 22.5 onward leave the string empty.
-                strSQL = ""
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "2 Hours" Then
@@ -240,18 +239,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Late starts drop the columns past t_22_half, so 21.5 tests three slots, 22 two
-                ' and 22.5 one.
-                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1)"
+                ' Late starts stop at t_23_half, the last column, so 22.5 tests three slots, 23
+                ' two and 23.5 one.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1 or t_22_half = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = "where (t_22_half = 1)"
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                ' Starts at 23 and 23.5 leave the string empty.
-                strSQL = ""
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "2.5 Hours" Then
@@ -316,18 +314,17 @@ Partial Public Class frmAddReservation
             ElseIf t_hour = 21 Then
                 strSQL = "where (t_21 = 1 or t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
             ElseIf t_hour = 21.5 Then
-                ' Past 21 the list stops at t_23. The slot count falls by one for each later
-                ' start, down to t_23 alone at 23.
-                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1)"
+                ' Past 21 the list stops at t_23_half, the last column. The slot count falls by
+                ' one for each later start, down to t_23_half alone at 23.5.
+                strSQL = "where (t_21_half = 1 or t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22 Then
-                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1)"
+                strSQL = "where (t_22 = 1 or t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 22.5 Then
-                strSQL = "where (t_22_half = 1 or t_23 = 1)"
+                strSQL = "where (t_22_half = 1 or t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23 Then
-                strSQL = "where (t_23 = 1)"
+                strSQL = "where (t_23 = 1 or t_23_half = 1)"
             ElseIf t_hour = 23.5 Then
-                ' A 23.5 start leaves the string empty.
-                strSQL = ""
+                strSQL = "where (t_23_half = 1)"
 
             End If
         ElseIf t_duration.Text = "3 Hours" Then
