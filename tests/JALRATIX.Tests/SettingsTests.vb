@@ -148,6 +148,28 @@ Public Class OnlineOrderingTests
         Assert.Equal("", Db.ErrorsSince(since))
     End Sub
 
+    ''' <summary>frmMain's online-order timer (getThenPrintNewOrders): a kitchen docket whose note holds an apostrophe prints, note and all.</summary>
+    <Fact>
+    Public Sub OnlineDocketWithAnApostropheInItsNotePrints()
+        Dim product = Db.Unique("Pad See Ew")
+        Dim before = Printouts.Mark()
+        Till.Run(Sub()
+                     Db.Ready()
+                     Dim site = System.Configuration.ConfigurationManager.AppSettings("iTakeOutConnectionString")
+                     JALRATIX.Common.Constants.iTakeOut = 79
+                     Db.Query("insert into products (t_printer0, t_printer1, t_printer2, t_printer3, t_printer4, t_printer5, t_printer6, t_printer7, t_printer8) values (0, 1, 0, 0, 0, 0, 0, 0, 0)", site)
+                     Dim productID = CInt(Db.Query("select max(productID) from products", site)(0)(0))
+                     Db.Query("insert into orders (storeID, customerID, t_localCustomerID, t_isProcessedInStore, t_confirmed, t_pickupOrDelivery, t_eta, t_firstname, t_lastname, t_email, t_mobile, t_company, t_line1, t_line2, t_suburb, t_notes, t_paid, t_subTotal, t_delivery, t_total, t_discount, t_delivery_year, t_delivery_month, t_delivery_day, t_delivery_hour, t_delivery_minute, t_order_year, t_order_month, t_order_day, t_order_hour, t_order_minute) " &
+                              "values (79, 7, 0, 0, 1, 0, '20 min', 'Kim', 'Wu', 'kim@example.com', '0400333444', '', '', '', '', 'Don''t ring', 'Cash', 14, 0, 14, 0, 2030, 1, 2, 18, 30, " & Now.Year & ", " & Now.Month & ", " & Now.Day & ", " & Now.Hour & ", " & Now.Minute & ")", site)
+                     Dim onlineID = CInt(Db.Query("select max(orderID) from orders", site)(0)(0))
+                     Db.Query("insert into orderItems (orderID, t_productID, t_qty, t_product, t_productPrice, t_productExtras, t_productExtrasPrice) values (" & onlineID & ", " & productID & ", 1, '" & product & "', 14, '', 0)", site)
+                     Call New JALRATIX.DAO.OnlineOrdering.onlineOrderingDAOImpl().getThenPrintNewOrders()
+                 End Sub)
+        Dim text As String = Printouts.WaitFor(before, "1* " & product)
+        Assert.True(text IsNot Nothing, "no kitchen docket printed")
+        Assert.Contains("Notes: Don't ring", text)
+    End Sub
+
     ''' <summary>An order stored here by an earlier download but left unflagged on the iTakeOut site no longer holds up the orders after it (the pass that finds it says so in a message box).</summary>
     <Fact>
     Public Sub OrderStoredButUnflaggedOnlineDoesNotHoldUpNewOrders()

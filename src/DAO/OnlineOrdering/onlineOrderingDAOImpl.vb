@@ -830,8 +830,9 @@ Namespace DAO.OnlineOrdering
                         onlinePrintOrderDTO.LineGapProperty = ""
                         ' The docket carries line breaks as the literal text "\r\n", since VB does
                         ' not interpret escapes. This is the same form the receipt columns use in
-                        ' printOnlineOrder.
-                        onlinePrintOrderDTO.TheLineProperty = thePrintPriority.Replace(vbCrLf, "\r\n")
+                        ' printOnlineOrder. Apostrophes are doubled, as doPrint takes the text
+                        ' into a quoted formula.
+                        onlinePrintOrderDTO.TheLineProperty = thePrintPriority.Replace(vbCrLf, "\r\n").Replace("'", "''")
                         onlinePrintOrderDTO.T_dateProperty = ""
 
                         onlinePrintOrder.Add(onlinePrintOrderDTO)
