@@ -1103,11 +1103,11 @@ Public Class frmReports
             Dim theOutPut As String = ""
             Dim theDoubleArray As Double
             ' In driver rows t_valueProperty is printed as the heading, t_productProperty as the
-            ' order ID, t_quantityProperty as the order total, and t_profitProperty as the date.
+            ' order ID, t_quantityProperty as the order total, and t_paidProperty as the date.
             ' Only non-empty totals are summed. A non-numeric total throws into the Catch.
             For i As Integer = 0 To theDTO.Count - 1
                 theOutPut = theOutPut & theDTO(i).t_valueProperty & "\r\n"
-                theOutPut = theOutPut & "Order ID: " & theDTO(i).t_productProperty & ", Total: " & theDTO(i).t_quantityProperty & ", Date: " & theDTO(i).t_profitProperty & "\r\n\r\n"
+                theOutPut = theOutPut & "Order ID: " & theDTO(i).t_productProperty & ", Total: " & theDTO(i).t_quantityProperty & ", Date: " & theDTO(i).t_paidProperty & "\r\n\r\n"
                 If Not theDTO(i).t_quantityProperty = "" Then
                     theDoubleArray += CDbl(theDTO(i).t_quantityProperty)
                 End If

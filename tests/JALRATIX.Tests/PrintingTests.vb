@@ -288,6 +288,32 @@ Public Class PrintingTests
         Assert.StartsWith("Payment Type Report", shown(1))
     End Sub
 
+    ''' <summary>frmReports, Driver report on the receipt printer: each order in the range prints with its total and date.</summary>
+    <Fact>
+    Public Sub DriverReportPrintsEachOrderWithItsDate()
+        Dim name As String = Db.Unique("Driver Dal")
+        Dim orderID As Integer
+        Dim before = Printouts.Mark()
+        Till.Run(Sub()
+                     Db.Ready()
+                     orderID = NewOrder("TAKEAWAY: 100", NewProduct(name, "Curry", 12), name, 12, 1)
+                     ' Alone in the report's range: today's first minute.
+                     Db.Query("update orders set t_date = '" & Now.Date.AddSeconds(30).ToString("M/d/yyyy h:mm:ss tt", Globalization.CultureInfo.InvariantCulture) & "' where t_orderID = " & orderID)
+                     Dim reports = MyProject.Forms.frmReports
+                     reports.Show()
+                     Try
+                         Till.Click(reports.btn_report_driver)
+                         reports.cboHr2.SelectedIndex = 0
+                         Till.Click(reports.bt_export_r)
+                     Finally
+                         reports.Close()
+                     End Try
+                 End Sub)
+        Dim text As String = Printouts.WaitFor(before, "Order ID: " & orderID & ",")
+        Assert.True(text IsNot Nothing, "no driver report printed")
+        Assert.Contains("Order ID: " & orderID & ", Total: $12.00, Date: " & Now.ToString("dd MMM, yyyy"), text)
+    End Sub
+
     ''' <summary>The kitchen ticket's courses (mainFunctions.formatKitchenPrinter): a dish whose name only holds a banquet's name stays on the ticket.</summary>
     <Fact>
     Public Sub KitchenTicketKeepsADishNamedAfterABanquet()

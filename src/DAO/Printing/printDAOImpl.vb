@@ -1293,10 +1293,10 @@ Public Class printDAOImpl
                 dto1.t_businessNameProperty = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
                 dto1.t_phoneProperty = JALRATIX.Common.Constants.invoiceDTO.t_phoneProperty
                 dto1.CreatedByProperty = frmMain.theStaffName
-                ' The DTO fields are reused here: product holds the order ID, quantity the net
-                ' total as currency, and value the driver name.
+                ' The DTO fields are reused here: product holds the order ID, paid the order
+                ' date as text, quantity the net total as currency, and value the driver name.
                 dto1.t_productProperty = CStr(mReader("t_orderID"))
-                dto1.t_profitProperty = CDbl(Format(mReader("t_date"), "dd MMM, yyyy"))
+                dto1.t_paidProperty = Format(mReader("t_date"), "dd MMM, yyyy")
                 dto1.t_quantityProperty = String.Format("{0:C}", CDbl(mReader("t_orderTotal")))
                 dto1.t_valueProperty = CStr(mReader("staffName"))
                 returnList.Add(dto1)
