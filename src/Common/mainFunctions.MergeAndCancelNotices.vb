@@ -41,7 +41,7 @@ Partial Public Class mainFunctions
 
             oneTicket.LineGapProperty = "======================================="
 
-            oneTicket.TheLineProperty = theMessage
+            oneTicket.TheLineProperty = theMessage.Replace("'", "''")
 
             oneTicket.LineGap1Property = ""
 

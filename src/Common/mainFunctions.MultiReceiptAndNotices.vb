@@ -489,7 +489,7 @@ Partial Public Class mainFunctions
             printOrders.T_abnProperty = ""
             printOrders.ServerByProperty = "Deleted by: " & orderDTO.t_staffStringProperty
             printOrders.LineGapProperty = "======================================="
-            printOrders.TheLineProperty = "Order with Inv # " & orderID & " has been DELETED by " & orderDTO.t_staffStringProperty & "!"
+            printOrders.TheLineProperty = "Order with Inv # " & orderID & " has been DELETED by " & orderDTO.t_staffStringProperty.Replace("'", "''") & "!"
             printOrders.LineGap1Property = ""
             printOrders.T_totalProperty = ""
             printOrders.LineGap2Property = ""
