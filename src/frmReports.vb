@@ -989,13 +989,12 @@ Public Class frmReports
                     If Not CDbl(theDTO(i).t_quantityProperty) = 0 Then
                         ' VB string literals have no escape sequences, so "\r\n" here is literal
                         ' backslash text, not a line break. Whatever renders receiptToPrintTill
-                        ' must treat it as one. Apostrophes are doubled and "- " prefixes removed
-                        ' from product names.
-                        theOutPut = theOutPut & theDTO(i).t_productProperty.Replace("- ", "").Replace("'", "''") & "\r\n"
+                        ' must treat it as one. "- " prefixes are removed from product names.
+                        theOutPut = theOutPut & theDTO(i).t_productProperty.Replace("- ", "") & "\r\n"
                         theOutPut = theOutPut & "Sold: " & theDTO(i).t_quantityProperty & ", GST: " & theDTO(i).t_gstProperty & ", Profit: " & theDTO(i).t_profitProperty & ", Gross Sales: " & theDTO(i).t_valueProperty & "\r\n\r\n"
                     End If
                 Else
-                    theOutPut = theOutPut & theDTO(i).t_productProperty.Replace("- ", "").Replace("'", "''") & "\r\n"
+                    theOutPut = theOutPut & theDTO(i).t_productProperty.Replace("- ", "") & "\r\n"
                     theOutPut = theOutPut & "Sold: " & theDTO(i).t_quantityProperty & ", GST: " & theDTO(i).t_gstProperty & ", Profit: " & theDTO(i).t_profitProperty & ", Gross Sales: " & theDTO(i).t_valueProperty & "\r\n\r\n"
                 End If
             Next

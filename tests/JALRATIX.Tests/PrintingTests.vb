@@ -314,6 +314,34 @@ Public Class PrintingTests
         Assert.Contains("Order ID: " & orderID & ", Total: $12.00, Date: " & Now.ToString("dd MMM, yyyy"), text)
     End Sub
 
+    ''' <summary>frmReports, Product report on the receipt printer for one category: a product named with an apostrophe prints as it is stored.</summary>
+    <Fact>
+    Public Sub ProductReportPrintsAnApostropheAsStored()
+        Dim marker As String = Db.Unique("Scone")
+        Dim category As String = Db.Unique("Baker")
+        Dim before = Printouts.Mark()
+        Till.Run(Sub()
+                     Db.Ready()
+                     NewOrder("TAKEAWAY: 100", NewProduct("Joe's " & marker, category, 4), "Joe's " & marker, 4, 1)
+                     Dim reports = MyProject.Forms.frmReports
+                     reports.Show()
+                     Try
+                         Till.Click(reports.btn_report_product_r)
+                         Till.Answer("frmSelectReportCategory", Sub(f)
+                                                                      Dim picker = CType(f, JALRATIX.frmSelectReportCategory)
+                                                                      picker.cboCategory.SelectedItem = category
+                                                                      Screens.Press(picker.btnOK)
+                                                                  End Sub)
+                         Till.Click(reports.bt_export_r)
+                     Finally
+                         reports.Close()
+                     End Try
+                 End Sub)
+        Dim text As String = Printouts.WaitFor(before, marker)
+        Assert.True(text IsNot Nothing, "no product report printed")
+        Assert.Contains("Joe's " & marker, text)
+    End Sub
+
     ''' <summary>The kitchen ticket's courses (mainFunctions.formatKitchenPrinter): a dish whose name only holds a banquet's name stays on the ticket.</summary>
     <Fact>
     Public Sub KitchenTicketKeepsADishNamedAfterABanquet()

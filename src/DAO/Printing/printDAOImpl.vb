@@ -346,9 +346,7 @@ Public Class printDAOImpl
             Dim currentOrderID As Integer = 0
             Dim theItemDescription As String = String.Empty
             While reader.Read
-                ' Apostrophes are doubled before the 30-character cut, so each apostrophe uses two
-                ' of the 30 characters.
-                theItemDescription = reader("t_dsca").ToString.Replace("'", "''").Replace(vbNewLine, "")
+                theItemDescription = reader("t_dsca").ToString.Replace(vbNewLine, "")
 
                 ' Blank descriptions are kept unchanged. Only non-blank ones are cut to 30
                 ' characters.
@@ -920,8 +918,7 @@ Public Class printDAOImpl
                 dto1.CreatedByProperty = frmMain.theStaffName & " (Covers: " & getNumberOfPeopleBetweenID(fromDate, toDate) & ")"
 
                 If t_option = 0 Then
-                    ' Apostrophes in product names are doubled in the printed text.
-                    dto1.t_productProperty = CStr(mReader("t_product").ToString.Replace("'", "''"))
+                    dto1.t_productProperty = CStr(mReader("t_product").ToString)
                 Else
                     dto1.t_productProperty = CStr(mReader("t_staffString"))
                 End If
@@ -1195,9 +1192,8 @@ Public Class printDAOImpl
 
                 dto1.CreatedByProperty = frmMain.theStaffName
 
-                ' Apostrophes are doubled and line breaks become commas so the category prints on
-                ' one line.
-                dto1.t_productProperty = mReader("t_category").ToString.Replace("'", "''").Replace(vbNewLine, ",")
+                ' Line breaks become commas so the category prints on one line.
+                dto1.t_productProperty = mReader("t_category").ToString.Replace(vbNewLine, ",")
 
                 dto1.t_gstProperty = String.Format("{0:C}", CDbl(mReader("totalGST")))
                 dto1.t_quantityProperty = CStr(CDbl(mReader("totalQty")))
@@ -1435,7 +1431,7 @@ Public Class printDAOImpl
                 dto1.t_productProperty = mReader("t_staff")
                 dto1.t_profit_totalProperty = mReader("t_staffString")
                 dto1.t_quantity_totalProperty = mReader("t_orderID")
-                dto1.t_value_totalProperty = mReader("t_dsca").ToString.Replace("'", "''").Replace(vbNewLine, ",")
+                dto1.t_value_totalProperty = mReader("t_dsca").ToString.Replace(vbNewLine, ",")
                 dto1.t_profitProperty = CDbl(String.Format("{0:C}", CDbl(mReader("SoldFor"))))
                 dto1.t_quantityProperty = String.Format("{0:C}", CDbl(mReader("SellingPrice")))
 
