@@ -14,9 +14,9 @@ Public Class frmAppBookings
         frmMain.areThereNewAppBookings = 0
         Dim count As Integer
         Dim client As New iTakeOutWS.iTakeOutSoapClient()
-        ' One minute at most, the binding's default send timeout that frmMain's own check for app
-        ' bookings keeps: the form makes these calls on the UI thread.
-        client.InnerChannel.OperationTimeout = New TimeSpan(0, 1, 0)
+        ' The form makes these calls on the UI thread, so each waits at most the binding's send
+        ' timeout (App.config; one minute when it sets none), as frmMain's SMS button does.
+        client.InnerChannel.OperationTimeout = client.Endpoint.Binding.SendTimeout
         Dim bookings As New iTakeOutWS.ArrayOfBookings
         bookings = client.getBookings("YOUR_SHOP_ID", Common.Constants.iTakeOut)
         client.Close()
@@ -45,7 +45,7 @@ Public Class frmAppBookings
             Me.Location = New Point(0, 30)
         End If
         Dim client As New iTakeOutWS.iTakeOutSoapClient()
-        client.InnerChannel.OperationTimeout = New TimeSpan(0, 1, 0)
+        client.InnerChannel.OperationTimeout = client.Endpoint.Binding.SendTimeout
         Dim bookings As New iTakeOutWS.ArrayOfBookings
         bookings = client.getBookings("YOUR_SHOP_ID", Common.Constants.iTakeOut)
         client.Close()
@@ -232,7 +232,7 @@ Public Class frmAppBookings
 
     Private Sub btnNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNO.Click
         Dim client As New iTakeOutWS.iTakeOutSoapClient
-        client.InnerChannel.OperationTimeout = New TimeSpan(0, 1, 0)
+        client.InnerChannel.OperationTimeout = client.Endpoint.Binding.SendTimeout
         client.updateBooking("YOUR_SHOP_ID", Common.Constants.iTakeOut, bookingID, 2)
         client.Close()
         doRefreshBeforeClosing()
@@ -281,7 +281,7 @@ Public Class frmAppBookings
             Dim SQL As String = "insert into reservationTime (reservationID," & returnInsertSQL(newID)
             reserDAO.addReservationTime(SQL)
             Dim client As New iTakeOutWS.iTakeOutSoapClient()
-            client.InnerChannel.OperationTimeout = New TimeSpan(0, 1, 0)
+            client.InnerChannel.OperationTimeout = client.Endpoint.Binding.SendTimeout
             client.updateBooking("YOUR_SHOP_ID", Common.Constants.iTakeOut, bookingID, 1)
             client.Close()
         Else
