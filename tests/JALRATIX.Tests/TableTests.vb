@@ -132,9 +132,7 @@ Public Class TableTests
     Public Sub CustomerAddedAtTheLoyaltyBranchIsTheOneSentOn()
         Till.Run(Sub()
                      Dim m = Till.Main
-                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
-                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
-                     Try
+                     Till.AtTheLoyaltyBranch(False, Sub()
                          Till.Click(m.btnGetTakeaway)
                          ' The customer chosen first has no email.
                          m.populateCustomer("", newCustomer("Nora", "Noemail", "0400555666", "3 Bay St", "Coogee"))
@@ -146,9 +144,7 @@ Public Class TableTests
                          Till.ClearDialogs()
                          Till.Click(m.btnDoAddNewCustomer)
                          Assert.Contains(Till.Dialogs, Function(d) d.Contains("Order Up! has also been updated!"))
-                     Finally
-                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
-                     End Try
+                     End Sub)
                  End Sub)
     End Sub
 
@@ -157,12 +153,7 @@ Public Class TableTests
     Public Sub CustomerAddedWhileOrderUpIsDownIsChosen()
         Till.Run(Sub()
                      Dim m = Till.Main
-                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
-                     Dim proxy = Net.WebRequest.DefaultWebProxy
-                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
-                     ' Nothing listens on port 9: the web is out of reach.
-                     Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
-                     Try
+                     Till.AtTheLoyaltyBranch(True, Sub()
                          Till.Click(m.btnGetTakeaway)
                          Till.Click(m.btnMyCustomer)
                          Till.Click(m.btnAddNewCustomer)
@@ -172,10 +163,7 @@ Public Class TableTests
                          Till.Click(m.btnDoAddNewCustomer)
                          Assert.True(m.xPanel_AddCustomer.Location.X > 1000, Till.State())
                          Assert.Equal(CInt(Till.Scalar("select max(t_customerID) from customers where t_name = 'Owen'")), frmMain.customerID)
-                     Finally
-                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
-                         Net.WebRequest.DefaultWebProxy = proxy
-                     End Try
+                     End Sub)
                  End Sub)
     End Sub
 

@@ -68,6 +68,21 @@ Public Module Till
         Next
     End Sub
 
+    ''' <summary>Runs the steps with the business named as the loyalty branch (Peldenor's), which tells Order Up! of
+    ''' its customers; with webDown the web is out of reach (nothing listens on port 9).</summary>
+    Public Sub AtTheLoyaltyBranch(ByVal webDown As Boolean, ByVal steps As Action)
+        Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
+        Dim proxy = Net.WebRequest.DefaultWebProxy
+        JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
+        If webDown Then Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+        Try
+            steps()
+        Finally
+            JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
+            Net.WebRequest.DefaultWebProxy = proxy
+        End Try
+    End Sub
+
     ''' <summary>Runs the steps on the UI thread and rethrows what they throw.</summary>
     Public Sub Run(ByVal steps As Action)
         If uiThread Is Nothing Then

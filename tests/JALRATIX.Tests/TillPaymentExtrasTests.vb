@@ -430,12 +430,7 @@ Public Class TillPaymentExtrasTests
                      Call New DAO.Customer.CustomerDAOImpl().doRecharge(customer, 50, "Cash")
                      Till.ReloadCache()
                      Till.Login()
-                     Dim business = JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty
-                     Dim proxy = Net.WebRequest.DefaultWebProxy
-                     JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = "Peldenor's Pizza"
-                     ' Nothing listens on port 9: the web is out of reach.
-                     Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
-                     Try
+                     Till.AtTheLoyaltyBranch(True, Sub()
                          Till.Click(m.btnGetTakeaway)
                          m.updateCart(wrap, "", 0)
                          m.populateCustomer("", customer)
@@ -444,10 +439,7 @@ Public Class TillPaymentExtrasTests
                          Till.Click(m.btnLoyalty)
                          Assert.Equal(999, Till.Count("select t_stock from products where t_productID = @p0", wrap))
                          Assert.DoesNotContain(Till.Dialogs, Function(d) d.Contains("critical error"))
-                     Finally
-                         JALRATIX.Common.Constants.invoiceDTO.t_businessNameProperty = business
-                         Net.WebRequest.DefaultWebProxy = proxy
-                     End Try
+                     End Sub)
                  End Sub)
     End Sub
 End Class
