@@ -414,8 +414,9 @@ Partial Public Class frmAddReservation
         End If
 
 
-        ' The returned text is made only from the fixed strings above. t_hour and t_duration.Text
-        ' select a branch but are never copied into it.
+        ' The returned text is made only from the fixed strings above, and for 30 minutes from
+        ' the column name built from t_hour. t_duration.Text selects a branch but is never copied
+        ' into it.
         Return strSQL
     End Function
 
