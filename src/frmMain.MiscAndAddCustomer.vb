@@ -429,9 +429,7 @@ Partial Public Class frmMain
                     t_loyaltyID.Text = theCustomerDTO.t_loyaltyIDProperty
                 End If
 
-                ' If CDbl throws here, the Catch below leaves the discount and the account flag at
-                ' their DTO defaults, and addCustomer still runs.
-                theCustomerDTO.t_loyaltyDiscountProperty = CDbl(t_loyaltyDiscount.Text)
+                theCustomerDTO.t_loyaltyDiscountProperty = Val(t_loyaltyDiscount.Text)
                 theCustomerDTO.t_accountProperty = 1
             Catch ex As Exception
 

@@ -231,7 +231,7 @@ Partial Public Class frmMaintainCustomers
                 Else
                     t_loyaltyID.Text = theUpdatedCustomerDTO.t_loyaltyIDProperty
                 End If
-                theUpdatedCustomerDTO.t_loyaltyDiscountProperty = t_loyaltyDiscount.Text
+                theUpdatedCustomerDTO.t_loyaltyDiscountProperty = Val(t_loyaltyDiscount.Text)
                 If t_account.Checked = True Then
                     theUpdatedCustomerDTO.t_accountProperty = 1
                 Else

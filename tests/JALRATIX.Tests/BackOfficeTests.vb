@@ -303,12 +303,15 @@ Public Class BackOfficeTests
                         c.t_surname.Text = "Nguyen"
                         c.t_mobile.Text = "0411222333"
                         c.t_email.Text = "olivia@example.com"
+                        c.t_loyaltyDiscount.Text = ""
+                        c.t_account.Checked = True
                         Screens.Press(c.btnSave)
                         Assert.Equal("Added!", c.lblStatus.Text)
                         c.Close()
                         Dim customers As New JALRATIX.DAO.Customer.CustomerDAOImpl
                         Dim customer = customers.getCustomer(name, "Name / Phone Number", 0, 0).Single()
                         Assert.Equal("0411222333", customer.t_mobileProperty)
+                        Assert.Equal(1, customer.t_accountProperty)
 
                         Dim voucher = CStr(New Random().Next(10000000, 99999999))
                         Screens.Menu(back.AddVoucherToolStripMenuItem)

@@ -119,11 +119,13 @@ Public Class TableTests
                      Assert.Equal({"Oaks Ave", "Pittwater Rd"}, m.cboStreet.Items.Cast(Of String).OrderBy(Function(x) x).ToArray())
                      m.cboStreet.SelectedItem = "Oaks Ave"
                      m.t_no.Text = "12"
+                     m.t_loyaltyDiscount.Text = ""
                      Till.Click(m.btnDoAddNewCustomer)
                      Assert.Equal(customersBefore + 1, Till.Count("select count(*) from customers"))
                      Assert.Equal(CInt(Till.Scalar("select max(t_customerID) from customers where t_name = 'Adam' and t_surname = 'Added'")), frmMain.customerID)
                      Assert.Equal("Adam Added", m.btnMyCustomer.Text)
                      Assert.Equal("12 Oaks Ave ST|Dee Why 2099", CStr(Till.Scalar("select t_add1_1 + '|' + t_city_1 from customers where t_customerID = @p0", frmMain.customerID)))
+                     Assert.Equal(1, CInt(Till.Scalar("select t_account from customers where t_customerID = @p0", frmMain.customerID)))
                  End Sub)
     End Sub
 
