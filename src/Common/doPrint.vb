@@ -75,38 +75,39 @@ Namespace Common
 
         Public Shared Sub superFastReceiptPrint()
             Try
-                Dim cr0 As New printOrderSmall
+                Using cr0 As New printOrderSmall
 
-                cr0.SetDataSource(printReceipt_DTO)
+                    cr0.SetDataSource(printReceipt_DTO)
 
-                Dim linesText As TextObject
-                Dim Crd1prt As TextObject
-                Dim cr0dockerObject As FieldObject
-                linesText = cr0.ReportDefinition.ReportObjects("txt7")
-                ' Formula fields are addressed by position in the template: index 1 takes the item
-                ' lines and index 0 the prices, so reordering the template's formulas swaps them.
-                ' The text becomes a Crystal string literal. VB does not treat \r\n as an escape,
-                ' so the literal four characters become line feeds: "A\r\nB" turns into 'A' +
-                ' chr(10) + 'B'.
-                cr0.DataDefinition.FormulaFields(1).Text = "'" & printReceipt_DTO(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") & "'"
-                Crd1prt = cr0.ReportDefinition.ReportObjects("txt15")
-                cr0.DataDefinition.FormulaFields(0).Text = "'" & printReceipt_DTO(0).TheLinePriceProperty.Replace("\r\n", "' + chr(10) + '") & "'"
-                cr0dockerObject = cr0.ReportDefinition.ReportObjects("t_dockerOffer")
-                ' Quotes are doubled before the line-break replacement. In the other order the
-                ' quotes that replacement inserts would be doubled too, which would break the
-                ' formula.
-                cr0.DataDefinition.FormulaFields(2).Text = "'" & printReceipt_DTO(0).t_docketInformationProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") & "'"
-                ' A value of 0 hides the divider and the docket offer field by collapsing both to
-                ' zero width.
-                If printReceipt_DTO(0).t_lineVisibleProperty = 0 Then
-                    Dim cr0Line As LineObject
-                    cr0Line = cr0.ReportDefinition.ReportObjects("Line1")
-                    cr0Line.Right = 0
-                    cr0dockerObject.Width = 0
-                End If
+                    Dim linesText As TextObject
+                    Dim Crd1prt As TextObject
+                    Dim cr0dockerObject As FieldObject
+                    linesText = cr0.ReportDefinition.ReportObjects("txt7")
+                    ' Formula fields are addressed by position in the template: index 1 takes the item
+                    ' lines and index 0 the prices, so reordering the template's formulas swaps them.
+                    ' The text becomes a Crystal string literal. VB does not treat \r\n as an escape,
+                    ' so the literal four characters become line feeds: "A\r\nB" turns into 'A' +
+                    ' chr(10) + 'B'.
+                    cr0.DataDefinition.FormulaFields(1).Text = "'" & printReceipt_DTO(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") & "'"
+                    Crd1prt = cr0.ReportDefinition.ReportObjects("txt15")
+                    cr0.DataDefinition.FormulaFields(0).Text = "'" & printReceipt_DTO(0).TheLinePriceProperty.Replace("\r\n", "' + chr(10) + '") & "'"
+                    cr0dockerObject = cr0.ReportDefinition.ReportObjects("t_dockerOffer")
+                    ' Quotes are doubled before the line-break replacement. In the other order the
+                    ' quotes that replacement inserts would be doubled too, which would break the
+                    ' formula.
+                    cr0.DataDefinition.FormulaFields(2).Text = "'" & printReceipt_DTO(0).t_docketInformationProperty.Replace("'", "''").Replace("\r\n", "' + chr(10) + '") & "'"
+                    ' A value of 0 hides the divider and the docket offer field by collapsing both to
+                    ' zero width.
+                    If printReceipt_DTO(0).t_lineVisibleProperty = 0 Then
+                        Dim cr0Line As LineObject
+                        cr0Line = cr0.ReportDefinition.ReportObjects("Line1")
+                        cr0Line.Right = 0
+                        cr0dockerObject.Width = 0
+                    End If
 
-                ' One uncollated copy. Pages 0 to 0 means all pages in Crystal.
-                cr0.PrintToPrinter(1, False, 0, 0)
+                    ' One uncollated copy. Pages 0 to 0 means all pages in Crystal.
+                    cr0.PrintToPrinter(1, False, 0, 0)
+                End Using
             Catch ex As Exception
                 ' Every failure in this method lands here and shows the runtime install message,
                 ' then opens the download page. That includes an empty printReceipt_DTO failing at
@@ -221,107 +222,108 @@ Namespace Common
             Try
                 If printKitchenReceiptToBeUsed.Count > 0 Then
                     If printKitchenReceiptToBeUsed(0).TheLineProperty <> "" Then
-                        Dim cr0Kitchen As New printOrderSmallKitchen
+                        Using cr0Kitchen As New printOrderSmallKitchen
 
-                        cr0Kitchen.SetDataSource(printKitchenReceiptToBeUsed)
+                            cr0Kitchen.SetDataSource(printKitchenReceiptToBeUsed)
 
-                        Dim linesText As TextObject
-                        linesText = cr0Kitchen.ReportDefinition.ReportObjects("txt7")
-                        cr0Kitchen.DataDefinition.FormulaFields(0).Text = "'" & printKitchenReceiptToBeUsed(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") & "'"
+                            Dim linesText As TextObject
+                            linesText = cr0Kitchen.ReportDefinition.ReportObjects("txt7")
+                            cr0Kitchen.DataDefinition.FormulaFields(0).Text = "'" & printKitchenReceiptToBeUsed(0).TheLineProperty.Replace("\r\n", "' + chr(10) + '") & "'"
 
-                        ' restType 3 changes fonts only for the venues named below. Other
-                        ' businesses under restType 3 keep the template sizes.
-                        If restType = 3 Then
-                            Dim serverBKitchenObject As FieldObject
-                            Dim tNotesBKitchenObject As FieldObject
-                            Dim lineBGapKitchenObject As FieldObject
-                            Dim tDateBKitchenObject As FieldObject
-                            serverBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("ServerByProperty1")
-                            tNotesBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("TnotesProperty1")
-                            lineBGapKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("LineGapProperty1")
-                            tDateBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("TdateProperty1")
+                            ' restType 3 changes fonts only for the venues named below. Other
+                            ' businesses under restType 3 keep the template sizes.
+                            If restType = 3 Then
+                                Dim serverBKitchenObject As FieldObject
+                                Dim tNotesBKitchenObject As FieldObject
+                                Dim lineBGapKitchenObject As FieldObject
+                                Dim tDateBKitchenObject As FieldObject
+                                serverBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("ServerByProperty1")
+                                tNotesBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("TnotesProperty1")
+                                lineBGapKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("LineGapProperty1")
+                                tDateBKitchenObject = cr0Kitchen.ReportDefinition.ReportObjects("TdateProperty1")
 
-                            ' All four coffee objects take the item text's template size plus 5.5,
-                            ' whatever their own sizes are. For example, 10 becomes 15.5.
-                            Dim fontSizeAffected_dian_double As Double = linesText.Font.Size
-                            fontSizeAffected_dian_double = fontSizeAffected_dian_double + 5.5
+                                ' All four coffee objects take the item text's template size plus 5.5,
+                                ' whatever their own sizes are. For example, 10 becomes 15.5.
+                                Dim fontSizeAffected_dian_double As Double = linesText.Font.Size
+                                fontSizeAffected_dian_double = fontSizeAffected_dian_double + 5.5
 
-                            ' ToUpper makes the venue match case-insensitive against the
-                            ' upper-case names.
-                            If (invoiceDTO.t_businessNameProperty.ToUpper.Contains("DISTILLERY WOODFIRE") = True) Or (invoiceDTO.t_businessNameProperty.ToUpper.Contains("SHANGHAI NOOO DUMPLING CHAT") = True) Then
-                                If printerID = 0 Then 'Coffee
-                                    ' Style is forced to Regular under restType 3. The other
-                                    ' branches keep the template style.
-                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, linesText.Font.Unit))
-                                    tNotesBKitchenObject.ApplyFont(New Font(tNotesBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tNotesBKitchenObject.Font.Unit))
-                                    lineBGapKitchenObject.ApplyFont(New Font(lineBGapKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, lineBGapKitchenObject.Font.Unit))
-                                    tDateBKitchenObject.ApplyFont(New Font(tDateBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tDateBKitchenObject.Font.Unit))
-                                Else
+                                ' ToUpper makes the venue match case-insensitive against the
+                                ' upper-case names.
+                                If (invoiceDTO.t_businessNameProperty.ToUpper.Contains("DISTILLERY WOODFIRE") = True) Or (invoiceDTO.t_businessNameProperty.ToUpper.Contains("SHANGHAI NOOO DUMPLING CHAT") = True) Then
+                                    If printerID = 0 Then 'Coffee
+                                        ' Style is forced to Regular under restType 3. The other
+                                        ' branches keep the template style.
+                                        linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, linesText.Font.Unit))
+                                        tNotesBKitchenObject.ApplyFont(New Font(tNotesBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tNotesBKitchenObject.Font.Unit))
+                                        lineBGapKitchenObject.ApplyFont(New Font(lineBGapKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, lineBGapKitchenObject.Font.Unit))
+                                        tDateBKitchenObject.ApplyFont(New Font(tDateBKitchenObject.Font.Name, fontSizeAffected_dian_double, FontStyle.Regular, tDateBKitchenObject.Font.Unit))
+                                    Else
+                                        Dim fontSizeAffected_Others As Double = linesText.Font.Size
+                                        ' The offset is t_fontProperty minus 12 with no lower bound
+                                        ' here. A setting of 14 turns a 10-point template into 12, and
+                                        ' a setting of 10 turns it into 8.
+                                        Dim updateFontBy_Others As Integer = otherSettings.t_fontProperty - 12
+                                        fontSizeAffected_Others = fontSizeAffected_Others + updateFontBy_Others + 0
+                                        linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, FontStyle.Regular, linesText.Font.Unit))
+                                    End If
+                                End If
+                            Else
+                                If invoiceDTO.t_businessNameProperty.ToUpper.Contains("YOUNG MANDARIN") = True Then
+                                    Dim fontSizeAffected_double As Double = linesText.Font.Size
+                                    fontSizeAffected_double = fontSizeAffected_double + 6
+                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
+                                ElseIf invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALTEX") = True Then
+                                    ' This venue gets a fixed 10 points whatever the template size or
+                                    ' font setting.
+                                    Dim fontSizeAffected_double As Double = 10
+                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
+                                ElseIf otherSettings.t_fontProperty > 12 Then
                                     Dim fontSizeAffected_Others As Double = linesText.Font.Size
-                                    ' The offset is t_fontProperty minus 12 with no lower bound
-                                    ' here. A setting of 14 turns a 10-point template into 12, and
-                                    ' a setting of 10 turns it into 8.
                                     Dim updateFontBy_Others As Integer = otherSettings.t_fontProperty - 12
                                     fontSizeAffected_Others = fontSizeAffected_Others + updateFontBy_Others + 0
-                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, FontStyle.Regular, linesText.Font.Unit))
+                                    linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, linesText.Font.Style, linesText.Font.Unit))
                                 End If
                             End If
-                        Else
-                            If invoiceDTO.t_businessNameProperty.ToUpper.Contains("YOUNG MANDARIN") = True Then
-                                Dim fontSizeAffected_double As Double = linesText.Font.Size
-                                fontSizeAffected_double = fontSizeAffected_double + 6
-                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
-                            ElseIf invoiceDTO.t_businessNameProperty.ToUpper.Contains("CALTEX") = True Then
-                                ' This venue gets a fixed 10 points whatever the template size or
-                                ' font setting.
-                                Dim fontSizeAffected_double As Double = 10
-                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_double, linesText.Font.Style, linesText.Font.Unit))
-                            ElseIf otherSettings.t_fontProperty > 12 Then
-                                Dim fontSizeAffected_Others As Double = linesText.Font.Size
-                                Dim updateFontBy_Others As Integer = otherSettings.t_fontProperty - 12
-                                fontSizeAffected_Others = fontSizeAffected_Others + updateFontBy_Others + 0
-                                linesText.ApplyFont(New Font(linesText.Font.Name, fontSizeAffected_Others, linesText.Font.Style, linesText.Font.Unit))
-                            End If
-                        End If
 
-                        ' NETWORK or an empty setting leaves the printer stored in the template.
-                        If printerID = 0 Then
-                            If UCase(optionsDTO.T_printerNameProperty) <> "NETWORK" And UCase(optionsDTO.T_printerNameProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_printerNameProperty
-                            End If
-                        ElseIf printerID = 1 Then
-                            If UCase(optionsDTO.T_sentToPrinterBarProperty) <> "NETWORK" And UCase(optionsDTO.T_sentToPrinterBarProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterBarProperty
-                            End If
-                        ElseIf printerID = 2 Then
-                            If UCase(optionsDTO.T_sentToPrinterPizzaProperty) <> "NETWORK" And UCase(optionsDTO.T_sentToPrinterPizzaProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterPizzaProperty
-                            End If
-                        ElseIf printerID = 3 Then
-                            If UCase(optionsDTO.t_printerAProperty) <> "NETWORK" And UCase(optionsDTO.t_printerAProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerAProperty
-                            End If
-                        ElseIf printerID = 4 Then
-                            If UCase(optionsDTO.t_printerBProperty) <> "NETWORK" And UCase(optionsDTO.t_printerBProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerBProperty
-                            End If
-                        ElseIf printerID = 5 Then
-                            If UCase(optionsDTO.t_printerCProperty) <> "NETWORK" And UCase(optionsDTO.t_printerCProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerCProperty
-                            End If
-                        ElseIf printerID = 6 Then
-                            If UCase(optionsDTO.t_printerDProperty) <> "NETWORK" And UCase(optionsDTO.t_printerDProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerDProperty
-                            End If
-                        ElseIf printerID = 7 Then
-                            If UCase(optionsDTO.t_printerEProperty) <> "NETWORK" And UCase(optionsDTO.t_printerEProperty) <> "" Then
-                                cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerEProperty
-                            End If
-                        ElseIf printerID = -1 Then
+                            ' NETWORK or an empty setting leaves the printer stored in the template.
+                            If printerID = 0 Then
+                                If UCase(optionsDTO.T_printerNameProperty) <> "NETWORK" And UCase(optionsDTO.T_printerNameProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_printerNameProperty
+                                End If
+                            ElseIf printerID = 1 Then
+                                If UCase(optionsDTO.T_sentToPrinterBarProperty) <> "NETWORK" And UCase(optionsDTO.T_sentToPrinterBarProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterBarProperty
+                                End If
+                            ElseIf printerID = 2 Then
+                                If UCase(optionsDTO.T_sentToPrinterPizzaProperty) <> "NETWORK" And UCase(optionsDTO.T_sentToPrinterPizzaProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterPizzaProperty
+                                End If
+                            ElseIf printerID = 3 Then
+                                If UCase(optionsDTO.t_printerAProperty) <> "NETWORK" And UCase(optionsDTO.t_printerAProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerAProperty
+                                End If
+                            ElseIf printerID = 4 Then
+                                If UCase(optionsDTO.t_printerBProperty) <> "NETWORK" And UCase(optionsDTO.t_printerBProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerBProperty
+                                End If
+                            ElseIf printerID = 5 Then
+                                If UCase(optionsDTO.t_printerCProperty) <> "NETWORK" And UCase(optionsDTO.t_printerCProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerCProperty
+                                End If
+                            ElseIf printerID = 6 Then
+                                If UCase(optionsDTO.t_printerDProperty) <> "NETWORK" And UCase(optionsDTO.t_printerDProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerDProperty
+                                End If
+                            ElseIf printerID = 7 Then
+                                If UCase(optionsDTO.t_printerEProperty) <> "NETWORK" And UCase(optionsDTO.t_printerEProperty) <> "" Then
+                                    cr0Kitchen.PrintOptions.PrinterName = optionsDTO.t_printerEProperty
+                                End If
+                            ElseIf printerID = -1 Then
 
-                        End If
-                        ' One uncollated copy with page range 0 to 2.
-                        cr0Kitchen.PrintToPrinter(1, False, 0, 2)
+                            End If
+                            ' One uncollated copy with page range 0 to 2.
+                            cr0Kitchen.PrintToPrinter(1, False, 0, 2)
+                        End Using
                     End If
                 End If
             Catch ex As Exception
@@ -353,11 +355,12 @@ Namespace Common
         ''' </summary>
         Public Shared Function printTyroSignature(ByVal theText As List(Of productDTO)) As Integer
             Try
-                Dim cr0 As New tyroReceipt
+                Using cr0 As New tyroReceipt
 
-                cr0.SetDataSource(theText)
+                    cr0.SetDataSource(theText)
 
-                cr0.PrintToPrinter(1, False, 0, 2)
+                    cr0.PrintToPrinter(1, False, 0, 2)
+                End Using
             Catch ex As Exception
 
             End Try
@@ -370,28 +373,29 @@ Namespace Common
         ''' </summary>
         Public Shared Function printToZebraPrinter(ByVal theList As List(Of printOrderSmallDTO), ByVal printerID As Integer) As Integer
             Try
-                Dim crZebra As New printToZebra
-                crZebra.SetDataSource(theList)
+                Using crZebra As New printToZebra
+                    crZebra.SetDataSource(theList)
 
-                If printerID = 0 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.T_printerNameProperty
-                ElseIf printerID = 1 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterBarProperty
-                ElseIf printerID = 2 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterPizzaProperty
-                ElseIf printerID = 3 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.t_printerAProperty
-                ElseIf printerID = 4 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.t_printerBProperty
-                ElseIf printerID = 5 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.t_printerCProperty
-                ElseIf printerID = 6 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.t_printerDProperty
-                ElseIf printerID = 7 Then
-                    crZebra.PrintOptions.PrinterName = optionsDTO.t_printerEProperty
-                End If
+                    If printerID = 0 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.T_printerNameProperty
+                    ElseIf printerID = 1 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterBarProperty
+                    ElseIf printerID = 2 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.T_sentToPrinterPizzaProperty
+                    ElseIf printerID = 3 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.t_printerAProperty
+                    ElseIf printerID = 4 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.t_printerBProperty
+                    ElseIf printerID = 5 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.t_printerCProperty
+                    ElseIf printerID = 6 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.t_printerDProperty
+                    ElseIf printerID = 7 Then
+                        crZebra.PrintOptions.PrinterName = optionsDTO.t_printerEProperty
+                    End If
 
-                crZebra.PrintToPrinter(1, False, 0, 2)
+                    crZebra.PrintToPrinter(1, False, 0, 2)
+                End Using
             Catch ex As Exception
 
             End Try
