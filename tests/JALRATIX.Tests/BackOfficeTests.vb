@@ -391,6 +391,39 @@ Public Class BackOfficeTests
                     End Sub)
     End Sub
 
+    ''' <summary>frmStaffClockReport on a month-first setting (en-US) for the 20th: the midnight re-clock-in and the
+    ''' 11:59 PM clock-out are in, a 22.50 wage is paid exactly, and the admin's empty wage drops no later staff.</summary>
+    <Fact>
+    Public Sub ClockInReportKeepsMidnightFractionalWageAndLaterStaff()
+        Screens.Run(Sub()
+                        Dim back = Enter()
+                        Dim dao As New staffDAOImpl
+                        Dim name = Db.Unique("Barista")
+                        dao.addStaff(New staffDTO With {.t_nameProperty = name, .t_positionProperty = "Bar", .T_passProperty = New Random().Next(800000, 899999), .t_wagesProperty = 22.5})
+                        Dim day As New Date(2019, 5, 20)
+                        Dim clock = Sub(who As String, at As Date, inOut As Integer) Screens.Rows("insert into staffClockInOut (t_staffID, t_staffName, t_date, t_in_out) values (@p0, @p1, @p2, @p3)", dao.getStaffID(who), who, at, inOut)
+                        clock("Admin", day.AddHours(10), 1)
+                        clock(name, day, 1)
+                        clock(name, day.AddHours(2), 2)
+                        clock(name, day.AddHours(22), 1)
+                        clock(name, day.AddDays(1).AddMilliseconds(-3), 2)
+                        Screens.Menu(back.ExportClockInToolStripMenuItem)
+                        Dim f = Screens.Forms.frmStaffClockReport
+                        Dim shop = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                        Try
+                            f.dateFrom.Value = day
+                            f.dateUntil.Value = day
+                            Dim rows = f.beforeExport().Where(Function(r) r.Surname = name.Substring(8)).ToList()
+                            Assert.Contains(rows, Function(r) r.Time_In = "12:00 AM" AndAlso r.Wages = "$45.00")
+                            Assert.Contains(rows, Function(r) r.Time_Out = "11:59 PM")
+                        Finally
+                            Threading.Thread.CurrentThread.CurrentCulture = shop
+                            f.Close()
+                        End Try
+                    End Sub)
+    End Sub
+
     ''' <summary>frmSearch (Order > View), option "Customer Name": the customer's order is listed, another customer's is not.</summary>
     <Fact>
     Public Sub OrderIsFoundByCustomerName()

@@ -790,8 +790,8 @@ Public Class staffDAOImpl
             Dim dateFormat As Integer = datetime808.getSQLDate("DECLARE @dt DATETIME SET @dt = '1/31/2011' SELECT @dt as test")
             Dim fromDate1 As String = ""
             Dim toDate1 As String = ""
-            Dim fromDate As Date = CDate(day1from & "/" & month1from & "/" & year1from)
-            Dim toDate As Date = CDate(day1to & "/" & month1to & "/" & year1to)
+            Dim fromDate As Date = New Date(year1from, month1from, day1from)
+            Dim toDate As Date = New Date(year1to, month1to, day1to)
             If dateFormat = 1 Then
                 fromDate1 = month1from & "/" & day1from & "/" & year1from
                 toDate1 = month1to & "/" & day1to & "/" & year1to
@@ -985,7 +985,7 @@ Public Class staffDAOImpl
     End Function
     Public Function getStaffClockReport(ByVal fromDate As String, ByVal toDate As String) As List(Of DTO.Staff.staffClockDTO)
         Dim searchString As String = ""
-        searchString = "select (select t_wages from staff where t_staffID = S.t_staffID) as t_wages, isnull(t_staffID, '0') as t_staffID, isnull(t_staffName, '') as t_staffName, t_date, isnull(t_in_out, '0') as t_in_out from staffClockInOut S where t_date between '" & fromDate & " 0:0:1 AM' and '" & toDate & " 11:59:59 PM' order by t_staffID asc, ID asc"
+        searchString = "select isnull((select t_wages from staff where t_staffID = S.t_staffID), '0') as t_wages, isnull(t_staffID, '0') as t_staffID, isnull(t_staffName, '') as t_staffName, t_date, isnull(t_in_out, '0') as t_in_out from staffClockInOut S where t_date between '" & fromDate & " 00:00:00.000' and '" & toDate & " 23:59:59.997' order by t_staffID asc, ID asc"
         Dim objCmd As SqlCommand = New SqlCommand(searchString, DBConnection)
         Dim theList As List(Of DTO.Staff.staffClockDTO) = New List(Of DTO.Staff.staffClockDTO)
         Dim armyReport As DTO.Staff.staffClockDTO
@@ -1010,7 +1010,7 @@ Public Class staffDAOImpl
                     armyReport.t_staffNameProperty = CStr(objDr.Item("t_staffName"))
                     armyReport.Surname = ""
                 End If
-                armyReport.Wages = CInt(objDr.Item("t_wages"))
+                armyReport.Wages = CDbl(objDr.Item("t_wages"))
                 theList.Add(armyReport)
             End While
         Catch ex As Exception
